@@ -1,0 +1,256 @@
+Imports NEGGeneral
+Imports Janus.Windows.ButtonBar
+Imports DevExpress.XtraGrid.Views.Grid
+Imports System.Windows.Forms
+
+Partial Public Class Agenda_T_Comunicacion
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Moves the appointment by rewriting its date to the day being viewed. The row keeps its id,
+    ''' so no copy is made.
+    ''' </summary>
+    Private Sub CortarCita()
+        Try
+            ' Doubling single quotes keeps the date inside one SQL literal.
+            NEGFichas.EjecutarSQL(" UPDATE AGEDIARIO SET Fecha= '" & Replace(DiaActual, "'", "''") & " ' WHERE IDAGEDIARIO=" & idCitaCopiar & " ", General.tipoAcceso.IUD)
+            ' Reload first, because the colouring works on the rows that were just loaded.
+            CargarCitasDiaActual()
+            ColoreaCitas(GVCitas)
+            ColoreaCitas(GVCitasAnt)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "CortarCita", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnEditar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEditar.Click
+        EditarCita(False)
+    End Sub
+    Private Sub TBtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
+        Try
+            ' The RowCount check stops a delete from acting on IdCitaActual when the grid is
+            ' empty.
+            If GVCitas.RowCount > 0 AndAlso MessageBox.Show("Se va a eliminar la cita, ¿ desea continuar ?", "Eliminar cita", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                EliminarCita(IdCitaActual)
+            End If
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnEliminar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
+        ' Calendario must have at least one selected date. The first one is passed as a
+        ' culture-formatted short date.
+        Dim AgendaCreaDS As New Agenda_F_Comunicacion(Calendario.SelectedDates(0).ToShortDateString(), IdUsuarioAgenda, aplicacion)
+        Try
+            AgendaCreaDS.Nuevo = True
+            AgendaCreaDS.WindowState = FormWindowState.Normal
+            AgendaCreaDS.StartPosition = FormStartPosition.CenterScreen
+            AgendaCreaDS.ocultarGrupos(aplicacion)
+            AgendaCreaDS.ShowDialog()
+            ' Reloads after the modal dialog closes, whether or not anything was saved.
+            CargarCitasDiaActual()
+            ColoreaCitas(GVCitas)
+            ColoreaCitas(GVCitasAnt)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnNuevo_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnCopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCopiar.Click
+        Try
+            ' Only the id is kept; pasting works from it later.
+            idCitaCopiar = IdCitaActual
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnCopiar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnCortar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCortar.Click
+        Try
+            idCitaCopiar = IdCitaActual
+            ' Marks the pending paste as a move rather than a copy.
+            cortar = True
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnCortar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnPegar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnPegar.Click
+        Try
+            PegarCita()
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnPegar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnFinalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnFinalizar.Click
+        Try
+            FinalizarCita()
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnPegar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnConfirmar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnConfirmar.Click
+        Try
+            ' Confirming also marks the appointment as read. Only the row for this staff member in
+            ' RLAgePer changes. The grid is not reloaded here.
+            cadenaSQL = "UPDATE RLAgePer SET Confirmado=1, Leido=1 WHERE IDAGEDIARIO=" & IdCitaActual & " AND idPersonal=" & IdPersonalAgenda & ""
+            NEGFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.IUD)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnConfirmar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Sets the end date to the day being viewed, not to today. Errors go to the caller's handler,
+    ''' since there is no Try here.
+    ''' </summary>
+    Private Sub FinalizarCita()
+        'Finalizamos la cita
+        cadenaSQL = "UPDATE AGEDIARIO SET FECFIN='" & Replace(DiaActual, "'", "''") & "' WHERE IDAGEDIARIO=" & IdCitaActual & ""
+        NEGFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.IUD)
+    End Sub
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        Try
+            ' Shows the legend for the current staff member as a modal dialog.
+            Dim formLeyenda As New PerLeyenda(IdPersonalAgenda)
+            formLeyenda.ShowDialog()
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "KryptonButton1_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnLeido_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnLeido.Click
+        Try
+            ' Marks the appointment as read only for the staff member this agenda belongs to.
+            cadenaSQL = "UPDATE RLAgePer SET Leido=1 WHERE IDAGEDIARIO=" & IdCitaActual & " AND idPersonal=" & IdPersonalAgenda & ""
+            NEGFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.IUD)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnLeido_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub BntRelaciones_ItemClick(ByVal sender As System.Object, ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) Handles BntRelaciones.ItemClick
+        Try
+            ' Only items in the PERSONAL group (any case) get the menu. The item's back colour
+            ' encodes its status: LightSkyBlue is confirmed, LightGreen is read, LightSalmon is
+            ' unread. Any other colour shows nothing.
+            If e.Item.Group.Text.ToUpper = "PERSONAL" Then
+                Select Case e.Item.FormatStyle.BackColor
+                    Case Drawing.Color.LightSkyBlue
+                        ContextMenu.Items(0).Text = "Confirmado"
+                        ContextMenu.Visible = True
+                        ContextMenu.Show(System.Windows.Forms.Control.MousePosition.X, System.Windows.Forms.Control.MousePosition.Y)
+
+                    Case Drawing.Color.LightGreen
+                        ContextMenu.Items(0).Text = "Leido"
+                        ContextMenu.Visible = True
+                        ContextMenu.Show(System.Windows.Forms.Control.MousePosition.X, System.Windows.Forms.Control.MousePosition.Y)
+
+                    Case Drawing.Color.LightSalmon
+                        ContextMenu.Items(0).Text = "Sin leer"
+                        ContextMenu.Visible = True
+                        ContextMenu.Show(System.Windows.Forms.Control.MousePosition.X, System.Windows.Forms.Control.MousePosition.Y)
+                End Select
+            End If
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "BntRelaciones_ItemClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    Private Sub TBtnHecho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnHecho.Click
+        Try
+            ' The caption holds the toggle state, so it must stay "Hecho" or "Rehacer" for this
+            ' test to work.
+            If TBtnHecho.Text.ToUpper = "HECHO" Then
+                cadenaSQL = "UPDATE RLAgePer SET Hecho=1 WHERE IDAGEDIARIO=" & IdCitaActual & " AND idPersonal=" & IdPersonalAgenda & ""
+                NEGFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.IUD)
+                CargarCitasDiaActual()
+                ' Only GVCitas is recoloured here; GVCitasAnt keeps its old colours.
+                ColoreaCitas(GVCitas)
+                TBtnHecho.Text = "Rehacer"
+                ' Widened to fit the longer caption "Rehacer"; the else branch restores the width
+                ' for "Hecho".
+                TBtnHecho.Width = 65
+            Else
+                cadenaSQL = "UPDATE RLAgePer SET Hecho=0 WHERE IDAGEDIARIO=" & IdCitaActual & " AND idPersonal=" & IdPersonalAgenda & ""
+                NEGFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.IUD)
+                CargarCitasDiaActual()
+                ColoreaCitas(GVCitas)
+                TBtnHecho.Text = "Hecho"
+                TBtnHecho.Width = 57
+            End If
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnHecho_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Counts rows before the reload so new arrivals can be measured. Both counts subtract 1, so
+    ''' the offsets cancel: 5 rows before and 7 after gives "Tiene 2 citas nuevas". The notice fires
+    ''' whenever the count differs, not only when it grows.
+    ''' </summary>
+    Private Sub Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer.Tick
+        Dim cantidadFilas As Integer = GVCitas.RowCount - 1
+        CargarCitasDiaActual()
+        If Not cantidadFilas = GVCitas.RowCount - 1 Then
+            ' The tray icon is shown only while a notice is up; the BalloonTipClosed handler hides
+            ' it again.
+            NotifyIcon.Visible = True
+            NotifyIcon.Icon = Me.Icon
+            NotifyIcon.BalloonTipIcon = ToolTipIcon.Info
+            NotifyIcon.BalloonTipText = "Tiene " & (GVCitas.RowCount - 1 - cantidadFilas) & " citas nuevas"
+            NotifyIcon.BalloonTipTitle = "Agenda"
+            NotifyIcon.ShowBalloonTip(6000)
+        End If
+    End Sub
+
+    Private Sub NotifyIcon_BalloonTipClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon.BalloonTipClosed
+        NotifyIcon.Visible = False
+    End Sub
+    Private Sub cargarGruposButtonBar()
+        Try
+            ' The match ignores case. Any other application name adds no extra groups.
+            Select Case aplicacion.ToUpper
+                Case "ERPCODE"
+                    BntRelaciones.Groups.Add(New Janus.Windows.ButtonBar.ButtonBarGroup)
+                    BntRelaciones.Groups.Add(New Janus.Windows.ButtonBar.ButtonBarGroup)
+                    BntRelaciones.Groups.Add(New Janus.Windows.ButtonBar.ButtonBarGroup)
+
+                    ' Groups 0 to 2 must already exist, since new groups are appended and index 3
+                    ' has to be the first one added here. A second call would append more groups,
+                    ' and these indexes would then point at the earlier ones.
+                    BntRelaciones.Groups(3).Key = "Clientes"
+                    BntRelaciones.Groups(3).Text = "Clientes"
+
+                    BntRelaciones.Groups(4).Key = "Proyectos"
+                    BntRelaciones.Groups(4).Text = "Proyectos"
+
+                    BntRelaciones.Groups(5).Key = "Proveedores"
+                    BntRelaciones.Groups(5).Text = "Proveedores"
+
+                    For i As Integer = 3 To 5
+                        With BntRelaciones.Groups(i)
+                            .FormatStyle.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                            .ItemsFormatStyle.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+                            .TextAlignment = Alignment.Near
+                            .View = ButtonBarView.LargeIcons
+                        End With
+                    Next
+                Case "NOVAGOLD"
+                    BntRelaciones.Groups.Add(New Janus.Windows.ButtonBar.ButtonBarGroup)
+                    ' Each group is added before it is indexed, so Groups(3) exists when its Key
+                    ' is set.
+                    BntRelaciones.Groups(3).Key = "Residentes"
+                    BntRelaciones.Groups(3).Text = "Residentes"
+
+                    BntRelaciones.Groups.Add(New Janus.Windows.ButtonBar.ButtonBarGroup)
+
+                    BntRelaciones.Groups(4).Key = "Proveedores"
+                    BntRelaciones.Groups(4).Text = "Proveedores"
+
+                    For i As Integer = 3 To 4
+                        With BntRelaciones.Groups(i)
+                            .FormatStyle.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                            .ItemsFormatStyle.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+                            .TextAlignment = Alignment.Near
+                            .View = ButtonBarView.LargeIcons
+                        End With
+                    Next
+            End Select
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "cargarGruposButtonBar", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+End Class

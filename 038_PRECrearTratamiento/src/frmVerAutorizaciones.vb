@@ -1,0 +1,81 @@
+Imports NEGFichas.General
+Imports NEGGeneral.General
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+
+
+Public Class frmVerAutorizaciones
+
+    Dim idTratamiento As Integer
+    Dim NGFicha As New NEGFichas.General
+
+    Public Sub New(ByVal pIdTratamiento As Integer)
+        InitializeComponent()
+        idTratamiento = pIdTratamiento
+    End Sub
+
+
+    Private Sub frmVerAutorizaciones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+
+            GCCitas.DataSource = NGFicha.EjecutarSelect("SELECT   idTraAutorizacion, " & _
+                             "FechaAutorizacion, NumSesiones " & _
+                             "FROM     TraAutorizacion " & _
+                             "WHERE   (idTraAutorizacion = " & idTratamiento & ") ", tipoAcceso.ficha)
+            ' Column 0 is idTraAutorizacion only while it stays first in the SELECT list.
+            GVCitas.Columns(0).Visible = False
+
+            GVCitas.BestFitColumns()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+   
+    Private Sub btnEliminarAutorizacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminarAutorizacion.Click
+        Try
+            Dim dtTemp As DataTable
+            Dim totalTra As Integer
+
+            ' With no focused row, the cell value is Nothing and ToString throws, so the Catch
+            ' ends the handler without any message.
+            totalTra = CInt(GVCitas.GetFocusedRowCellValue("NumSesiones").ToString)
+
+            If GVCitas.GetFocusedRowCellValue("idTraAutorizacion").ToString <> "" Then
+                If MsgBox("¿Esta seguro que desea eliminar la autorizacion?", MsgBoxStyle.YesNo, "Eliminar Autorizacion") = MsgBoxResult.Yes Then
+                    dtTemp = New DataTable
+                    dtTemp = NGFicha.EjecutarSelect("SELECT   COUNT(*) AS Total " & _
+                                "FROM     AgeCita " & _
+                                "WHERE   (idTipAgecita = 2 " & _
+                                " 	OR idTipAgecita = 4 " & _
+                                " 	OR idTipAgecita = 7) " & _
+                                "GROUP BY idTratamiento, Confirmar " & _
+                                "HAVING   (idTratamiento = " & idTratamiento & ") " & _
+                                " AND (Confirmar = 0) ", tipoAcceso.ficha)
+                    ' The grouped query returns no row, not a zero count, when the treatment has
+                    ' no unconfirmed appointments, so the check is skipped then.
+                    If dtTemp.Rows.Count > 0 Then
+                        ' Sessions may not exceed the unconfirmed appointments: 5 sessions against
+                        ' 3 unconfirmed shows the message, 5 against 5 passes.
+                        If totalTra > CInt(dtTemp.Rows(0)("Total").ToString) Then
+                            MsgBox("No tiene suficientes citas sin confirmar para poder eliminar la autorizacion." & vbCrLf & _
+                              "  Si quiere eliminar está autorizacion, vaya a la agenda y quite la marca de CONFIRMADA a las citas que quiera eliminar", MsgBoxStyle.Information, "Autorizaciones")
+                        Else
+
+
+                        End If
+
+                    End If
+
+                End If
+
+            End If
+
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class EntFacturable_F_General
+    Inherits PREFormFicha.FormFicha
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class HistoriaClinica_F_General
+    Inherits PREFormFicha.FormFicha
+
+    Friend WithEvents chkhistratamientofarmacologico_15 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents chkhistratamientofarmacologico_11 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents txthistratamientofarmacologico_16 As CLPTextBox.TextBoxEx
+    Friend WithEvents txthistratamientofarmacologico_12 As CLPTextBox.TextBoxEx
+    Friend WithEvents Label3 As CLPLabel.LabelEx
+    Friend WithEvents Label2 As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_19 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx201 As CLPLabel.LabelEx
+    Friend WithEvents chkhistratamientofarmacologico_23 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents chkhistratamientofarmacologico_22 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents LabelVisadoUlt As CLPLabel.LabelEx
+    Friend WithEvents LabelVisadoFin As CLPLabel.LabelEx
+    Friend WithEvents LabelVisadoIni As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_26 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents txthistratamientofarmacologico_24 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents BtnBuscarEpisodioClinico_medico As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnBuscarDiagCie10_medico As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnBuscarMedicamento As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Btnhisdiagnosticomedico As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txthistratamientofarmacologico_4 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx167 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx222 As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_30 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx221 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx220 As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_29 As CLPTextBox.TextBoxEx
+    Friend WithEvents txthistratamientofarmacologico_28 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx219 As CLPLabel.LabelEx
+    Friend WithEvents txthisdiagnosticomedico_9 As CLPTextBox.TextBoxEx
+    Friend WithEvents txthisdiagnosticomedico_8 As CLPTextBox.TextBoxEx
+    Friend WithEvents chkhistratamientofarmacologico_13 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents txthistratamientofarmacologico_14 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelMerienda As CLPLabel.LabelEx
+    Friend WithEvents LabelEx204 As CLPLabel.LabelEx
+    Friend WithEvents cmbhistratamientofarmacologico_31 As CLPComboBox.ComboBoxEx
+    Friend WithEvents txthistratamientofarmacologico_27 As CLPTextBox.TextBoxEx
+    Friend WithEvents chkhistratamientofarmacologico_17 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents txthistratamientofarmacologico_18 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelAlAcostarse As CLPLabel.LabelEx
+    Friend WithEvents BtnBuscarEpisodioClinico_tratamientofarmacologico As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx166 As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_32 As CLPTextBox.TextBoxEx
+    Friend WithEvents btnCalcularFecha As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LabelEx218 As CLPLabel.LabelEx
+    Friend WithEvents txthistratamientofarmacologico_33 As CLPTextBox.TextBoxEx
+    Friend WithEvents txthistratamientofarmacologico_25 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents RectangleShape21 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents CMAviso As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolSMItemAviso As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RectangleShape28 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents CMTest As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMNorton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMBarthel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMMec35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BtnAvisos As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx186 As CLPLabel.LabelEx
+
+End Class
