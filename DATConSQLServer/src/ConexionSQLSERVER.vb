@@ -4,7 +4,7 @@ Imports System.IO
 
 Public Class ConexionSQLSERVER
 
-    ' Los enums de NEGGeneral y NEGGeneralAdvGrid llegan por su valor: 0 texto SQL, 1 y 3 procedimiento, 4 nombre de tabla.
+    ' Los enums de NEGGeneral y NEGGeneralAdvGrid llegan por su valor: 1 y 3 procedimiento, 4 nombre de tabla, el resto texto SQL.
     Public Enum tipoConsulta
         S = 0
         SQL = 0
@@ -84,7 +84,7 @@ Public Class ConexionSQLSERVER
     End Sub
 
     ''' <summary>
-    ''' Texto SQL, procedimiento con los parámetros pendientes (se vacían después) o todas las filas de una tabla.
+    ''' Texto SQL, procedimiento o todas las filas de una tabla; lleva los parámetros pendientes y los vacía.
     ''' </summary>
     Public Function CargarDataTable(ByVal sql As String, ByVal tipo As tipoConsulta, ByVal acceso As tipoAcceso) As DataTable
         Dim dt As New DataTable
@@ -93,10 +93,10 @@ Public Class ConexionSQLSERVER
                 Select Case CInt(tipo)
                     Case 1, 3
                         cmd.CommandType = CommandType.StoredProcedure
-                        cmd.Parameters.AddRange(Parametros.ToArray)
                     Case tipoConsulta.FormCombo
                         cmd.CommandText = "SELECT * FROM " & sql
                 End Select
+                cmd.Parameters.AddRange(Parametros.ToArray)
                 Dim da As New SqlDataAdapter(cmd)
                 da.Fill(dt)
             Finally
@@ -119,8 +119,14 @@ Public Class ConexionSQLSERVER
 
     Public Sub EjecutarSQL(ByVal sql As String, ByVal acceso As tipoAcceso)
         Using cn As New SqlConnection(CadenaConexion(acceso)), cmd As New SqlCommand(sql, cn)
-            cn.Open()
-            cmd.ExecuteNonQuery()
+            Try
+                cmd.Parameters.AddRange(Parametros.ToArray)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                cmd.Parameters.Clear()
+                Parametros.Clear()
+            End Try
         End Using
     End Sub
 
