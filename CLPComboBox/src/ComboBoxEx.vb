@@ -1,0 +1,114 @@
+' The program's combo box: CbTipoTexto filters and changes what is typed in it, CbBuscarEntidad names the table
+' its rows come from (id<entidad>/des<entidad>), and the *Disabled colours show while it is disabled.
+Public Class ComboBoxEx
+    Inherits ComboBox
+
+    ' What the combo lets be typed; every spelling the forms use. Normal (0) lets everything through.
+    Public Enum TipTexto
+        Normal
+        Aleatorio
+        Alfabetico
+        AlfaNumerico
+        Alfanumericos
+        Cadena
+        Descripcion
+        Descriptivo
+        Entero
+        EnValores
+        Letras
+        Maiscula
+        Mayuscula
+        Mayusculas
+        Minuscula
+        Ninguno
+        Numerico
+        NumerosEnteros
+        Otro
+        Self
+        SinTilde
+        SoloTexto
+        Text
+        Texto
+        TipTexto
+        Todos
+        T_Mayusculas
+        Valor
+    End Enum
+
+    Private _fondo, _letra As Color
+    Private _backColorDisabled, _foreColorDisabled As Color
+    Private _buscarEntidad As String = ""
+
+    Public Property CbTipoTexto As TipTexto
+    Public Property CbBuscarPosicion As Integer
+    Public Property CbTabla As Object
+
+    Public Property CbBuscarEntidad As String
+        Get
+            Return _buscarEntidad
+        End Get
+        Set(ByVal value As String)
+            _buscarEntidad = If(value, "")
+        End Set
+    End Property
+
+    Public Property BackColorDisabled As Color
+        Get
+            Return _backColorDisabled
+        End Get
+        Set(ByVal value As Color)
+            _backColorDisabled = value
+            Pintar()
+        End Set
+    End Property
+
+    Public Property ForeColorDisabled As Color
+        Get
+            Return _foreColorDisabled
+        End Get
+        Set(ByVal value As Color)
+            _foreColorDisabled = value
+            Pintar()
+        End Set
+    End Property
+
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        Dim c As Char = e.KeyChar
+        If Not Char.IsControl(c) Then
+            Select Case CbTipoTexto
+                Case TipTexto.Maiscula, TipTexto.Mayuscula, TipTexto.Mayusculas, TipTexto.T_Mayusculas
+                    e.KeyChar = Char.ToUpper(c)
+                Case TipTexto.Minuscula
+                    e.KeyChar = Char.ToLower(c)
+                Case TipTexto.Entero, TipTexto.Numerico, TipTexto.NumerosEnteros
+                    e.Handled = Not Char.IsDigit(c)
+                Case TipTexto.Letras, TipTexto.Alfabetico, TipTexto.SoloTexto
+                    e.Handled = Not (Char.IsLetter(c) OrElse c = " "c)
+                Case TipTexto.AlfaNumerico, TipTexto.Alfanumericos
+                    e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
+            End Select
+        End If
+        MyBase.OnKeyPress(e)
+    End Sub
+
+    Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
+        MyBase.OnEnabledChanged(e)
+        Pintar()
+    End Sub
+
+    ' While disabled the combo shows the *Disabled colours; its own colours come back when it is enabled.
+    Private Sub Pintar()
+        If Not Enabled Then
+            If _fondo.IsEmpty Then
+                _fondo = BackColor
+                _letra = ForeColor
+            End If
+            If Not _backColorDisabled.IsEmpty Then BackColor = _backColorDisabled
+            If Not _foreColorDisabled.IsEmpty Then ForeColor = _foreColorDisabled
+        ElseIf Not _fondo.IsEmpty Then
+            BackColor = _fondo
+            ForeColor = _letra
+            _fondo = Color.Empty
+        End If
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+' The program's label: a Windows Forms Label.
+Public Class LabelEx
+    Inherits Label
+End Class
