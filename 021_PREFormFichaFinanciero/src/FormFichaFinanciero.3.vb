@@ -508,15 +508,15 @@ Partial Public Class FormFichaFinanciero
 
             For Each con As Object In JTab.TabPages.Item(tablaRel).ControlS
 
-                If TypeOf con Is BRIMERATextBox.TextBoxEx Then
+                If TypeOf con Is CLPTextBox.TextBoxEx Then
                     ' Tag 0 marks the related record's own id box and Tag 1 the parent id box.
                     ' Other tags are left unchanged.
-                    Select Case CType(con, BRIMERATextBox.TextBoxEx).Tag
+                    Select Case CType(con, CLPTextBox.TextBoxEx).Tag
                         Case 0
-                            CType(con, BRIMERATextBox.TextBoxEx).Text = idTablaRel
+                            CType(con, CLPTextBox.TextBoxEx).Text = idTablaRel
 
                         Case 1 'campo txtPadre
-                            CType(con, BRIMERATextBox.TextBoxEx).Text = idTabla
+                            CType(con, CLPTextBox.TextBoxEx).Text = idTabla
 
                     End Select
 
