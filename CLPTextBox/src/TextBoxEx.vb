@@ -7,7 +7,7 @@ Public Class TextBoxEx
     Inherits TextBox
 
     Private _tipo As TipTexto
-    Private _fondo, _letra As Color
+    Private _fondo, _letra As Color    ' set on the control; Empty is the default colour
     Private _backColorDisabled, _foreColorDisabled As Color
     Private _buscarEntidad As String = ""
 
@@ -39,6 +39,26 @@ Public Class TextBoxEx
                 [ReadOnly] = False
             End If
             _tipo = value
+        End Set
+    End Property
+
+    Public Overrides Property BackColor As Color
+        Get
+            Return MyBase.BackColor
+        End Get
+        Set(ByVal value As Color)
+            _fondo = value
+            MyBase.BackColor = value
+        End Set
+    End Property
+
+    Public Overrides Property ForeColor As Color
+        Get
+            Return MyBase.ForeColor
+        End Get
+        Set(ByVal value As Color)
+            _letra = value
+            MyBase.ForeColor = value
         End Set
     End Property
 
@@ -146,19 +166,10 @@ Public Class TextBoxEx
         Pintar()
     End Sub
 
-    ' While disabled or read-only the box shows the *Disabled colours; its own colours come back afterwards.
+    ' While disabled or read-only the box shows the *Disabled colours, otherwise the colours set on it.
     Private Sub Pintar()
-        If Not Enabled OrElse [ReadOnly] Then
-            If _fondo.IsEmpty Then
-                _fondo = BackColor
-                _letra = ForeColor
-            End If
-            If Not _backColorDisabled.IsEmpty Then BackColor = _backColorDisabled
-            If Not _foreColorDisabled.IsEmpty Then ForeColor = _foreColorDisabled
-        ElseIf Not _fondo.IsEmpty Then
-            BackColor = _fondo
-            ForeColor = _letra
-            _fondo = Color.Empty
-        End If
+        Dim apagado As Boolean = Not Enabled OrElse [ReadOnly]
+        MyBase.BackColor = If(apagado AndAlso Not _backColorDisabled.IsEmpty, _backColorDisabled, _fondo)
+        MyBase.ForeColor = If(apagado AndAlso Not _foreColorDisabled.IsEmpty, _foreColorDisabled, _letra)
     End Sub
 End Class
