@@ -1,4 +1,4 @@
-' Stand-in for Janus.Windows.UI.Tab.UITabPage: a panel that is one page of a UITab; Text is its tab's caption.
+' Stand-in for Janus.Windows.UI.Tab.UITabPage: a scrolling panel that is one page of a UITab; Text is its tab's caption.
 Namespace Janus.Windows.UI.Tab
     Public Class UITabPage
         Inherits Panel
@@ -8,6 +8,10 @@ Namespace Janus.Windows.UI.Tab
         Public Property Key As String = ""
         Public ReadOnly Property StateStyles As New TabStateStyles
         Friend Property Tab As UITab
+
+        Public Sub New()
+            AutoScroll = True
+        End Sub
 
         Public Property TabVisible As Boolean
             Get
