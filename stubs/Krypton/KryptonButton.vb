@@ -69,7 +69,14 @@ Namespace ComponentFactory.Krypton.Toolkit
             Dim normal As Boolean = st Is StateNormal
             ' A low-profile button shows no back or border of its own until the mouse is over it.
             Dim plano As Boolean = normal AndAlso ButtonStyle = ButtonStyle.LowProfile
-            Dim predeterminado As Color = If(plano, Color.Empty, If(st Is StatePressed, SystemColors.ControlDark, If(st Is StateTracking, SystemColors.ControlLight, SystemColors.Control)))
+            Dim predeterminado As Color = SystemColors.ControlDark
+            If plano Then
+                predeterminado = Color.Empty
+            ElseIf st Is StateTracking Then
+                predeterminado = SystemColors.ControlLight
+            ElseIf normal OrElse st Is StateDisabled Then
+                predeterminado = SystemColors.Control
+            End If
 
             Dim dibujar As InheritBool = If(st.Back.Draw <> InheritBool.Inherit, st.Back.Draw, co.Back.Draw)
             If dibujar <> InheritBool.False Then

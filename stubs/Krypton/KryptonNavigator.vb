@@ -10,6 +10,7 @@ Namespace ComponentFactory.Krypton.Navigator
         Private iniciando As Boolean
         Private pagina As KryptonPage
         Private modo As NavigatorMode
+        Private altoBarra As Integer
 
         Public Sub New()
             Pages = New KryptonPageCollection(Me)
@@ -76,7 +77,6 @@ Namespace ComponentFactory.Krypton.Navigator
 
         Friend Sub Agregada(ByVal p As KryptonPage)
             p.Navegador = Me
-            p.Dock = DockStyle.Fill
             p.Mostrar(False)
             Controls.Add(p)
             If pagina Is Nothing Then SelectedPage = p
@@ -103,6 +103,7 @@ Namespace ComponentFactory.Krypton.Navigator
 
         Friend Sub Recalcular()
             If pagina IsNot Nothing AndAlso Not pagina.Visible Then
+                pagina.Mostrar(False)
                 pagina = Nothing
                 SelectedPage = Pages.FirstOrDefault(Function(x) x.Visible)
             End If
@@ -110,8 +111,25 @@ Namespace ComponentFactory.Krypton.Navigator
             For Each kv As KeyValuePair(Of KryptonPage, Rectangle) In Elementos()
                 alto = Math.Max(alto, kv.Value.Bottom)
             Next
-            Padding = New Padding(1, alto + 1, 1, 1)
+            If alto <> altoBarra Then
+                altoBarra = alto
+                PerformLayout()
+            End If
             Invalidate()
+        End Sub
+
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Return New Rectangle(1, altoBarra + 1, Math.Max(Width - 2, 0), Math.Max(Height - altoBarra - 2, 0))
+            End Get
+        End Property
+
+        ' Every page, shown or not, takes the room under the bar.
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            For Each p As KryptonPage In Pages
+                p.Bounds = DisplayRectangle
+            Next
         End Sub
 
         ' The bar items, left to right, wrapping onto a new row when the width runs out.
