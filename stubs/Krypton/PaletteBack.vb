@@ -7,7 +7,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property ColorStyle As PaletteColorStyle
         Public Property ColorAlign As PaletteRectangleAlign
         Public Property Draw As InheritBool
-        Public Property GraphicsHint As PaletteGraphicsHint = PaletteGraphicsHint.Inherit
+        Public Property GraphicsHint As PaletteGraphicsHint
         Public Property Image As Image
         Public Property ImageAlign As PaletteRectangleAlign
         Public Property ImageStyle As PaletteImageStyle

@@ -6,7 +6,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property ColorAngle As Single
         Public Property Draw As InheritBool
         Public Property DrawBorders As PaletteDrawBorders = PaletteDrawBorders.Inherit
-        Public Property GraphicsHint As PaletteGraphicsHint = PaletteGraphicsHint.Inherit
+        Public Property GraphicsHint As PaletteGraphicsHint
         Public Property Image As Image
         Public Property ImageStyle As PaletteImageStyle
         Public Property Rounding As Integer
