@@ -10,9 +10,14 @@ Public Class GeneralResto
         Normal
         Busqueda
         NormalModal
+        Hijo = Normal
+        Ficha_Buscador = Busqueda
+        Buscar = Busqueda
+        VentanaEmergente = Busqueda
+        tipFormulario = NormalModal
     End Enum
 
-    Public Sub AbrirVentana(ByVal formAbrir As System.Windows.Forms.Form, ByVal formDueño As System.Windows.Forms.Form, ByVal tipo As tipoFormulario)
+    Public Sub AbrirVentana(ByVal formAbrir As System.Windows.Forms.Form, ByVal formDueño As System.Windows.Forms.Form, Optional ByVal tipo As tipoFormulario = tipoFormulario.Normal)
         Select Case tipo
             Case tipoFormulario.Busqueda
                 formAbrir.Owner = formDueño
@@ -41,6 +46,16 @@ Public Class GeneralResto
         NOMFORMEXT
         PBUSCAR
         CAPTION
+        Tabla = T
+        klase = T
+        sinPre = T
+        caso = T
+        NombreADONET = T
+        ES_NOMBRE_BD = T
+        sp = T
+        tipForm = T
+        singular = NOMF
+        formulario = NOMF
     End Enum
     Public Function DameNombres(ByVal NombreForm As String, Optional ByVal tipoNombre As tipNombre = tipNombre.T) As String
         Try
@@ -119,11 +134,66 @@ Public Class GeneralResto
     Public Enum tipoAcceso
         D
         S
+        Normal = D
+        SQLServer = D
+        SoloLectura = D
+        Consulta = D
+        Escritura = D
+        Forms = D
+        clsAccesoDB = D
+        VGDatos = D
+        Datos = D
+        Desarrollo = D
+        Origen = D
+        AppAgenda = D
+        SELECT_ = D
+        SQL = D
+        [Select] = D
+        Tablas_Datos = D
+        ACCESO_EJECUCION = D
+        modificar = D
+        lectura = D
+        IUD = D
+        ModoConectado = D
+        MultiUsuarioReadWrite = D
+        Insercion = D
+        curso = D
+        ModoConsulta = D
+        Web = D
+        Sistema = D
+        Local = D
+        Fichas = D
+        ficha = D
+        TSQL = D
+        MaximoId = D
+        PrimerAcceso = D
+        VGCliente = D
+        SQL1 = D
+        Configuracion = D
+        ProcesosNegocio = D
+        desconectado = D
+        Produccion = D
+        usuario = S
+        administradorBBDD = S
     End Enum
     Public Enum tipoConsulta
         S
         P
         T
         FormTABLA
+        FormCombo
+        Datatable = S
+        Texto = S
+        TextoSQL = S
+        Form = S
+        SoloLectura = S
+        ConsultaNormal = S
+        General = S
+        sModeloHistorico = S
+        All = S
+        todos = S
+        Muestra = S
+        Ficha = P
+        TabPage = P
     End Enum
 End Class

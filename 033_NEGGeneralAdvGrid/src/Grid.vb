@@ -19,11 +19,23 @@ Public Class Grid
         P
         T
         FormTABLA
+        Procedimiento = P
+        cdisenocpro = FormTABLA
     End Enum
     Private IDConsultaProcPredefinido As Integer
     Public Enum tipoAcceso
         D
         S
+        SQLServer = D
+        Normal = D
+        Consulta = D
+        datos = D
+        Full = D
+        Sistema = D
+        Local = D
+        MultiUsuarioReadWrite = D
+        CodigoSql = D
+        usuario = S
     End Enum
     Public Enum tipNombre
         T
