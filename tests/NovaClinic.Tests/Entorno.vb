@@ -1,0 +1,69 @@
+Imports System.IO
+Imports System.Windows.Forms
+
+''' <summary>
+''' Lo común de las pruebas: gest_bd.cfg como lo deja el login (datos y seguridad en la base de
+''' datos de la clínica) y las cajas de mensajes y diálogos modales, que se contestan solos.
+''' </summary>
+Public Module Entorno
+
+    Public ReadOnly Property Carpeta As String
+        Get
+            Return Path.GetDirectoryName(GetType(Entorno).Assembly.Location)
+        End Get
+    End Property
+
+    ''' <summary>Deja gest_bd.cfg como tras entrar en NC_POLICLINICAS_CD.</summary>
+    Public Sub Preparar()
+        Dim servidor As String = File.ReadAllLines(Path.Combine(Carpeta, "$gest_bd.cfg"))(0)
+        File.WriteAllText(Path.Combine(Carpeta, "gest_bd.cfg"), servidor & vbCrLf & "NC_POLICLINICAS_CD" & vbCrLf & "NC_POLICLINICAS_CD")
+    End Sub
+
+    ''' <summary>Texto de cada caja de mensajes contestada ("título: mensaje").</summary>
+    Public Mensajes As New List(Of String)
+
+    Private respuesta As DialogResult = DialogResult.OK
+    Private acciones As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private WithEvents reloj As Timer
+
+    ''' <summary>Contesta con la respuesta dada cada caja de mensajes que se abra a partir de ahora.</summary>
+    Public Sub Responder(Optional ByVal r As DialogResult = DialogResult.OK)
+        respuesta = r
+        If reloj Is Nothing Then
+            reloj = New Timer With {.Interval = 100}
+            reloj.Start()
+        End If
+    End Sub
+
+    ''' <summary>Cuando se abra un formulario que cumpla la condición, ejecuta la acción una vez.</summary>
+    Public Sub Cuando(ByVal condicion As Func(Of Form, Boolean), ByVal accion As Action(Of Form))
+        acciones.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(condicion, accion))
+        Responder(respuesta)
+    End Sub
+
+    Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim texto = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                Mensajes.Add(f.Text & ": " & Convert.ToString(texto))
+                f.DialogResult = respuesta
+            Else
+                For Each a In acciones.ToList
+                    If f.Visible AndAlso a.Key.Invoke(f) Then
+                        acciones.Remove(a)
+                        a.Value.Invoke(f)
+                    End If
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Deja correr los mensajes de Windows Forms durante el tiempo dado.</summary>
+    Public Sub Esperar(Optional ByVal ms As Integer = 300)
+        Dim fin = DateTime.Now.AddMilliseconds(ms)
+        Do While DateTime.Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
