@@ -22,6 +22,10 @@ Public Class Financiero
     Public Enum Entidad
         VENTAS = 0
         COMPRAS = 1
+        Venta = VENTAS
+        Compra = COMPRAS
+        Cliente = VENTAS
+        Proveedor = COMPRAS
     End Enum
 #End Region
 

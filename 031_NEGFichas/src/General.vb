@@ -842,6 +842,10 @@ Public Class General
         Enabled
         Oculto
         Visible
+        antesDeAceptar = Visible
+        despuesDeGuardar = Oculto
+        Nuevo = Visible
+        Activo = Oculto
     End Enum
     Public Function ComprobarSeguridad(ByVal dtSegUsu As DataTable, _
                                         ByVal RelaSeleccionada As String, ByVal botonNuevo As ComponentFactory.Krypton.Toolkit.KryptonButton, _
