@@ -26,6 +26,8 @@ Public Class Financiero
         Compra = COMPRAS
         Cliente = VENTAS
         Proveedor = COMPRAS
+        Factura = VENTAS
+        FAVENTAS = VENTAS
     End Enum
 #End Region
 
