@@ -6,7 +6,7 @@ Public Class MenuMdi
 
 #Region " Eventos Menu MDI "
 
-    Private Sub Restaurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+    Public Overrides Sub Restaurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The window is not restored while the login is showing, such as during a user switch.
             If frmLogin.Visible = False Then
@@ -19,7 +19,7 @@ Public Class MenuMdi
         End Try
     End Sub
 
-    Private Sub NavBar_LinkClicked2(ByVal sender As Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBar.LinkClicked
+    Private Sub NavBar_LinkClicked2(ByVal sender As Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs)
         Try
 
             ' TipoForm decides what a link opens: 2 and 7 open a table, 6 opens an action form,
@@ -38,7 +38,7 @@ Public Class MenuMdi
 
                         ' The record form named with the singular of the table is checked first;
                         ' if it is open, it gets the focus and the MDI buttons are disabled.
-                        Dim NumFormularioFicha As Integer = EstaAbierto(NEGGeneral.DameNombres(NombreForm, NEGGeneral.General.tipNombre.singular))
+                        Dim NumFormularioFicha As Integer = EstaAbierto(NEGGeneral.DameNombres(NombreForm, Global.NEGGeneral.General.tipNombre.singular))
 
                         If NumFormularioFicha >= 0 Then
                             AbrirFormulario(NumFormularioFicha)
@@ -91,7 +91,7 @@ Public Class MenuMdi
                     If FTabla.idConsulta < 0 Then
                         Dim frmConsulta As New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(FTabla.Name, False, idUsuario, TablaTemporal, FTabla.GC, 0)
                         frmConsulta.ShowDialog()
-                        FTabla.idConsulta = CInt(FTabla.idConsulta)
+                        FTabla.idConsulta = frmConsulta.idConsultaTMP
                     End If
                     FTabla.NombreForm = NombreForm
                     dtSeguridadUsuario.TableName = TablaTemporal
@@ -168,8 +168,7 @@ Public Class MenuMdi
 
     Private Sub MnuMdi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
-            Select Case TBtnPulsado
-                ' This comparison is case-sensitive, unlike the ToUpper check on user change.
+            Select Case TBtnPulsado.ToUpper
                 Case "PCERRAR"
                     frmLogin.Close()
             End Select

@@ -108,7 +108,7 @@ Public Class MenuMDI
                 For x = 0 To dt.Rows.Count - 1
                     ' Group names come from NombreInterno. A name with no matching group throws,
                     ' and the catch below reports it.
-                    If NavBar.Groups.Count > 1 Then
+                    If NavBar.Groups.Count > 0 Then
                         NavBar.Groups(dt.Rows(x).Item(0).ToString).Visible = True
                     End If
                 Next
@@ -210,7 +210,7 @@ Public Class MenuMDI
         End Try
 
     End Sub
-    Public Sub Restaurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+    Public Overridable Sub Restaurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
     End Sub
     Private Sub AcercaDe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MessageBox.Show(Application.ProductName & " v" & Application.ProductVersion, "Acerca de ...", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -244,6 +244,7 @@ Public Class MenuMDI
         FinalizarProcesos()
     End Sub
     Private Sub CambiarUsurio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.TBtnPulsado = "PCambiarUsuario"
         Call CierraTodasVentanas()
     End Sub
 
@@ -367,6 +368,18 @@ Public Class MenuMDI
         Catch ex As Exception  'si no hay hija activa, salta el error.
             MessageBox.Show(ex.Message, "krBotonesMDI_Selected", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+    ''' <summary>
+    ''' Nuevo / Modificar sobre la tabla activa: deja en estadoFicha el botón pulsado y abre su ficha,
+    ''' con GC_DoubleClick si la opción es una tabla con DLL asociada o con MetodoGrid_DoubleClick si no.
+    ''' </summary>
+    Protected Sub Llamada_GC_DoubleClick_Tabla(ByVal tablaConDLL As Boolean)
+        pInfo.SetValue(ActiveMdiChild, TBtnPulsado, Nothing)
+        If tablaConDLL Then
+            mi2.Invoke(ActiveMdiChild, New Object() {Nothing, Nothing})
+        Else
+            CType(ActiveMdiChild, PREFormTablaAdvGrid.frmTabla).MetodoGrid_DoubleClick()
+        End If
     End Sub
     Protected Sub DesactivarBotonesMdi()
         krBotonesMDI.Enabled = False
@@ -757,7 +770,7 @@ Public Class MenuMDI
                 If tabla.idConsulta < 0 Then
                     Dim consultas As New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(tabla.Name, False, Me.idUsuario, Me.TablaTemporal, tabla.GC, 0)
                     consultas.ShowDialog()
-                    tabla.idConsulta = tabla.idConsulta
+                    tabla.idConsulta = consultas.idConsultaTMP
                 End If
                 tabla.NombreForm = Me.NombreForm
                 dtSeguridadUsuario.TableName = Me.TablaTemporal
