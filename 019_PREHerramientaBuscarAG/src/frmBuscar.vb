@@ -19,6 +19,18 @@ Public Class frmBuscar
         Tabla = 0
         Procedimiento = 1
         Consulta = 2
+        SenTencia = Procedimiento
+        BuscarActivos = Procedimiento
+        ControlHijoconPadre = Procedimiento
+        Query = Procedimiento
+        Presentar = Procedimiento
+        Cargar_TODOS_CLIENTE = Procedimiento
+        SoloTextoyValor = Procedimiento
+        TipoSQL = Consulta
+        DATATABLE = Consulta
+        SQL = Consulta
+        StoredProcedure = Consulta
+        Eventual = Consulta
     End Enum
 
     ''' <summary>

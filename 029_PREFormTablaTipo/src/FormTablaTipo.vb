@@ -117,8 +117,9 @@ Public Class FormTablaTipo
             If Nuevo = True Then
                 SQL = "INSERT INTO " & TablaSel & " VALUES ( "
 
-                If Not RecorrerColumnas(False, e) = "" Then
-                    SQL = SQL & RecorrerColumnas(False, e) & ")"
+                Dim valores As String = RecorrerColumnas(False, e)
+                If Not valores = "" Then
+                    SQL = SQL & valores & ")"
                     NGSql.EjecutarSQL(SQL, CType(0, NEGGeneralAdvGrid.Grid.tipoAcceso))
                 Else
                     cont = 0
@@ -279,7 +280,7 @@ Public Class FormTablaTipo
                     cont = cont + 1
                     array.Add(-1)
 
-                ElseIf GVDatosTablaSel.Columns(n).ColumnType.ToString = "System.Double" Then
+                Else
                     nombreTablas &= "" & vbTab & "- " & GVDatosTablaSel.Columns(n).Caption & vbCrLf
                     cont = cont + 1
                     array.Add(-1)

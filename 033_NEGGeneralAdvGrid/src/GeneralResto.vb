@@ -10,7 +10,7 @@ Public Class GeneralResto
         Normal
         Busqueda
         NormalModal
-        Hijo = Normal
+        Hijo = Busqueda
         Ficha_Buscador = Busqueda
         Buscar = Busqueda
         VentanaEmergente = Busqueda
@@ -52,7 +52,7 @@ Public Class GeneralResto
         caso = T
         NombreADONET = T
         ES_NOMBRE_BD = T
-        sp = T
+        sp = PBUSCAR
         tipForm = T
         singular = NOMF
         formulario = NOMF
