@@ -35,7 +35,7 @@ Public Class frmAviso
 
     Private Sub CrearAviso()
         Try
-            idAviso = negFichas.CalcularIdMaximo("Aviso", NEGGeneral.General.tipoAcceso.insercion)
+            idAviso = negFichas.CalcularIdMaximo("Aviso", Global.NEGGeneral.General.tipoAcceso.insercion)
             If dtFechFin.Checked = True Then
                 cadenaSQL = " INSERT INTO AVISO ( IDAVISO,IDTABLA, " & _
                             " IDCFGCAMPO,DESAVISO,IDTIPAVISO, " & _
@@ -53,7 +53,7 @@ Public Class frmAviso
                                       "'" & txtAviso.Text.Replace("'", "''") & "'," & cmbTipoAviso.SelectedValue & ", " & _
                                       " '" & dtFechIni.Text & "', NULL)"
             End If
-            negFichas.EjecutarSQL(cadenaSQL, NEGGeneral.General.tipoAcceso.insercion)
+            negFichas.EjecutarSQL(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.insercion)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearAviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -62,7 +62,7 @@ Public Class frmAviso
     Private Sub CargarCombo()
         Try
             negFichas.CargarCombo("TIPAVISO", "IDTIPAVISO", "DESTIPAVISO", 0, _
-                                         cmbTipoAviso, NEGGeneral.General.tipoConsulta.General, NEGGeneral.General.tipoAcceso.insercion)
+                                         cmbTipoAviso, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.insercion)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCombo", MessageBoxButtons.OK, MessageBoxIcon.Information)

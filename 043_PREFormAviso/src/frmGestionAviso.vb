@@ -40,13 +40,13 @@ Public Class frmGestionAviso
         Try
             If TDBGLeyendas.RowCount > 0 Then
                 ' Column indexes follow the SELECT * order in CargarLeyendas: 0 is the notice id,
-                ' 3 the text, 4 the type id, 5 and 6 the dates, and 7 the type description from
-                ' TipAviso.
+                ' 3 the text, 4 the type id, 5 and 6 the dates, 7 the type id and 8 the type
+                ' description from TipAviso.
                 idAviso = CInt(TDBGLeyendas.Columns(0).CellText(TDBGLeyendas.Row))
                 txtAviso.Text = TDBGLeyendas.Columns(3).CellText(TDBGLeyendas.Row)
                 OcultarColumnas()
                 cmbTipoAviso.SelectedValue = TDBGLeyendas.Columns(4).CellText(TDBGLeyendas.Row)
-                cmbTipoAviso.Text = TDBGLeyendas.Columns(7).CellText(TDBGLeyendas.Row)
+                cmbTipoAviso.Text = TDBGLeyendas.Columns(8).CellText(TDBGLeyendas.Row)
                 ' An empty start date only sets FechaIni to NULL; the picker keeps whatever value
                 ' it showed before.
                 If TDBGLeyendas.Columns(5).CellText(TDBGLeyendas.Row).ToString <> "" Then
@@ -109,7 +109,7 @@ Public Class frmGestionAviso
         Try
             ' This deletes the notice whose id RowColChange stored last, not the grid's current
             ' selection.
-            negFichas.EjecutarSQL("DELETE FROM AVISO WHERE IDAVISO=" & idAviso, NEGGeneral.General.tipoAcceso.Escritura)
+            negFichas.EjecutarSQL("DELETE FROM AVISO WHERE IDAVISO=" & idAviso, Global.NEGGeneral.General.tipoAcceso.Escritura)
             CargarLeyendas()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TBtnEliminar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -127,7 +127,7 @@ Public Class frmGestionAviso
                                        " IDTIPAVISO=" & cmbTipoAviso.SelectedValue & ", " & _
                                        " FECINICIO=" & FechaIni & ", " & _
                                        " FECFIN=" & FechaFin & " " & _
-                                       " WHERE (IDAVISO = " & idAviso & ")", NEGGeneral.General.tipoAcceso.Escritura)
+                                       " WHERE (IDAVISO = " & idAviso & ")", Global.NEGGeneral.General.tipoAcceso.Escritura)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ModificarLeyenda", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -137,7 +137,7 @@ Public Class frmGestionAviso
         Try
             ' The new id is kept in idAviso, so later edits or deletes use this row until another
             ' row is selected.
-            idAviso = negFichas.CalcularIdMaximo("Aviso", NEGGeneral.General.tipoAcceso.Escritura)
+            idAviso = negFichas.CalcularIdMaximo("Aviso", Global.NEGGeneral.General.tipoAcceso.Escritura)
             negFichas.EjecutarSQL("INSERT INTO AVISO " & _
                                   "(IDAVISO,DESAVISO,IDTIPAVISO,IDTABLA,IDCFGCAMPO,FECINICIO,FECFIN) " & _
                                   "VALUES (  " & _
@@ -147,7 +147,7 @@ Public Class frmGestionAviso
                                   " " & idTabla & ", " & _
                                   " " & idCfgCampo & ", " & _
                                   " " & FechaIni & " , " & _
-                                  " " & FechaFin & ")", NEGGeneral.General.tipoAcceso.Escritura)
+                                  " " & FechaFin & ")", Global.NEGGeneral.General.tipoAcceso.Escritura)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GrabarLeyenda", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -165,7 +165,7 @@ Public Class frmGestionAviso
             cadenaSQL = " SELECT *  " & _
                         " FROM Aviso LEFT OUTER JOIN  TipAviso ON Aviso.idTipAviso = TipAviso.idTipAviso " & _
                         " WHERE (idTabla=" & idTabla & " AND idcfgCampo=" & idCfgCampo & ") "
-            negGeneral.CargarGrid(TDBGLeyendas, cadenaSQL, NEGGeneral.General.tipoConsulta.TextoSQL, NEGGeneral.General.tipoAcceso.Escritura, -1)
+            negGeneral.CargarGrid(TDBGLeyendas, cadenaSQL, Global.NEGGeneral.General.tipoConsulta.TextoSQL, Global.NEGGeneral.General.tipoAcceso.Escritura, -1)
             OcultarColumnas()
             dtLeyendas = CType(TDBGLeyendas.DataSource, DataTable)
         Catch ex As Exception
@@ -175,7 +175,7 @@ Public Class frmGestionAviso
 
     Private Sub CargarCombo()
         Try
-            negFichas.CargarCombo("TIPAVISO", "IDTIPAVISO", "DESTIPAVISO", 0, cmbTipoAviso, NEGGeneral.General.tipoConsulta.TextoSQL, NEGGeneral.General.tipoAcceso.Escritura)
+            negFichas.CargarCombo("TIPAVISO", "IDTIPAVISO", "DESTIPAVISO", 0, cmbTipoAviso, Global.NEGGeneral.General.tipoConsulta.TextoSQL, Global.NEGGeneral.General.tipoAcceso.Escritura)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCombo", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

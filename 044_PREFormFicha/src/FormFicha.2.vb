@@ -27,7 +27,7 @@ Partial Public Class FormFicha
 
     Dim negocioFichas As New NEGFichas.General
     Dim negocioGeneral As New NEGGeneral.General
-    Dim dtSeguridadUsuarioFicha As DataTable = New DataTable
+    Protected dtSeguridadUsuarioFicha As DataTable = New DataTable
 
 #End Region
 
@@ -43,6 +43,42 @@ Partial Public Class FormFicha
         End Get
         Set(ByVal value As Object)
             _idUsuario = value
+        End Set
+    End Property
+
+    Public Property idTabla()
+        Get
+            Return _idTabla
+        End Get
+        Set(ByVal value)
+            _idTabla = value
+        End Set
+    End Property
+
+    Public Property idTablaRel()
+        Get
+            Return _idTablaRel
+        End Get
+        Set(ByVal value)
+            _idTablaRel = value
+        End Set
+    End Property
+
+    Public Property estadoPrincipal()
+        Get
+            Return estPrincipal
+        End Get
+        Set(ByVal value)
+            estPrincipal = value
+        End Set
+    End Property
+
+    Public Property estadoRelacion()
+        Get
+            Return estRelacion
+        End Get
+        Set(ByVal value)
+            estRelacion = value
         End Set
     End Property
 
@@ -106,7 +142,7 @@ Partial Public Class FormFicha
     End Sub
 
 
-    Public Overridable Sub TBtnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub TBtnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         ' The header is validated before anything is saved, and Event_TBtnAceptar_Click is raised
         ' only after MetodoBotonAceptar. Exceptions from its handlers are shown here and do not
         ' reach the caller.
@@ -125,7 +161,7 @@ Partial Public Class FormFicha
     End Sub
 
 
-    Public Overridable Sub TBtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub TBtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
         ' Closing while the master record is still new removes its relation first, before
         ' subscribers are told the form is closing.
         If Me.estadoPrincipal = FormFicha.tipestadoPrincipal.Nuevo = True Then
@@ -141,16 +177,16 @@ Partial Public Class FormFicha
     End Sub
 
 
-    Private Sub TBtnNuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBtnNuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
         Me.NuevaRelacion()
-        negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.Nuevo)
+        negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.Nuevo)
     End Sub
 
     '*****************************************************************************************
     'Nombre:TBtnEditar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     'Descripcion:Desencadena el proceso de editar de una relación, es decir, 
     '*****************************************************************************************
-    Private Sub TBtnEditar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBtnEditar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEditar.Click
 
         Me.editarRelacion()
     End Sub
@@ -160,7 +196,7 @@ Partial Public Class FormFicha
     'Nombre:TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     'Descripcion:Desencadena el proceso de eliminar de una relación, 
     '*****************************************************************************************
-    Public Overridable Sub TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
 
         ' The delete runs only on Yes, but DesabilitarNuevo runs either way so the button state
         ' matches the current table.
@@ -174,7 +210,7 @@ Partial Public Class FormFicha
     'Nombre:TBtnImprimirCuadricula_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     'Descripcion: Lanza el menu contextual del click en el botón de imprimir cuadrícula 
     '*****************************************************************************************
-    Private Sub TBtnImprimirCuadricula_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBtnImprimirCuadricula_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnImprimirCuadricula.Click
 
         CMTbtnImprimirCuadricula.Show(Cursor.Position)
     End Sub
@@ -183,11 +219,11 @@ Partial Public Class FormFicha
     'Nombre:TBtnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     'Descripcion: Lanza el menu contextual del click en el botón Imprimir de informes o fichas
     '*****************************************************************************************
-    Private Sub TBtnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBtnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnImprimir.Click
         CmTBtnImprimir.Show(Cursor.Position)
     End Sub
 
-    Private Sub btnNuevaRela_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNuevaRela_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNuevaRela.Click
         ' Validation must pass before the save. Otherwise nothing is written and the button state
         ' is left unchanged.
         If Me.validarDatosTab() = False Then
@@ -209,7 +245,7 @@ Partial Public Class FormFicha
         End Try
     End Sub
 
-    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
 
 
 
@@ -242,7 +278,7 @@ Partial Public Class FormFicha
 
 
             'Deshabilitamos los botones Aceptar y Cancelar
-            negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.Activo)
+            negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.Activo)
 
             'Deshabilitamos los controles
             deshabilitarControles(True)
@@ -260,7 +296,7 @@ Partial Public Class FormFicha
     'Descripcion:Oculta el grid de detalle ,actualiza los botones a su estado inicial:estadoBotones.activo 
     'y deshabilita los controles
     '*****************************************************************************************
-    Private Sub btnCancelar_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCancelar_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         Me.MetodobtnCancelar_Click()
         Me.DesabilitarNuevo(Me.tablaRel)
     End Sub
@@ -275,7 +311,7 @@ Partial Public Class FormFicha
             ' Cancel resets the tab and buttons first, then removes the pending row only when the
             ' relation was new, so an edit that is cancelled keeps its stored data.
             negocioFichas.TabVisible(Me.JTab, Me.dt, Me.TDBGrid1, Me.tablaRel, True, True)
-            negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.Activo)
+            negocioFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.Activo)
             deshabilitarControles(True)
 
             'Eliminamos si el estado era nuevo
@@ -306,7 +342,7 @@ Partial Public Class FormFicha
     'AgruparTStripMItem
     '*****************************************************************************************
 
-    Private Sub CmTDBGrid1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CmTDBGrid1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmTDBGrid1.ItemClicked
 
         Try
             Dim posicionInicial As Integer
@@ -438,7 +474,7 @@ Partial Public Class FormFicha
 
 #End Region
 
-    Private Sub FuncionAgregadoTStripMItem_DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub FuncionAgregadoTStripMItem_DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles FuncionAgregadoTStripMItem.DropDownItemClicked
         Try
 
             Dim clickedItem As String = e.ClickedItem.Name.ToString
@@ -474,7 +510,7 @@ Partial Public Class FormFicha
     '*****************************************************************************************
     'Descripcion:Añadir máxima funcionalidad para el botón de imprimir cuadricula
     '*****************************************************************************************
-    Private Sub CMTbtnImprimirCuadricula_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CMTbtnImprimirCuadricula_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTbtnImprimirCuadricula.ItemClicked
         Try
 
             Select Case e.ClickedItem.Name.ToString.ToUpper()
@@ -533,7 +569,7 @@ Partial Public Class FormFicha
 
     End Sub
 
-    Private Sub TDBGrid1_FetchCellTips(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchCellTipsEventArgs)
+    Private Sub TDBGrid1_FetchCellTips(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchCellTipsEventArgs) Handles TDBGrid1.FetchCellTips
 
         Try
             ' Cell tips serve as a hover hook. Each time one is fetched, the menu labels and
@@ -541,7 +577,7 @@ Partial Public Class FormFicha
             If CmTDBGrid1.Items.Item("AgruparTStripMItem").Text.Substring(0, 7).ToUpper = "AGRUPAR" Then
                 CmTDBGrid1.Items.Item("AgruparTStripMItem").Text = CmTDBGrid1.Items.Item("AgruparTStripMItem").Text.Substring(0, 7) & " " & e.Column.Name.ToString
             ElseIf CmTDBGrid1.Items.Item("AgruparTStripMItem").Text.Substring(0, 7).ToUpper = "Ocultar" Then
-                CmTDBGrid1.Items.Item("AgruparTStripMItem").Text = "Ocultar " & Right(CmTDBGrid1.Items.Item("AgruparTStripMItem").Text, CmTDBGrid1.Items.Item("AgruparTStripMItem").Text.Length - 7)
+                CmTDBGrid1.Items.Item("AgruparTStripMItem").Text = "Ocultar " & Strings.Right(CmTDBGrid1.Items.Item("AgruparTStripMItem").Text, CmTDBGrid1.Items.Item("AgruparTStripMItem").Text.Length - 7)
             End If
             CmTDBGrid1.Items.Item("OcultarTStripMItem").Text = "Ocultar " & e.Column.Name.ToString
             CmTDBGrid1.Items.Item("FijarTStripMItem").Text = "Fijar " & e.Column.Name.ToString
@@ -562,7 +598,7 @@ Partial Public Class FormFicha
     ' el estado de los botones: activo o inactivo
     ' 2º) Que el usurio sea  <<EDITOR>>  de la tabla.
     '*****************************************************************************************
-    Public Overridable Sub TDBGrid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub TDBGrid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDBGrid1.DoubleClick
         ' Double-click edits only when the Edit button is enabled and the user passes the security
         ' check for tablaRel.
         If TBtnEditar.Enabled Then
@@ -572,14 +608,14 @@ Partial Public Class FormFicha
         End If
     End Sub
 
-    Public Overridable Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs)
+    Public Overridable Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGrid1.RowColChange
         MostrarVistaPrevia()
 
     End Sub
 #Region " TDBGridBTN "
 
 
-    Private Sub TDBGrid1_FilterChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TDBGrid1_FilterChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDBGrid1.FilterChange
         ' Filtering changes the visible rows, so the grid, column and row are all redrawn.
         TDBGrid1.Refresh()
         TDBGrid1.RefreshCol()
@@ -587,14 +623,14 @@ Partial Public Class FormFicha
 
     End Sub
 
-    Private Sub TDBGrid1_AfterFilter(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FilterEventArgs)
+    Private Sub TDBGrid1_AfterFilter(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FilterEventArgs) Handles TDBGrid1.AfterFilter
 
         TDBGrid1.Refresh()
         TDBGrid1.RefreshCol()
         TDBGrid1.RefreshRow()
 
     End Sub
-    Private Sub TDBGrid1_BeforeRowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.CancelEventArgs)
+    Private Sub TDBGrid1_BeforeRowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.CancelEventArgs) Handles TDBGrid1.BeforeRowColChange
         TDBGrid1.Refresh()
         TDBGrid1.RefreshCol()
         TDBGrid1.RefreshRow()
@@ -602,7 +638,7 @@ Partial Public Class FormFicha
     End Sub
 
 
-    Private Sub TDBGridBTN_FetchCellTips(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchCellTipsEventArgs)
+    Private Sub TDBGridBTN_FetchCellTips(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchCellTipsEventArgs) Handles TDBGridBTN.FetchCellTips
 
 
         Try
@@ -625,7 +661,7 @@ Partial Public Class FormFicha
     '/-->Refrescar el grid:grd
     'Deshabilita el campo de relación
     '*****************************************************************************************
-    Private Sub TDBGridBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TDBGridBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDBGridBTN.Click
 
 
         Me.Metodo_TDBGridBTN_Click()
@@ -645,7 +681,7 @@ Partial Public Class FormFicha
     'Nombre:TDBGridBTN_FetchRowStyle(ByVal sender As System.Object, ByVal e As C1.Win.C1TrueDBGrid.FetchRowStyleEventArgs)
     'Descripcion:Da estilo al grid de las relaciones, dando estilo diferente a la relación seleccionada 
     '*****************************************************************************************
-    Private Sub TDBGridBTN_FetchRowStyle(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchRowStyleEventArgs)
+    Private Sub TDBGridBTN_FetchRowStyle(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.FetchRowStyleEventArgs) Handles TDBGridBTN.FetchRowStyle
 
         Try
             ' The row of the current related table is highlighted, compared without case. tablaRel

@@ -44,7 +44,7 @@ Partial Class FormFicha
                 EliminarCitaAgenda()
                 RefrescarGrid()
             Else
-                negGeneral.EliminarRelacion(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.caso), idTabla, -1)
+                negGeneral.EliminarRelacion(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.caso), idTabla, -1)
             End If
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
         Catch ex As Exception
@@ -61,7 +61,7 @@ Partial Class FormFicha
             ' filled in.
             deshabilitarControles(False)
             'Calculamos el nuevoid de la tabla
-            idTablaRel = negFichas.CalcularIdMaximo(tablaRel, NEGGeneral.General.tipoAcceso.modificar)
+            idTablaRel = negFichas.CalcularIdMaximo(tablaRel, Global.NEGGeneral.General.tipoAcceso.modificar)
             ' The new related row is inserted before the grid reloads, so the refresh already
             ' contains it.
             negFichas.insertarId(tablaRel, negGeneral.DameNombres(Me.Name.ToString, 0), idTabla, idTablaRel)
@@ -130,7 +130,7 @@ Partial Class FormFicha
 
     Public Sub RefrescarGrid()
         Try
-            dt = negGeneral.CargarGrid(TDBGrid1, Me.Name.ToString, NEGGeneral.General.tipoConsulta.ficha, NEGGeneral.General.tipoAcceso.modificar, idTabla, tablaRel, idUsuario, True)
+            dt = negGeneral.CargarGrid(TDBGrid1, Me.Name.ToString, Global.NEGGeneral.General.tipoConsulta.ficha, Global.NEGGeneral.General.tipoAcceso.modificar, idTabla, tablaRel, idUsuario, True)
             IdConDiseño = negGeneral.TieneVista(idUsuario, tablaRel, Me.Name)
             If IdConDiseño > 0 Then
                 'Si existe vista cargamos estilos y vista
@@ -152,7 +152,7 @@ Partial Class FormFicha
     Private Function DimeNombreVistaActual() As String
         Try
             Dim dt = New DataTable
-            dt = negFichas.EjecutarSelect("SELECT NombreDiseño FROM CONDISEÑO WHERE IDCONDISEÑO=" & IdConDiseño & "", NEGGeneral.General.tipoAcceso.modificar)
+            dt = negFichas.EjecutarSelect("SELECT NombreDiseño FROM CONDISEÑO WHERE IDCONDISEÑO=" & IdConDiseño & "", Global.NEGGeneral.General.tipoAcceso.modificar)
             ' With no matching row the function returns Nothing, which concatenates as an empty
             ' view name in the caption.
             If dt.Rows.Count > 0 Then
@@ -170,9 +170,9 @@ Partial Class FormFicha
         ' Only the view marked Predefinida = 1 for this user, form and related table is taken;
         ' text values have their single quotes doubled.
         strSqlSelect = "Select  idConDiseño  FROM ConDiseño  WHERE idCfgUsuario=" & idUsuario & " AND NombreFormulario='" & Replace(Me.Name, "'", "''") & "' " & "       AND NombreCaso ='" & Replace(tablaRel, "'", "''") & "'  AND Predefinida=1"
-        If negFichas.EjecutarSelect(strSqlSelect, NEGGeneral.General.tipoAcceso.modificar).Rows.Count > 0 Then
+        If negFichas.EjecutarSelect(strSqlSelect, Global.NEGGeneral.General.tipoAcceso.modificar).Rows.Count > 0 Then
             ' The same select runs a second time to read the id.
-            IdConDiseñoAct = CInt(negFichas.EjecutarSelect(strSqlSelect, NEGGeneral.General.tipoAcceso.modificar).Rows(0).Item(0))
+            IdConDiseñoAct = CInt(negFichas.EjecutarSelect(strSqlSelect, Global.NEGGeneral.General.tipoAcceso.modificar).Rows(0).Item(0))
 
             If IdConDiseñoAct.ToString = "" Then
                 negGeneral.CargarEstilosGridNaranja(Me.TDBGrid1)
@@ -194,7 +194,7 @@ Partial Class FormFicha
                 ' The file works as a cache keyed by idConDiseño: once it exists, the Diseño
                 ' column is not read again for that id.
                 Dim VarBinaria() As Byte
-                VarBinaria = negFichas.EjecutarSelect(" SELECT Diseño  FROM ConDiseño  WHERE idConDiseño=" & pidConDiseño & "", NEGGeneral.General.tipoAcceso.modificar).Rows(0)("Diseño")
+                VarBinaria = negFichas.EjecutarSelect(" SELECT Diseño  FROM ConDiseño  WHERE idConDiseño=" & pidConDiseño & "", Global.NEGGeneral.General.tipoAcceso.modificar).Rows(0)("Diseño")
                 Dim l As Long, Arch As System.IO.FileStream, FicheroDiseño As String
                 ' UBound gives the last index, so a 1024-byte layout gives l = 1023 and l + 1 =
                 ' 1024 bytes are written.
@@ -270,7 +270,7 @@ Partial Class FormFicha
             ' it.
             If estadoPrincipal = tipestadoPrincipal.Nuevo Then
                 'Obtenemos el IDmaximo de la tabla principal
-                idTabla = negFichas.CalcularIdMaximo(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.caso), NEGGeneral.General.tipoAcceso.modificar)
+                idTabla = negFichas.CalcularIdMaximo(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.caso), Global.NEGGeneral.General.tipoAcceso.modificar)
                 negFichas.insertarId(negGeneral.DameNombres(Me.Name.ToString, 0), idTabla)
             End If
             negFichas.RellenarText(Me, idTabla)
@@ -452,7 +452,7 @@ Partial Class FormFicha
 
     End Sub
 
-    Private Sub TBtnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TBtnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnGuardar.Click
         ' A False from the overridable header validation cancels the save.
         If validarDatosCabecera() = False Then
             Exit Sub
@@ -487,7 +487,7 @@ Partial Class FormFicha
 
 
     ''Abrimos el aviso elegido en el menú del boton Aviso.
-    Private Sub CmTBtnAvisos_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CmTBtnAvisos_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmTBtnAvisos.ItemClicked
         ' Item names are compared in upper case, so their casing in the menu does not matter.
         Select Case e.ClickedItem.Name.ToUpper
             Case "NUEVOTSTRIPMITEM"
@@ -501,7 +501,7 @@ Partial Class FormFicha
         End Select
     End Sub
 
-    Private Sub TBtnAvisos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TBtnAvisos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAvisos.Click
         CmTBtnAvisos.Show(Cursor.Position)
     End Sub
 

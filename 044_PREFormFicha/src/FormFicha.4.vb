@@ -28,12 +28,22 @@ Partial Public Class FormFicha
       Triple '4
       Cuadrúple '5
       Quintuple '6
+      MuyPequeño '7
+      VENTANA '8: deja la distancia del diseñador
+      Ninguno = Ocultar
+      Pequeño = Reducido
+      Mediano = Doble
+      Grande = Triple
+      MuyGrande = Cuadrúple
+      Alto = Triple
    End Enum
 
 
    Enum tipestadoPrincipal
       Editar '0
       Nuevo '1
+      pmodificar = Editar
+      paniadir = Nuevo
    End Enum
 
 

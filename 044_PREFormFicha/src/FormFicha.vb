@@ -23,54 +23,54 @@ Partial Public Class FormFicha
     ''' With WithEvents, any Handles clauses follow the field. Assigning a new control here unhooks
     ''' the old one and hooks the new one, and setting it to Nothing stops those handlers.
     ''' </summary>
-    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
-    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
-    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
-    Friend WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
-    Friend WithEvents TDBGrid1 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
-    Friend WithEvents JTab As Janus.Windows.UI.Tab.UITab
-    Friend WithEvents btnCancelar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents btnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents btnNuevaRela As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
-    Friend WithEvents TBtnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TBtnEliminar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TBtnEditar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TBtnNuevo As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents PDFTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EXCELTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WORDTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CMTbtnImprimirCuadricula As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents TBtnImprimirCuadricula As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents VistaPreviaTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ConfigurarTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OcultarTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FijarTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FuncionAgregadoTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SumaTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MaximoTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MinimoTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MediaTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TotalTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents AgruparTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PieTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VistaGridTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AgruparIdTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents TBtnImprimir As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents CmTDBGrid1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents TBtnGuardar As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TBtnAvisos As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents NuevoTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GestionTStripMItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CmTBtnImprimir As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents CmTBtnAvisos As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents TDBGridBTN As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Protected WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Protected WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Protected WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Protected WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
+    Protected WithEvents TDBGrid1 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Protected WithEvents JTab As Janus.Windows.UI.Tab.UITab
+    Protected WithEvents btnCancelar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents btnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents btnNuevaRela As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEliminar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEditar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnNuevo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents PDFTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents EXCELTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents WORDTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents CMTbtnImprimirCuadricula As System.Windows.Forms.ContextMenuStrip
+    Protected WithEvents TBtnImprimirCuadricula As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Protected WithEvents VistaPreviaTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents ConfigurarTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents OcultarTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents FijarTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents FuncionAgregadoTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents SumaTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents MaximoTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents MinimoTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents MediaTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents TotalTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents AgruparTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents PieTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents VistaGridTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents AgruparIdTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents TBtnImprimir As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents CmTDBGrid1 As System.Windows.Forms.ContextMenuStrip
+    Protected WithEvents TBtnGuardar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnAvisos As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents NuevoTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents GestionTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents CmTBtnImprimir As System.Windows.Forms.ContextMenuStrip
+    Protected WithEvents CmTBtnAvisos As System.Windows.Forms.ContextMenuStrip
+    Protected WithEvents TDBGridBTN As C1.Win.C1TrueDBGrid.C1TrueDBGrid
 
     ''' <summary>
     ''' These events reach only handlers that callers have attached with AddHandler or WithEvents.
@@ -97,8 +97,8 @@ Partial Public Class FormFicha
     Public NomFormularioLlamador As String
     Public casoBusqueda As String
 
-    Private negFichas As NEGFichas.General
-    Private negGeneral As NEGGeneral.General
+    Private negFichas As New NEGFichas.General
+    Private negGeneral As New NEGGeneral.General
 
     ''' <summary>
     ''' Because dt is public, code outside this form can replace or change the table. Nothing here
