@@ -55,6 +55,8 @@ Partial Public Class FormFichaFinanciero
     Protected WithEvents VistaGridTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents AgruparIdTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents TBtnGuardar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnTrazabilidad As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents VerOcultarColumnasTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents CMTbtnImprimirCuadricula As System.Windows.Forms.ContextMenuStrip
 
 

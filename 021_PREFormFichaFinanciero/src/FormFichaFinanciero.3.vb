@@ -129,7 +129,7 @@ Partial Public Class FormFichaFinanciero
     ''' <remarks></remarks>
     Private Sub TBtnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
         NuevaRelacion()
-        negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.antesDeAceptar)
+        negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.antesDeAceptar)
     End Sub
 
     ''' <summary>
@@ -211,7 +211,7 @@ Partial Public Class FormFichaFinanciero
             RefrescarGrid()
             'La vista de la pestaña se pone a no editable
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
-            negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.despuesDeGuardar)
+            negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.despuesDeGuardar)
             deshabilitarControles(True)
 
         Catch ex As Exception
@@ -231,7 +231,7 @@ Partial Public Class FormFichaFinanciero
         Try
             ' pone la vista de la pestaña a no editable
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, True)
-            negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.despuesDeGuardar)
+            negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.despuesDeGuardar)
             deshabilitarControles(True)
             ' elimina el nuevo registro 
             If estadoRelacion = tipestadoRelacion.Nuevo Then
@@ -354,6 +354,9 @@ Partial Public Class FormFichaFinanciero
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "ConfigurarTStripMItem", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Try
+                Case "VEROCULTARCOLUMNASTSTRIPMITEM"
+                    Dim objColumnas As New PREHerramientaColumnas.frmColumnas(TDBGrid1)
+                    objColumnas.ShowDialog(Me)
 
             End Select
         Catch ex As Exception
@@ -472,7 +475,7 @@ Partial Public Class FormFichaFinanciero
             Else
                 ' The main table name is taken from the form name without its prefix, together
                 ' with idTabla.
-                negGeneral.EliminarRelacion(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.sinPre), idTabla, -1L)
+                negGeneral.EliminarRelacion(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.sinPre), idTabla, -1L)
 
 
             End If
@@ -498,10 +501,10 @@ Partial Public Class FormFichaFinanciero
             deshabilitarControles(False)
             ' The new id comes from the table's maximum id. The row is inserted at once, linked to
             ' the parent idTabla, and before the tab is shown.
-            idTablaRel = negFichas.CalcularIdMaximo(tablaRel, NEGGeneral.General.tipoAcceso.MaximoId)
+            idTablaRel = negFichas.CalcularIdMaximo(tablaRel, Global.NEGGeneral.General.tipoAcceso.MaximoId)
             ' CInt throws if either id is outside Integer range. The error is caught below and the
             ' row is not inserted.
-            negFichas.insertarId(tablaRel, negGeneral.DameNombres(Me.Name.ToString, NEGGeneral.General.tipNombre.sinPre), CInt(idTabla), CInt(idTablaRel))
+            negFichas.insertarId(tablaRel, negGeneral.DameNombres(Me.Name.ToString, Global.NEGGeneral.General.tipNombre.sinPre), CInt(idTabla), CInt(idTablaRel))
             RefrescarGrid()
             'la tabla donde se estan metiendo los datos vuelve a ser visible
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, True)
@@ -544,7 +547,7 @@ Partial Public Class FormFichaFinanciero
 
                 'El nuevo, el editar y el eliminar desabilitados
                 'Guardar y Cancelar habilitados
-                negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.antesDeAceptar)
+                negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, Global.NEGFichas.General.estadoBotones.antesDeAceptar)
                 deshabilitarControles(False)
             End If
 

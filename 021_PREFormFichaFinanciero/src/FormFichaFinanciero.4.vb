@@ -359,7 +359,6 @@ Partial Public Class FormFichaFinanciero
 
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
             MostrarVistaPrevia()
-            MostrarVistaPrevia()
             TDBGrid1.Splits(0).RecordSelectorStyle.BackColor = Color.Moccasin
             negFichas.ComprobarSeguridad(dtSeguridadUsuarioFicha, tablaRel, TBtnNuevo, TBtnEditar, TBtnEliminar, WORDTStripMItem, EXCELTStripMItem)
         Catch ex As Exception

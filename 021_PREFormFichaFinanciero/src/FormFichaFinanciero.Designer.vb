@@ -11,6 +11,7 @@ Partial Class FormFichaFinanciero
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.KryptonPanelToolBarFicha = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
         Me.TBtnGuardar = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.TBtnTrazabilidad = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.TBtnImprimir = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.CMTBtnImprimir = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.TBtnImprimirCuadricula = New ComponentFactory.Krypton.Toolkit.KryptonButton()
@@ -27,6 +28,7 @@ Partial Class FormFichaFinanciero
         Me.TDBGrid1 = New C1.Win.C1TrueDBGrid.C1TrueDBGrid()
         Me.CmTDBGrid1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ConfigurarTStripMItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VerOcultarColumnasTStripMItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.AgruparTStripMItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OcultarTStripMItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -59,6 +61,7 @@ Partial Class FormFichaFinanciero
         CType(Me.KryptonPanelToolBarFicha, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.KryptonPanelToolBarFicha.SuspendLayout()
         CType(Me.TBtnGuardar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TBtnTrazabilidad, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TBtnImprimir, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TBtnImprimirCuadricula, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TBtnEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -109,6 +112,7 @@ Partial Class FormFichaFinanciero
         '
         'KryptonPanelToolBarFicha
         '
+        Me.KryptonPanelToolBarFicha.Controls.Add(Me.TBtnTrazabilidad)
         Me.KryptonPanelToolBarFicha.Controls.Add(Me.TBtnGuardar)
         Me.KryptonPanelToolBarFicha.Controls.Add(Me.TBtnImprimir)
         Me.KryptonPanelToolBarFicha.Controls.Add(Me.TBtnImprimirCuadricula)
@@ -180,6 +184,17 @@ Partial Class FormFichaFinanciero
         Me.TBtnGuardar.StateTracking.Back.Image = CType(resources.GetObject("TBtnGuardar.StateTracking.Back.Image"), System.Drawing.Image)
         Me.TBtnGuardar.TabIndex = 13
         Me.TBtnGuardar.Values.Text = "Guardar"
+        '
+        'TBtnTrazabilidad
+        '
+        Me.TBtnTrazabilidad.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.LowProfile
+        Me.TBtnTrazabilidad.Location = New System.Drawing.Point(585, 2)
+        Me.TBtnTrazabilidad.Margin = New System.Windows.Forms.Padding(1)
+        Me.TBtnTrazabilidad.Name = "TBtnTrazabilidad"
+        Me.TBtnTrazabilidad.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.ProfessionalSystem
+        Me.TBtnTrazabilidad.Size = New System.Drawing.Size(95, 21)
+        Me.TBtnTrazabilidad.TabIndex = 14
+        Me.TBtnTrazabilidad.Values.Text = "Trazabilidad"
         '
         'TBtnImprimir
         '
@@ -719,7 +734,7 @@ Partial Class FormFichaFinanciero
         'CmTDBGrid1
         '
         Me.CmTDBGrid1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CmTDBGrid1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConfigurarTStripMItem, Me.ToolStripSeparator4, Me.AgruparTStripMItem, Me.OcultarTStripMItem, Me.FijarTStripMItem, Me.FuncionAgregadoTStripMItem, Me.ToolStripSeparator3, Me.PieTStripMItem, Me.VistaGridTStripMItem, Me.ToolStripSeparator5, Me.AgruparIdTStripMItem})
+        Me.CmTDBGrid1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConfigurarTStripMItem, Me.VerOcultarColumnasTStripMItem, Me.ToolStripSeparator4, Me.AgruparTStripMItem, Me.OcultarTStripMItem, Me.FijarTStripMItem, Me.FuncionAgregadoTStripMItem, Me.ToolStripSeparator3, Me.PieTStripMItem, Me.VistaGridTStripMItem, Me.ToolStripSeparator5, Me.AgruparIdTStripMItem})
         Me.CmTDBGrid1.Name = "CmRaton"
         Me.CmTDBGrid1.Size = New System.Drawing.Size(164, 198)
         '
@@ -730,6 +745,12 @@ Partial Class FormFichaFinanciero
         Me.ConfigurarTStripMItem.Name = "ConfigurarTStripMItem"
         Me.ConfigurarTStripMItem.Size = New System.Drawing.Size(163, 22)
         Me.ConfigurarTStripMItem.Text = "Configuracion"
+        '
+        'VerOcultarColumnasTStripMItem
+        '
+        Me.VerOcultarColumnasTStripMItem.Name = "VerOcultarColumnasTStripMItem"
+        Me.VerOcultarColumnasTStripMItem.Size = New System.Drawing.Size(163, 22)
+        Me.VerOcultarColumnasTStripMItem.Text = "Ver/Ocultar Columnas"
         '
         'ToolStripSeparator4
         '
@@ -979,6 +1000,7 @@ Partial Class FormFichaFinanciero
         CType(Me.KryptonPanelToolBarFicha, System.ComponentModel.ISupportInitialize).EndInit()
         Me.KryptonPanelToolBarFicha.ResumeLayout(False)
         CType(Me.TBtnGuardar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TBtnTrazabilidad, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBtnImprimir, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBtnImprimirCuadricula, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBtnEliminar, System.ComponentModel.ISupportInitialize).EndInit()
