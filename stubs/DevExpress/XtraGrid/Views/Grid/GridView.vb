@@ -1,0 +1,392 @@
+' Stand-in for DevExpress.XtraGrid.Views.Grid.GridView: shows the visible columns of its rows in a
+' DataGridView, keeps the selection, paints the format conditions and raises the grid events.
+Imports DevExpress.Data
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraGrid.Views.Grid
+    Public Class GridView
+        Inherits BaseView
+
+        Private WithEvents dgv As New Rejilla
+        Private ReadOnly mSeleccion As New HashSet(Of DataRow)
+        Private mSincronizando As Boolean
+
+        Public ReadOnly Property Appearance As New GridViewAppearances
+        Public ReadOnly Property PaintAppearance As New GridViewAppearances
+        Public ReadOnly Property FormatConditions As StyleFormatConditionCollection
+        Public ReadOnly Property OptionsBehavior As GridOptionsBehavior
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
+        Public ReadOnly Property OptionsDetail As New GridOptionsDetail
+        Public ReadOnly Property OptionsFilter As New GridOptionsFilter
+        Public ReadOnly Property OptionsMenu As New GridOptionsMenu
+        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation
+        Public ReadOnly Property OptionsPrint As New GridOptionsPrint
+        Public ReadOnly Property OptionsSelection As GridOptionsSelection
+        Public ReadOnly Property OptionsView As GridOptionsView
+        Public Property BorderStyle As XtraEditors.Controls.BorderStyles
+        Public Property FocusRectStyle As DrawFocusRectStyle
+        Public Property GroupFooterShowMode As GroupFooterShowMode
+        Public Property GroupPanelText As String = ""
+        Public Property HorzScrollVisibility As ScrollVisibility
+        Public Property VertScrollVisibility As ScrollVisibility
+        Public Property NewItemRowText As String = ""
+        Public Property PaintStyleName As String = ""
+        Public Property ViewCaption As String = ""
+
+        Public Event DoubleClick As EventHandler
+        Public Event KeyDown As KeyEventHandler
+        Public Event SelectionChanged As SelectionChangedEventHandler
+        Public Event CellValueChanging As CellValueChangedEventHandler
+        Public Event InitNewRow As InitNewRowEventHandler
+        Public Event ValidateRow As ValidateRowEventHandler
+        Public Event RowCellStyle As RowCellStyleEventHandler
+
+        Public Sub New()
+            FormatConditions = New StyleFormatConditionCollection(Me)
+            OptionsBehavior = New GridOptionsBehavior(Me)
+            OptionsSelection = New GridOptionsSelection(Me)
+            OptionsView = New GridOptionsView(Me)
+            dgv.Vista = Me
+            dgv.AutoGenerateColumns = False
+            dgv.AllowUserToDeleteRows = False
+            dgv.AllowUserToOrderColumns = True
+            dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            dgv.BackgroundColor = SystemColors.Window
+            dgv.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+        End Sub
+
+        Friend Overrides ReadOnly Property Pantalla As Control
+            Get
+                Return dgv
+            End Get
+        End Property
+
+        Private mRowHeight As Integer = -1
+        Public Property RowHeight As Integer
+            Get
+                Return mRowHeight
+            End Get
+            Set(ByVal value As Integer)
+                mRowHeight = value
+                Refrescar()
+            End Set
+        End Property
+
+        Friend Overrides Sub Refrescar()
+            If Iniciando Then Return
+            mSincronizando = True
+            Try
+                dgv.Columns.Clear()
+                For Each col As GridColumn In Visibles
+                    dgv.Columns.Add(ColumnaPantalla(col))
+                Next
+                If dgv.DataSource IsNot Lista Then dgv.DataSource = Lista
+                AplicarOpciones()
+            Finally
+                mSincronizando = False
+            End Try
+            MostrarFoco()
+        End Sub
+
+        Private Function ColumnaPantalla(ByVal col As GridColumn) As DataGridViewColumn
+            Dim c As DataGridViewColumn
+            If TypeOf col.ColumnEdit Is RepositoryItemButtonEdit Then
+                c = New DataGridViewButtonColumn
+            ElseIf TypeOf col.ColumnEdit Is RepositoryItemCheckEdit OrElse col.ColumnType Is GetType(Boolean) Then
+                c = New DataGridViewCheckBoxColumn
+            Else
+                c = New DataGridViewTextBoxColumn
+            End If
+            If Lista IsNot Nothing AndAlso Lista.Table.Columns.Contains(col.FieldName) Then c.DataPropertyName = col.FieldName
+            c.HeaderText = col.Caption
+            c.Tag = col
+            c.Width = Math.Max(col.Width, 5)
+            c.Resizable = If(col.OptionsColumn.AllowSize, DataGridViewTriState.True, DataGridViewTriState.False)
+            c.ToolTipText = col.ToolTip
+            c.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
+            If TypeOf col.ColumnEdit Is RepositoryItemTimeEdit Then
+                c.DefaultCellStyle.Format = CType(col.ColumnEdit, RepositoryItemTimeEdit).EditMask
+            ElseIf col.DisplayFormat.FormatString <> "" Then
+                c.DefaultCellStyle.Format = col.DisplayFormat.FormatString
+            ElseIf col.ColumnType Is GetType(Date) Then
+                c.DefaultCellStyle.Format = "d"
+            End If
+            Return c
+        End Function
+
+        Friend Overrides Sub ListaCambiada()
+            MyBase.ListaCambiada()
+            If dgv.IsHandleCreated Then dgv.BeginInvoke(New MethodInvoker(AddressOf MostrarFoco))
+        End Sub
+
+        Friend Sub AplicarOpciones()
+            dgv.ReadOnly = Not OptionsBehavior.Editable
+            dgv.MultiSelect = OptionsSelection.MultiSelect
+            dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
+            dgv.RowHeadersVisible = OptionsView.ShowIndicator
+            dgv.AllowUserToAddRows = OptionsBehavior.Editable AndAlso OptionsView.NewItemRowPosition <> NewItemRowPosition.None
+            dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            If OptionsView.ShowHorzLines AndAlso OptionsView.ShowVertLines Then
+                dgv.CellBorderStyle = DataGridViewCellBorderStyle.Single
+            ElseIf OptionsView.ShowHorzLines Then
+                dgv.CellBorderStyle = DataGridViewCellBorderStyle.SingleHorizontal
+            ElseIf OptionsView.ShowVertLines Then
+                dgv.CellBorderStyle = DataGridViewCellBorderStyle.SingleVertical
+            Else
+                dgv.CellBorderStyle = DataGridViewCellBorderStyle.None
+            End If
+            If mRowHeight > 0 Then
+                dgv.RowTemplate.Height = mRowHeight
+                For Each fila As DataGridViewRow In dgv.Rows
+                    fila.Height = mRowHeight
+                Next
+            End If
+            dgv.Invalidate()
+        End Sub
+
+        Friend Sub Repintar()
+            dgv.Invalidate()
+        End Sub
+
+        Friend Overrides Sub CambiarFoco(ByVal nuevo As Integer, ByVal desdePantalla As Boolean)
+            If Not desdePantalla AndAlso OptionsSelection.MultiSelect Then
+                mSeleccion.Clear()
+                If EsFilaValida(nuevo) Then mSeleccion.Add(Lista(nuevo).Row)
+            End If
+            MyBase.CambiarFoco(nuevo, desdePantalla)
+            If desdePantalla Then Return
+            MostrarFoco()
+            If OptionsSelection.MultiSelect Then RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
+        End Sub
+
+        Private Sub MostrarFoco()
+            If Iniciando OrElse dgv.Columns.Count = 0 Then Return
+            mSincronizando = True
+            Try
+                Dim foco As Integer = FocusedRowHandle
+                If foco >= 0 AndAlso foco < dgv.Rows.Count AndAlso Not dgv.Rows(foco).IsNewRow Then
+                    If dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> foco Then dgv.CurrentCell = dgv.Rows(foco).Cells(0)
+                End If
+                If OptionsSelection.MultiSelect Then
+                    For Each fila As DataGridViewRow In dgv.Rows
+                        fila.Selected = Not fila.IsNewRow AndAlso EsFilaValida(fila.Index) AndAlso mSeleccion.Contains(Lista(fila.Index).Row)
+                    Next
+                End If
+            Catch ex As InvalidOperationException
+            Finally
+                mSincronizando = False
+            End Try
+        End Sub
+
+        Public Function GetSelectedRows() As Integer()
+            If Not OptionsSelection.MultiSelect Then
+                Return If(EsFilaValida(FocusedRowHandle), New Integer() {FocusedRowHandle}, New Integer() {})
+            End If
+            Dim filas As New List(Of Integer)
+            For i As Integer = 0 To RowCount - 1
+                If mSeleccion.Contains(Lista(i).Row) Then filas.Add(i)
+            Next
+            Return filas.ToArray
+        End Function
+
+        Public ReadOnly Property SelectedRowsCount As Integer
+            Get
+                Return GetSelectedRows().Length
+            End Get
+        End Property
+
+        Public Sub SelectRow(ByVal rowHandle As Integer)
+            If Not OptionsSelection.MultiSelect OrElse Not EsFilaValida(rowHandle) Then Return
+            If mSeleccion.Add(Lista(rowHandle).Row) Then SeleccionCambiada()
+        End Sub
+
+        Public Sub UnselectRow(ByVal rowHandle As Integer)
+            If Not OptionsSelection.MultiSelect OrElse Not EsFilaValida(rowHandle) Then Return
+            If mSeleccion.Remove(Lista(rowHandle).Row) Then SeleccionCambiada()
+        End Sub
+
+        Private Sub SeleccionCambiada()
+            MostrarFoco()
+            RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
+        End Sub
+
+        Public Function IsFilterRow(ByVal rowHandle As Integer) As Boolean
+            Return rowHandle = GridControl.AutoFilterRowHandle
+        End Function
+
+        Public ReadOnly Property FocusedColumn As GridColumn
+            Get
+                If dgv.CurrentCell Is Nothing Then Return If(Visibles.Count > 0, Visibles(0), Nothing)
+                Return CType(dgv.Columns(dgv.CurrentCell.ColumnIndex).Tag, GridColumn)
+            End Get
+        End Property
+
+        Public ReadOnly Property ActiveEditor As XtraEditors.BaseEdit
+            Get
+                If dgv.CurrentCell Is Nothing Then Return Nothing
+                Return New XtraEditors.BaseEdit(dgv.CurrentCell.EditedFormattedValue)
+            End Get
+        End Property
+
+        Public Sub BestFitColumns()
+            Iniciando = True
+            For Each col As GridColumn In Visibles
+                col.BestFit()
+            Next
+            Iniciando = False
+            Refrescar()
+        End Sub
+
+        Friend Sub LanzarKeyDown(ByVal e As KeyEventArgs)
+            RaiseEvent KeyDown(Me, e)
+        End Sub
+
+        Private Sub dgv_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgv.KeyDown
+            If e.KeyCode <> Keys.Enter Then RaiseEvent KeyDown(Me, e)
+        End Sub
+
+        Private Sub dgv_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.DoubleClick
+            RaiseEvent DoubleClick(Me, e)
+            If GridControl IsNot Nothing Then GridControl.LanzarDobleClick()
+        End Sub
+
+        Private Sub dgv_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles dgv.DataBindingComplete
+            If mRowHeight > 0 Then AplicarOpciones()
+            MostrarFoco()
+        End Sub
+
+        Private Sub dgv_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.CurrentCellChanged
+            If mSincronizando OrElse Not dgv.Usuario OrElse dgv.CurrentCell Is Nothing Then Return
+            Dim fila As Integer = dgv.CurrentCell.RowIndex
+            If fila <> FocusedRowHandle AndAlso EsFilaValida(fila) Then CambiarFoco(fila, True)
+        End Sub
+
+        Private Sub dgv_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.SelectionChanged
+            If mSincronizando OrElse Not dgv.Usuario OrElse Not OptionsSelection.MultiSelect Then Return
+            Dim filas As New HashSet(Of DataRow)
+            For Each fila As DataGridViewRow In dgv.SelectedRows
+                If EsFilaValida(fila.Index) Then filas.Add(Lista(fila.Index).Row)
+            Next
+            If filas.SetEquals(mSeleccion) Then Return
+            mSeleccion.Clear()
+            mSeleccion.UnionWith(filas)
+            RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
+        End Sub
+
+        Private Sub dgv_ColumnWidthChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs) Handles dgv.ColumnWidthChanged
+            If Not mSincronizando Then CType(e.Column.Tag, GridColumn).AnchoDesdePantalla(e.Column.Width)
+        End Sub
+
+        Private Sub dgv_ColumnDisplayIndexChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs) Handles dgv.ColumnDisplayIndexChanged
+            If mSincronizando Then Return
+            Visibles.Clear()
+            For Each c As DataGridViewColumn In dgv.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(x) x.DisplayIndex)
+                Visibles.Add(CType(c.Tag, GridColumn))
+            Next
+        End Sub
+
+        Private Sub dgv_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.CurrentCellDirtyStateChanged
+            If Not dgv.IsCurrentCellDirty Then Return
+            Dim celda As DataGridViewCell = dgv.CurrentCell
+            Dim col As GridColumn = CType(dgv.Columns(celda.ColumnIndex).Tag, GridColumn)
+            Dim valor As Object = celda.EditedFormattedValue
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(celda.RowIndex, col, valor))
+            If TypeOf celda Is DataGridViewCheckBoxCell Then
+                dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                If TypeOf col.ColumnEdit Is RepositoryItemCheckEdit Then
+                    CType(col.ColumnEdit, RepositoryItemCheckEdit).LanzarCheckedChanged(New XtraEditors.CheckEdit With {.Checked = CBool(valor)})
+                End If
+            ElseIf TypeOf col.ColumnEdit Is RepositoryItemTimeEdit Then
+                CType(col.ColumnEdit, RepositoryItemTimeEdit).LanzarEditValueChanged()
+            End If
+        End Sub
+
+        Private Sub dgv_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.CellValueChanged
+            If mSincronizando OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            LanzarCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, CType(dgv.Columns(e.ColumnIndex).Tag, GridColumn), dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
+        End Sub
+
+        Private Sub dgv_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.CellContentClick
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim editor As Object = CType(dgv.Columns(e.ColumnIndex).Tag, GridColumn).ColumnEdit
+            If TypeOf editor Is RepositoryItemButtonEdit Then CType(editor, RepositoryItemButtonEdit).LanzarButtonClick()
+        End Sub
+
+        Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgv.UserAddedRow
+            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(e.Row.Index - 1))
+        End Sub
+
+        Private Sub dgv_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv.RowValidating
+            If dgv.IsCurrentRowDirty AndAlso Not mSincronizando Then RaiseEvent ValidateRow(Me, New ValidateRowEventArgs(e.RowIndex))
+        End Sub
+
+        Private Sub dgv_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles dgv.DataError
+            e.ThrowException = False
+        End Sub
+
+        Private Sub dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgv.CellFormatting
+            If e.ColumnIndex < 0 OrElse Not EsFilaValida(e.RowIndex) Then Return
+            Dim col As GridColumn = CType(dgv.Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim aspecto As New Utils.AppearanceObject
+            If OptionsView.EnableAppearanceEvenRow AndAlso e.RowIndex Mod 2 = 1 Then aspecto.BackColor = Appearance.EvenRow.BackColor
+            For Each condicion As StyleFormatCondition In FormatConditions
+                If (condicion.ApplyToRow OrElse condicion.Column Is col) AndAlso condicion.Cumple(Me, e.RowIndex) Then
+                    Copiar(condicion.Appearance, aspecto)
+                End If
+            Next
+            Dim args As New RowCellStyleEventArgs(e.RowIndex, col, aspecto)
+            RaiseEvent RowCellStyle(Me, args)
+            If Not aspecto.BackColor.IsEmpty Then e.CellStyle.BackColor = aspecto.BackColor
+            If Not aspecto.ForeColor.IsEmpty Then e.CellStyle.ForeColor = aspecto.ForeColor
+            If aspecto.TieneFuente Then e.CellStyle.Font = aspecto.Font
+        End Sub
+
+        Private Shared Sub Copiar(ByVal origen As Utils.AppearanceObject, ByVal destino As Utils.AppearanceObject)
+            If Not origen.BackColor.IsEmpty Then destino.BackColor = origen.BackColor
+            If Not origen.ForeColor.IsEmpty Then destino.ForeColor = origen.ForeColor
+            If origen.TieneFuente Then destino.Font = origen.Font
+        End Sub
+
+        ' The DataGridView also moves its current cell and selection when the list changes; only what the
+        ' user does with the mouse or the keys moves the view's focus and selection.
+        Private Class Rejilla
+            Inherits DataGridView
+            Friend Vista As GridView
+            Friend Usuario As Boolean
+
+            Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+                Usuario = True
+                Try
+                    MyBase.OnMouseDown(e)
+                Finally
+                    Usuario = False
+                End Try
+            End Sub
+
+            Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+                Usuario = True
+                Try
+                    MyBase.OnKeyDown(e)
+                Finally
+                    Usuario = False
+                End Try
+            End Sub
+
+            Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+                If (keyData And Keys.KeyCode) = Keys.Enter Then
+                    Dim e As New KeyEventArgs(keyData)
+                    Vista.LanzarKeyDown(e)
+                    If e.Handled Then Return True
+                End If
+                Usuario = True
+                Try
+                    Return MyBase.ProcessDialogKey(keyData)
+                Finally
+                    Usuario = False
+                End Try
+            End Function
+        End Class
+    End Class
+End Namespace

@@ -1,0 +1,13 @@
+' Stand-in for DevExpress.XtraNavBar.NavBarLinkEventArgs: a link was clicked.
+Namespace DevExpress.XtraNavBar
+    Public Delegate Sub NavBarLinkEventHandler(ByVal sender As Object, ByVal e As NavBarLinkEventArgs)
+
+    Public Class NavBarLinkEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property Link As NavBarItemLink
+
+        Public Sub New(ByVal link As NavBarItemLink)
+            Me.Link = link
+        End Sub
+    End Class
+End Namespace
