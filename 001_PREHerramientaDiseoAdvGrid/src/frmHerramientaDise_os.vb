@@ -83,7 +83,7 @@ Public Class frmHerramientaDiseños
             ' row's flag. Reversing the order would clear the new default too. The Ficha and EA
             ' modes never reach this, since their idConsulta is -1 or -2.
             NegocioFichas.EjecutarSQL(" UPDATE CONDISEÑO  SET PREDEFINIDA=0 " & _
-                                      " WHERE idconsulta=" & idConsulta & " ", 0)
+                                      " WHERE idconsulta=" & idConsulta & " AND idCfgUsuario=" & idUsuario & " ", 0)
         End If
 
         NegocioFichas.EjecutarSQL(" UPDATE CONDISEÑO  SET " & _
@@ -123,7 +123,7 @@ Public Class frmHerramientaDiseños
         LimpiarDirectorioTMP()
     End Sub
     Private Sub TBtnCargarDiseño_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCargarDiseño.Click
-        If Grid.MainView.RowCount > 0 Then
+        If GridView1.RowCount > 0 Then
             LeerFicheroBBDD()
             CargarDiseñoGrid()
             ' Deleting the cached file makes the next load read the stored layout again.
@@ -135,7 +135,7 @@ Public Class frmHerramientaDiseños
     Private Sub TBtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         If MessageBox.Show("Se va a eliminar permanentemente este diseño, ¿ desea continuar ? ", _
                            "Eliminar diseño", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-            If Grid.MainView.RowCount > 0 Then
+            If GridView1.RowCount > 0 Then
                 NegocioFichas.EjecutarSQL(" DELETE FROM Condiseño " & _
                                           " WHERE idCondiseño=" & idConDiseño & " ", 0)
             End If
@@ -144,13 +144,13 @@ Public Class frmHerramientaDiseños
     End Sub
 
     Private Sub TBtnEditar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEditar.Click
-        If Grid.MainView.RowCount > 0 Then
+        If GridView1.RowCount > 0 Then
             ' The file is fetched and deleted straight away. Editing only opens the form's fields,
             ' and the layout is saved again from the grid on Aceptar.
             LeerFicheroBBDD()
             LimpiarDirectorioTMP()
         End If
-        If Grid.MainView.RowCount > 0 Then
+        If GridView1.RowCount > 0 Then
             BotonesVisibles(True)
             txtNombreDiseño.CbTipoTexto = CLPTextBox.TipTexto.noVacio
         End If
@@ -196,10 +196,9 @@ Public Class frmHerramientaDiseños
             Grid.MainView.SaveLayoutToXml(path)
             Dim filestreamReader As FileStream
             filestreamReader = New FileStream(path, FileMode.OpenOrCreate, FileAccess.Read)
-            ' VB sizes arrays by upper bound, so a 100-byte layout file gives a 101-element buffer
-            ' with a trailing zero. LeerFicheroBBDD writes back only UBound bytes (100), so the
-            ' round trip returns the original file. Change both places together.
-            Dim Buffer(filestreamReader.Length) As Byte
+            ' VB sizes arrays by upper bound, so the buffer is declared up to Length - 1 to hold
+            ' exactly the file's bytes. LeerFicheroBBDD writes them all back.
+            Dim Buffer(filestreamReader.Length - 1) As Byte
             filestreamReader.Read(Buffer, 0, filestreamReader.Length)
             filestreamReader.Close()
             filestreamReader = Nothing
@@ -222,9 +221,7 @@ Public Class frmHerramientaDiseños
                                                       " FROM ConDiseño " & _
                                                       " WHERE idConDiseño=" & idConDiseño & "", 0).Rows(0).Item("Diseño")
                 Dim filestreamWriter As FileStream
-                ' UBound of the stored buffer equals the original file length, because
-                ' GuardarFicheroBDD stores one extra byte.
-                Dim size As Int64 = UBound(Buffer)
+                Dim size As Int64 = UBound(Buffer) + 1
                 filestreamWriter = New FileStream(path, FileMode.OpenOrCreate, FileAccess.Write)
                 filestreamWriter.Write(Buffer, 0, size)
                 filestreamWriter.Close()

@@ -105,9 +105,7 @@ Public Class frmVerColumnas
             DR(2) = DRV(2).ToString 'Nombre Campo Original
             DR(3) = DRV(3).ToString 'vacio
             DT_Poner.Rows.Add(DR)
-            ' The grid row handle is used as the table row index, so the two must point at the
-            ' same row.
-            DT_Quitar.Rows(GV_Quitar.GetSelectedRows(0)).Delete()
+            DRV.Delete()
             ' Accepting right after Delete removes the row from Rows, so the next index counts
             ' only the remaining rows.
             DT_Quitar.AcceptChanges()
@@ -131,9 +129,9 @@ Public Class frmVerColumnas
 
     Private Sub RecorrerTodos(ByVal GV_Quitar As DevExpress.XtraGrid.Views.Grid.GridView, ByVal GV_Poner As DevExpress.XtraGrid.Views.Grid.GridView, ByVal DT_Quitar As DataTable, ByVal DT_Poner As DataTable)
         GV_Quitar.MoveFirst()
-        For i = 0 To GV_Quitar.RowCount - 1
+        For i = 0 To DT_Quitar.Rows.Count - 1
             Dim DR As DataRow = DT_Poner.NewRow
-            Dim DRV As DataRowView = CType(GV_Quitar.GetRow(i), System.Data.DataRowView)
+            Dim DRV As DataRow = DT_Quitar.Rows(i)
             DR(0) = DRV(0).ToString 'Nombre de la columna (visible)
             DR(1) = DRV(1).ToString
             DR(2) = DRV(2).ToString 'Nombre Campo Original

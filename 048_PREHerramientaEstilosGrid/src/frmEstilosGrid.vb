@@ -122,13 +122,13 @@ Private Sub TBtnCargarDiseño_Click(ByVal sender As System.Object, ByVal e As Sy
         ' Conditions are added on top of those already on GridPV, and nothing is removed first, so
         ' each click adds another full set.
         GridPV.FormatConditions.Add(formato)
-        ' NombreColumna holds the text chosen in cmbColumnas, which is filled with column
-        ' captions. Columns.Item with a string looks the column up by that string.
+        ' NombreColumna holds the field name chosen in cmbColumnas; Columns.Item looks it up.
         formato.Column = GridPV.Columns.Item(dtDatosEst.Rows(i).Item("NombreColumna").ToString)
         ' The stored condition id is cast straight to the grid's condition enum, so
         ' CfgTipCondicionEstilo ids must equal those enum values.
         formato.Condition = CInt(dtDatosEst.Rows(i).Item("IdCfgTipCondicionEstilo").ToString())
         formato.Value1 = dtDatosEst.Rows(i).Item("Valor1").ToString()
+        formato.Value2 = dtDatosEst.Rows(i).Item("Valor2").ToString()
         ' TamañoFuente must convert to a number. An empty value makes CSng throw and ends the
         ' loop.
         formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -190,6 +190,7 @@ Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.E
         formato.Column = GridPV.Columns.Item(dtDatosEst.Rows(i).Item("NombreColumna").ToString)
         formato.Condition = CInt(dtDatosEst.Rows(i).Item("IdCfgTipCondicionEstilo").ToString())
         formato.Value1 = dtDatosEst.Rows(i).Item("Valor1").ToString()
+        formato.Value2 = dtDatosEst.Rows(i).Item("Valor2").ToString()
         formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         If Not dtDatosEst.Rows(i).Item("ColorFondo").ToString = "" Then
             formato.Appearance.BackColor = Color.FromArgb(CInt(dtDatosEst.Rows(i).Item("ColorFondo").ToString))
@@ -264,7 +265,7 @@ End Sub
 
 Private Sub CargarCombos()
     For i = 0 To GridPV.Columns.Count - 1
-        cmbColumnas.Items.Add(GridPV.Columns.Item(i).Caption)
+        cmbColumnas.Items.Add(GridPV.Columns.Item(i).FieldName)
     Next
     ' ValueMember and DisplayMember are set before DataSource so the first binding already uses
     ' them.
