@@ -249,7 +249,7 @@ Public Class frmColumnas
     Private Sub MostrarColumnas()
         Dim i As Integer
         For i = 0 To DtColVisibles.Rows.Count - 1
-            If DtColVisibles.Rows(i).Item(1).ToString = "S" Then
+            If DtColVisibles.Columns.Count = 1 OrElse DtColVisibles.Rows(i).Item(1).ToString = "S" Then
                 ' The lookup is by caption, so two Grid columns with the same caption resolve
                 ' to a single column.
                 Grid.Splits(0).DisplayColumns.Item(DtColVisibles.Rows(i).Item(0).ToString).Visible = True
@@ -267,20 +267,19 @@ Public Class frmColumnas
 
                 strTipoDato = DtColVisibles.Rows(i).Item(3).ToString
 
-                ' Tipo holds the stored DataType as text, and it must equal one of these codes
-                ' exactly. 104 gets a centred check box, 58 and 61 a date format, 62 a
-                ' two-decimal format aligned right, and 56 right alignment only. Any other
-                ' value keeps default formatting.
-                If strTipoDato = CStr(104) Then
+                ' Tipo holds the stored DataType as text. Booleans get a centred check box, dates a
+                ' date format, doubles a two-decimal format aligned right, and integers right
+                ' alignment only. Any other type keeps default formatting.
+                If strTipoDato = GetType(Boolean).ToString Then
                     c1Columna.ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.CheckBox
                     Grid.Splits(0).DisplayColumns.Item(c1Columna).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
 
-                ElseIf strTipoDato = CStr(58) OrElse strTipoDato = CStr(61) Then
+                ElseIf strTipoDato = GetType(Date).ToString Then
                     c1Columna.NumberFormat = "dd/MM/yyyy"
-                ElseIf strTipoDato = CStr(62) Then
+                ElseIf strTipoDato = GetType(Double).ToString Then
                     c1Columna.NumberFormat = "#,##0.00"
                     Grid.Splits(0).DisplayColumns.Item(c1Columna).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
-                ElseIf strTipoDato = CStr(56) Then
+                ElseIf strTipoDato = GetType(Integer).ToString Then
                     Grid.Splits(0).DisplayColumns.Item(c1Columna).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
 
                 End If
@@ -294,8 +293,9 @@ Public Class frmColumnas
     Private Sub OcultarColumnas()
         Dim i As Integer
         For i = 0 To DtColNOVisibles.Rows.Count - 1
-            ' "N" rows are skipped because Grid has no such column to hide.
-            If DtColNOVisibles.Rows(i).Item(1).ToString = "S" Then
+            ' "N" rows are skipped because Grid has no such column to hide; the caption-only lists
+            ' (CargarColumnasFicha) hold existing columns alone.
+            If DtColNOVisibles.Columns.Count = 1 OrElse DtColNOVisibles.Rows(i).Item(1).ToString = "S" Then
                 Grid.Splits(0).DisplayColumns.Item(DtColNOVisibles.Rows(i).Item(0).ToString).Visible = False
             End If
         Next

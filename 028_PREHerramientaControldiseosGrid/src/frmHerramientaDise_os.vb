@@ -204,10 +204,8 @@ Public Class frmHerramientaDiseños
             Dim b As Byte()
             Grid.SaveLayout(RutaArchivo)
             fs = New System.IO.FileStream(RutaArchivo, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-            ' ReDim sets the upper bound, so b holds fs.Length + 1 bytes and the last one stays
-            ' zero. For a 100-byte file the array has 101 entries. LeerFicheroBBDD writes back
-            ' only UBound(b) bytes, which drops that extra byte, so change both together.
-            ReDim b(CInt(fs.Length))
+            ' ReDim sets the upper bound, so b holds exactly fs.Length bytes.
+            ReDim b(CInt(fs.Length) - 1)
             fs.Read(b, 0, CInt(fs.Length))
             fs.Close()
             fs = Nothing
@@ -225,9 +223,8 @@ Public Class frmHerramientaDiseños
             Dim size As Long
             Dim objfilestream As System.IO.FileStream
             Dim alm As String
-            ' size is the upper bound, one less than the array length. It therefore equals the
-            ' size of the file that GuardarFicheroBDD saved.
-            size = UBound(b)
+            ' size is the array length, the size of the file that GuardarFicheroBDD saved.
+            size = UBound(b) + 1
             alm = My.Application.Info.DirectoryPath & "\RECURSOS\TMP\TMPDiseño_" & idConDiseño & ".xml"
             objfilestream = New System.IO.FileStream(alm, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
             objfilestream.Write(b, 0, CInt(size))
