@@ -225,6 +225,13 @@ Public Class Sesion
         For k = 1 To lista.Count - 1
             NoConsulta(lista(k))
         Next
+        ' SELECT ... INTO: the new columns keep the names as written in the select list
+        If tr.Destino IsNot Nothing AndAlso tr.Nombres IsNot Nothing AndAlso Not tr.Nombres.Contains(Nothing) Then
+            Dim cols = Filas("SELECT attname FROM pg_attribute WHERE attnum > 0 AND attrelid = " & Traductor.Literal(tr.Destino) & "::regclass ORDER BY attnum")
+            For k = 0 To Math.Min(cols.Count, tr.Nombres.Count) - 1
+                If tr.Nombres(k) <> "" Then NoConsulta("COMMENT ON COLUMN " & tr.Destino & "." & Traductor.Ident(CStr(cols(k)(0)), True) & " IS " & Traductor.Literal(tr.Nombres(k)))
+            Next
+        End If
     End Sub
 
     Private Sub Hecho(n As Long, cmd As Integer, cuenta As Boolean)

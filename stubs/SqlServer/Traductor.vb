@@ -7,9 +7,11 @@ Public Class Traductor
     Private ses As Sesion
     Private vars As Dictionary(Of String, Variable)
     Private toks As List(Of Token)
-    Private enSet As Boolean
+    Private enSet As Boolean, enInto As Boolean
+    Private noComparar As Integer = -1                   ' the token after "alias =" in a select list
     Public Nombres As List(Of String)          ' output names of the first top-level SELECT (Nothing for *)
     Public Asignaciones As List(Of String)     ' SELECT @v = ...: the variables, in order
+    Public Destino As String                   ' SELECT ... INTO: the new table
 
     Private Shared ReadOnly ReservadasPg As New HashSet(Of String) From {
         "limit", "offset", "analyse", "analyze", "array", "both", "leading", "trailing", "only", "placing", "returning",
@@ -29,8 +31,58 @@ Public Class Traductor
     End Sub
 
     Public Function Traducir(t As List(Of Token)) As String
+        If t.Count > 0 AndAlso t(0).Es("UPDATE") Then t = UpdateDesde(t)
         Return Trozo(t, True)
     End Function
+
+    ' UPDATE t SET ... FROM t [a] INNER JOIN x ON c ... WHERE w  =>  UPDATE t [AS a] SET ... FROM x WHERE c AND (w)
+    ' (PostgreSQL would join a second copy of t). Other UPDATE ... FROM forms stay as written.
+    Private Shared Function UpdateDesde(t As List(Of Token)) As List(Of Token)
+        Dim k = 1
+        While k + 2 < t.Count AndAlso t(k + 1).EsSimbolo(".") : k += 2 : End While
+        Dim objetivo = t(k).Texto
+        Dim desde = -1, donde = t.Count, prof = 0
+        For m = k + 1 To t.Count - 1
+            If t(m).EsSimbolo("(") Then prof += 1
+            If t(m).EsSimbolo(")") Then prof -= 1
+            If prof = 0 AndAlso desde < 0 AndAlso t(m).Es("FROM") Then desde = m
+            If prof = 0 AndAlso desde >= 0 AndAlso t(m).Es("WHERE") Then donde = m : Exit For
+        Next
+        If desde < 0 Then Return t
+        Dim e = desde + 1
+        While e + 2 < t.Count AndAlso t(e + 1).EsSimbolo(".") : e += 2 : End While
+        Dim otro = If(e + 1 < donde AndAlso t(e + 1).EsNombre AndAlso Not t(e + 1).Es("INNER", "JOIN", "AS"), t(e + 1), Nothing)
+        If e + 2 < donde AndAlso t(e + 1).Es("AS") Then otro = t(e + 2) : e += 1
+        If Not t(e).Texto.Equals(objetivo, StringComparison.OrdinalIgnoreCase) AndAlso
+           Not (otro IsNot Nothing AndAlso otro.Texto.Equals(objetivo, StringComparison.OrdinalIgnoreCase)) Then Return t
+        Dim resto = t.GetRange(e + If(otro Is Nothing, 1, 2), donde - e - If(otro Is Nothing, 1, 2))
+        Dim tablas As New List(Of Token), conds As New List(Of Token)
+        Dim i = 0
+        While i < resto.Count
+            If resto(i).Es("INNER") Then i += 1
+            If Not resto(i).Es("JOIN") Then Return t                     ' LEFT JOIN, CROSS JOIN...: as written
+            Dim sobre = resto.FindIndex(i, Function(x) x.Es("ON"))
+            Dim fin = resto.FindIndex(sobre, Function(x) x.Es("INNER", "JOIN", "LEFT", "RIGHT", "FULL", "CROSS"))
+            If fin < 0 Then fin = resto.Count
+            If tablas.Count > 0 Then tablas.Add(New Token("S"c, ",", 0, 0))
+            tablas.AddRange(resto.GetRange(i + 1, sobre - i - 1))
+            If conds.Count > 0 Then conds.Add(New Token("P"c, "AND", 0, 0))
+            conds.Add(New Token("S"c, "(", 0, 0)) : conds.AddRange(resto.GetRange(sobre + 1, fin - sobre - 1)) : conds.Add(New Token("S"c, ")", 0, 0))
+            i = fin
+        End While
+        Dim r = t.GetRange(0, k + 1)
+        If otro IsNot Nothing Then r.Add(New Token("P"c, "AS", 0, 0)) : r.Add(otro)
+        r.AddRange(t.GetRange(k + 1, desde - k - 1))
+        If tablas.Count > 0 Then r.Add(New Token("P"c, "FROM", 0, 0)) : r.AddRange(tablas)
+        If conds.Count > 0 OrElse donde < t.Count Then r.Add(New Token("P"c, "WHERE", 0, 0))
+        r.AddRange(conds)
+        If donde < t.Count Then
+            If conds.Count > 0 Then r.Add(New Token("P"c, "AND", 0, 0))
+            r.Add(New Token("S"c, "(", 0, 0)) : r.AddRange(t.GetRange(donde + 1, t.Count - donde - 1)) : r.Add(New Token("S"c, ")", 0, 0))
+        End If
+        Return r
+    End Function
+
 
     Private Function Trozo(t As List(Of Token), Optional arriba As Boolean = False) As String
         Dim guardado = toks
@@ -62,7 +114,9 @@ Public Class Traductor
                         Case "!>" : sb.Add("<=")
                         Case Else : sb.Add(t.Texto)
                     End Select
-                Case "C"c : sb.Add(Literal(t.Texto, Comparado(i)))
+                Case "C"c
+                    ' a blank compared with a number or date is 0 or 1900-01-01 in SQL Server (type tsql.blanco)
+                    sb.Add(If(Comparado(i) AndAlso t.Texto.Trim = "", "''::tsql.blanco", Literal(t.Texto, Comparado(i))))
                 Case "D"c : sb.Add(t.Texto)
                 Case "X"c : sb.Add("'\x" & t.Texto & "'::bytea")
                 Case "V"c : sb.Add(ValorVariable(t.Texto, Comparado(i)))
@@ -83,6 +137,7 @@ Public Class Traductor
                         Case "INTO"
                             sb.Add("INTO")
                             If sig.Texto.StartsWith("#") AndAlso Not (i > 0 AndAlso toks(i - 1).Es("INSERT")) Then sb.Add("TEMP")
+                            enInto = arriba AndAlso toks(0).Es("SELECT")
                         Case "SET"
                             sb.Add("SET")
                             enSet = toks(0).Es("UPDATE")
@@ -140,6 +195,7 @@ Public Class Traductor
             If q - p > 2 AndAlso toks(p).Tipo = "V"c AndAlso toks(p + 1).EsSimbolo("=") Then
                 asig.Add(toks(p).Texto) : items.Add(Nivel(p + 2, q, False)) : lista.Add("")
             ElseIf q - p > 2 AndAlso (toks(p).EsNombre OrElse toks(p).Tipo = "C"c) AndAlso toks(p + 1).EsSimbolo("=") Then
+                noComparar = p + 2
                 items.Add(Nivel(p + 2, q, False) & " AS " & Ident(toks(p).Texto, True)) : lista.Add(toks(p).Texto)
             ElseIf q - p > 2 AndAlso toks(q - 2).Es("AS") Then
                 items.Add(Nivel(p, q - 2, False) & " AS " & Ident(toks(q - 1).Texto, True)) : lista.Add(toks(q - 1).Texto)
@@ -201,6 +257,7 @@ Public Class Traductor
             texto = Ident(partes.Last.Texto, partes.Last.Tipo = "N"c)
         End If
         sb.Add(texto)
+        If enInto Then Destino = texto : enInto = False
         Return k
     End Function
 
@@ -424,7 +481,7 @@ Public Class Traductor
 
     ' A string next to a comparison: SQL Server ignores trailing blanks when comparing.
     Private Function Comparado(i As Integer) As Boolean
-        If enSet Then Return False
+        If enSet OrElse i = noComparar Then Return False
         Return (i > 0 AndAlso toks(i - 1).Tipo = "S"c AndAlso Comparadores.Contains(toks(i - 1).Texto)) OrElse
                (i + 1 < toks.Count AndAlso toks(i + 1).Tipo = "S"c AndAlso Comparadores.Contains(toks(i + 1).Texto))
     End Function
@@ -441,6 +498,7 @@ Public Class Traductor
         End Select
         Dim v As Variable = Nothing
         If vars Is Nothing OrElse Not vars.TryGetValue(nombre, v) Then Throw New ErrorSql(137, "Must declare the scalar variable """ & nombre & """.")
+        If v.Valor Is Nothing AndAlso v.Tipo <> "" AndAlso v.Tipo <> "citext" Then Return "CAST(NULL AS " & v.Tipo & ")"
         Return Literal(v.Valor, recortar)
     End Function
 
@@ -464,7 +522,9 @@ Public Class Traductor
         If TypeOf v Is Byte() Then Return "'\x" & Convert.ToHexString(CType(v, Byte())) & "'::bytea"
         If TypeOf v Is Guid Then Return "'" & v.ToString & "'::uuid"
         If TypeOf v Is TimeSpan Then Return "'" & v.ToString & "'::time"
-        Dim n = If(TypeOf v Is Double OrElse TypeOf v Is Single, CDbl(v).ToString("R", inv), Convert.ToString(v, inv))
+        If TypeOf v Is Double OrElse TypeOf v Is Single Then Return "CAST(" & CDbl(v).ToString("R", inv) & " AS double precision)"
+        If TypeOf v Is Short Then Return "CAST(" & v.ToString & " AS smallint)"
+        Dim n = Convert.ToString(v, inv)
         Return If(n.StartsWith("-"), "(" & n & ")", n)
     End Function
 End Class

@@ -19,6 +19,21 @@ DO $$ BEGIN
     CREATE OPERATOR tsql.+ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = tsql.concatenar);
 EXCEPTION WHEN duplicate_function THEN NULL; END $$;
 
+-- '' or ' ' compared with a number or a date: 0 or 1900-01-01, as SQL Server converts them
+DO $$ BEGIN
+    CREATE TYPE tsql.blanco AS ENUM ('');
+    CREATE FUNCTION tsql.blanco_int(tsql.blanco) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT 0';
+    CREATE FUNCTION tsql.blanco_num(tsql.blanco) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT 0::numeric';
+    CREATE FUNCTION tsql.blanco_dbl(tsql.blanco) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT 0::float8';
+    CREATE FUNCTION tsql.blanco_txt(tsql.blanco) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT ''''::text';
+    CREATE FUNCTION tsql.blanco_ts(tsql.blanco) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT ''1900-01-01''::timestamp';
+    CREATE CAST (tsql.blanco AS integer) WITH FUNCTION tsql.blanco_int(tsql.blanco) AS IMPLICIT;
+    CREATE CAST (tsql.blanco AS numeric) WITH FUNCTION tsql.blanco_num(tsql.blanco) AS IMPLICIT;
+    CREATE CAST (tsql.blanco AS double precision) WITH FUNCTION tsql.blanco_dbl(tsql.blanco) AS IMPLICIT;
+    CREATE CAST (tsql.blanco AS text) WITH FUNCTION tsql.blanco_txt(tsql.blanco) AS IMPLICIT;
+    CREATE CAST (tsql.blanco AS timestamp) WITH FUNCTION tsql.blanco_ts(tsql.blanco) AS IMPLICIT;
+EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+
 CREATE OR REPLACE FUNCTION tsql.getdate() RETURNS timestamp LANGUAGE sql AS 'SELECT localtimestamp(3)::timestamp';
 CREATE OR REPLACE FUNCTION tsql.newid() RETURNS uuid LANGUAGE sql AS 'SELECT gen_random_uuid()';
 CREATE OR REPLACE FUNCTION tsql.len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length(rtrim($1))';
