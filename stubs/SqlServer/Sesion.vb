@@ -56,7 +56,7 @@ Public Class Sesion
     End Sub
 
     Private Sub Fallo(ex As Exception, token As Byte)
-        Console.Error.WriteLine("error: " & ex.Message & If(TypeOf ex Is PostgresException, " | sql: " & ultimoSql, ""))
+        Console.Error.WriteLine("error: " & ex.Message & If(TypeOf ex Is PostgresException, " | sql: " & Corto(ultimoSql), ""))
         nivelProc = 0
         Salida.Fallo(ex, token)
     End Sub
@@ -70,11 +70,15 @@ Public Class Sesion
             Catch ex As Exception
                 errores += 1
                 Console.Error.WriteLine(Path.GetFileName(archivo) & ": " & ex.Message & vbLf & "  en: " & lote.Trim.Split(vbLf)(0) &
-                                        If(TypeOf ex Is PostgresException, vbLf & "  sql: " & ultimoSql, ""))
+                                        If(TypeOf ex Is PostgresException, vbLf & "  sql: " & Corto(ultimoSql), ""))
             End Try
         Next
         NoConsulta("SELECT tsql.resincronizar(a.attrelid) FROM pg_attribute a WHERE a.attidentity <> '' AND a.attnum > 0")
         Return errores
+    End Function
+
+    Private Shared Function Corto(s As String) As String
+        Return If(s.Length > 600, s.Substring(0, 600) & "...", s)
     End Function
 
     Private Shared Function Variables() As Dictionary(Of String, Variable)
@@ -136,14 +140,16 @@ Public Class Sesion
                 If Salida IsNot Nothing Then Salida.CambioEntorno(1, s.Nombre, vieja)
             Case "MODULO"
                 GuardarModulo(s.Texto)
-            Case "PRINT", "ERROR"
-                Dim t = s.Toks
-                If s.Tipo = "ERROR" AndAlso t.Count > 0 AndAlso t(0).EsSimbolo("(") Then
-                    t = t.GetRange(1, t.FindIndex(Function(x) x.EsSimbolo(",") OrElse x.EsSimbolo(")")) - 1)
-                End If
-                Dim texto = Convert.ToString(Evaluar(t, vars))
-                If s.Tipo = "ERROR" Then Throw New ErrorSql(50000, texto)
+            Case "PRINT"
+                Dim texto = Convert.ToString(Evaluar(s.Toks, vars))
                 If Salida Is Nothing Then Console.WriteLine(texto) Else Salida.Mensaje(&HAB, 0, 0, texto)
+            Case "ERROR"                                        ' RAISERROR (msg, severity, state, args...)
+                Dim partes = Trozos(s.Toks.GetRange(1, s.Toks.Count - 2))
+                Dim texto = Convert.ToString(Evaluar(partes(0), vars))
+                For k = 3 To partes.Count - 1
+                    texto = New Text.RegularExpressions.Regex("%[-+ 0#]*\d*[dsiu]").Replace(texto, Convert.ToString(Evaluar(partes(k), vars)).Replace("$", "$$"), 1)
+                Next
+                Throw New ErrorSql(50000, texto)
             Case "SQL"
                 Sql(s.Toks, vars)
         End Select
@@ -200,7 +206,7 @@ Public Class Sesion
         End If
         If Array.IndexOf({"SELECT", "INSERT", "UPDATE", "DELETE"}, uno) < 0 OrElse (uno = "SELECT" AndAlso t.Any(Function(x) x.Es("INTO"))) Then mapaNombres = Nothing
         ultimoSql = lista(0)
-        If Traza Then Console.WriteLine("[" & Base & "] " & String.Join("; ", lista))
+        If Traza Then Console.WriteLine("[" & Base & "] " & Corto(String.Join("; ", lista)))
         Dim datos As List(Of Object()) = Nothing, tipos As Type() = Nothing, nombres As String() = Nothing
         Using cmd As New NpgsqlCommand(lista(0), Pg), rd = cmd.ExecuteReader()
             If rd.FieldCount > 0 Then
@@ -329,12 +335,12 @@ Public Class Sesion
         Dim t = Lexico.Tokenizar(texto)
         Dim k = If(t(1).Es("OR"), 3, 1)
         Dim esFuncion = t(k).Es("FUNCTION")
-        Dim nombre = ""
-        k += 1
-        While t(k).EsNombre OrElse t(k).EsSimbolo(".") OrElse t(k).EsSimbolo(";") OrElse t(k).Tipo = "D"c
-            If t(k).EsNombre Then nombre = t(k).Texto
-            k += 1
+        Dim nombre = t(k + 1).Texto
+        k += 2
+        While t(k).EsSimbolo(".")
+            nombre = t(k + 1).Texto : k += 2
         End While
+        If t(k).EsSimbolo(";") Then k += 2                    ' proc;1
         Dim params As New List(Of Token)
         Dim fin = k
         If t(k).EsSimbolo("(") Then
