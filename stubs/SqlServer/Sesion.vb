@@ -19,8 +19,8 @@ Public Class Sesion
 
     Public Sub New(salida As EscritorTds)
         Me.Salida = salida
-        Pg = New NpgsqlConnection(CadenaPg & ";Pooling=false;Command Timeout=0")
-        Pg.Open()
+        ' a data source of its own: types are read anew, so a database made again (reset) is seen as it is now
+        Pg = NpgsqlDataSource.Create(CadenaPg & ";Pooling=false;Command Timeout=0").OpenConnection()
         NoConsulta("SET datestyle = 'ISO, DMY'")
         Usar("master")
     End Sub

@@ -362,6 +362,7 @@ Public Class Traductor
         otras.Insert(0, "CREATE " & If(temporal, "TEMP ", "") & "TABLE " & tabla & " (" & String.Join(", ", defs) & ")")
         If temporal Then otras.RemoveAll(Function(x) x.StartsWith("COMMENT"))
         If Not temporal Then otras.Add("COMMENT ON TABLE " & tabla & " IS " & Literal(orig))
+        otras.Add("SELECT tsql.poner_bits(" & Literal(tabla) & "::regclass)")
         Return otras
     End Function
 
@@ -407,6 +408,7 @@ Public Class Traductor
                 cols.Add("ADD COLUMN " & Columna(d.GetRange(a(0), a(1) - a(0)), tabla, r))
             Next
             r.Insert(0, "ALTER TABLE " & tabla & " " & String.Join(", ", cols))
+            r.Add("SELECT tsql.poner_bits(" & Literal(tabla) & "::regclass)")
         ElseIf d(k).Es("ALTER") AndAlso d(k + 1).Es("COLUMN") Then
             Dim fin = d.FindIndex(k + 3, Function(x) x.Es("NULL", "NOT"))
             If fin < 0 Then fin = d.Count

@@ -149,3 +149,22 @@ BEGIN
         IF m IS NOT NULL THEN PERFORM setval(pg_get_serial_sequence(t::text, c), m); END IF;
     END LOOP;
 END $$;
+-- bit columns (smallint here) keep 0 or 1: any other number becomes 1, as in SQL Server (CInt(True) is -1)
+CREATE OR REPLACE FUNCTION tsql.bits() RETURNS trigger LANGUAGE plpgsql AS $$
+DECLARE c text; r jsonb := '{}';
+BEGIN
+    FOREACH c IN ARRAY TG_ARGV LOOP
+        IF (to_jsonb(NEW) ->> c)::int NOT IN (0, 1) THEN r := r || jsonb_build_object(c, 1); END IF;
+    END LOOP;
+    IF r <> '{}' THEN NEW := jsonb_populate_record(NEW, r); END IF;
+    RETURN NEW;
+END $$;
+CREATE OR REPLACE FUNCTION tsql.poner_bits(t regclass) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE cols text;
+BEGIN
+    SELECT string_agg(quote_literal(attname), ', ') INTO cols FROM pg_attribute
+    WHERE attrelid = t AND atttypid = 21 AND attnum > 0 AND NOT attisdropped;
+    IF cols IS NOT NULL THEN
+        EXECUTE format('CREATE OR REPLACE TRIGGER tsql_bits BEFORE INSERT OR UPDATE ON %s FOR EACH ROW EXECUTE FUNCTION tsql.bits(%s)', t, cols);
+    END IF;
+END $$;
