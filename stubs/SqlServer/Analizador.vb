@@ -184,7 +184,7 @@ Public Class Analizador
                     Dim ant = If(lista.Count > 0, lista(lista.Count - 1), New Token("S"c, "", 0, 0))
                     Dim sigue = False
                     Select Case t.Texto.ToUpperInvariant
-                        Case "SELECT" : sigue = ant.Es("UNION", "ALL", "EXCEPT", "INTERSECT") OrElse (primero = "INSERT" AndAlso Not vistoSelect)
+                        Case "SELECT" : sigue = ant.Es("UNION", "ALL", "EXCEPT", "INTERSECT") OrElse ((primero = "INSERT" OrElse primero = "WITH") AndAlso Not vistoSelect)
                         Case "SET" : sigue = (primero = "UPDATE" AndAlso Not vistoSet) OrElse ant.Es("DELETE", "UPDATE")
                         Case "DELETE", "UPDATE" : sigue = ant.Es("ON")
                         Case "DROP", "ALTER" : sigue = primero = "ALTER"

@@ -14,7 +14,8 @@ Public Class Sesion
     Private nivelProc As Integer
     Private sinCuenta As Boolean                      ' SET NOCOUNT ON
     Private funciones As HashSet(Of String)           ' scalar functions of the current database
-    Private mapaNombres As Dictionary(Of String, String)
+    Private mapaNombres As Dictionary(Of String, String)  ' lower-case column name -> as written in CREATE TABLE
+    Private mapaLeido As Boolean                            ' mapaNombres read during this statement
     Private ultimoSql As String
 
     Public Sub New(salida As EscritorTds)
@@ -183,6 +184,7 @@ Public Class Sesion
     ' A plain SQL statement (DDL translated apart); rows go to the client or into SELECT @v = ... variables.
     Private Sub Sql(t As List(Of Token), vars As Dictionary(Of String, Variable))
         Dim tr As New Traductor(Me, vars)
+        mapaLeido = False
         Dim uno = t(0).Texto.ToUpperInvariant, dos = If(t.Count > 1, t(1).Texto.ToUpperInvariant, "")
         Dim lista As List(Of String)
         If uno = "CREATE" AndAlso dos = "TABLE" Then
@@ -231,7 +233,8 @@ Public Class Sesion
         For k = 1 To lista.Count - 1
             NoConsulta(lista(k))
         Next
-        ' SELECT ... INTO: the new columns keep the names as written in the select list
+        ' SELECT ... INTO, CREATE VIEW: the new columns keep the names as written in the select list
+        If uno = "CREATE" AndAlso tr.Destino IsNot Nothing Then NoConsulta("COMMENT ON VIEW " & tr.Destino & " IS " & Traductor.Literal(tr.NombreDestino))
         If tr.Destino IsNot Nothing AndAlso tr.Nombres IsNot Nothing AndAlso Not tr.Nombres.Contains(Nothing) Then
             Dim cols = Filas("SELECT attname FROM pg_attribute WHERE attnum > 0 AND attrelid = " & Traductor.Literal(tr.Destino) & "::regclass ORDER BY attnum")
             For k = 0 To Math.Min(cols.Count, tr.Nombres.Count) - 1
@@ -248,37 +251,39 @@ Public Class Sesion
     ' and for * the names written in CREATE TABLE.
     Private Function NombresSalida(lista As List(Of String), pg As String()) As String()
         Dim n = pg.Length
+        If lista IsNot Nothing AndAlso Not lista.Contains(Nothing) AndAlso lista.Count = n Then Return lista.ToArray
         Dim r(n - 1) As String
-        Dim mapa = MapaDeNombres()
-        For c = 0 To n - 1
-            If Not mapa.TryGetValue(pg(c), r(c)) Then r(c) = pg(c)
-        Next
-        If lista Is Nothing Then Return r
-        Dim primera = lista.IndexOf(Nothing), ultima = lista.LastIndexOf(Nothing)
-        If primera < 0 Then
-            If lista.Count = n Then lista.CopyTo(r)
-        Else
-            For c = 0 To Math.Min(primera, n) - 1
-                r(c) = lista(c)
-            Next
-            Dim tras = lista.Count - 1 - ultima
-            For c = 0 To tras - 1
-                If n - tras + c >= 0 Then r(n - tras + c) = lista(ultima + 1 + c)
-            Next
+        Dim desde = 0, hasta = n                                 ' the fields that * stands for
+        If lista IsNot Nothing AndAlso lista.Contains(Nothing) Then
+            desde = Math.Min(lista.IndexOf(Nothing), n)
+            hasta = Math.Max(desde, n - (lista.Count - 1 - lista.LastIndexOf(Nothing)))
+            lista.CopyTo(0, r, 0, desde)
+            lista.CopyTo(lista.Count - (n - hasta), r, hasta, n - hasta)
         End If
+        For c = desde To hasta - 1
+            r(c) = Original(pg(c))
+        Next
         Return r
     End Function
 
-    Private Function MapaDeNombres() As Dictionary(Of String, String)
-        If mapaNombres Is Nothing Then
-            mapaNombres = New Dictionary(Of String, String)
-            For Each f In Filas("SELECT a.attname, split_part(col_description(a.attrelid, a.attnum), '|', 1) FROM pg_attribute a " &
-                                "JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace " &
-                                "WHERE n.nspname = current_schema() AND a.attnum > 0 AND col_description(a.attrelid, a.attnum) IS NOT NULL")
-                mapaNombres(CStr(f(0))) = CStr(f(1))
-            Next
-        End If
-        Return mapaNombres
+    ' The written name of a column (lower case in PostgreSQL); the catalog is read again once per statement if missing.
+    Private Function Original(nombre As String) As String
+        Dim r As String = Nothing
+        For vuelta = 1 To 2
+            If mapaNombres Is Nothing Then
+                mapaNombres = New Dictionary(Of String, String)
+                mapaLeido = True
+                For Each f In Filas("SELECT a.attname, split_part(col_description(a.attrelid, a.attnum), '|', 1) FROM pg_attribute a " &
+                                    "JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace " &
+                                    "WHERE n.nspname = current_schema() AND a.attnum > 0 AND col_description(a.attrelid, a.attnum) IS NOT NULL")
+                    mapaNombres(CStr(f(0))) = CStr(f(1))
+                Next
+            End If
+            If mapaNombres.TryGetValue(nombre, r) Then Return r
+            If mapaLeido Then Exit For
+            mapaNombres = Nothing
+        Next
+        Return nombre
     End Function
 
     ' ---- procedures and functions

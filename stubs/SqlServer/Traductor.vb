@@ -11,7 +11,7 @@ Public Class Traductor
     Private noComparar As Integer = -1                   ' the token after "alias =" in a select list
     Public Nombres As List(Of String)          ' output names of the first top-level SELECT (Nothing for *)
     Public Asignaciones As List(Of String)     ' SELECT @v = ...: the variables, in order
-    Public Destino As String                   ' SELECT ... INTO: the new table
+    Public Destino As String, NombreDestino As String   ' SELECT ... INTO, CREATE VIEW: the new table or view
 
     Private Shared ReadOnly ReservadasPg As New HashSet(Of String) From {
         "limit", "offset", "analyse", "analyze", "array", "both", "leading", "trailing", "only", "placing", "returning",
@@ -141,6 +141,8 @@ Public Class Traductor
                         Case "SET"
                             sb.Add("SET")
                             enSet = toks(0).Es("UPDATE")
+                        Case "VIEW"
+                            sb.Add("VIEW") : enInto = arriba AndAlso toks(0).Es("CREATE")
                         Case "FROM", "WHERE"
                             sb.Add(t.Texto) : enSet = False
                         Case "WITH"
@@ -257,7 +259,7 @@ Public Class Traductor
             texto = Ident(partes.Last.Texto, partes.Last.Tipo = "N"c)
         End If
         sb.Add(texto)
-        If enInto Then Destino = texto : enInto = False
+        If enInto Then Destino = texto : NombreDestino = partes.Last.Texto : enInto = False
         Return k
     End Function
 
@@ -413,7 +415,7 @@ Public Class Traductor
             Dim fin = d.FindIndex(k + 3, Function(x) x.Es("NULL", "NOT"))
             If fin < 0 Then fin = d.Count
             Dim def = Columna(d.GetRange(k + 2, fin - k - 2), tabla, r)
-            Dim col = Ident(d(k + 2).Texto, True)
+            Dim col = Ident(d(k + 2).Texto, d(k + 2).Tipo = "N"c)
             Dim pg = def.Substring(col.Length).Trim
             Dim cambio = "ALTER TABLE " & tabla & " ALTER COLUMN " & col & " TYPE " & pg & " USING " & col & "::" & pg
             If fin < d.Count Then cambio &= ", ALTER COLUMN " & col & If(d(fin).Es("NOT"), " SET", " DROP") & " NOT NULL"
