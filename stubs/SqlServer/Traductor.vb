@@ -38,6 +38,7 @@ Public Class Traductor
     ' UPDATE t SET ... FROM t [a] INNER JOIN x ON c ... WHERE w  =>  UPDATE t [AS a] SET ... FROM x WHERE c AND (w)
     ' (PostgreSQL would join a second copy of t). Other UPDATE ... FROM forms stay as written.
     Private Shared Function UpdateDesde(t As List(Of Token)) As List(Of Token)
+        If t.Count < 4 Then Return t
         Dim k = 1
         While k + 2 < t.Count AndAlso t(k + 1).EsSimbolo(".") : k += 2 : End While
         Dim objetivo = t(k).Texto
@@ -194,7 +195,9 @@ Public Class Traductor
         Dim items As New List(Of String), lista As New List(Of String), asig As New List(Of String)
         For Each r In Argumentos(k, fin)
             Dim p = r(0), q = r(1)
-            If q - p > 2 AndAlso toks(p).Tipo = "V"c AndAlso toks(p + 1).EsSimbolo("=") Then
+            If q = p Then
+                items.Add("") : lista.Add("")
+            ElseIf q - p > 2 AndAlso toks(p).Tipo = "V"c AndAlso toks(p + 1).EsSimbolo("=") Then
                 asig.Add(toks(p).Texto) : items.Add(Nivel(p + 2, q, False)) : lista.Add("")
             ElseIf q - p > 2 AndAlso (toks(p).EsNombre OrElse toks(p).Tipo = "C"c) AndAlso toks(p + 1).EsSimbolo("=") Then
                 noComparar = p + 2
@@ -271,6 +274,9 @@ Public Class Traductor
             Case "isnull" : sb.Add("coalesce(" & Nivel(k + 1, j, False) & ")")
             Case "count" : sb.Add("CAST(count(" & Nivel(k + 1, j, False) & ") AS integer)")
             Case "char", "nchar" : sb.Add("chr(" & Nivel(k + 1, j, False) & ")")
+            Case "datalength" : sb.Add("octet_length(" & Nivel(k + 1, j, False) & ")")
+            Case "iif"
+                sb.Add("CASE WHEN " & Nivel(args(0)(0), args(0)(1), False) & " THEN " & Nivel(args(1)(0), args(1)(1), False) & " ELSE " & Nivel(args(2)(0), args(2)(1), False) & " END")
             Case "cast"
                 Dim c = j - 1
                 While c > k AndAlso Not toks(c).Es("AS") : c -= 1 : End While

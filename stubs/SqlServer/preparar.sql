@@ -37,6 +37,7 @@ EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 CREATE OR REPLACE FUNCTION tsql.getdate() RETURNS timestamp LANGUAGE sql AS 'SELECT localtimestamp(3)::timestamp';
 CREATE OR REPLACE FUNCTION tsql.newid() RETURNS uuid LANGUAGE sql AS 'SELECT gen_random_uuid()';
 CREATE OR REPLACE FUNCTION tsql.len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length(rtrim($1))';
+CREATE OR REPLACE FUNCTION tsql.len(anyelement) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length(rtrim($1::text))';
 CREATE OR REPLACE FUNCTION tsql.replicate(anyelement, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat($1::text, $2)';
 CREATE OR REPLACE FUNCTION tsql.replicate(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat($1, $2)';
 CREATE OR REPLACE FUNCTION tsql.space(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat('' '', $1)';

@@ -16,7 +16,8 @@ export NOVACLINIC_PG="Host=127.0.0.1;Port=$PGPUERTO;Username=postgres;Database=n
 pg() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
 escucha() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 parar_sqlserver() {
-    if [ -f "$PIDFILE" ]; then kill "$(cat "$PIDFILE")" 2>/dev/null || true; rm -f "$PIDFILE"; fi
+    if [ -f "$PIDFILE" ] && grep -qs SqlServer "/proc/$(cat "$PIDFILE")/cmdline"; then kill "$(cat "$PIDFILE")"; fi
+    rm -f "$PIDFILE"
     for _ in $(seq 50); do escucha $PUERTO || break; sleep 0.1; done
 }
 
