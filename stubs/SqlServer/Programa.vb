@@ -4,6 +4,7 @@
 '   SqlServer --load-dir db/                    run every *.sql of a folder in name order
 '   SqlServer --reset                           empty the PostgreSQL database
 ' PostgreSQL: --pg "connection string", or NOVACLINIC_PG, or Host=127.0.0.1;Port=54329;Username=postgres;Database=novaclinic
+' SQLSERVER_TRAZA=1 in the environment prints every translated statement.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets

@@ -34,6 +34,12 @@ DO $$ BEGIN
     CREATE CAST (tsql.blanco AS timestamp) WITH FUNCTION tsql.blanco_ts(tsql.blanco) AS IMPLICIT;
 EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 
+-- a number compared with a text column (SQL Server converts): integer to citext without a cast
+DO $$ BEGIN
+    CREATE CAST (integer AS citext) WITH INOUT AS IMPLICIT;
+    CREATE CAST (bigint AS citext) WITH INOUT AS IMPLICIT;
+EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+
 CREATE OR REPLACE FUNCTION tsql.getdate() RETURNS timestamp LANGUAGE sql AS 'SELECT localtimestamp(3)::timestamp';
 CREATE OR REPLACE FUNCTION tsql.newid() RETURNS uuid LANGUAGE sql AS 'SELECT gen_random_uuid()';
 CREATE OR REPLACE FUNCTION tsql.len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length(rtrim($1))';
