@@ -1,0 +1,38 @@
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports Xunit
+
+''' <summary>
+''' G7: estilos de fila por columna de la consulta (048 frmEstilosGrid, que frmTabla abre con su GV).
+''' </summary>
+Public Class EstilosGridTests
+
+    <Fact>
+    Public Sub DefinirUnEstiloYVerloEnLaRejilla()
+        Entorno.Preparar()
+        Call New NEGFichas.General().EjecutarSQL("INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta) VALUES (9301, 1, 'frmPruebaEstilos', 'Todos')", 0)
+        Dim GC = HerramientaDiseñosTests.Rejilla(3)
+        Dim GV = CType(GC.MainView, GridView)
+        GV.Columns("Nombre").Caption = "Nombre del paciente"
+        Using f As New PREHerramientaEstilosGrid.frmEstilosGrid(9301, GV, "frmPruebaEstilos", 1)
+            f.Show()
+            Entorno.Esperar()
+            HerramientaDiseñosTests.Pulsar(f, "TBtnNuevo")
+            CType(f.Controls.Find("cmbColumnas", True)(0), ComboBox).SelectedIndex = 1
+            CType(f.Controls.Find("cmbCondiciones", True)(0), ComboBox).SelectedValue = 3
+            f.Controls.Find("txtVal1", True)(0).Text = "Paciente 1"
+            f.Controls.Find("txtVal2", True)(0).Text = "Paciente 2"
+            f.Controls.Find("txtTamañoFuente", True)(0).Text = "9"
+            f.Controls.Find("txtColorFondo1", True)(0).BackColor = Color.Orange
+            HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
+            HerramientaDiseñosTests.Pulsar(f, "TBtnAceptar")
+        End Using
+        Dim condicion = GV.FormatConditions.Single
+        Assert.Same(GV.Columns("Nombre"), condicion.Column)
+        Assert.Equal(FormatConditionEnum.Between, condicion.Condition)
+        Assert.Equal({"Paciente 1", "Paciente 2"}, {condicion.Value1, condicion.Value2})
+        Assert.Equal(Color.Orange.ToArgb, condicion.Appearance.BackColor.ToArgb)
+        Assert.True(condicion.ApplyToRow)
+    End Sub
+End Class

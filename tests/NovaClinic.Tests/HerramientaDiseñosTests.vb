@@ -1,0 +1,95 @@
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports Xunit
+
+''' <summary>
+''' G1: los diseños de la rejilla de una tabla (001 frmHerramientaDiseños, que frmTabla abre con su GC).
+''' </summary>
+Public Class HerramientaDiseñosTests
+    Private Const Formulario As String = "frmPruebaDiseños"
+
+    Private Shared Function Leer(ByVal sql As String) As DataTable
+        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
+    End Function
+
+    ' La rejilla de la tabla como la tiene frmTabla: GC con su vista GV y las filas de la consulta.
+    Friend Shared Function Rejilla(ByVal filas As Integer) As GridControl
+        Dim dt As New DataTable
+        dt.Columns.Add("idPaciente", GetType(Integer))
+        dt.Columns.Add("Nombre")
+        dt.Columns.Add("Telefono")
+        For i As Integer = 1 To filas
+            dt.Rows.Add(i, "Paciente " & i, "60000000" & i)
+        Next
+        Dim GC As New GridControl
+        GC.MainView = New GridView With {.Name = "GV"}
+        GC.DataSource = dt
+        Return GC
+    End Function
+
+    Friend Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
+        CType(f.Controls.Find(boton, True)(0), Button).PerformClick()
+        Entorno.Esperar(100)
+    End Sub
+
+    Private Shared Function Abrir(ByVal idConsulta As Integer, ByVal GC As GridControl) As Form
+        Entorno.Preparar()
+        IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
+        Dim f As New PREHerramientaDiseñoAdvGrid.frmHerramientaDiseños(idConsulta, GC, Formulario, "", 1)
+        f.Show()
+        Entorno.Esperar()
+        Return f
+    End Function
+
+    Private Shared Sub Guardar(ByVal f As Form, ByVal nombre As String, ByVal predefinida As Boolean)
+        f.Controls.Find("txtNombreDiseño", True)(0).Text = nombre
+        CType(f.Controls.Find("chkPredefinida", True)(0), CLPCheckBox.CheckBoxEx).Checked = predefinida
+        Pulsar(f, "btnAceptar")
+    End Sub
+
+    <Fact>
+    Public Sub GuardarRenombrarPredefinirAplicarYBorrarUnDiseño()
+        Entorno.Responder(DialogResult.Yes)
+        Dim GC = Rejilla(3)
+        Dim GV = CType(GC.MainView, GridView)
+        GV.Columns("Nombre").Visible = False
+        Using f = Abrir(9101, GC)
+            Pulsar(f, "TBtnNuevo")
+            Guardar(f, "Sin nombre", True)
+            Pulsar(f, "TBtnEditar")
+            Guardar(f, "Sin nombre ni teléfono", True)
+        End Using
+        Dim fila = Leer("SELECT idConDiseño, NombreDiseño, Diseño FROM ConDiseño WHERE idConsulta = 9101").Rows(0)
+        Assert.Equal("Sin nombre ni teléfono", fila("NombreDiseño"))
+        ' Lo guardado es el fichero del diseño, byte a byte.
+        Dim fichero = IO.Path.GetTempFileName()
+        GV.SaveLayoutToXml(fichero)
+        Assert.Equal(IO.File.ReadAllBytes(fichero), CType(fila("Diseño"), Byte()))
+        ' Predefinido: frmTabla lo aplica al abrirse.
+        Assert.Equal(CInt(fila("idConDiseño")), New NEGGeneralAdvGrid.Grid().TieneVista(1, Formulario, 9101))
+
+        GV.Columns("Nombre").Visible = True
+        Using f = Abrir(9101, GC)
+            Pulsar(f, "TBtnCargarDiseño")
+            Assert.False(GV.Columns("Nombre").Visible)
+            Pulsar(f, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM ConDiseño WHERE idConsulta = 9101").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConLaTablaVaciaSeBorraElDiseñoYElPredefinidoDeOtroUsuarioSeQueda()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Call New NEGFichas.General().EjecutarSQL("INSERT INTO ConDiseño (idConDiseño, idConsulta, NombreDiseño, NombreFormulario, NombreCaso, idCfgUsuario, Predefinida) " &
+                                            "VALUES (9201, 9102, 'De otro', '" & Formulario & "', '', 2, 1)", 0)
+        Using f = Abrir(9102, Rejilla(0))
+            Pulsar(f, "TBtnNuevo")
+            Guardar(f, "Mío", True)
+            Assert.True(CBool(Leer("SELECT Predefinida FROM ConDiseño WHERE idConDiseño = 9201").Rows(0)(0)))
+            Pulsar(f, "TBtnEliminar")
+        End Using
+        Assert.Equal(0, Leer("SELECT * FROM ConDiseño WHERE idConsulta = 9102 AND idCfgUsuario = 1").Rows.Count)
+    End Sub
+End Class
