@@ -952,7 +952,7 @@ Partial Class frmEstadistica
         Me.EXITTStripMItem.Image = CType(resources.GetObject("EXITTStripMItem.Image"), System.Drawing.Image)
         Me.EXITTStripMItem.Name = "EXITTStripMItem"
         Me.EXITTStripMItem.Size = New System.Drawing.Size(100, 22)
-        Me.EXITTStripMItem.Text = "Exit"
+        Me.EXITTStripMItem.Text = "Exif"
         '
         'CMTBtnCargarDiseño
         '

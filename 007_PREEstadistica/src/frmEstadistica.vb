@@ -342,11 +342,11 @@ Public Class frmEstadistica
                 ' DiseñoPV is read as a byte array holding the saved layout XML. The file is
                 ' fetched only when it is not already in TMP.
                 filDatos = NGSql.EjecutarSelect(" SELECT DiseñoPV  FROM CfgEstDiseño  WHERE idCfgEstDiseño=" & pIdCfgEstDiseño & "", Grid.tipoAcceso.usuario).Rows(0)("DiseñoPV")
-                ' UBound returns the last index, not the length. For example, 2048 bytes give
-                ' Indice 2047, so Indice + 1 writes all 2048.
+                ' UBound returns the last index, not the length. The stored blob holds one trailing
+                ' zero byte more than the file (see 016 GuardarFicheroBDD), so Indice bytes are written.
                 Indice = UBound(filDatos)
                 Dim fsEntrada As New System.IO.FileStream(Nombre, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
-                fsEntrada.Write(filDatos, 0, Indice + 1)
+                fsEntrada.Write(filDatos, 0, Indice)
                 fsEntrada.Close()
                 fsEntrada = Nothing
             End If
@@ -489,8 +489,10 @@ Public Class frmEstadistica
         ' CargarDiseñoGrid reads them back.
         Dim dialogDiseño As New PREHerramientaDiseñoEstadistica.frmDiseñosEstadistica(IdConsulta, PV, NombreFormulario, IdUsuario, Me.cmbTipoDiagrama.SelectedValue, Me.chkVerEtiquetas.Checked)
 
-        dialogDiseño.ShowDialog(CType(Me, IWin32Window))
         dialogDiseño.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        dialogDiseño.ShowDialog(CType(Me, IWin32Window))
+        Me.CMTBtnCargarDiseño.Items.Clear()
+        CargarDiseñosPV()
 
     End Sub
 
@@ -526,7 +528,6 @@ Public Class frmEstadistica
 
         Dim column As New DevExpress.XtraGrid.Columns.GridColumn
         For Each column In gridTabla.VisibleColumns
-            PV.Fields.Add(column.Name, DevExpress.XtraPivotGrid.PivotArea.FilterArea)
             If column.ColumnType.ToString = "System.DateTime" Then
                 Me.cmbCamposFecha.Items.Add(column.Name)
                 Me.cmbCamposFecha.SelectedItem = column.Name
@@ -573,10 +574,13 @@ Public Class frmEstadistica
             Case "PNGTSTRIPMITEM"
                 OutFileXLS = My.Application.Info.DirectoryPath & "\RECURSOS\PNG\" & Replace(Replace("Estadistica" & Date.Now & ".png", "/", ""), ":", "")
                 Me.chartControl1.ExportToImage(OutFileXLS, System.Drawing.Imaging.ImageFormat.Png)
+            Case "GIFTSTRIPMITEM"
+                OutFileXLS = My.Application.Info.DirectoryPath & "\RECURSOS\GIF\" & Replace(Replace("Estadistica" & Date.Now & ".gif", "/", ""), ":", "")
+                Me.chartControl1.ExportToImage(OutFileXLS, System.Drawing.Imaging.ImageFormat.Gif)
             Case "EMFTSTRIPMITEM"
                 OutFileXLS = My.Application.Info.DirectoryPath & "\RECURSOS\EMF\" & Replace(Replace("Estadistica" & Date.Now & ".emf", "/", ""), ":", "")
                 Me.chartControl1.ExportToImage(OutFileXLS, System.Drawing.Imaging.ImageFormat.Emf)
-            Case "EXIFTTSTRIPMITEM"
+            Case "EXITTSTRIPMITEM"
                 OutFileXLS = My.Application.Info.DirectoryPath & "\RECURSOS\EXIF\" & Replace(Replace("Estadistica" & Date.Now & ".exif", "/", ""), ":", "")
                 Me.chartControl1.ExportToImage(OutFileXLS, System.Drawing.Imaging.ImageFormat.Exif)
         End Select
