@@ -39,11 +39,11 @@ if [ ! -f "$PGDATA/PG_VERSION" ]; then
 fi
 if ! escucha $PGPUERTO; then
     pg "$PGBIN/pg_ctl" -D "$PGDATA" -l "$PGDATA/log.txt" -w \
-        -o "-p $PGPUERTO -k $PGDATA -c listen_addresses=127.0.0.1" start >/dev/null
+        -o "-p $PGPUERTO -k $PGDATA -c listen_addresses=127.0.0.1 -c max_connections=300" start >/dev/null
 fi
 
 # 2) the stand-in
-if [ ! -f "$DLL" ] || [ -n "$(find "$DIR" -name '*.vb' -newer "$DLL" -o -name '*.sql' -newer "$DLL" | head -1)" ]; then
+if [ ! -f "$DLL" ] || [ -n "$(find "$DIR" -maxdepth 1 -name '*.vb' -newer "$DLL" -o -name '*.sql' -newer "$DLL" | head -1)" ]; then
     dotnet build "$DIR/SqlServer.vbproj" -c Release -nologo -v q >/dev/null
 fi
 if [ ! -f "$PGDATA/novaclinic_cargado" ]; then
