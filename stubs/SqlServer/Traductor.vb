@@ -253,7 +253,7 @@ Public Class Traductor
                 partes.RemoveAt(0)
             End If
         End If
-        Dim esTabla = i > 0 AndAlso toks(i - 1).Es("INTO", "TABLE", "JOIN", "FROM", "UPDATE", "REFERENCES", "ON")
+        Dim esTabla = i > 0 AndAlso toks(i - 1).Es("INTO", "TABLE", "JOIN", "FROM", "UPDATE", "REFERENCES")
         If k < b AndAlso toks(k).EsSimbolo("(") AndAlso Not esTabla Then Return Funcion(partes(partes.Count - 1), k, sb)
         Dim texto = String.Join(".", partes.Select(Function(x) Ident(x.Texto, x.Tipo = "N"c)))
         If k + 1 < b AndAlso toks(k).EsSimbolo(".") AndAlso toks(k + 1).EsSimbolo("*") Then texto &= ".*" : k += 2
