@@ -46,13 +46,13 @@ Public Class GeneralResto
         NOMFORMEXT
         PBUSCAR
         CAPTION
+        sp
         Tabla = T
         klase = T
         sinPre = T
         caso = T
         NombreADONET = T
         ES_NOMBRE_BD = T
-        sp = PBUSCAR
         tipForm = T
         singular = NOMF
         formulario = NOMF
@@ -99,6 +99,10 @@ Public Class GeneralResto
                     End If
                 Case tipNombre.PBUSCAR
                     resultado = "PBuscar"
+                Case tipNombre.sp
+                    ' The entity's procedure prefix ("Paciente_F_General" gives "Paciente"); a name with no
+                    ' entity (FRMBuscar passes " ") gives the search prefix "PBuscar".
+                    If posicion > 0 Then resultado = Left(NombreForm, posicion - 1) Else resultado = "PBuscar"
                 Case tipNombre.CAPTION
                     ' Rows(0) throws when the form has no row with Predefinida=1, and the Catch
                     ' rethrows it to the caller.
