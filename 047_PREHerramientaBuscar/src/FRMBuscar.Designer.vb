@@ -41,6 +41,7 @@ Partial Class FRMBuscar
         Me.TDBGBuscar.CaptionHeight = 17
         Me.TDBGBuscar.CellTips = C1.Win.C1TrueDBGrid.CellTipEnum.Floating
         Me.TDBGBuscar.CellTipsDelay = 5
+        Me.TDBGBuscar.ContextMenuStrip = Me.ContextMenuStripBuscar
         Me.TDBGBuscar.ColumnFooters = True
         Me.TDBGBuscar.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TDBGBuscar.ExtendRightColumn = True

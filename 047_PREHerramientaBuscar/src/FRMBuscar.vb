@@ -183,10 +183,9 @@ Public Class FRMBuscar
                     Dim ch As Char = Microsoft.VisualBasic.Left(_tabla, tabla.Length - 1).ToUpper()
                     tabla = ch + Microsoft.VisualBasic.Right(tabla, tabla.Length - 1)
 
-                    ' With a null assembly name, Activator looks for the type in the executing
-                    ' assembly, so a class named <AssemblyName>.<tabla>_F_General must exist there
-                    ' or this throws and the catch below shows the message.
-                    frmFicha = CType(Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString + "." + _tabla + "_F_General").Unwrap(), PREFormFicha.FormFicha)
+                    ' The record form lives in the entity's own library in DLLEXTERNAS, named in the security table as for its table window.
+                    Dim ensamblado As String = dtSeguridadUsuario.Select("NombreInterno='op" & _tabla & "_T_General'")(0)("NombreEnsamblado").ToString
+                    frmFicha = CType(Activator.CreateInstanceFrom(My.Application.Info.DirectoryPath & "\DLLEXTERNAS\" & ensamblado & ".dll", ensamblado + "." + _tabla + "_F_General").Unwrap(), PREFormFicha.FormFicha)
                     frmFicha.abiertoDesdeBusqueda = True
                     frmFicha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
                     frmFicha.NomFormularioLlamador = Me.Owner.Name.ToString 'necesario para saber si se esta llamando a un formulario normal o una tab
