@@ -25,6 +25,14 @@ Public Class frmEjecutarAccionAdvGrid
         Triple = 5
         Cuadrúple = 6
         Quintuple = 7
+        ' Spellings of the subclasses, by the room their lower panel needs.
+        Maximizar = Ocultar
+        Normal = Ocultar
+        Minimizar = Minimo
+        TabPage = Minimo
+        ENTRECONTROLES = Minimo
+        media = Reducido
+        EspacioInferior = Reducido
     End Enum
     ''' <summary>
     ''' Determina los espacios en pantalla para la busqueda y muestra mas o menos registros a la vez en el grid 
@@ -51,6 +59,15 @@ Public Class frmEjecutarAccionAdvGrid
     Public Enum enumTipoPantalla
         EjecutarAccion = 0
         Listados = 1
+        ' Spellings of the subclasses: those that run a process show its buttons.
+        GenerarProceso = EjecutarAccion
+        Lista = EjecutarAccion
+        listado = EjecutarAccion
+        Ficha = EjecutarAccion
+        VerNormal = EjecutarAccion
+        h_g_b = Listados
+        Personalizado = Listados
+        frmDetalleActualizarCitas = Listados
     End Enum
 
     Public Sub New()
@@ -211,7 +228,7 @@ Public Class frmEjecutarAccionAdvGrid
                                                     " FROM ConDiseño " & _
                                                     " WHERE idConDiseño=" & CStr(idConDiseño) & "", NEGGeneral.General.tipoAcceso.Local).Rows(0).Item("Diseño"), Byte())
                 Dim lngDatos As Long
-                lngDatos = UBound(arrBytes)
+                lngDatos = UBound(arrBytes) + 1
 
                 Dim rutaFich As String
                 rutaFich = My.Application.Info.DirectoryPath & "\RECURSOS\TMP\TMPDiseño_" & CStr(idConDiseño) & ".xml"
