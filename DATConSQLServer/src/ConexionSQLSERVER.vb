@@ -92,7 +92,7 @@ Public Class ConexionSQLSERVER
             Try
                 Select Case CInt(tipo)
                     Case 1, 3
-                        cmd.CommandType = CommandType.StoredProcedure
+                        If Not sql.TrimStart.StartsWith("EXEC", StringComparison.OrdinalIgnoreCase) Then cmd.CommandType = CommandType.StoredProcedure
                     Case tipoConsulta.FormCombo
                         cmd.CommandText = "SELECT * FROM " & sql
                 End Select
