@@ -104,7 +104,6 @@ Partial Public Class FormFichaSimple
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.Text = "FormFichaSimple"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.ResumeLayout(False)
         CType(Me.KryptonPanelToolBarFicha, System.ComponentModel.ISupportInitialize).EndInit()
