@@ -934,7 +934,6 @@ Partial Class FormFicha
         Me.ShowInTaskbar = False
         Me.Text = "Form1"
         Me.TopMost = True
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         Me.SplitContainer1.ResumeLayout(False)
