@@ -463,6 +463,9 @@ Partial Public Class FormFicha
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "ConfigurarTStripMItem", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Try
+                Case "VerOcultarColumnasTStripMItem".ToUpper()
+                    Dim objColumnas As New PREHerramientaColumnas.frmColumnas(TDBGrid1)
+                    objColumnas.ShowDialog(Me)
 
             End Select
 

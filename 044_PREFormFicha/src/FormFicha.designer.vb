@@ -35,6 +35,7 @@ Partial Class FormFicha
         Me.TDBGrid1 = New C1.Win.C1TrueDBGrid.C1TrueDBGrid
         Me.CmTDBGrid1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ConfigurarTStripMItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VerOcultarColumnasTStripMItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.AgruparTStripMItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OcultarTStripMItem = New System.Windows.Forms.ToolStripMenuItem
@@ -714,7 +715,7 @@ Partial Class FormFicha
         'CmTDBGrid1
         '
         Me.CmTDBGrid1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CmTDBGrid1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConfigurarTStripMItem, Me.ToolStripSeparator4, Me.AgruparTStripMItem, Me.OcultarTStripMItem, Me.FijarTStripMItem, Me.FuncionAgregadoTStripMItem, Me.ToolStripSeparator3, Me.PieTStripMItem, Me.VistaGridTStripMItem, Me.ToolStripSeparator5, Me.AgruparIdTStripMItem})
+        Me.CmTDBGrid1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConfigurarTStripMItem, Me.VerOcultarColumnasTStripMItem, Me.ToolStripSeparator4, Me.AgruparTStripMItem, Me.OcultarTStripMItem, Me.FijarTStripMItem, Me.FuncionAgregadoTStripMItem, Me.ToolStripSeparator3, Me.PieTStripMItem, Me.VistaGridTStripMItem, Me.ToolStripSeparator5, Me.AgruparIdTStripMItem})
         Me.CmTDBGrid1.Name = "CmRaton"
         Me.CmTDBGrid1.Size = New System.Drawing.Size(164, 198)
         '
@@ -725,6 +726,12 @@ Partial Class FormFicha
         Me.ConfigurarTStripMItem.Name = "ConfigurarTStripMItem"
         Me.ConfigurarTStripMItem.Size = New System.Drawing.Size(163, 22)
         Me.ConfigurarTStripMItem.Text = "Configuracion"
+        '
+        'VerOcultarColumnasTStripMItem
+        '
+        Me.VerOcultarColumnasTStripMItem.Name = "VerOcultarColumnasTStripMItem"
+        Me.VerOcultarColumnasTStripMItem.Size = New System.Drawing.Size(163, 22)
+        Me.VerOcultarColumnasTStripMItem.Text = "Ver/Ocultar Columnas"
         '
         'ToolStripSeparator4
         '

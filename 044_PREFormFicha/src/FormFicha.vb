@@ -47,6 +47,7 @@ Partial Public Class FormFicha
     Protected WithEvents VistaPreviaTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Protected WithEvents ConfigurarTStripMItem As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents VerOcultarColumnasTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents OcultarTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents FijarTStripMItem As System.Windows.Forms.ToolStripMenuItem
     Protected WithEvents FuncionAgregadoTStripMItem As System.Windows.Forms.ToolStripMenuItem

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Windows.Forms
 Imports Xunit
 
@@ -28,6 +29,12 @@ Public Class PruFicha_F_General
         End If
         Return True
     End Function
+
+    Public ReadOnly Property Informes As ContextMenuStrip
+        Get
+            Return CmTBtnImprimir
+        End Get
+    End Property
 
     Private Sub TBtnCerrar_Click2(ByVal sender As Object, ByVal e As EventArgs) Handles TBtnCerrar.Click
         Close()
@@ -178,6 +185,39 @@ Public Class FormFichaTests
             Pulsar(f, "TBtnAceptar")
             Assert.Contains("validarDatosCabecera: Falta el nombre", Entorno.Mensajes)
             Assert.False(aceptada)
+            f.Close()
+        End Using
+    End Sub
+
+    ' T9: el menú Imprimir lista los informes de la relación (CfgInforme) y la rejilla se exporta a Excel.
+    <Fact>
+    Public Sub ListaLosInformesYExportaLaRelacionAExcel()
+        Dim seguridad = Preparar()
+        Datos.EjecutarSQL("DELETE FROM CfgInforme WHERE idCfgInforme = 99002")
+        Datos.EjecutarSQL("INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, idCfgTipInforme, RutaInforme, SQLValido) VALUES (99002, 'PruFichaLin.rpt', 'Listado de líneas', 99002, 1, '\RECURSOS\RPT\', 'PruFichaLin_RPT')")
+        Entorno.Responder(DialogResult.OK)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = Abrir(mdi, seguridad, 0)
+            Dim informe = f.Informes.Items("PruFichaLin.rpt")
+            Assert.Equal("Listado de líneas", informe.Text)
+            Assert.Equal("\RECURSOS\RPT\", informe.Tag)
+
+            Pulsar(f, "TBtnNuevo")
+            f.txtprufichalin_2.Text = "Para Excel"
+            Pulsar(f, "btnAceptar")
+            Dim carpeta = Path.Combine(Entorno.Carpeta, "RECURSOS", "XLS")
+            Directory.CreateDirectory(carpeta)
+            Dim antes = Directory.GetFiles(carpeta)
+            Pulsar(f, "TBtnImprimirCuadricula")
+            Dim cuadricula = CType(GetType(PREFormFicha.FormFicha).GetProperty("CMTbtnImprimirCuadricula", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ContextMenuStrip)
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cuadricula, {New ToolStripItemClickedEventArgs(cuadricula.Items("EXCELTStripMItem"))})
+            cuadricula.Close()
+            Entorno.Esperar()
+            Dim libro = Directory.GetFiles(carpeta).Except(antes).Single()
+            Assert.Contains("Para Excel", File.ReadAllText(libro))
+            Dim excel = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Text.EndsWith(" - Excel"))
+            excel.Close()
             f.Close()
         End Using
     End Sub
