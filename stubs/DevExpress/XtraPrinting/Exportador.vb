@@ -186,21 +186,25 @@ Namespace DevExpress.XtraPrinting
         End Function
 
         Private Sub ImprimirPagina(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-            Dim zona As Rectangle = e.MarginBounds
+            e.HasMorePages = DibujarPagina(e.Graphics, e.MarginBounds)
+        End Sub
+
+        ' Draws the next page (the picture on the first one, then as many rows as fit); True while rows remain.
+        Private Function DibujarPagina(ByVal g As Graphics, ByVal zona As Rectangle) As Boolean
             Dim y As Single = zona.Top
             Using fuente As New Font("Arial", 8), negrita As New Font("Arial", 8, FontStyle.Bold)
                 If mImagen IsNot Nothing AndAlso mFilaImpresa = 0 Then
                     Dim alto As Integer = CInt(mImagen.Height * zona.Width / mImagen.Width)
-                    e.Graphics.DrawImage(mImagen, zona.Left, zona.Top, zona.Width, alto)
+                    g.DrawImage(mImagen, zona.Left, zona.Top, zona.Width, alto)
                     y += alto + 10
                 End If
                 Dim anchos As Integer() = CalcularAnchos()
                 Dim escala As Single = CSng(zona.Width / Math.Max(1, anchos.Sum()))
-                Dim linea As Single = fuente.GetHeight(e.Graphics) + 2
+                Dim linea As Single = fuente.GetHeight(g) + 2
                 Dim dibujar = Sub(textos As String(), f As Font)
                                   Dim x As Single = zona.Left
                                   For c As Integer = 0 To textos.Length - 1
-                                      e.Graphics.DrawString(textos(c), f, Brushes.Black, New RectangleF(x, y, anchos(c) * escala, linea))
+                                      g.DrawString(textos(c), f, Brushes.Black, New RectangleF(x, y, anchos(c) * escala, linea))
                                       x += anchos(c) * escala
                                   Next
                                   y += linea
@@ -211,16 +215,33 @@ Namespace DevExpress.XtraPrinting
                     mFilaImpresa += 1
                 End While
             End Using
-            e.HasMorePages = mFilaImpresa < mFilas.Count
-        End Sub
+            Return mFilaImpresa < mFilas.Count
+        End Function
 
+        ' A4 pages drawn on pictures (no printer needed), shown in a window that does not block.
         Friend Sub VistaPrevia(ByVal duenyo As Form)
-            Dim vista As New Form With {.Text = "Vista previa", .Size = New Size(800, 600), .StartPosition = FormStartPosition.CenterScreen}
-            Dim control As New PrintPreviewControl With {.Dock = DockStyle.Fill, .Document = Documento(), .Zoom = 1}
+            Dim vista As New Form With {.Text = "Vista previa", .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterScreen}
+            Dim paginas As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
+            mFilaImpresa = 0
+            Dim quedan As Boolean = True
+            While quedan
+                Dim hoja As New Bitmap(827, 1169)
+                Using g As Graphics = Graphics.FromImage(hoja)
+                    g.Clear(Color.White)
+                    quedan = DibujarPagina(g, New Rectangle(60, 60, 707, 1049))
+                End Using
+                paginas.Controls.Add(New PictureBox With {.Image = hoja, .Size = hoja.Size, .Margin = New Padding(10)})
+            End While
             Dim barra As New ToolStrip
-            barra.Items.Add("Imprimir", Nothing, Sub() control.Document.Print())
+            barra.Items.Add("Imprimir", Nothing, Sub()
+                                                     Try
+                                                         Documento().Print()
+                                                     Catch ex As Exception
+                                                         MessageBox.Show(ex.Message, "Imprimir", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                                     End Try
+                                                 End Sub)
             barra.Items.Add("Cerrar", Nothing, Sub() vista.Close())
-            vista.Controls.Add(control)
+            vista.Controls.Add(paginas)
             vista.Controls.Add(barra)
             vista.Show(duenyo)
         End Sub

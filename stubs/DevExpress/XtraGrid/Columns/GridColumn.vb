@@ -78,11 +78,14 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Public ReadOnly Property AbsoluteIndex As Integer
+        Public Property AbsoluteIndex As Integer
             Get
                 If Vista Is Nothing Then Return -1
                 Return Vista.Columns.IndexOf(Me)
             End Get
+            Set(ByVal value As Integer)
+                If Vista IsNot Nothing Then Vista.Columns.Mover(Me, value)
+            End Set
         End Property
 
         Public ReadOnly Property ColumnType As Type

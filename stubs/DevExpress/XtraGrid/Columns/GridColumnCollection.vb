@@ -28,6 +28,11 @@ Namespace DevExpress.XtraGrid.Columns
             Return Me.FirstOrDefault(Function(c) c.Name <> "" AndAlso c.Name = nombre)
         End Function
 
+        Friend Sub Mover(ByVal column As GridColumn, ByVal index As Integer)
+            Items.Remove(column)
+            Items.Insert(Math.Max(0, Math.Min(index, Count)), column)
+        End Sub
+
         Public Overloads Sub Remove(ByVal column As GridColumn)
             If column IsNot Nothing Then MyBase.Remove(column)
         End Sub

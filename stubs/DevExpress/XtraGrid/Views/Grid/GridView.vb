@@ -12,6 +12,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private WithEvents dgv As New Rejilla
         Private ReadOnly mSeleccion As New HashSet(Of DataRow)
         Private mSincronizando As Boolean
+        Private mSeleccionPendiente As Boolean
+        Private mValorInicial As Object
+        Private mFilaEditada As Integer = -1
+        Private WithEvents mEditor As Control
 
         Public ReadOnly Property Appearance As New GridViewAppearances
         Public ReadOnly Property PaintAppearance As New GridViewAppearances
@@ -51,6 +55,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             dgv.Vista = Me
             dgv.AutoGenerateColumns = False
             dgv.AllowUserToDeleteRows = False
+            dgv.AllowUserToAddRows = False
             dgv.AllowUserToOrderColumns = True
             dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             dgv.BackgroundColor = SystemColors.Window
@@ -95,7 +100,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If TypeOf col.ColumnEdit Is RepositoryItemButtonEdit Then
                 c = New DataGridViewButtonColumn
             ElseIf TypeOf col.ColumnEdit Is RepositoryItemCheckEdit OrElse col.ColumnType Is GetType(Boolean) Then
-                c = New DataGridViewCheckBoxColumn
+                c = New DataGridViewCheckBoxColumn With {.ReadOnly = True}
             Else
                 c = New DataGridViewTextBoxColumn
             End If
@@ -126,7 +131,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             dgv.MultiSelect = OptionsSelection.MultiSelect
             dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             dgv.RowHeadersVisible = OptionsView.ShowIndicator
-            dgv.AllowUserToAddRows = OptionsBehavior.Editable AndAlso OptionsView.NewItemRowPosition <> NewItemRowPosition.None
             dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             If OptionsView.ShowHorzLines AndAlso OptionsView.ShowVertLines Then
                 dgv.CellBorderStyle = DataGridViewCellBorderStyle.Single
@@ -257,14 +261,26 @@ Namespace DevExpress.XtraGrid.Views.Grid
             MostrarFoco()
         End Sub
 
+        ' Moving to another row after editing one (or adding one) raises ValidateRow for it first.
         Private Sub dgv_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.CurrentCellChanged
+            If mFilaEditada >= 0 AndAlso (dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> mFilaEditada) Then
+                Dim editada As Integer = mFilaEditada
+                mFilaEditada = -1
+                RaiseEvent ValidateRow(Me, New ValidateRowEventArgs(editada))
+            End If
             If mSincronizando OrElse Not dgv.Usuario OrElse dgv.CurrentCell Is Nothing Then Return
             Dim fila As Integer = dgv.CurrentCell.RowIndex
             If fila <> FocusedRowHandle AndAlso EsFilaValida(fila) Then CambiarFoco(fila, True)
         End Sub
 
         Private Sub dgv_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.SelectionChanged
-            If mSincronizando OrElse Not dgv.Usuario OrElse Not OptionsSelection.MultiSelect Then Return
+            If Not mSincronizando AndAlso dgv.Usuario Then mSeleccionPendiente = True
+        End Sub
+
+        ' Called when the DataGridView has handled a mouse click or a key: its selection becomes the view's.
+        Friend Sub FinEntrada()
+            If Not mSeleccionPendiente OrElse Not OptionsSelection.MultiSelect Then Return
+            mSeleccionPendiente = False
             Dim filas As New HashSet(Of DataRow)
             For Each fila As DataGridViewRow In dgv.SelectedRows
                 If EsFilaValida(fila.Index) Then filas.Add(Lista(fila.Index).Row)
@@ -287,40 +303,66 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
         End Sub
 
-        Private Sub dgv_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.CurrentCellDirtyStateChanged
-            If Not dgv.IsCurrentCellDirty Then Return
-            Dim celda As DataGridViewCell = dgv.CurrentCell
-            Dim col As GridColumn = CType(dgv.Columns(celda.ColumnIndex).Tag, GridColumn)
-            Dim valor As Object = celda.EditedFormattedValue
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(celda.RowIndex, col, valor))
-            If TypeOf celda Is DataGridViewCheckBoxCell Then
-                dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                If TypeOf col.ColumnEdit Is RepositoryItemCheckEdit Then
-                    CType(col.ColumnEdit, RepositoryItemCheckEdit).LanzarCheckedChanged(New XtraEditors.CheckEdit With {.Checked = CBool(valor)})
-                End If
-            ElseIf TypeOf col.ColumnEdit Is RepositoryItemTimeEdit Then
-                CType(col.ColumnEdit, RepositoryItemTimeEdit).LanzarEditValueChanged()
-            End If
+        Private Function ColumnaDe(ByVal indice As Integer) As GridColumn
+            Return CType(dgv.Columns(indice).Tag, GridColumn)
+        End Function
+
+        Private Sub dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv.CellBeginEdit
+            mValorInicial = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+        End Sub
+
+        Private Sub dgv_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dgv.EditingControlShowing
+            mEditor = e.Control
+        End Sub
+
+        ' While the user types in a cell: CellValueChanging, and EditValueChanged of a time editor.
+        Private Sub mEditor_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mEditor.TextChanged
+            If dgv.CurrentCell Is Nothing OrElse Not dgv.IsCurrentCellInEditMode Then Return
+            Dim col As GridColumn = ColumnaDe(dgv.CurrentCell.ColumnIndex)
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(dgv.CurrentCell.RowIndex, col, mEditor.Text))
+            If TypeOf col.ColumnEdit Is RepositoryItemTimeEdit Then CType(col.ColumnEdit, RepositoryItemTimeEdit).LanzarEditValueChanged()
         End Sub
 
         Private Sub dgv_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.CellValueChanged
             If mSincronizando OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            LanzarCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, CType(dgv.Columns(e.ColumnIndex).Tag, GridColumn), dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
+            Dim valor As Object = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            If Equals(valor, mValorInicial) Then Return
+            mValorInicial = valor
+            mFilaEditada = e.RowIndex
+            LanzarCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, ColumnaDe(e.ColumnIndex), valor))
         End Sub
 
+        ' A click on a check box cell ticks or unticks it (CellValueChanging, the value, CellValueChanged and the
+        ' editor's CheckedChanged); a click on a button cell raises the editor's ButtonClick.
         Private Sub dgv_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.CellContentClick
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Dim editor As Object = CType(dgv.Columns(e.ColumnIndex).Tag, GridColumn).ColumnEdit
-            If TypeOf editor Is RepositoryItemButtonEdit Then CType(editor, RepositoryItemButtonEdit).LanzarButtonClick()
+            If Not EsFilaValida(e.RowIndex) OrElse e.ColumnIndex < 0 Then Return
+            Dim col As GridColumn = ColumnaDe(e.ColumnIndex)
+            If TypeOf col.ColumnEdit Is RepositoryItemButtonEdit Then CType(col.ColumnEdit, RepositoryItemButtonEdit).LanzarButtonClick()
+            If Not TypeOf dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn OrElse Not OptionsBehavior.Editable Then Return
+            Dim actual As Object = GetRowCellValue(e.RowIndex, col)
+            Dim marcado As Boolean = Not (actual IsNot Nothing AndAlso Not IsDBNull(actual) AndAlso CBool(actual))
+            Dim valor As Object = If(col.ColumnType Is GetType(Boolean), marcado, CObj(If(marcado, 1, 0)))
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(e.RowIndex, col, valor))
+            SetRowCellValue(e.RowIndex, col, valor)
+            If TypeOf col.ColumnEdit Is RepositoryItemCheckEdit Then
+                CType(col.ColumnEdit, RepositoryItemCheckEdit).LanzarCheckedChanged(New XtraEditors.CheckEdit With {.Checked = marcado})
+            End If
         End Sub
 
-        Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgv.UserAddedRow
-            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(e.Row.Index - 1))
-        End Sub
+        ' The new item row: Down on the last row adds a row to the data and raises InitNewRow.
+        Private Function NuevaFila() As Boolean
+            If Not OptionsBehavior.Editable OrElse OptionsView.NewItemRowPosition = NewItemRowPosition.None OrElse Lista Is Nothing Then Return False
+            If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex < RowCount - 1 Then Return False
+            dgv.EndEdit()
+            Dim fila As DataRow = Lista.Table.NewRow()
+            Lista.Table.Rows.Add(fila)
+            Dim handle As Integer = Enumerable.Range(0, RowCount).First(Function(i) Lista(i).Row Is fila)
+            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(handle))
+            FocusedRowHandle = handle
+            mFilaEditada = handle
+            Return True
+        End Function
 
-        Private Sub dgv_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv.RowValidating
-            If dgv.IsCurrentRowDirty AndAlso Not mSincronizando Then RaiseEvent ValidateRow(Me, New ValidateRowEventArgs(e.RowIndex))
-        End Sub
 
         Private Sub dgv_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles dgv.DataError
             e.ThrowException = False
@@ -362,15 +404,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     MyBase.OnMouseDown(e)
                 Finally
                     Usuario = False
+                    Vista.FinEntrada()
                 End Try
             End Sub
 
             Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+                If e.KeyCode = Keys.Down AndAlso Vista.NuevaFila() Then Return
                 Usuario = True
                 Try
                     MyBase.OnKeyDown(e)
                 Finally
                     Usuario = False
+                    Vista.FinEntrada()
                 End Try
             End Sub
 
@@ -380,11 +425,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Vista.LanzarKeyDown(e)
                     If e.Handled Then Return True
                 End If
+                If keyData = Keys.Down AndAlso Vista.NuevaFila() Then Return True
                 Usuario = True
                 Try
                     Return MyBase.ProcessDialogKey(keyData)
                 Finally
                     Usuario = False
+                    Vista.FinEntrada()
                 End Try
             End Function
         End Class
