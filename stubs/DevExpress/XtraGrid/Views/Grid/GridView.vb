@@ -10,6 +10,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits BaseView
 
         Private WithEvents dgv As New Rejilla
+        Private ReadOnly mPantalla As New Panel
+        Private ReadOnly mFiltros As New Panel With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
         Private ReadOnly mSeleccion As New HashSet(Of DataRow)
         Private mSincronizando As Boolean
         Private mSeleccionPendiente As Boolean
@@ -60,11 +62,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             dgv.BackgroundColor = SystemColors.Window
             dgv.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            dgv.Dock = DockStyle.Fill
+            mPantalla.Controls.Add(dgv)
+            mPantalla.Controls.Add(mFiltros)
         End Sub
 
         Friend Overrides ReadOnly Property Pantalla As Control
             Get
-                Return dgv
+                Return mPantalla
             End Get
         End Property
 
@@ -89,6 +94,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
                 If dgv.DataSource IsNot Lista Then dgv.DataSource = Lista
                 AplicarOpciones()
+                CrearFiltros()
             Finally
                 mSincronizando = False
             End Try
@@ -124,6 +130,39 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Sub ListaCambiada()
             MyBase.ListaCambiada()
             If dgv.IsHandleCreated Then dgv.BeginInvoke(New MethodInvoker(AddressOf MostrarFoco))
+        End Sub
+
+        ' The auto filter row: a box over each column; typing in it filters the rows that begin with the text.
+        Private Sub CrearFiltros()
+            mFiltros.Visible = OptionsView.ShowAutoFilterRow
+            mFiltros.Controls.Clear()
+            If Not OptionsView.ShowAutoFilterRow Then Return
+            For Each c As DataGridViewColumn In dgv.Columns
+                Dim col As GridColumn = CType(c.Tag, GridColumn)
+                Dim caja As New TextBox With {.Tag = c, .Text = If(col.FilterInfo.Value Is Nothing, "", col.FilterInfo.Value.ToString)}
+                AddHandler caja.TextChanged, Sub() Filtrar(col, caja.Text)
+                mFiltros.Controls.Add(caja)
+            Next
+            ColocarFiltros()
+        End Sub
+
+        Private Sub Filtrar(ByVal col As GridColumn, ByVal texto As String)
+            If texto = "" Then
+                col.ClearFilter()
+                Return
+            End If
+            Dim patron As String = texto.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
+            Dim campo As String = "[" & col.FieldName.Replace("]", "\]") & "]"
+            If col.ColumnType IsNot GetType(String) Then campo = "Convert(" & campo & ", 'System.String')"
+            col.FilterInfo = New ColumnFilterInfo(ColumnFilterType.AutoFilter, texto, campo & " LIKE '" & patron & "%'")
+        End Sub
+
+        Private Sub ColocarFiltros() Handles dgv.ColumnWidthChanged, dgv.Scroll, dgv.Resize, dgv.ColumnDisplayIndexChanged
+            For Each caja As Control In mFiltros.Controls
+                Dim r As Rectangle = dgv.GetColumnDisplayRectangle(CType(caja.Tag, DataGridViewColumn).Index, False)
+                caja.Visible = r.Width > 0
+                caja.SetBounds(r.X, 0, r.Width, mFiltros.Height)
+            Next
         End Sub
 
         Friend Sub AplicarOpciones()
