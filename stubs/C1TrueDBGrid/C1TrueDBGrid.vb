@@ -397,7 +397,8 @@ Namespace C1.Win.C1TrueDBGrid
                 Return Vista.RowTemplate.Height
             End Get
             Set(ByVal value As Integer)
-                Vista.RowTemplate.Height = value
+                ' Mono's DataGridView draws no cell text in rows lower than 18 pixels (the designers' 15).
+                Vista.RowTemplate.Height = Math.Max(value, 18)
             End Set
         End Property
 
