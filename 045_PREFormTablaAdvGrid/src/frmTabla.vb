@@ -594,13 +594,13 @@ Public Class frmTabla
     Public Overridable Sub GC_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GC.DoubleClick
         ' Expects a row named "op" plus NombreForm in DtSeguridad. An empty NombreEnsamblado means
         ' no plug-in is installed.
+        Try
         If DtSeguridad.Select("NombreInterno='op" & Me.NombreForm & "'")(0)("NombreEnsamblado").ToString = "" Then
             Exit Sub     'Si no tengo instalada la DLL asociada, no continua
         End If
         'Aqui compruebo si tiene seguridad(4) para lanzar la creacion del evento que abre el formulario
 
         If NFGeneral.ComprobarSeguridad(DtSeguridad, "op" & Me.Name) Then
-            Try
                 RaiseEvent Event_Ficha_Abierta()
                 ' sender is Nothing when this is called from code. Only a real double-click sets
                 ' modify mode; otherwise estadoFicha keeps its previous value.
@@ -611,10 +611,10 @@ Public Class frmTabla
                     CrearFormularioFichaDLL(sender.name, tipoFormulario)
                 End If
 
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, "GC_DoubleClick", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            End Try
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "GC_DoubleClick", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        End Try
     End Sub
 
 
@@ -665,11 +665,10 @@ Public Class frmTabla
         DtEstilos = NGSql.EjecutarSelect("Select * from ConEstilo where idConsulta=" & idConsulta & "", NEGGeneralAdvGrid.Grid.tipoAcceso.datos)
 
         'Cargo las condiciones existentes en la tabla ConEstilo
+        GV.FormatConditions.Clear()
         For intFilas = 0 To DtEstilos.Rows.Count - 1
             'Inserto nuevas condiciones de estilo en la colección
             CondiciónEstilo = New DevExpress.XtraGrid.StyleFormatCondition
-            ' Conditions are appended to those already on GV, so each call adds another full set
-            ' from ConEstilo.
             GV.FormatConditions.Add(CondiciónEstilo)
 
 
