@@ -1,0 +1,16 @@
+-- Avisos de agenda: qué pestaña de ficha avisa a qué grupo (CfgAgenda) y a qué usuarios (CfgAgeEnvio).
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE CfgAgenda (
+    idCfgAgenda int NOT NULL PRIMARY KEY,
+    idCfgCampo int NOT NULL,
+    idCfgGrupo int NOT NULL,
+    Mensaje nvarchar(255) NULL
+)
+GO
+CREATE TABLE CfgAgeEnvio (
+    idCfgAgeEnvio int NOT NULL PRIMARY KEY,
+    idCfgAgenda int NOT NULL,
+    idCfgUsuario int NOT NULL
+)
+GO
