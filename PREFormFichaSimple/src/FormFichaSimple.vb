@@ -12,25 +12,15 @@ Partial Public Class FormFichaSimple
     Public Event Event_TBtnCerrar_Click()
 
     Private _idTabla As Integer
-    Private _idUsuario As Integer
-    Public estPrincipal As Integer
+    Private estPrincipal As Integer
     ''' <summary>
     ''' False cuando Aceptar no ha podido grabar: se anula el cierre que piden después los botones de la ficha.
     ''' </summary>
-    Public Continuar As Boolean = True
+    Private Continuar As Boolean = True
 
     Private negocioFichas As New NEGFichas.General
     Private negocioSimple As New NEGFichas.Simple
     Private negocioGeneral As New NEGGeneral.General
-
-    Public Property idUsuario() As Object
-        Get
-            Return _idUsuario
-        End Get
-        Set(ByVal value As Object)
-            _idUsuario = value
-        End Set
-    End Property
 
     Public Property idTabla()
         Get
@@ -62,7 +52,6 @@ Partial Public Class FormFichaSimple
     Public Sub CargaFormulario(ByVal dtSeguridadUsuario As DataTable, ByVal idUsuarioActual As Integer)
         Try
             dtSeguridadUsuarioFicha = dtSeguridadUsuario
-            idUsuario = idUsuarioActual
             ' Un registro nuevo se inserta con su id antes de rellenar los campos desde él.
             If estadoPrincipal = tipestadoPrincipal.Nuevo Then
                 idTabla = negocioFichas.CalcularIdMaximo(negocioGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.caso), NEGGeneral.General.tipoAcceso.modificar)
@@ -74,7 +63,7 @@ Partial Public Class FormFichaSimple
         End Try
     End Sub
 
-    Public Overridable Sub TBtnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
+    Private Sub TBtnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         Continuar = validarDatosCabecera()
         If Continuar = False Then
             Exit Sub
@@ -88,7 +77,7 @@ Partial Public Class FormFichaSimple
         End Try
     End Sub
 
-    Public Overridable Sub TBtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+    Private Sub TBtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
         Continuar = True
         ' El registro nuevo que no se ha aceptado se borra.
         If estadoPrincipal = tipestadoPrincipal.Nuevo Then
@@ -104,7 +93,7 @@ Partial Public Class FormFichaSimple
     ''' <summary>
     ''' Un campo obligatorio vacío se avisa (TextBoxEx.validar) y no deja grabar.
     ''' </summary>
-    Public Overridable Function validarDatosCabecera() As Boolean
+    Private Function validarDatosCabecera() As Boolean
         For Each ctl As Control In SplitContainer1.Panel2.Controls
             If TypeOf ctl Is CLPTextBox.TextBoxEx AndAlso CType(ctl, CLPTextBox.TextBoxEx).validar() Then
                 Return False
