@@ -3,8 +3,6 @@ Namespace DevExpress.LookAndFeel
     Public Enum LookAndFeelStyle
         Flat
         UltraFlat
-        Style3D
-        Office2003
         Skin
     End Enum
 End Namespace

@@ -9,25 +9,17 @@ Namespace DevExpress.Utils
 
     Public Enum ToolTipType
         [Default]
-        Standard
         SuperTip
     End Enum
 
     Public Enum ToolTipIconType
         None
-        Application
-        Asterisk
-        [Error]
-        Exclamation
         Hand
         Information
-        Question
-        Warning
     End Enum
 
     Public Enum GroupElementLocation
         [Default]
-        BeforeText
         AfterText
     End Enum
 End Namespace

@@ -3,7 +3,5 @@ Namespace DevExpress.XtraEditors
     Public Enum ImageLocation
         [Default]
         MiddleCenter
-        MiddleLeft
-        MiddleRight
     End Enum
 End Namespace

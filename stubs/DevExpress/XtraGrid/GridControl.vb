@@ -10,7 +10,6 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
         Public Const AutoFilterRowHandle As Integer = -999997
 
         Private mDataSource As Object
@@ -110,7 +109,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Sub ShowPrintPreview()
-            MainView.Exportador().VistaPrevia(FindForm())
+            MainView.Exportador().VistaPrevia()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

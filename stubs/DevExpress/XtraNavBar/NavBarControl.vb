@@ -10,7 +10,7 @@ Namespace DevExpress.XtraNavBar
         Friend ReadOnly Lista As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
 
         Public ReadOnly Property Groups As NavBarGroupCollection
-        Public ReadOnly Property Items As New NavBarItemCollection
+        Public ReadOnly Property Items As New Collections.ObjectModel.Collection(Of NavBarItem)
         Public ReadOnly Property Appearance As New NavBarAppearances
         Public ReadOnly Property OptionsNavPane As New OptionsNavPane
         Public Property ActiveGroup As NavBarGroup

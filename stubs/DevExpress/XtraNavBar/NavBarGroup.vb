@@ -11,13 +11,9 @@ Namespace DevExpress.XtraNavBar
 
         Public ReadOnly Property ItemLinks As NavLinkCollection
 
-        Public Sub New()
+        Public Sub New(ByVal caption As String)
             ItemLinks = New NavLinkCollection(Me)
             Panel.Controls.Add(btnCabecera)
-        End Sub
-
-        Public Sub New(ByVal caption As String)
-            Me.New()
             Me.Caption = caption
         End Sub
 

@@ -3,9 +3,6 @@ Namespace DevExpress.XtraNavBar
     Public Class NavBarItem
         Inherits NavElement
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal caption As String)
             Me.Caption = caption
         End Sub

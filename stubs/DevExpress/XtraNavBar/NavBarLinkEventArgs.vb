@@ -6,7 +6,7 @@ Namespace DevExpress.XtraNavBar
         Inherits EventArgs
         Public ReadOnly Property Link As NavBarItemLink
 
-        Public Sub New(ByVal link As NavBarItemLink)
+        Friend Sub New(ByVal link As NavBarItemLink)
             Me.Link = link
         End Sub
     End Class

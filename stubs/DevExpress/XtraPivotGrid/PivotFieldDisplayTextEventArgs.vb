@@ -10,7 +10,7 @@ Namespace DevExpress.XtraPivotGrid
         Public ReadOnly Property ValueType As PivotGridValueType
         Public Property DisplayText As String
 
-        Public Sub New(ByVal field As PivotGridField, ByVal value As Object, ByVal valueType As PivotGridValueType, ByVal displayText As String)
+        Friend Sub New(ByVal field As PivotGridField, ByVal value As Object, ByVal valueType As PivotGridValueType, ByVal displayText As String)
             Me.Field = field
             Me.Value = value
             Me.ValueType = valueType

@@ -7,7 +7,7 @@ Namespace DevExpress.XtraPivotGrid
         Inherits EventArgs
         Public ReadOnly Property Field As PivotGridField
 
-        Public Sub New(ByVal field As PivotGridField)
+        Friend Sub New(ByVal field As PivotGridField)
             Me.Field = field
         End Sub
     End Class

@@ -228,7 +228,7 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub SaveLayoutToXml(ByVal ruta As String)
             Dim xml As New XElement("Pivot")
             For Each f As PivotGridField In Fields
-                xml.Add(New XElement("Campo", New XAttribute("Name", f.Name), New XAttribute("FieldName", f.FieldName), New XAttribute("Caption", f.Caption),
+                xml.Add(New XElement("Campo", New XAttribute("FieldName", f.FieldName), New XAttribute("Caption", f.Caption),
                     New XAttribute("Area", CInt(f.Area)), New XAttribute("AreaIndex", f.AreaIndex), New XAttribute("SummaryType", CInt(f.SummaryType)),
                     New XAttribute("GroupInterval", CInt(f.GroupInterval)), New XAttribute("Formato", f.CellFormat.FormatString)))
             Next
@@ -241,7 +241,6 @@ Namespace DevExpress.XtraPivotGrid
             Fields.Clear()
             For Each nodo As XElement In xml.Elements("Campo")
                 Dim f As New PivotGridField(nodo.@FieldName, CType(CInt(nodo.@Area), PivotArea))
-                f.Name = nodo.@Name
                 f.Caption = nodo.@Caption
                 f.AreaIndex = CInt(nodo.@AreaIndex)
                 f.SummaryType = CType(CInt(nodo.@SummaryType), PivotSummaryType)

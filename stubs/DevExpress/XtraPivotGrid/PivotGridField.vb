@@ -11,7 +11,6 @@ Namespace DevExpress.XtraPivotGrid
         Private mSummaryType As PivotSummaryType = PivotSummaryType.Sum
         Friend Pivot As PivotGridControl
 
-        Public Property Name As String = ""
         Public Property FieldName As String = ""
         Public Property AreaIndex As Integer
         Public ReadOnly Property CellFormat As New FormatInfo
@@ -21,7 +20,7 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal fieldName As String, ByVal area As PivotArea)
+        Friend Sub New(ByVal fieldName As String, ByVal area As PivotArea)
             Me.FieldName = fieldName
             mArea = area
         End Sub

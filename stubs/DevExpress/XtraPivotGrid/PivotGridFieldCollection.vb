@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraPivotGrid.PivotGridFieldCollection: the fields of a pivot grid; Item(String) finds
-' a field by Name, FieldName or Caption.
+' a field by FieldName or Caption.
 Imports System.Collections.ObjectModel
 
 Namespace DevExpress.XtraPivotGrid
@@ -13,8 +13,7 @@ Namespace DevExpress.XtraPivotGrid
 
         Default Public Overloads ReadOnly Property Item(ByVal name As String) As PivotGridField
             Get
-                Return If(Me.FirstOrDefault(Function(f) f.Name <> "" AndAlso f.Name = name),
-                    If(Me.FirstOrDefault(Function(f) f.FieldName = name), Me.FirstOrDefault(Function(f) f.Caption = name)))
+                Return If(Me.FirstOrDefault(Function(f) f.FieldName = name), Me.FirstOrDefault(Function(f) f.Caption = name))
             End Get
         End Property
 

@@ -219,7 +219,7 @@ Namespace DevExpress.XtraPrinting
         End Function
 
         ' A4 pages drawn on pictures (no printer needed), shown in a window that does not block.
-        Friend Sub VistaPrevia(ByVal duenyo As Form)
+        Friend Sub VistaPrevia()
             Dim vista As New Form With {.Text = "Vista previa", .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterScreen}
             Dim paginas As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
             mFilaImpresa = 0
@@ -243,7 +243,7 @@ Namespace DevExpress.XtraPrinting
             barra.Items.Add("Cerrar", Nothing, Sub() vista.Close())
             vista.Controls.Add(paginas)
             vista.Controls.Add(barra)
-            vista.Show(duenyo)
+            vista.Show()
         End Sub
 
         Friend Sub Imprimir()

@@ -11,7 +11,7 @@ Namespace DevExpress.XtraEditors.Calendar
         Public ReadOnly Property Style As Utils.AppearanceObject
         Public Property Handled As Boolean
 
-        Public Sub New(ByVal fecha As Date, ByVal bounds As Rectangle, ByVal graphics As Graphics, ByVal style As Utils.AppearanceObject)
+        Friend Sub New(ByVal fecha As Date, ByVal bounds As Rectangle, ByVal graphics As Graphics, ByVal style As Utils.AppearanceObject)
             Me.Date = fecha
             Me.Bounds = bounds
             Me.Graphics = graphics

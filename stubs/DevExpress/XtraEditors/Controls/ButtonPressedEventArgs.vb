@@ -6,7 +6,7 @@ Namespace DevExpress.XtraEditors.Controls
         Inherits EventArgs
         Public ReadOnly Property Button As EditorButton
 
-        Public Sub New(ByVal button As EditorButton)
+        Friend Sub New(ByVal button As EditorButton)
             Me.Button = button
         End Sub
     End Class

@@ -2,15 +2,13 @@
 ' expression ("Seleccion=True", "[Nombre] LIKE 'a%'").
 Namespace DevExpress.XtraGrid.Columns
     Public Class ColumnFilterInfo
-        Public ReadOnly Property Type As ColumnFilterType
         Public ReadOnly Property Value As Object
         Public ReadOnly Property FilterString As String = ""
 
-        Public Sub New()
+        Friend Sub New()
         End Sub
 
         Public Sub New(ByVal type As ColumnFilterType, ByVal filterString As String)
-            Me.Type = type
             Me.FilterString = If(filterString, "")
         End Sub
 

@@ -1,9 +1,7 @@
 ' Stand-in for DevExpress.XtraGrid.Columns.ColumnFilterType.
 Namespace DevExpress.XtraGrid.Columns
     Public Enum ColumnFilterType
-        None
-        Value
-        AutoFilter
-        Custom
+        Value = 1
+        AutoFilter = 2
     End Enum
 End Namespace

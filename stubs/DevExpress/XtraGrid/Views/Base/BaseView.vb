@@ -74,10 +74,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Friend Overridable Sub CambiarFoco(ByVal nuevo As Integer, ByVal desdePantalla As Boolean)
-            Dim anterior As Integer = mFoco
             mFoco = nuevo
             mCambiosFoco += 1
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(anterior, nuevo))
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(nuevo))
         End Sub
 
         Friend Sub EnlazarDatos()

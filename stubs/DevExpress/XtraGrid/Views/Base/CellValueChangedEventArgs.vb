@@ -10,7 +10,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property Value As Object
 
-        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
+        Friend Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
             Me.RowHandle = rowHandle
             Me.Column = column
             Me.Value = value

@@ -1,13 +1,11 @@
 ' Stand-in for the DevExpress.XtraGrid.Views.Base enumerations the program names.
 Namespace DevExpress.XtraGrid.Views.Base
     Public Enum ScrollVisibility
-        Never
-        Always
         Auto
+        Always
     End Enum
 
     Public Enum ShowFilterPanelMode
-        [Default]
         ShowAlways
         Never
         ShowNever
@@ -16,8 +14,5 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Enum ShowButtonModeEnum
         [Default]
         ShowAlways
-        ShowForFocusedRow
-        ShowForFocusedCell
-        ShowOnlyInEditor
     End Enum
 End Namespace

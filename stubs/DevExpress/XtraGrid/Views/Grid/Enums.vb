@@ -1,7 +1,6 @@
 ' Stand-in for the DevExpress.XtraGrid.Views.Grid enumerations the program names.
 Namespace DevExpress.XtraGrid.Views.Grid
     Public Enum DrawFocusRectStyle
-        None
         CellFocus
         RowFocus
     End Enum
@@ -15,14 +14,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Enum
 
     Public Enum GroupFooterShowMode
-        Hidden
         VisibleIfExpanded
         VisibleAlways
     End Enum
 
     Public Enum NewItemRowPosition
         None
-        Top
         Bottom
     End Enum
 End Namespace

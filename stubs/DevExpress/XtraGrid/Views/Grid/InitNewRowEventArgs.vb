@@ -6,7 +6,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits EventArgs
         Public ReadOnly Property RowHandle As Integer
 
-        Public Sub New(ByVal rowHandle As Integer)
+        Friend Sub New(ByVal rowHandle As Integer)
             Me.RowHandle = rowHandle
         End Sub
     End Class

@@ -10,7 +10,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property Appearance As Utils.AppearanceObject
 
-        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal appearance As Utils.AppearanceObject)
+        Friend Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal appearance As Utils.AppearanceObject)
             Me.RowHandle = rowHandle
             Me.Column = column
             Me.Appearance = appearance
