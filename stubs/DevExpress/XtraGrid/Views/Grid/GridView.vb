@@ -15,6 +15,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly mSeleccion As New HashSet(Of DataRow)
         Private mSincronizando As Boolean
         Private mSeleccionPendiente As Boolean
+        Private mFocoPendiente As Boolean
         Private mValorInicial As Object
         Private mFilaEditada As Integer = -1
         Private WithEvents mEditor As Control
@@ -129,7 +130,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Overrides Sub ListaCambiada()
             MyBase.ListaCambiada()
-            If dgv.IsHandleCreated Then dgv.BeginInvoke(New MethodInvoker(AddressOf MostrarFoco))
+            If mFocoPendiente OrElse Not dgv.IsHandleCreated Then Return
+            mFocoPendiente = True
+            dgv.BeginInvoke(New MethodInvoker(Sub()
+                                                  mFocoPendiente = False
+                                                  MostrarFoco()
+                                              End Sub))
         End Sub
 
         ' The auto filter row: a box over each column; typing in it filters the rows that begin with the text.
@@ -213,8 +219,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     If dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> foco Then dgv.CurrentCell = dgv.Rows(foco).Cells(0)
                 End If
                 If OptionsSelection.MultiSelect Then
-                    For Each fila As DataGridViewRow In dgv.Rows
-                        fila.Selected = Not fila.IsNewRow AndAlso EsFilaValida(fila.Index) AndAlso mSeleccion.Contains(Lista(fila.Index).Row)
+                    dgv.ClearSelection()
+                    For Each fila As Integer In GetSelectedRows()
+                        If fila < dgv.Rows.Count Then dgv.Rows(fila).Selected = True
                     Next
                 End If
             Catch ex As InvalidOperationException
