@@ -95,10 +95,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
                 If dgv.DataSource IsNot Lista Then dgv.DataSource = Lista
                 AplicarOpciones()
-                CrearFiltros()
             Finally
                 mSincronizando = False
             End Try
+            CrearFiltros()
             MostrarFoco()
         End Sub
 
@@ -164,8 +164,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub ColocarFiltros() Handles dgv.ColumnWidthChanged, dgv.Scroll, dgv.Resize, dgv.ColumnDisplayIndexChanged
+            If mSincronizando Then Return
             For Each caja As Control In mFiltros.Controls
-                Dim r As Rectangle = dgv.GetColumnDisplayRectangle(CType(caja.Tag, DataGridViewColumn).Index, False)
+                Dim c As DataGridViewColumn = CType(caja.Tag, DataGridViewColumn)
+                If c.DataGridView Is Nothing OrElse c.Index >= dgv.Columns.Count Then Continue For
+                Dim r As Rectangle = dgv.GetColumnDisplayRectangle(c.Index, False)
                 caja.Visible = r.Width > 0
                 caja.SetBounds(r.X, 0, r.Width, mFiltros.Height)
             Next
@@ -212,6 +215,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub MostrarFoco()
             If Iniciando OrElse dgv.Columns.Count = 0 Then Return
+            Dim previo As Boolean = mSincronizando
             mSincronizando = True
             Try
                 Dim foco As Integer = FocusedRowHandle
@@ -226,7 +230,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
             Catch ex As InvalidOperationException
             Finally
-                mSincronizando = False
+                mSincronizando = previo
             End Try
         End Sub
 
