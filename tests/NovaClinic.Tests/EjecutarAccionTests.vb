@@ -78,7 +78,7 @@ Public Class EjecutarAccionTests
 
     ' Como el usuario: pulsa con el ratón la celda de la fila (la casilla Seleccion, el botón del almacén).
     Private Shared Sub Marcar(ByVal f As frmEjecutarAccionAdvGrid, ByVal fila As Integer, Optional ByVal campo As String = "Seleccion")
-        Dim rejilla = f.GC.Controls.OfType(Of DataGridView).First
+        Dim rejilla = f.GC.Controls(0).Controls.OfType(Of DataGridView).First
         Dim columna = rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = campo)
         Dim r = rejilla.GetCellDisplayRectangle(columna.Index, fila, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
