@@ -4,9 +4,8 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' T11, H8, P5: las fichas simples (023 Prot10, 027 DiagCIE10, 032 DiasInhabil) abiertas como las abre
-''' frmTabla.CrearEnsambladoFicha con tipoFormulario SIMPLE: tipo de DLLEXTERNAS, eventos, estado, id, carga y
-''' ventana hija del MDI.
+''' T11, H8, P5: las fichas simples (023 Prot10, 027 DiagCIE10, 032 DiasInhabil) desde su tabla del menú: el
+''' frmTabla genérico que crea MenuMDI (tipo de ficha 0, SIMPLE), su Nuevo (MDI) y su doble clic.
 ''' </summary>
 Public Class FormFichaSimpleTests
 
@@ -25,34 +24,52 @@ Public Class FormFichaSimpleTests
         Entorno.Esperar(100)
     End Sub
 
-    Private Shared Function Abrir(ByVal mdi As Form, ByVal ensamblado As String, ByVal idTabla As Integer, Optional ByVal eventos As List(Of String) = Nothing) As Object
-        Dim dll = Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "DLLEXTERNAS", ensamblado & ".dll"))
-        Dim f As Object = Activator.CreateInstance(dll.GetType(ensamblado & "." & ensamblado.Substring(3) & "_F_General"))
-        AddHandler CType(f, PREFormFichaSimple.FormFichaSimple).Event_TBtnAceptar_Click, Sub() eventos?.Add("Aceptar")
-        AddHandler CType(f, PREFormFichaSimple.FormFichaSimple).Event_TBtnCerrar_Click, Sub() eventos?.Add("Cerrar")
-        If idTabla > 0 Then
-            f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.pmodificar
-            f.idTabla = idTabla
-        Else
-            f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.paniadir
-        End If
-        f.Dock = DockStyle.Fill
-        f.CargaFormulario(New DataTable, 1)
-        f.MdiParent = mdi
-        f.Show()
-        Entorno.Esperar()
-        Return f
-    End Function
-
-    ' T11/H8: un procedimiento Prot10 nuevo se graba, sale en la consulta predefinida de su tabla y se modifica.
-    <Fact>
-    Public Sub Prot10NuevoListadoYModificado()
+    ' Como MenuMDI.CrearEnsambladoTabla para una entrada sin CargaTabla: frmTabla con la consulta predefinida del usuario.
+    Private Shared Function AbrirTabla(ByVal mdi As Form, ByVal nombre As String, ByVal idCfgCampo As Integer) As Object
         Entorno.Preparar()
         Entorno.Responder()
+        Dim seguridad = New NEGMenuMDI.General().CargarSeguridad(New ComponentFactory.Krypton.Navigator.KryptonNavigator, "TMPFICHASIMPLE", New DevExpress.XtraNavBar.NavBarControl, 1)
+        seguridad.TableName = "TMPFICHASIMPLE"
+        Dim tabla As Object = Activator.CreateInstance(Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "PREFormTablaAdvGrid.dll")).GetType("PREFormTablaAdvGrid.frmTabla"))
+        tabla.idConsulta = CInt(Leer("SELECT idConsulta FROM Consulta WHERE idUsuario = 1 AND NombreForm = '" & nombre & "' AND Predefinida = 1").Rows(0)(0))
+        tabla.Name = nombre
+        tabla.NombreForm = nombre
+        tabla.DtSeguridad = seguridad
+        tabla.idUsuario = 1
+        tabla.idCfgCampo = idCfgCampo
+        tabla.RefrescarGrid()
+        tabla.tipoFormulario = "SIMPLE"
+        Call New NEGGeneral.General().AbrirVentana(tabla, mdi, 0)
+        Entorno.Esperar()
+        Return tabla
+    End Function
+
+    ' MDI Nuevo (Llamada_GC_DoubleClick_Tabla) o doble clic en la fila del id dado.
+    Private Shared Function AbrirFicha(ByVal tabla As Object, Optional ByVal id As Integer = 0) As PREFormFichaSimple.FormFichaSimple
+        If id = 0 Then
+            tabla.estadoFicha = "PNuevo"
+            tabla.GC_DoubleClick(Nothing, Nothing)
+        Else
+            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(id)
+            tabla.GC_DoubleClick(tabla.GC, EventArgs.Empty)
+        End If
+        Entorno.Esperar()
+        Return CType(tabla.MdiParent, Form).MdiChildren.OfType(Of PREFormFichaSimple.FormFichaSimple).Single
+    End Function
+
+    ' Los ids que lista la tabla (primera columna de su consulta).
+    Private Shared Function Filas(ByVal tabla As Object) As List(Of Integer)
+        Return CType(tabla.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList
+    End Function
+
+    ' T11/H8: un procedimiento Prot10 nuevo se graba y la tabla lo lista; con doble clic se abre y se modifica.
+    <Fact>
+    Public Sub Prot10NuevoListadoYModificado()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim eventos As New List(Of String)
-            Dim f = Abrir(mdi, "PREProt10", 0, eventos)
+            Dim tabla = AbrirTabla(mdi, "Prot10_T_General", 222)
+            Assert.Contains(1, Filas(tabla))
+            Dim f = AbrirFicha(tabla)
             Dim id As Integer = f.idTabla
             Assert.Equal(id.ToString, Campo(f, "text_0").Text)
             Assert.Equal("Ambos", Campo(f, "text_3").Text)
@@ -62,18 +79,11 @@ Public Class FormFichaSimpleTests
             Campo(f, "text_4").Text = "18"
             Pulsar(f, "TBtnAceptar")
             Assert.True(f.IsDisposed)
-            Assert.Equal({"Aceptar"}, eventos)
             Dim fila = Leer("SELECT CodProt10, DesProt10, idTipSexo, EdadMinima, EdadMaxima FROM Prot10 WHERE idProt10 = " & id).Rows(0)
             Assert.Equal({"93.22", "Entrenamiento de la marcha", "1", "18", "0"}, fila.ItemArray.Select(Function(v) v.ToString))
+            Assert.Contains(id, Filas(tabla))
 
-            ' La tabla del menú (frmTabla.RefrescarGrid) lista la consulta predefinida con el id que lee DevolveridTablaSeleccionada.
-            Dim gc As New DevExpress.XtraGrid.GridControl
-            Dim gv As New DevExpress.XtraGrid.Views.Grid.GridView
-            gc.MainView = gv
-            Dim lista = New NEGGeneralAdvGrid.Grid().CargarAdvGrid(gc, gv, "Prot10_T_General", NEGGeneralAdvGrid.Grid.tipoConsulta.cdisenocpro, NEGGeneralAdvGrid.Grid.tipoAcceso.datos, 1, -1)
-            Assert.Contains(id, lista.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idProt10"))))
-
-            f = Abrir(mdi, "PREProt10", id)
+            f = AbrirFicha(tabla, id)
             Assert.Equal("Entrenamiento de la marcha", Campo(f, "text_2").Text)
             Assert.Equal("Hombre", Campo(f, "text_3").Text)
             Campo(f, "text_2").Text = "Reeducación de la marcha"
@@ -86,12 +96,10 @@ Public Class FormFichaSimpleTests
     ' Cerrar el diagnóstico nuevo sin aceptarlo lo borra.
     <Fact>
     Public Sub DiagCIE10ObligatorioVacioYNuevoCerradoSeBorra()
-        Entorno.Preparar()
-        Entorno.Responder()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim eventos As New List(Of String)
-            Dim f = Abrir(mdi, "PREDiagCIE10", 0, eventos)
+            Dim tabla = AbrirTabla(mdi, "DiagCIE10_T_General", 223)
+            Dim f = AbrirFicha(tabla)
             Dim id As Integer = f.idTabla
             CType(Campo(f, "text_1"), CLPTextBox.TextBoxEx).CbEsRequerido = True
             Campo(f, "text_2").Text = "Cefalea"
@@ -99,24 +107,21 @@ Public Class FormFichaSimpleTests
             Pulsar(f, "TBtnAceptar")
             Assert.Contains(Entorno.Mensajes, Function(m) m.Contains("obligatorio"))
             Assert.False(f.IsDisposed)
-            Assert.Empty(eventos)
             Assert.True(IsDBNull(Leer("SELECT DesDiagCIE10 FROM DiagCIE10 WHERE idDiagCIE10 = " & id).Rows(0)(0)))
 
             Pulsar(f, "TBtnCerrar")
             Assert.True(f.IsDisposed)
-            Assert.Equal({"Cerrar"}, eventos)
             Assert.Equal(0, Leer("SELECT * FROM DiagCIE10 WHERE idDiagCIE10 = " & id).Rows.Count)
         End Using
     End Sub
 
-    ' P5: un día inhábil nuevo toma el año de su fecha, se graba y se vuelve a cargar.
+    ' P5: un día inhábil nuevo toma el año de su fecha, se graba y se vuelve a abrir con su fecha.
     <Fact>
     Public Sub DiaInhabilNuevoConSuAño()
-        Entorno.Preparar()
-        Entorno.Responder()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim f = Abrir(mdi, "PREDiasInhabil", 0)
+            Dim tabla = AbrirTabla(mdi, "DiasInhabil_T_General", 522)
+            Dim f = AbrirFicha(tabla)
             Dim id As Integer = f.idTabla
             CType(Campo(f, "text_1"), DateTimePicker).Value = New Date(2027, 3, 19)
             Assert.Equal("2027", Campo(f, "text_2").Text)
@@ -127,7 +132,7 @@ Public Class FormFichaSimpleTests
             Assert.Equal(2027, CInt(fila(1)))
             Assert.Equal("San José", fila(2))
 
-            f = Abrir(mdi, "PREDiasInhabil", id)
+            f = AbrirFicha(tabla, id)
             Assert.Equal(New Date(2027, 3, 19), CType(Campo(f, "text_1"), DateTimePicker).Value.Date)
             Assert.Equal("2027", Campo(f, "text_2").Text)
             Pulsar(f, "TBtnCerrar")
