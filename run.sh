@@ -6,5 +6,5 @@ cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
 bash stubs/SqlServer/servidor.sh
 cd bin
-export LANG=es_ES.UTF-8 MONO_IOMAP=all
+export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 if [ -n "$DISPLAY" ]; then exec mono NovaClinic.exe "$@"; else exec xvfb-run -a mono NovaClinic.exe "$@"; fi

@@ -5,7 +5,7 @@ set -e
 cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
 bash stubs/SqlServer/servidor.sh reset
-export LANG=es_ES.UTF-8 MONO_IOMAP=all
+export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/bin/fonts.conf"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
 xvfb-run -a mono "$runner" bin/NovaClinic.Tests.dll -noshadow -parallel none | tee /tmp/novaclinic-tests.log

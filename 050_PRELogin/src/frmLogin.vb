@@ -272,7 +272,7 @@ Public Class frmLogin
             ' contents. If $gest_bd.cfg cannot be read, the method ends with no gest_bd.cfg at
             ' all.
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\gest_bd.cfg") Then
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\gest_bd.cfg", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\gest_bd.cfg")
             End If
 
 
