@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress.XtraCharts.SeriesLabelBase: whether the values are written next to the points.
 Namespace DevExpress.XtraCharts
     Public Class SeriesLabelBase
+        Implements System.ComponentModel.ISupportInitialize
         Private mVisible As Boolean = True
         Friend Grafico As ChartControl
 
@@ -13,5 +14,11 @@ Namespace DevExpress.XtraCharts
                 If Grafico IsNot Nothing Then Grafico.Invalidate()
             End Set
         End Property
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
     End Class
 End Namespace

@@ -87,6 +87,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Overrides Sub Refrescar()
             If Iniciando Then Return
+            Dim previo As Boolean = mSincronizando
             mSincronizando = True
             Try
                 dgv.Columns.Clear()
@@ -96,7 +97,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If dgv.DataSource IsNot Lista Then dgv.DataSource = Lista
                 AplicarOpciones()
             Finally
-                mSincronizando = False
+                mSincronizando = previo
             End Try
             CrearFiltros()
             MostrarFoco()
