@@ -51,7 +51,7 @@ Namespace DevExpress.XtraNavBar
         Friend Sub AjustarAncho()
             If NavBar Is Nothing Then Return
             For Each c As Control In Panel.Controls
-                c.Width = NavBar.AnchoBoton
+                c.Size = New Size(NavBar.AnchoBoton, TextRenderer.MeasureText(c.Text, c.Font, New Size(NavBar.AnchoBoton - 8, 0), TextFormatFlags.WordBreak).Height + 10)
             Next
         End Sub
 

@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraNavBar.NavBarItemLink: an item shown in a group, as a button named like the item.
 Namespace DevExpress.XtraNavBar
     Public Class NavBarItemLink
-        Friend WithEvents Boton As New Button With {.FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .AutoSize = True, .Margin = New Padding(1)}
+        Friend WithEvents Boton As New Button With {.FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .Margin = New Padding(1)}
         Public ReadOnly Property Item As NavBarItem
         Public ReadOnly Property Group As NavBarGroup
 
