@@ -116,6 +116,16 @@ Public Class ComboBoxEx
         Pintar()
     End Sub
 
+    ' As on .NET, an item that is not in the list leaves the selection as it is (Mono's ComboBox clears it).
+    Public Shadows Property SelectedItem As Object
+        Get
+            Return MyBase.SelectedItem
+        End Get
+        Set(ByVal value As Object)
+            If value Is Nothing OrElse Items.IndexOf(value) >= 0 Then MyBase.SelectedItem = value
+        End Set
+    End Property
+
     ' While disabled the combo shows the *Disabled colours, otherwise the colours set on it.
     Private Sub Pintar()
         Dim apagado As Boolean = Not Enabled
