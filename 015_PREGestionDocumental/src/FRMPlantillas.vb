@@ -107,7 +107,7 @@ Public Class FRMPlantillas
     Private Sub TBtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         Dim dt_resultado As New DataTable
 
-        dt_resultado = NegFichas.EjecutarSelect("SELECT COUNT(*) FROM DOCUMENTO WHERE IDPLANTILLA=" & idPlantilla & "", NEGGeneral.General.tipoAcceso.Tablas_Datos)
+        dt_resultado = NegFichas.EjecutarSelect("SELECT COUNT(*) FROM DOCUMENTO WHERE IDPLANTILLA=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
         ' A template cannot be deleted while any row in DOCUMENTO still refers to it.
         If dt_resultado.Rows(0).Item(0) > 0 Then
             MessageBox.Show("Esta plantilla tiene " & dt_resultado.Rows(0).Item(0) & " documentos asociados. " & vbCrLf & "Elimine primero todos los documentos creados con esta plantilla para poder continuar", "Eliminar plantilla", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -194,7 +194,7 @@ Public Class FRMPlantillas
 
             ' idPlantilla is set before the insert, so that AbrirPlantillaWord and the later
             ' upload use the new row's id.
-            idPlantilla = NegFichas.CalcularIdMaximo("Plantilla", NEGGeneral.General.tipoAcceso.Tablas_Datos)
+            idPlantilla = NegFichas.CalcularIdMaximo("Plantilla", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
             NegFichas.EjecutarSQL("INSERT INTO Plantilla ([idPlantilla], [idUsuario], [Referencia], [Nombre], [idConsulta], [Plantilla]) " & _
             " VALUES (  " & _
             idPlantilla & " ,  " & _
@@ -202,7 +202,7 @@ Public Class FRMPlantillas
             "'" & txtReferencia.Text.Replace("'", "''") & "',  " & _
             "'" & txtNombrePlantilla.Text.Replace("'", "''") & "',  " & _
             idConsulta & ", " & _
-            "NULL" & ")", NEGGeneral.General.tipoAcceso.Tablas_Datos)
+            "NULL" & ")", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InsertarTablaPlantilla", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -216,7 +216,7 @@ Public Class FRMPlantillas
                                 "Referencia='" & txtReferencia.Text.Replace("'", "''") & "', " & _
                                 "      Nombre='" & txtNombrePlantilla.Text.Replace("'", "''") & "', " & _
                                 "      idConsulta=" & idConsulta & _
-                                " WHERE idPlantilla=" & idPlantilla & " ", NEGGeneral.General.tipoAcceso.Tablas_Datos)
+                                " WHERE idPlantilla=" & idPlantilla & " ", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Modificar Plantilla", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -224,7 +224,7 @@ Public Class FRMPlantillas
     End Sub
 
     Private Sub EliminarTablaPlantilla()
-        NegFichas.EjecutarSQL("DELETE FROM PLANTILLA WHERE IDPLANTILLA=" & idPlantilla & "", NEGGeneral.General.tipoAcceso.Tablas_Datos)
+        NegFichas.EjecutarSQL("DELETE FROM PLANTILLA WHERE IDPLANTILLA=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
     End Sub
 
 
@@ -234,7 +234,7 @@ Public Class FRMPlantillas
                                                                    ",consulta.NombreConsulta, plantilla.idConsulta" & _
                                                                  " FROM   Plantilla LEFT OUTER JOIN" & _
                                                                         "         Consulta ON Plantilla.idConsulta = Consulta.idConsulta" _
-                                                                    , NEGGeneral.General.tipoAcceso.Tablas_Datos)
+                                                                    , Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
 
             ' The id columns and the query name are hidden. They stay in the data source because
             ' RowColChange reads them by index.
@@ -282,7 +282,7 @@ Public Class FRMPlantillas
                                                                         " 	FROM    PlanGrupo" & _
                                                                         " 	WHERE   (PlanGrupo.idPlantilla = " & idPlantilla & ")" & _
                                                                     " 	) ORDER BY NOMBRE ASC " _
-                                                                    , NEGGeneral.General.tipoAcceso.Tablas_Datos)
+                                                                    , Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
 
 
             TDBGGrupos.Splits(0).DisplayColumns(0).Visible = False
@@ -320,7 +320,7 @@ Public Class FRMPlantillas
 
 
             Dim fichero() As Byte
-            fichero = NegFichas.EjecutarSelect(" SELECT Plantilla  FROM PLANTILLA  WHERE idPlantilla=" & idPlantilla & "", NEGGeneral.General.tipoAcceso.Tablas_Datos).Rows.Item(0).Item("Plantilla")
+            fichero = NegFichas.EjecutarSelect(" SELECT Plantilla  FROM PLANTILLA  WHERE idPlantilla=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos).Rows.Item(0).Item("Plantilla")
 
             Dim lTamanyo As Long
             ' This pairs with GuardarFicheroBDD. That method uploads fs.Length + 1 bytes, so
@@ -358,7 +358,7 @@ Public Class FRMPlantillas
             fs = Nothing
             ' The file is read from the same TMP path that AbrirPlantillaWord saved the Word
             ' document to. Whatever Word last saved there is what gets uploaded.
-            NegFichas.EjecutarProcedimientoAlmacenadoWord("UploadPlantilla", fichero, idPlantilla, NEGGeneral.General.tipoAcceso.Tablas_Datos)
+            NegFichas.EjecutarProcedimientoAlmacenadoWord("UploadPlantilla", fichero, idPlantilla, Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
             My.Computer.FileSystem.DeleteFile(strPath, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             CargarGridPlantillas()
         Catch ex As Exception
@@ -379,7 +379,7 @@ Public Class FRMPlantillas
             Else
                 oBuscador = Nothing
             End If
-            NegGeneral.AbrirVentana(oBuscador, Me, NEGGeneral.General.tipoFormulario.VentanaEmergente)
+            NegGeneral.AbrirVentana(oBuscador, Me, Global.NEGGeneral.General.tipoFormulario.VentanaEmergente)
 
             ' idConsulta is read from consulta_0 after AbrirVentana returns. The search window is
             ' given JTab and the key "consulta" to know which boxes to fill.
@@ -493,17 +493,17 @@ Public Class FRMPlantillas
         SQL = "DELETE FROM PlanGrupo  "
         ' Filtro is the idPlanGrupo taken from the grid's first column.
         SQL += "WHERE idPlanGrupo =" & Filtro
-        NegFichas.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Tablas_Datos)
+        NegFichas.EjecutarSQL(SQL, Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
     End Sub
 
     Private Sub InsertarSeguridad(ByVal IDCampo As Integer)
         Dim SQL As String
         SQL = "INSERT INTO PlanGrupo ( [idPlanGrupo],  [idPlantilla],  [idCfgGrupo])"
         SQL += "VALUES ( "
-        SQL += " " & NegFichas.CalcularIdMaximo("PlanGrupo", NEGGeneral.General.tipoAcceso.Tablas_Datos) & " ,   "
+        SQL += " " & NegFichas.CalcularIdMaximo("PlanGrupo", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos) & " ,   "
         SQL += " " & idPlantilla & " ,  "
         SQL += " " & IDCampo & " )"
-        NegFichas.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Tablas_Datos)
+        NegFichas.EjecutarSQL(SQL, Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
     End Sub
 
 #End Region

@@ -115,7 +115,7 @@ Public Class FRMGestionAvisosAgenda
             & vbTab & vbTab & "FROM          CFGAGENDA " _
             & vbTab & vbTab & "WHERE      IDCFGGRUPO = " & IDGrupoActualAccesos & "))) AND (CfgCampo.idCfgTipoCampo =4)  " _
             & "ORDER BY ORDEN ASC "
-            Tabla = NegFichas.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.AppAgenda)
+            Tabla = NegFichas.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
             TDBGPermisos.DataSource = Tabla
             TDBGPermisos.Splits(0).DisplayColumns("Agenda").Width = 60
             With TDBGPermisos
@@ -155,7 +155,7 @@ Public Class FRMGestionAvisosAgenda
                         & "FROM CfgGrupo"
         ' CargarGrupos has no Try of its own, so a query failure here surfaces in the Load
         ' handler's message.
-        Tabla = NegFichas.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.AppAgenda)
+        Tabla = NegFichas.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
         Combo.DisplayMember = "Nombre"
         Combo.ValueMember = "idCfgGrupo"
         Combo.DataSource = Tabla
@@ -204,7 +204,7 @@ Public Class FRMGestionAvisosAgenda
                             & "FROM   CfgRUsuGru INNER JOIN " _
                             & "       CfgUsuario ON CfgRUsuGru.idCfgUsuario = CfgUsuario.idCfgUsuario " _
                             & "WHERE  (CfgRUsuGru.idCfgGrupo = " & IDGrupoActualAccesos & ") "
-            Tabla = NegFichas.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.AppAgenda)
+            Tabla = NegFichas.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
             Combo.DisplayMember = "Usuario"
             Combo.ValueMember = "idCfgUsuario"
             Combo.DataSource = Tabla
@@ -254,7 +254,7 @@ Public Class FRMGestionAvisosAgenda
             Tabla = NegFichas.EjecutarSelect("SELECT    idCfgCampo, " _
                                                & "           NombreExterno " _
                                                & " FROM      CfgCampo " _
-                                               & " WHERE     (idCfgCampoPadre IS NULL) ORDER BY Orden ", NEGGeneral.General.tipoAcceso.AppAgenda)
+                                               & " WHERE     (idCfgCampoPadre IS NULL) ORDER BY Orden ", Global.NEGGeneral.General.tipoAcceso.AppAgenda)
 
             For AuxContador = 0 To Tabla.Rows.Count - 1
                 Dim Tnode As New TreeNode
@@ -286,7 +286,7 @@ Public Class FRMGestionAvisosAgenda
                 Tabla = NegFichas.EjecutarSelect("SELECT    idCfgCampo, " _
                                                 & "           NombreExterno " _
                                                 & " FROM      CfgCampo " _
-                                                & " WHERE     (idCfgCampoPadre = " & idPadre & ") ORDER BY Orden ", NEGGeneral.General.tipoAcceso.AppAgenda)
+                                                & " WHERE     (idCfgCampoPadre = " & idPadre & ") ORDER BY Orden ", Global.NEGGeneral.General.tipoAcceso.AppAgenda)
                 For AuxContador = 0 To Tabla.Rows.Count - 1
                     Dim Tnode As New TreeNode
                     Tnode.Text = Tabla.Rows(AuxContador)(1)
@@ -323,7 +323,7 @@ Public Class FRMGestionAvisosAgenda
         'Borro el registro del aviso de agenda
         Sql = ("DELETE FROM CfgAgenda  ")
         Sql += ("WHERE idCfgAgenda =" & Filtro)
-        NegFichas.EjecutarSQL(Sql, NEGGeneral.General.tipoAcceso.AppAgenda)
+        NegFichas.EjecutarSQL(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
 
     End Sub
     Private Sub InsertarSeguridad(ByVal Columna As String, ByVal Permiso As Integer, ByVal IDCampo As Integer)
@@ -331,7 +331,7 @@ Public Class FRMGestionAvisosAgenda
         'Inserto un nuevo registro
         Sql = "INSERT INTO CfgAgenda ( [idCfgAgenda],  [idCfgCampo],  [idCfgGrupo],Mensaje )"
         Sql += "VALUES ( "
-        Sql += " " & NegFichas.CalcularIdMaximo("CfgAgenda", NEGGeneral.General.tipoAcceso.AppAgenda).ToString & " ,   "
+        Sql += " " & NegFichas.CalcularIdMaximo("CfgAgenda", Global.NEGGeneral.General.tipoAcceso.AppAgenda).ToString & " ,   "
         Sql += " " & IDCampo.ToString & " ,  "
         Sql += " " & IDGrupoActualAccesos & " ,"
         ' Single quotes are doubled so that a screen or field name containing an apostrophe
@@ -339,7 +339,7 @@ Public Class FRMGestionAvisosAgenda
         Sql += " 'Creado Automaticamente desde : " & Replace(TRProgramas.SelectedNode.Text, "'", "''") & " - " & Replace(Columna, "'", "''") & "' )"
 
 
-        NegFichas.EjecutarSQL(Sql, NEGGeneral.General.tipoAcceso.AppAgenda)
+        NegFichas.EjecutarSQL(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
     End Sub
 
 #End Region
@@ -371,9 +371,9 @@ Public Class FRMGestionAvisosAgenda
     Private Sub AgregarUsuariosCitaAgenda(ByVal idUsuario As Integer)
         Try
             NegFichas.EjecutarSQL("INSERT INTO CFGAGEENVIO (IDCFGAGEENVIO,IDCFGAGENDA,IDCFGUSUARIO) VALUES (  " _
-                                  & NegFichas.CalcularIdMaximo("CfgAgeEnvio", NEGGeneral.General.tipoAcceso.AppAgenda).ToString _
+                                  & NegFichas.CalcularIdMaximo("CfgAgeEnvio", Global.NEGGeneral.General.tipoAcceso.AppAgenda).ToString _
                                   & ",  " & idCfgAgenda & ",  " & idUsuario & "  )", _
-NEGGeneral.General.tipoAcceso.AppAgenda)
+Global.NEGGeneral.General.tipoAcceso.AppAgenda)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message(), "AgregarUsuariosCitaAgenda", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -388,7 +388,7 @@ NEGGeneral.General.tipoAcceso.AppAgenda)
         Try
             NegFichas.EjecutarSQL(" DELETE FROM CfgAgeEnvio " _
                                  & " WHERE idCfgAgeEnvio=" & idCfgAgendaEnvio & " ", _
-NEGGeneral.General.tipoAcceso.AppAgenda)
+Global.NEGGeneral.General.tipoAcceso.AppAgenda)
         Catch ex As Exception
             MessageBox.Show(ex.Message(), "QuitarUsuariosCitaAgenda", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -403,7 +403,7 @@ NEGGeneral.General.tipoAcceso.AppAgenda)
             TDBGUsuariosDisponibles.DataSource = NegFichas.EjecutarSelect("SELECT * FROM CFGUSUARIO WHERE idCfgUsuario not in (" _
                                                             & " SELECT idCfgUsuario " _
                                                             & " FROM CfgAgeEnvio " _
-                                                            & " WHERE idCfgAgenda=" & idCfgAgenda & " )", NEGGeneral.General.tipoAcceso.AppAgenda)
+                                                            & " WHERE idCfgAgenda=" & idCfgAgenda & " )", Global.NEGGeneral.General.tipoAcceso.AppAgenda)
             ' Column 0 (the id) is hidden but still read by the add handlers.
             TDBGUsuariosDisponibles.Splits(0).DisplayColumns(0).Visible = False
             TDBGUsuariosDisponibles.Splits(0).DisplayColumns(2).Visible = False
@@ -420,7 +420,7 @@ NEGGeneral.General.tipoAcceso.AppAgenda)
 "SELECT CfgAgeEnvio.*, CfgUsuario.Usuario " _
 & " FROM   CfgAgeEnvio INNER JOIN" _
 & "        CfgUsuario ON CfgAgeEnvio.idCfgUsuario = CfgUsuario.idCfgUsuario " _
-& "WHERE idCfgAgenda=" & idCfgAgenda & " ", NEGGeneral.General.tipoAcceso.AppAgenda)
+& "WHERE idCfgAgenda=" & idCfgAgenda & " ", Global.NEGGeneral.General.tipoAcceso.AppAgenda)
             ' Column 0 must stay idCfgAgeEnvio, because the remove buttons pass it to
             ' QuitarUsuariosCitaAgenda.
             TDBGUsuariosIncluidos.Splits(0).DisplayColumns(0).Visible = False
