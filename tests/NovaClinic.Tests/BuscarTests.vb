@@ -16,6 +16,11 @@ Public Class BuscarTests
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    Private Shared Function Rejilla(ByVal c As Control) As DataGridView
+        If TypeOf c Is DataGridView Then Return CType(c, DataGridView)
+        Return c.Controls.Cast(Of Control).Select(Function(h) Rejilla(h)).FirstOrDefault(Function(d) d IsNot Nothing)
+    End Function
+
     <Fact>
     Public Sub BuscarRellenaLasCajasDeLaFicha()
         Entorno.Preparar()
@@ -34,6 +39,7 @@ Public Class BuscarTests
                                Dim grid = CType(f.Controls.Find("TDBGBuscar", True)(0), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
                                grid.Row = 2
                                DobleClic(grid)
+                               f.Close()
                            End Sub)
             Dim buscar As New PREHerramientaBuscar.FRMBuscar("cfgcampo", split, "cfgcontcampo", New DataTable, 1, True, 0, Nothing)
             Dim neg As New NEGGeneral.General
@@ -54,7 +60,8 @@ Public Class BuscarTests
                            Dim b = CType(f, PREHerramientaBuscarAG.frmBuscar)
                            Assert.False(b.GV.Columns(0).Visible)
                            b.GV.FocusedRowHandle = 1
-                           DobleClic(b.GV.GridControl.Controls(0))
+                           DobleClic(Rejilla(b.GC))
+                           f.Close()
                        End Sub)
         ' Como la agenda o la facturación: una llamada PBuscar_ con la carga que escribe quien llama.
         Using b As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.SoloTextoyValor, "PBuscar_cfgcampo 0,0", "Buscar campo", "CfgCampo")
