@@ -78,6 +78,7 @@ Public Class CfgContadorTests
     Public Sub ContadorNuevoConSuTablaPredefinidaYModificado()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("UPDATE CfgContCampo SET Predefinido = 1 WHERE idCfgContCampo = 1")
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
             Dim tabla = AbrirTabla(mdi)
@@ -132,9 +133,11 @@ Public Class CfgContadorTests
             Campo(f, "text_1").Text = "Albaranes de entrega"
             Pulsar(f, "TBtnGuardar")
             Pulsar(f, "TBtnCerrar")
+            Assert.True(f.IsDisposed)
             Assert.Equal("Albaranes de entrega", Leer("SELECT Descripcion FROM CfgContador WHERE idCfgContador = " & id).Rows(0)(0))
-            Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Contador Predefinido") AndAlso Not m.StartsWith("Eliminar relación")))
             Datos.EjecutarSQL("UPDATE CfgContCampo SET Predefinido = 1 WHERE idCfgContCampo = 1")
+            Datos.EjecutarSQL("DELETE FROM CfgContador WHERE idCfgContador = " & id)
+            Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Contador Predefinido") AndAlso Not m.StartsWith("Eliminar relación")))
         End Using
     End Sub
 
