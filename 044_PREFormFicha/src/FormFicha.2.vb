@@ -319,6 +319,7 @@ Partial Public Class FormFicha
                 'Eliminamos la relación
                 negocioGeneral.EliminarRelacion(Me.tablaRel, Me.idTablaRel, -1)
                 Me.RefrescarGrid()
+                negocioFichas.TabVisible(Me.JTab, Me.dt, Me.TDBGrid1, Me.tablaRel, True, True)
             End If
 
         Catch ex As Exception
