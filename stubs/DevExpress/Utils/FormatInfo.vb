@@ -2,7 +2,18 @@
 Namespace DevExpress.Utils
     Public Class FormatInfo
         Public Property FormatType As FormatType
-        Public Property FormatString As String = ""
+        Private mFormatString As String = ""
+        Friend AlCambiar As Action      ' a pivot shows its cells again when a field's format changes
+
+        Public Property FormatString As String
+            Get
+                Return mFormatString
+            End Get
+            Set(ByVal value As String)
+                mFormatString = value
+                If AlCambiar IsNot Nothing Then AlCambiar()
+            End Set
+        End Property
 
         Friend Function Formatear(ByVal valor As Object) As String
             If valor Is Nothing OrElse IsDBNull(valor) Then Return ""

@@ -228,11 +228,14 @@ Namespace DevExpress.XtraCharts
         Public Sub ExportToImage(ByVal ruta As String, ByVal formato As ImageFormat)
             Using bmp As Bitmap = Imagen()
                 IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(ruta)))
-                Try
-                    bmp.Save(ruta, formato)
-                Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is Runtime.InteropServices.ExternalException
-                    bmp.Save(ruta, ImageFormat.Png)
-                End Try
+                Using fichero As New IO.FileStream(ruta, IO.FileMode.Create)
+                    Try
+                        bmp.Save(fichero, formato)
+                    Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is Runtime.InteropServices.ExternalException
+                        fichero.SetLength(0)
+                        bmp.Save(fichero, ImageFormat.Png)
+                    End Try
+                End Using
             End Using
         End Sub
 

@@ -222,6 +222,10 @@ Namespace DevExpress.XtraPivotGrid
             If campo.Area = area Then Return
             campo.AreaIndex = Campos(area).Count
             campo.Area = area
+        End Sub
+
+        ' FieldAreaChanged follows every change of a field's area, made by the user or in code.
+        Friend Sub AreaCambiada(ByVal campo As PivotGridField)
             RaiseEvent FieldAreaChanged(Me, New PivotFieldEventArgs(campo))
         End Sub
 

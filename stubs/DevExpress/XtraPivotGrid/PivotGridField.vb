@@ -13,8 +13,8 @@ Namespace DevExpress.XtraPivotGrid
 
         Public Property FieldName As String = ""
         Public Property AreaIndex As Integer
-        Public ReadOnly Property CellFormat As New FormatInfo
-        Public ReadOnly Property GrandTotalCellFormat As New FormatInfo
+        Public ReadOnly Property CellFormat As New FormatInfo With {.AlCambiar = AddressOf Cambio}
+        Public ReadOnly Property GrandTotalCellFormat As New FormatInfo With {.AlCambiar = AddressOf Cambio}
         Public ReadOnly Property TotalValueFormat As New FormatInfo
 
         Public Sub New()
@@ -30,8 +30,10 @@ Namespace DevExpress.XtraPivotGrid
                 Return mArea
             End Get
             Set(ByVal value As PivotArea)
+                Dim otra As Boolean = value <> mArea
                 mArea = value
                 Cambio()
+                If otra AndAlso Pivot IsNot Nothing Then Pivot.AreaCambiada(Me)
             End Set
         End Property
 
