@@ -1,0 +1,56 @@
+Imports System.Windows.Forms
+Imports DevExpress.XtraPivotGrid
+Imports Xunit
+
+''' <summary>
+''' G6: los diseños de la estadística (016 frmDiseñosEstadistica, que frmEstadistica abre con su PV).
+''' </summary>
+Public Class DiseñosEstadisticaTests
+
+    Private Shared Function Leer(ByVal sql As String) As DataTable
+        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
+    End Function
+
+    Private Shared Function Abrir(ByVal PV As PivotGridControl) As Form
+        Dim f As New PREHerramientaDiseñoEstadistica.frmDiseñosEstadistica(9202, PV, "frmPrueba", 1, 34, True)
+        f.Show()
+        Entorno.Esperar()
+        Return f
+    End Function
+
+    Private Shared Sub Guardar(ByVal f As Form, ByVal nombre As String)
+        f.Controls.Find("txtNombreDiseño", True)(0).Text = nombre
+        CType(f.Controls.Find("chkPredefinida", True)(0), CLPCheckBox.CheckBoxEx).Checked = True
+        EstadisticaTests.Pulsar(f, "btnAceptar")
+    End Sub
+
+    <Fact>
+    Public Sub GuardarRenombrarCargarYBorrarUnDiseño()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
+        Dim PV As New PivotGridControl
+        PV.DataSource = EstadisticaTests.Vista().DataSource
+        PV.Fields.Add("Paciente", PivotArea.RowArea)
+        PV.Fields.Add("Importe", PivotArea.DataArea)
+        Using f = Abrir(PV)
+            EstadisticaTests.Pulsar(f, "TBtnNuevo")
+            Guardar(f, "Por paciente")
+            EstadisticaTests.Pulsar(f, "TBtnEditar")
+            Guardar(f, "Importe por paciente")
+        End Using
+        Dim fila = Leer("SELECT NombreDiseño, Predefinida, idCfgEstTipoDiagrama, VerEtiquetas, DiseñoPV FROM CfgEstDiseño WHERE idConsulta = 9202").Rows(0)
+        Assert.Equal({"Importe por paciente", "True", "34", "True"}, {fila(0).ToString, fila(1).ToString, fila(2).ToString, fila(3).ToString})
+        Assert.Contains("Importe", Text.Encoding.UTF8.GetString(CType(fila("DiseñoPV"), Byte())))
+
+        PV.Fields("Importe").Area = PivotArea.FilterArea
+        Using f = Abrir(PV)
+            EstadisticaTests.Pulsar(f, "TBtnCargarDiseño")
+            Assert.Equal(PivotArea.DataArea, PV.Fields("Importe").Area)
+            Assert.Equal({"Total general", "42"}, EstadisticaTests.Fila(PV, 2))
+            EstadisticaTests.Pulsar(f, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM CfgEstDiseño WHERE idConsulta = 9202 AND idCfgUsuario = 1").Rows.Count)
+        End Using
+    End Sub
+
+End Class
