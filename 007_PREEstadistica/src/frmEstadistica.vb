@@ -65,11 +65,11 @@ Public Class frmEstadistica
         PV.DataSource = gridTabla.DataSource
         For Each column In gridTabla.VisibleColumns
             ' Every visible grid column becomes a pivot field in the filter area, named by
-            ' column.Name. The last DateTime column found ends up selected as the date field.
-            PV.Fields.Add(column.Name, DevExpress.XtraPivotGrid.PivotArea.FilterArea)
+            ' column.FieldName. The last DateTime column found ends up selected as the date field.
+            PV.Fields.Add(column.FieldName, DevExpress.XtraPivotGrid.PivotArea.FilterArea)
             If column.ColumnType.ToString = "System.DateTime" Then
-                Me.cmbCamposFecha.Items.Add(column.Name)
-                Me.cmbCamposFecha.SelectedItem = column.Name
+                Me.cmbCamposFecha.Items.Add(column.FieldName)
+                Me.cmbCamposFecha.SelectedItem = column.FieldName
             End If
         Next
 
@@ -364,7 +364,7 @@ Public Class frmEstadistica
 
         Try
             If Me.cmbCamposFecha.Items.Count > 0 Then
-                ' Pivot fields were added under column.Name, the same text the combo holds, so the
+                ' Pivot fields were added under column.FieldName, the same text the combo holds, so the
                 ' lookup by name finds the date field. This handler is shared by four combos, so
                 ' any of them retargets fieldOrderDate.
                 Me.fieldOrderDate = Me.PV.Fields.Item(Me.cmbCamposFecha.SelectedItem)
@@ -529,8 +529,8 @@ Public Class frmEstadistica
         Dim column As New DevExpress.XtraGrid.Columns.GridColumn
         For Each column In gridTabla.VisibleColumns
             If column.ColumnType.ToString = "System.DateTime" Then
-                Me.cmbCamposFecha.Items.Add(column.Name)
-                Me.cmbCamposFecha.SelectedItem = column.Name
+                Me.cmbCamposFecha.Items.Add(column.FieldName)
+                Me.cmbCamposFecha.SelectedItem = column.FieldName
                 CampoFecha = True
             End If
         Next

@@ -9,7 +9,7 @@ Imports Xunit
 ''' </summary>
 Public Class EstadisticaTests
 
-    ' La vista GV de frmTabla: columnas con Name = FieldName, como las pone NEGGeneralAdvGrid.
+    ' La vista GV de frmTabla: columnas creadas de las de la tabla (PopulateColumns: Name "col" & FieldName).
     Friend Shared Function Vista() As GridView
         Dim dt As New DataTable
         dt.Columns.Add("Paciente")
@@ -22,11 +22,7 @@ Public Class EstadisticaTests
         Dim GC As New GridControl
         GC.MainView = New GridView With {.Name = "GV"}
         GC.DataSource = dt
-        Dim GV = CType(GC.MainView, GridView)
-        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GV.Columns
-            c.Name = c.FieldName
-        Next
-        Return GV
+        Return CType(GC.MainView, GridView)
     End Function
 
     ' Lo que muestra la rejilla dinámica: títulos y filas.
