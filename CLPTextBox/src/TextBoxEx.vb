@@ -118,7 +118,7 @@ Public Class TextBoxEx
                     Else
                         e.Handled = Not Char.IsDigit(c)
                     End If
-                Case TipTexto.Letras, TipTexto.Alfabetico
+                Case TipTexto.Alfabetico
                     e.Handled = Not (Char.IsLetter(c) OrElse c = " "c)
                 Case TipTexto.AlfaNumerico, TipTexto.Alfanumericos
                     e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
