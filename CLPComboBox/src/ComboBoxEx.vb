@@ -126,6 +126,19 @@ Public Class ComboBoxEx
         End Set
     End Property
 
+    ' As on .NET, a new DataSource that leaves the same index selected raises no SelectedIndexChanged (Mono raised it,
+    ' so a handler that reloads its own combo never ended).
+    Private indiceAntes As Integer = -2
+    Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+        indiceAntes = SelectedIndex
+        MyBase.OnDataSourceChanged(e)
+        indiceAntes = -2
+    End Sub
+
+    Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+        If SelectedIndex <> indiceAntes Then MyBase.OnSelectedIndexChanged(e)
+    End Sub
+
     ' While disabled the combo shows the *Disabled colours, otherwise the colours set on it.
     Private Sub Pintar()
         Dim apagado As Boolean = Not Enabled
