@@ -7,10 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class BuscarTests
 
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
-    End Function
-
     ' El usuario hace doble clic en una rejilla (el control o la rejilla de Windows Forms que lleva dentro).
     Private Shared Sub DobleClic(ByVal c As Control)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

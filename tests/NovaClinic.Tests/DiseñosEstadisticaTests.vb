@@ -7,10 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class DiseñosEstadisticaTests
 
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
-    End Function
-
     Private Shared Function Abrir(ByVal PV As PivotGridControl) As Form
         Dim f As New PREHerramientaDiseñoEstadistica.frmDiseñosEstadistica(9202, PV, "frmPrueba", 1, 34, True)
         f.Show()

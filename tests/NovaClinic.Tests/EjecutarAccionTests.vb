@@ -37,8 +37,6 @@ End Class
 ''' </summary>
 Public Class EjecutarAccionTests
 
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
     Private Shared Sub Preparar()
         Entorno.Preparar()
         For Each orden In {"IF OBJECT_ID('PruAccion') IS NOT NULL DROP TABLE PruAccion",

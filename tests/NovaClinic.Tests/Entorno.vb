@@ -19,6 +19,23 @@ Public Module Entorno
         File.WriteAllText(Path.Combine(Carpeta, "gest_bd.cfg"), servidor & vbCrLf & "NC_POLICLINICAS_CD" & vbCrLf & "NC_POLICLINICAS_CD")
     End Sub
 
+    Private _datos As NEGFichas.General
+
+    ''' <summary>Lecturas y escrituras de las pruebas en la base de datos de la clínica.</summary>
+    Public ReadOnly Property Datos As NEGFichas.General
+        Get
+            If _datos Is Nothing Then
+                Preparar()
+                _datos = New NEGFichas.General
+            End If
+            Return _datos
+        End Get
+    End Property
+
+    Public Function Leer(ByVal sql As String) As DataTable
+        Return Datos.EjecutarSelect(sql)
+    End Function
+
     ''' <summary>Texto de cada caja de mensajes contestada ("título: mensaje").</summary>
     Public Mensajes As New List(Of String)
 

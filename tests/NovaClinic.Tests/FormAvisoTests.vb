@@ -29,7 +29,7 @@ Public Class FormAvisoTests
             mdi.Show()
             Dim f = FormFichaTests.Abrir(mdi, seguridad, 0)
             Dim donde = " FROM Aviso WHERE idTabla = " & f.idTabla & " AND idCfgCampo = 99001"
-            FormFichaTests.Leer("DELETE" & donde)
+            Leer("DELETE" & donde)
 
             Entorno.Cuando(Function(x) TypeOf x Is PREFormAviso.frmAviso,
                            Sub(x)
@@ -38,7 +38,7 @@ Public Class FormAvisoTests
                                Control(Of Button)(x, "btnAceptar").PerformClick()
                            End Sub)
             Menu(f, "NuevoTStripMItem")
-            Dim aviso = FormFichaTests.Leer("SELECT DesAviso, idTipAviso, FecInicio, FecFin" & donde)
+            Dim aviso = Leer("SELECT DesAviso, idTipAviso, FecInicio, FecFin" & donde)
             Assert.Equal(1, aviso.Rows.Count)
             Assert.Equal("Llamar al cliente", aviso.Rows(0)("DesAviso"))
             Assert.Equal(3, CInt(aviso.Rows(0)("idTipAviso")))
@@ -53,13 +53,13 @@ Public Class FormAvisoTests
                                Control(Of TextBox)(x, "txtAviso").Text = "Llamado"
                                Control(Of Button)(x, "btnAceptar").PerformClick()
                                Entorno.Esperar()
-                               Assert.Equal("Llamado", FormFichaTests.Leer("SELECT DesAviso" & donde).Rows(0)(0))
+                               Assert.Equal("Llamado", Leer("SELECT DesAviso" & donde).Rows(0)(0))
                                Control(Of Button)(x, "TBtnEliminar").PerformClick()
                                Control(Of Button)(x, "TBtnCerrar").PerformClick()
                            End Sub)
             Menu(f, "GestionTStripMItem")
             Assert.Equal("Urgente", tipoMostrado)
-            Assert.Equal(0, FormFichaTests.Leer("SELECT *" & donde).Rows.Count)
+            Assert.Equal(0, Leer("SELECT *" & donde).Rows.Count)
             f.Close()
         End Using
     End Sub

@@ -24,8 +24,6 @@ End Class
 ''' </summary>
 Public Class FormFichaFinancieroTests
 
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
     Private Shared Function Abrir() As PruFinan_F_General
         Entorno.Preparar()
         Entorno.Responder(DialogResult.OK)

@@ -9,12 +9,6 @@ Imports Xunit
 ''' </summary>
 Public Class FormFichaSimpleTests
 
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return Datos.EjecutarSelect(sql)
-    End Function
-
     Private Shared Function Campo(ByVal f As Form, ByVal nombre As String) As Control
         Return f.Controls.Find(nombre, True)(0)
     End Function

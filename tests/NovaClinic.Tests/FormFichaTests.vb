@@ -46,12 +46,6 @@ End Class
 ''' </summary>
 Public Class FormFichaTests
 
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
-    Friend Shared Function Leer(ByVal sql As String) As DataTable
-        Return Datos.EjecutarSelect(sql)
-    End Function
-
     ' La entidad de prueba: tablas, procedimiento de la relación y su entrada de menú con permisos.
     Friend Shared Function Preparar() As DataTable
         Entorno.Preparar()

@@ -12,11 +12,6 @@ Public Class FormTablaTests
 
     Private Const Usuario As Integer = 4545
     Private Const Nombre As String = "Prot10_T_General"
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return Datos.EjecutarSelect(sql)
-    End Function
 
     ' Deja al usuario de prueba sin consultas ni diseños; con predefinida, le da la consulta Todos (4501).
     Private Shared Sub Consultas(ByVal predefinida As Boolean)

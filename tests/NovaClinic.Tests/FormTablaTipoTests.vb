@@ -6,10 +6,6 @@ Imports Xunit
 ''' </summary>
 Public Class FormTablaTipoTests
 
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
-    End Function
-
     Private Shared Sub Lanzar(ByVal c As Control, ByVal metodo As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub

@@ -6,8 +6,6 @@ Imports Xunit
 ''' </summary>
 Public Class HerramientaDiseñosGridTests
 
-    Private Shared ReadOnly Datos As New NEGFichas.General
-
     Private Shared Sub Pulsar(ByVal f As Form, ByVal nombre As String)
         CType(f.Controls.Find(nombre, True)(0), Button).PerformClick()
         Entorno.Esperar(100)

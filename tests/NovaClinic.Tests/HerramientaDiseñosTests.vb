@@ -9,10 +9,6 @@ Imports Xunit
 Public Class HerramientaDiseñosTests
     Private Const Formulario As String = "frmPruebaDiseños"
 
-    Private Shared Function Leer(ByVal sql As String) As DataTable
-        Return New NEGGeneralAdvGrid.SQL().EjecutarSelect(sql, 0)
-    End Function
-
     ' La rejilla de la tabla como la tiene frmTabla: GC con su vista GV y las filas de la consulta.
     Friend Shared Function Rejilla(ByVal filas As Integer) As GridControl
         Dim dt As New DataTable

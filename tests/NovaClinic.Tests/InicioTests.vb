@@ -140,7 +140,7 @@ Public Class InicioTests
         Entorno.Esperar()
         Assert.False(Menu.Visible)
         Assert.True(Instancia("frmLogin").Visible)
-        Assert.Empty(New NEGFichas.General().EjecutarSelect("SELECT name FROM sysobjects WHERE name = '" & tabla & "'").Rows)
+        Assert.Empty(Leer("SELECT name FROM sysobjects WHERE name = '" & tabla & "'").Rows)
         Entrar("ADMIN", "ADMIN")
         Assert.True(Menu.Visible)
         Assert.Equal(7, Menu.krHorizontal.Pages.Count)
