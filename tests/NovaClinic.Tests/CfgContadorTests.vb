@@ -9,52 +9,6 @@ Imports Xunit
 ''' </summary>
 Public Class CfgContadorTests
 
-    Private Shared Function Campo(ByVal f As Form, ByVal nombre As String) As Control
-        Return f.Controls.Find(nombre, True)(0)
-    End Function
-
-    Private Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
-        CType(Campo(f, boton), Button).PerformClick()
-        Entorno.Esperar(100)
-    End Sub
-
-    ' Como MenuMDI.CrearEnsambladoTabla para una entrada sin CargaTabla: frmTabla con la consulta predefinida del usuario.
-    Private Shared Function AbrirTabla(ByVal mdi As Form) As Object
-        Entorno.Preparar()
-        Dim seguridad = New NEGMenuMDI.General().CargarSeguridad(New ComponentFactory.Krypton.Navigator.KryptonNavigator, "TMPCFGCONTADOR", New DevExpress.XtraNavBar.NavBarControl, 1)
-        seguridad.TableName = "TMPCFGCONTADOR"
-        Dim tabla As Object = Activator.CreateInstance(Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "PREFormTablaAdvGrid.dll")).GetType("PREFormTablaAdvGrid.frmTabla"))
-        tabla.idConsulta = CInt(Leer("SELECT idConsulta FROM Consulta WHERE idUsuario = 1 AND NombreForm = 'CfgContador_T_General' AND Predefinida = 1").Rows(0)(0))
-        tabla.Name = "CfgContador_T_General"
-        tabla.NombreForm = "CfgContador_T_General"
-        tabla.DtSeguridad = seguridad
-        tabla.idUsuario = 1
-        tabla.idCfgCampo = 521
-        tabla.RefrescarGrid()
-        tabla.tipoFormulario = "NORMAL"
-        Call New NEGGeneral.General().AbrirVentana(tabla, mdi, 0)
-        Entorno.Esperar()
-        Return tabla
-    End Function
-
-    ' MDI Nuevo (Llamada_GC_DoubleClick_Tabla) o doble clic en la fila del id dado: la ficha de DLLEXTERNAS\PRECfgContador.dll.
-    Private Shared Function AbrirFicha(ByVal tabla As Object, Optional ByVal id As Integer = 0) As PREFormFicha.FormFicha
-        If id = 0 Then
-            tabla.estadoFicha = "PNuevo"
-            tabla.GC_DoubleClick(Nothing, Nothing)
-        Else
-            tabla.estadoFicha = "PModificar"
-            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(id)
-            tabla.GC_DoubleClick(tabla.GC, EventArgs.Empty)
-        End If
-        Entorno.Esperar()
-        Return CType(tabla.MdiParent, Form).MdiChildren.OfType(Of PREFormFicha.FormFicha).Single
-    End Function
-
-    Private Shared Function Filas(ByVal tabla As Object) As List(Of Integer)
-        Return CType(tabla.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList
-    End Function
-
     ' Asigna la tabla con la búsqueda de la pestaña (PBuscar_cfgcampo) eligiendo la fila del idCfgCampo dado.
     Private Shared Sub BuscarTabla(ByVal f As Form, ByVal idCfgCampo As Integer)
         Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
@@ -75,9 +29,9 @@ Public Class CfgContadorTests
         Datos.EjecutarSQL("UPDATE CfgContCampo SET Predefinido = 1 WHERE idCfgContCampo = 1")
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim tabla = AbrirTabla(mdi)
+            Dim tabla = AbrirTabla(mdi, "CfgContador_T_General", 521, "NORMAL")
             Assert.Contains(1, Filas(tabla))
-            Dim f = AbrirFicha(tabla)
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla)
             Dim id As Integer = f.idTabla
             Assert.Equal("PRECfgContador.CfgContador_F_General", f.GetType.FullName)
             Assert.Equal(id.ToString, Campo(f, "text_0").Text)
@@ -119,7 +73,7 @@ Public Class CfgContadorTests
             Assert.Contains(id, Filas(tabla))
 
             ' Doble clic: se quita la tabla, se cambia la descripción, Guardar y Cerrar no lo borra.
-            f = AbrirFicha(tabla, id)
+            f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
             Assert.Equal("Albaranes", Campo(f, "text_1").Text)
             Assert.Equal("Albarán", Campo(f, "text_7").Text)
             Pulsar(f, "TBtnEliminar")
@@ -142,7 +96,7 @@ Public Class CfgContadorTests
         Entorno.Responder(DialogResult.Yes)
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim f = AbrirFicha(AbrirTabla(mdi), 1)
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "CfgContador_T_General", 521, "NORMAL"), 1)
             Dim combo = CType(Campo(f, "text_7"), ComboBox)
             Dim titulo As String = Nothing
             Entorno.Cuando(Function(x) TypeOf x Is PREFormTablaTipo.FormTablaTipo,

@@ -83,4 +83,50 @@ Public Module Entorno
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+    Public Function Campo(ByVal f As Control, ByVal nombre As String) As Control
+        Return f.Controls.Find(nombre, True)(0)
+    End Function
+
+    Public Sub Pulsar(ByVal f As Control, ByVal boton As String)
+        CType(Campo(f, boton), Button).PerformClick()
+        Esperar(100)
+    End Sub
+
+    ' Como MenuMDI.CrearEnsambladoTabla para una entrada sin CargaTabla: el frmTabla genérico con la consulta predefinida del usuario 1.
+    Public Function AbrirTabla(ByVal mdi As Form, ByVal nombre As String, ByVal idCfgCampo As Integer, ByVal tipoFormulario As String) As Object
+        Preparar()
+        Dim seguridad = New NEGMenuMDI.General().CargarSeguridad(New ComponentFactory.Krypton.Navigator.KryptonNavigator, "TMPPRUEBAS", New DevExpress.XtraNavBar.NavBarControl, 1)
+        seguridad.TableName = "TMPPRUEBAS"
+        Dim tabla As Object = Activator.CreateInstance(Reflection.Assembly.LoadFrom(Path.Combine(Carpeta, "PREFormTablaAdvGrid.dll")).GetType("PREFormTablaAdvGrid.frmTabla"))
+        tabla.idConsulta = CInt(Leer("SELECT idConsulta FROM Consulta WHERE idUsuario = 1 AND NombreForm = '" & nombre & "' AND Predefinida = 1").Rows(0)(0))
+        tabla.Name = nombre
+        tabla.NombreForm = nombre
+        tabla.DtSeguridad = seguridad
+        tabla.idUsuario = 1
+        tabla.idCfgCampo = idCfgCampo
+        tabla.RefrescarGrid()
+        tabla.tipoFormulario = tipoFormulario
+        Call New NEGGeneral.General().AbrirVentana(tabla, mdi, 0)
+        Esperar()
+        Return tabla
+    End Function
+
+    ' MDI Nuevo (Llamada_GC_DoubleClick_Tabla) o doble clic en la fila del id dado: la ficha de la tabla, de DLLEXTERNAS.
+    Public Function AbrirFicha(Of T As Form)(ByVal tabla As Object, Optional ByVal id As Integer = 0) As T
+        If id = 0 Then
+            tabla.estadoFicha = "PNuevo"
+            tabla.GC_DoubleClick(Nothing, Nothing)
+        Else
+            tabla.estadoFicha = "PModificar"
+            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(id)
+            tabla.GC_DoubleClick(tabla.GC, EventArgs.Empty)
+        End If
+        Esperar()
+        Return CType(tabla.MdiParent, Form).MdiChildren.OfType(Of T).Single
+    End Function
+
+    ' Los ids que lista la tabla (primera columna de su consulta).
+    Public Function Filas(ByVal tabla As Object) As List(Of Integer)
+        Return CType(tabla.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList
+    End Function
 End Module

@@ -9,61 +9,18 @@ Imports Xunit
 ''' </summary>
 Public Class FormFichaSimpleTests
 
-    Private Shared Function Campo(ByVal f As Form, ByVal nombre As String) As Control
-        Return f.Controls.Find(nombre, True)(0)
-    End Function
-
-    Private Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
-        CType(Campo(f, boton), Button).PerformClick()
-        Entorno.Esperar(100)
-    End Sub
-
-    ' Como MenuMDI.CrearEnsambladoTabla para una entrada sin CargaTabla: frmTabla con la consulta predefinida del usuario.
-    Private Shared Function AbrirTabla(ByVal mdi As Form, ByVal nombre As String, ByVal idCfgCampo As Integer) As Object
-        Entorno.Preparar()
+    Public Sub New()
         Entorno.Responder()
-        Dim seguridad = New NEGMenuMDI.General().CargarSeguridad(New ComponentFactory.Krypton.Navigator.KryptonNavigator, "TMPFICHASIMPLE", New DevExpress.XtraNavBar.NavBarControl, 1)
-        seguridad.TableName = "TMPFICHASIMPLE"
-        Dim tabla As Object = Activator.CreateInstance(Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "PREFormTablaAdvGrid.dll")).GetType("PREFormTablaAdvGrid.frmTabla"))
-        tabla.idConsulta = CInt(Leer("SELECT idConsulta FROM Consulta WHERE idUsuario = 1 AND NombreForm = '" & nombre & "' AND Predefinida = 1").Rows(0)(0))
-        tabla.Name = nombre
-        tabla.NombreForm = nombre
-        tabla.DtSeguridad = seguridad
-        tabla.idUsuario = 1
-        tabla.idCfgCampo = idCfgCampo
-        tabla.RefrescarGrid()
-        tabla.tipoFormulario = "SIMPLE"
-        Call New NEGGeneral.General().AbrirVentana(tabla, mdi, 0)
-        Entorno.Esperar()
-        Return tabla
-    End Function
-
-    ' MDI Nuevo (Llamada_GC_DoubleClick_Tabla) o doble clic en la fila del id dado.
-    Private Shared Function AbrirFicha(ByVal tabla As Object, Optional ByVal id As Integer = 0) As PREFormFichaSimple.FormFichaSimple
-        If id = 0 Then
-            tabla.estadoFicha = "PNuevo"
-            tabla.GC_DoubleClick(Nothing, Nothing)
-        Else
-            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(id)
-            tabla.GC_DoubleClick(tabla.GC, EventArgs.Empty)
-        End If
-        Entorno.Esperar()
-        Return CType(tabla.MdiParent, Form).MdiChildren.OfType(Of PREFormFichaSimple.FormFichaSimple).Single
-    End Function
-
-    ' Los ids que lista la tabla (primera columna de su consulta).
-    Private Shared Function Filas(ByVal tabla As Object) As List(Of Integer)
-        Return CType(tabla.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList
-    End Function
+    End Sub
 
     ' T11/H8: un procedimiento Prot10 nuevo se graba y la tabla lo lista; con doble clic se abre y se modifica.
     <Fact>
     Public Sub Prot10NuevoListadoYModificado()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim tabla = AbrirTabla(mdi, "Prot10_T_General", 222)
+            Dim tabla = AbrirTabla(mdi, "Prot10_T_General", 222, "SIMPLE")
             Assert.Contains(1, Filas(tabla))
-            Dim f = AbrirFicha(tabla)
+            Dim f = AbrirFicha(Of PREFormFichaSimple.FormFichaSimple)(tabla)
             Dim id As Integer = f.idTabla
             Assert.Equal(id.ToString, Campo(f, "text_0").Text)
             Assert.Equal("Ambos", Campo(f, "text_3").Text)
@@ -77,7 +34,7 @@ Public Class FormFichaSimpleTests
             Assert.Equal({"93.22", "Entrenamiento de la marcha", "1", "18", "0"}, fila.ItemArray.Select(Function(v) v.ToString))
             Assert.Contains(id, Filas(tabla))
 
-            f = AbrirFicha(tabla, id)
+            f = AbrirFicha(Of PREFormFichaSimple.FormFichaSimple)(tabla, id)
             Assert.Equal("Entrenamiento de la marcha", Campo(f, "text_2").Text)
             Assert.Equal("Hombre", Campo(f, "text_3").Text)
             Campo(f, "text_2").Text = "Reeducación de la marcha"
@@ -92,8 +49,8 @@ Public Class FormFichaSimpleTests
     Public Sub DiagCIE10ObligatorioVacioYNuevoCerradoSeBorra()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim tabla = AbrirTabla(mdi, "DiagCIE10_T_General", 223)
-            Dim f = AbrirFicha(tabla)
+            Dim tabla = AbrirTabla(mdi, "DiagCIE10_T_General", 223, "SIMPLE")
+            Dim f = AbrirFicha(Of PREFormFichaSimple.FormFichaSimple)(tabla)
             Dim id As Integer = f.idTabla
             CType(Campo(f, "text_1"), CLPTextBox.TextBoxEx).CbEsRequerido = True
             Campo(f, "text_2").Text = "Cefalea"
@@ -114,8 +71,8 @@ Public Class FormFichaSimpleTests
     Public Sub DiaInhabilNuevoConSuAño()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
             mdi.Show()
-            Dim tabla = AbrirTabla(mdi, "DiasInhabil_T_General", 522)
-            Dim f = AbrirFicha(tabla)
+            Dim tabla = AbrirTabla(mdi, "DiasInhabil_T_General", 522, "SIMPLE")
+            Dim f = AbrirFicha(Of PREFormFichaSimple.FormFichaSimple)(tabla)
             Dim id As Integer = f.idTabla
             CType(Campo(f, "text_1"), DateTimePicker).Value = New Date(2027, 3, 19)
             Assert.Equal("2027", Campo(f, "text_2").Text)
@@ -126,7 +83,7 @@ Public Class FormFichaSimpleTests
             Assert.Equal(2027, CInt(fila(1)))
             Assert.Equal("San José", fila(2))
 
-            f = AbrirFicha(tabla, id)
+            f = AbrirFicha(Of PREFormFichaSimple.FormFichaSimple)(tabla, id)
             Assert.Equal(New Date(2027, 3, 19), CType(Campo(f, "text_1"), DateTimePicker).Value.Date)
             Assert.Equal("2027", Campo(f, "text_2").Text)
             Pulsar(f, "TBtnCerrar")
