@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Builds everything, starts the database from its seed, runs every test under Mono and xvfb-run and
-# ends with the line "N passed, N failed".
+# Builds everything, starts the database from its seed, runs every test under Mono and xvfb-run, puts
+# the seed back and ends with the line "N passed, N failed".
 set -e
 cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
@@ -15,5 +15,6 @@ total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$linea")
 fallos=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$linea")
 errores=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$linea")
 saltados=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$linea")
+bash stubs/SqlServer/servidor.sh reset >/dev/null 2>&1 || true
 echo "$((total - fallos - saltados)) passed, $((fallos + errores)) failed"
 [ "$((fallos + errores))" -eq 0 ] && [ "${total:-0}" -gt 0 ]
