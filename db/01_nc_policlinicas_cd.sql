@@ -8,7 +8,8 @@ CREATE TABLE Personal (
     Nombre nvarchar(50) NULL,
     Apellido1 nvarchar(50) NULL,
     Apellido2 nvarchar(50) NULL,
-    idTipEstadoPersonal int NULL
+    idTipEstadoPersonal int NULL,
+    idTipEspMed int NULL
 )
 GO
 CREATE TABLE CfgUsuario (

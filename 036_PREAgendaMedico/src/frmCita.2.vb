@@ -107,6 +107,9 @@ Partial Public Class frmCita
             End If
             If estado = tipEstado.NUEVO Then
                 txtidAgetratamiento.Text = "NULL"
+                txtFecha.Text = Fecha
+                If horaIniAuto <> "" Then dtHoraIni.Text = horaIniAuto
+                If horaFinAuto <> "" Then dtHoraFin.Text = horaFinAuto
             End If
 
             ' Runs after the combos are filled, since cmbTipoCita.SelectedValue must hold a type

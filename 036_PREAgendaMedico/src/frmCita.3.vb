@@ -274,6 +274,8 @@ Partial Public Class frmCita
         Datos = ngFicha.EjecutarSelect("SELECT FirmaDigital FROM TipAgeCita WHERE idTipAgeCita=" + cmbTipoCita.SelectedItem(0).ToString)
         If Datos.Rows.Count > 0 Then
             If Datos.Rows(0).Item(0).ToString = "True" Then
+                Dim Firma As New VBTestSigCapt(txtPaciente.Text, dtHoraIni.Text, txtEntFacturable.Text)
+                Firma.ShowDialog(Me)
             End If
         End If
     End Sub

@@ -5,7 +5,7 @@ Imports NEGFichas
 Public Class frmConsulta
 
     Private NGSql As New SQL
-    Private NGFicha As New General
+    Private NGFicha As New NEGFichas.General
     Private idPersonal As Int32
     Private Personal As String
     Private idPerConsulta As Int32

@@ -36,7 +36,12 @@ Public Class NEGAgendaMedico
 
     Public Sub LimpiarCita(ByVal pidCitas As Integer)
         Try
-
+            SQL = " UPDATE AGECITA SET  idTipAgecita=0, idEntFacturable=NULL,idPaciente=NULL,  idTipSala=0, idTipRegistro=0, Observaciones=NULL, " & _
+                " Documentacion=NULL, Recepcionada=0, Confirmar=0, idAgeTratamiento=NULL " & _
+                " WHERE IDAGECITA= " & pidCitas & ""
+            ngFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
+            SQL = "DELETE FROM AGECONCEPTO WHERE IDAGECITA= " & pidCitas & ""
+            ngFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "LimpiarCita", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

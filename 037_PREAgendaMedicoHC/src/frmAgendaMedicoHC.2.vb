@@ -317,7 +317,7 @@ Partial Public Class frmAgendaMedicoHC
             End If
 
             ' The start and end times come from the focused grid row, not from the filtered view.
-            Dim frm As New frmCita(dvEdicionCita, GVCitas.GetFocusedRowCellValue("HoraIni"), _
+            Dim frm As New frmCita(dvEdicionCita, GVCitas.GetFocusedRowCellValue("HoraInicio"), _
                                    GVCitas.GetFocusedRowCellValue("HoraFin"), idUsuario)
             frm.WindowState = FormWindowState.Normal
             frm.StartPosition = FormStartPosition.CenterScreen

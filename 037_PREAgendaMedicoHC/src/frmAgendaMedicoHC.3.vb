@@ -125,7 +125,7 @@ Partial Public Class frmAgendaMedicoHC
 
         ' The focused row's start and end times are offered as defaults for the new appointment.
         ' The grid is reloaded after the dialog closes, whatever its result.
-        Dim objfrmCita As New frmCita(DiaActual, idPersonal, Me.GVCitas.GetFocusedRowCellValue("HoraIni"), Me.GVCitas.GetFocusedRowCellValue("HoraFin"), idUsuario)
+        Dim objfrmCita As New frmCita(DiaActual, idPersonal, Me.GVCitas.GetFocusedRowCellValue("HoraInicio"), Me.GVCitas.GetFocusedRowCellValue("HoraFin"), idUsuario)
         Try
             objfrmCita.WindowState = FormWindowState.Normal
             objfrmCita.StartPosition = FormStartPosition.CenterScreen

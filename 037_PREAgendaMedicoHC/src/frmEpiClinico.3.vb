@@ -160,7 +160,7 @@ Partial Public Class frmEpiClinico
                         If TratamientoCreado = False Then
                             idHCEpiTratamiento = NGFicha.CalcularIdMaximo("HCEpiTratamiento", NEGGeneral.General.tipoAcceso.SQLServer)
                             NGFicha.insertarId("HCEpiTratamiento", "HCEpisodio", idHCEpisodio, idHCEpiTratamiento)
-                            EvolucionCreada = True
+                            TratamientoCreado = True
                         End If
 
                         'update
