@@ -92,7 +92,7 @@ Public Class Compras
                         " GROUP BY ProAnexo.id" & tablaTipAgrupacionCli & ", Proveedor.idProveedor,Proveedor.RazonSocial" & _
                         " ORDER BY ProAnexo.id" & tablaTipAgrupacionCli & ""
 
-            dtRegistrosPorAgrupacion = EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
+            dtRegistrosPorAgrupacion = NegFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RegistrosPortipoAgrupacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -133,7 +133,7 @@ Public Class Compras
                 'Añadimos el orden
                 cadenaSQL = cadenaSQL & cadObtenerUltimo
 
-                dtDatos = EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
+                dtDatos = NegFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
 
                 ' A supplier without a grouping value in ProAnexo gets only this message and no
                 ' documents, even when a fixed tipoAgrupacion was passed in; its lines are left
@@ -250,7 +250,7 @@ Public Class Compras
 
                 'Obtenemos los datos del presupuesto que se va a descargar
                 cadenaSQL = "SELECT idProveedor FROM " & ptablaCabOri & " WHERE id" & ptablaCabOri & "= " & pidCabOri & ""
-                dtEmpresaDatos = EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
+                dtEmpresaDatos = NegFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Origen)
 
                 If dtEmpresaDatos.Rows.Count > 0 Then
 
@@ -260,7 +260,7 @@ Public Class Compras
 
                     ' idCabeceraNuevo is shared state. The following line inserts and every
                     ' Actualizar update target the row created here.
-                    idCabeceraNuevo = CalcularIdMaximo(ptablaCabDest, NEGGeneral.General.tipoAcceso.Origen)
+                    idCabeceraNuevo = NegFichas.CalcularIdMaximo(ptablaCabDest, NEGGeneral.General.tipoAcceso.Origen)
 
                     'Insertamos los datos de la cabecera del presupuesto
                     cadenaInsertar = "INSERT INTO " & ptablaCabDest & " ( " & _
@@ -285,7 +285,7 @@ Public Class Compras
                     " DescProPagoPor, DescProPagoEur " & _
                     " FROM " & ptablaCabOri & "" & _
                     "  WHERE id" & ptablaCabOri & "= " & pidCabOri & " "
-                    EjecutarSQL(cadenaInsertar, NEGGeneral.General.tipoAcceso.Origen)
+                    NegFichas.EjecutarSQL(cadenaInsertar, NEGGeneral.General.tipoAcceso.Origen)
                     InsertarCabeceraOk = True
 
                     ' These updates need the row inserted above and the current idCabeceraNuevo,

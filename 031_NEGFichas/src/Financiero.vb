@@ -916,7 +916,7 @@ Public Class Financiero
     Public Function CalcularLineaFinanciero(ByVal pCantidad As Double, _
                                             ByVal pPrecioUnitario As Double, _
                                             ByVal pDescPorcen As Double, _
-                                            ByVal entidad As Entidad) As DataTable
+                                            Optional ByVal entidad As Entidad = Entidad.VENTAS) As DataTable
 
 
         Dim cantidad As Double = pCantidad
