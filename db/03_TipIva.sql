@@ -1,0 +1,13 @@
+-- Tipos de IVA (combos tipiva: id/des; 042 lee ValorReal y la columna 3, el recargo de equivalencia). Fila 0 en blanco.
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE TipIva (
+    idTipIva int NOT NULL PRIMARY KEY,
+    DesTipIva nvarchar(100) NULL,
+    ValorReal float NULL,
+    RecargoEquivalencia float NULL
+)
+GO
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RecargoEquivalencia) VALUES
+(0, N'', 0, 0), (1, N'Exento', 0, 0), (2, N'Superreducido 4%', 4, 0.5), (3, N'Reducido 10%', 10, 1.4), (4, N'General 21%', 21, 5.2)
+GO
