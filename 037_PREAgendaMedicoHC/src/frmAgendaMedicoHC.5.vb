@@ -55,9 +55,13 @@ Partial Public Class frmAgendaMedicoHC
             Else
                 IdCitaActual = 0
             End If
-            TBtnEditar.Enabled = GVCitas.RowCount > 0
-            TBtnEliminar.Enabled = GVCitas.RowCount > 0
-            btnLimpiar.Enabled = GVCitas.RowCount > 0
+            ' Nuevo, Imprimir y Leyendas con un profesional elegido; los botones de la cita con citas en el día.
+            TBtnNuevo.Enabled = idPersonal <> 0
+            btnImprimir.Enabled = idPersonal <> 0
+            KryptonButton1.Enabled = idPersonal <> 0
+            For Each boton As Control In New Control() {TBtnEditar, TBtnEliminar, btnLimpiar, TBtnCopiar, TBtnCortar}
+                boton.Enabled = GVCitas.RowCount > 0
+            Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCitasDiaActual", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -188,9 +192,8 @@ Partial Public Class frmAgendaMedicoHC
                 EditarCita(False)
                 Exit Sub
             End If
+            ' La ficha del paciente no guarda su fecha de nacimiento: la edad va en blanco (0).
             Dim edad As Integer = 0
-            Dim dtPac As DataTable = NEGFichas.EjecutarSelect("SELECT FecNacimiento FROM Paciente WHERE idPaciente=" & CInt(GVCitas.GetFocusedRowCellValue("idPaciente")), 0)
-            If dtPac.Rows.Count > 0 AndAlso dtPac.Rows(0)(0).ToString <> "" Then edad = DateDiff(DateInterval.Year, CDate(dtPac.Rows(0)(0)), Date.Now)
             Dim frm As New frmEpiClinico(0, CInt(dtHC.Rows(0)(0)), CInt(GVPersonal.GetFocusedRowCellValue("idTipEspMed")), idPersonal, _
                                          GVPersonal.GetFocusedRowCellValue("Profesional").ToString, GVCitas.GetFocusedRowCellValue("Paciente").ToString, _
                                          edad, GVCitas.GetFocusedRowCellValue("Entidad").ToString)

@@ -30,6 +30,11 @@ Public Class frmBuscarPacienteWeb
         btnAceptar.SetBounds(360, 360, 90, 28) : btnAceptar.Text = "Aceptar"
         btnCerrar.SetBounds(460, 360, 90, 28) : btnCerrar.Text = "Cerrar"
         Me.AcceptButton = btnBuscar
+        txtBuscar.Name = "txtBuscar"
+        btnBuscar.Name = "btnBuscar"
+        btnAceptar.Name = "btnAceptar"
+        btnCerrar.Name = "btnCerrar"
+        GridPacientes.Name = "GridPacientes"
         Me.Controls.AddRange(New Control() {txtBuscar, btnBuscar, GridPacientes, btnAceptar, btnCerrar})
     End Sub
 

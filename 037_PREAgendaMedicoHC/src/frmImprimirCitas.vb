@@ -36,6 +36,12 @@ Public Class frmImprimirCitas
         cmbInforme.DropDownStyle = ComboBoxStyle.DropDownList
         TBtnImprimir.SetBounds(220, 130, 90, 28) : TBtnImprimir.Text = "Imprimir"
         TBtnCerrar.SetBounds(320, 130, 90, 28) : TBtnCerrar.Text = "Cerrar"
+        lblProfesional.Name = "lblProfesional"
+        lblEspecialidad.Name = "lblEspecialidad"
+        lblFecha.Name = "lblFecha"
+        cmbInforme.Name = "cmbInforme"
+        TBtnImprimir.Name = "TBtnImprimir"
+        TBtnCerrar.Name = "TBtnCerrar"
         Me.Controls.AddRange(New Control() {lblProfesional, lblEspecialidad, lblFecha, cmbInforme, TBtnImprimir, TBtnCerrar})
     End Sub
 

@@ -34,6 +34,9 @@ Public Class frmImprimirHisCli
         chkSoloEvolucion.Checked = idHCEpiEvolucion <> 0
         TBtnImprimir.SetBounds(220, 150, 90, 28) : TBtnImprimir.Text = "Imprimir"
         TBtnCerrar.SetBounds(320, 150, 90, 28) : TBtnCerrar.Text = "Cerrar"
+        chkSoloEvolucion.Name = "chkSoloEvolucion"
+        TBtnImprimir.Name = "TBtnImprimir"
+        TBtnCerrar.Name = "TBtnCerrar"
         Me.Controls.AddRange(New Control() {chkSoloEvolucion, TBtnImprimir, TBtnCerrar})
     End Sub
 

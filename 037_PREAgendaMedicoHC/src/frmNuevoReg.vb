@@ -53,6 +53,12 @@ Public Class frmNuevoReg
         Next
         TBtnAceptar.SetBounds(200, 140, 90, 28) : TBtnAceptar.Text = "Aceptar"
         TBtnCerrar.SetBounds(300, 140, 90, 28) : TBtnCerrar.Text = "Cerrar"
+        lblEntidad.Name = "lblEntidad"
+        txtNombre.Name = "txtNombre"
+        txtApellido1.Name = "txtApellido1"
+        txtApellido2.Name = "txtApellido2"
+        TBtnAceptar.Name = "TBtnAceptar"
+        TBtnCerrar.Name = "TBtnCerrar"
         Me.Controls.AddRange(New Control() {lblEntidad, txtNombre, txtApellido1, txtApellido2, TBtnAceptar, TBtnCerrar})
     End Sub
 

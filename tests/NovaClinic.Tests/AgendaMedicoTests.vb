@@ -1,0 +1,226 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' M1-M5, M8: la agenda médica (037 frmAgendaMedicoHC) como la abre el menú, con la cita (036), el episodio
+''' clínico y la asignación de consulta. Cada prueba trabaja en su propio día de 2027 (filas 1250..1299).
+''' </summary>
+Public Class AgendaMedicoTests
+
+    Private Shared Function Agenda() As PREAgendaMedicoHC.frmAgendaMedicoHC
+        Entorno.Preparar()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder(DialogResult.Yes)
+        Dim f As New PREAgendaMedicoHC.frmAgendaMedicoHC(1)
+        f.Show()
+        Entorno.Esperar()
+        Return f
+    End Function
+
+    Private Shared Sub Lanzar(ByVal f As Form, ByVal manejador As String, ByVal ParamArray args As Object())
+        f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, args)
+        Entorno.Esperar()
+    End Sub
+
+    ' El usuario pulsa un día del calendario (vacío: la agenda lo llena con los huecos del horario).
+    Private Shared Sub Dia(ByVal f As Form, ByVal fecha As Date)
+        Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE Fecha='" & Format(fecha, "dd/MM/yyyy") & "'")
+        Lanzar(f, "Calendario_DayClick", Entorno.Campo(f, "Calendario"), New Pabo.Calendar.DayClickEventArgs(fecha))
+    End Sub
+
+    Private Shared Function Citas(ByVal f As PREAgendaMedicoHC.frmAgendaMedicoHC) As DataTable
+        Return CType(f.GCCitas.DataSource, DataTable)
+    End Function
+
+    ' Da la cita de esa hora al paciente y enfoca su fila.
+    Private Shared Function Reservar(ByVal f As PREAgendaMedicoHC.frmAgendaMedicoHC, ByVal fecha As String, ByVal hora As String, ByVal idPaciente As Integer, Optional ByVal confirmada As Integer = 0) As Integer
+        Entorno.Datos.EjecutarSQL("UPDATE AgeCita SET idPaciente=" & idPaciente & ", idEntFacturable=1200, idTipAgecita=1, Confirmar=" & confirmada & " WHERE idPersonal=1 AND Fecha='" & fecha & "' AND HoraInicio='" & hora & "'")
+        Entorno.Pulsar(f, "btnActualizar")
+        Dim fila = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) r("HoraInicio").ToString = hora)
+        f.GVCitas.FocusedRowHandle = fila
+        Return CInt(Citas(f).Rows(fila)("idAgeCita"))
+    End Function
+
+    <Fact>
+    Public Sub M1_PersonalYHuecosDelDiaColoreadosDiaYProfesionalCambian()
+        Using f = Agenda()
+            Dim personal = CType(f.GCPersonal.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idPersonal"))).ToList
+            Assert.Contains(1, personal)
+            Assert.Contains(1200, personal)
+
+            Dia(f, #3/10/2027#)
+            Assert.Equal(6, Citas(f).Rows.Count)
+            Assert.Equal("09:00", Citas(f).Rows(0)("HoraInicio"))
+            Assert.Equal("17:00", Citas(f).Rows(5)("HoraFin"))
+            Assert.True(f.GVCitas.FormatConditions.Count > 0)
+            Assert.Contains("10/3/2027", Entorno.Campo(f, "btnTituloCitas").Text)
+
+            f.GVPersonal.FocusedRowHandle = personal.IndexOf(1200)
+            Entorno.Esperar()
+            Assert.Equal("10:00", Citas(f).Rows(0)("HoraInicio"))
+            Assert.Equal(6, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idPersonal=1200 AND Fecha='10/03/2027'").Rows(0)(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub M2_CitaConPacienteBuscadoYConfirmadaCreaLaHistoria()
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE IdPaciente=1200")
+        Using f = Agenda()
+            Dia(f, #3/11/2027#)
+            ' Como Modificar (EditarCita) sobre el primer hueco del día.
+            Dim dv = Citas(f).DefaultView
+            dv.RowFilter = "idAgeCita=" & CInt(Citas(f).Rows(0)("idAgeCita"))
+            Using c As New PREAgendaMedicoHC.frmCita(dv, "09:00", "09:30", 1)
+                c.Show()
+                Entorno.Esperar()
+                Entorno.Pulsar(c, "TBtnAceptar")
+                ' Sin paciente, la cita no se guarda y lo dice.
+                Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Datos incompletos") AndAlso m.Contains("- Paciente"))
+                Assert.True(c.Visible)
+
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmBuscarPacienteWeb,
+                    Sub(b)
+                        Entorno.Campo(b, "txtBuscar").Text = "martín"
+                        Entorno.Pulsar(b, "btnBuscar")
+                        Entorno.Pulsar(b, "btnAceptar")
+                    End Sub)
+                Entorno.Pulsar(c, "BtnBuscarPaciente")
+                Assert.Equal("1200", Entorno.Campo(c, "txtidEntFacturable").Text)
+                Assert.Equal("TAR-1200", Entorno.Campo(c, "txtTarjeta").Text)
+                CType(Entorno.Campo(c, "cmbTipoCita"), ComboBox).SelectedValue = 1
+                Dim confirmada As Object = Entorno.Campo(c, "chkConfirmada")
+                confirmada.Checked = True
+                Entorno.Pulsar(c, "TBtnAceptar")
+            End Using
+            Entorno.Pulsar(f, "btnActualizar")
+
+            Dim cita = Leer("SELECT idPaciente, idEntFacturable, idTipAgecita, Confirmar FROM AgeCita WHERE idPersonal=1 AND Fecha='11/03/2027' AND HoraInicio='09:00'").Rows(0)
+            Assert.Equal(1200, CInt(cita(0)))
+            Assert.Equal(1200, CInt(cita(1)))
+            Assert.Equal(1, CInt(cita(2)))
+            Assert.NotEqual(0, CInt(cita(3)))
+            Assert.Equal("ANA MARTÍN LÓPEZ", Citas(f).Rows(0)("Paciente"))
+            Assert.Equal(1, Leer("SELECT idHC FROM HC WHERE IdPaciente=1200").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub M3_CopiarCortarPegarLimpiarYEliminar()
+        Using f = Agenda()
+            Dia(f, #3/12/2027#)
+            Dim id = Reservar(f, "12/03/2027", "09:30", 1201)
+            Entorno.Datos.EjecutarSQL("INSERT INTO AgeConcepto VALUES (1250, " & id & ", 1200, NULL, NULL, 0, 0)")
+            Entorno.Pulsar(f, "TBtnCopiar")
+            Dia(f, #3/15/2027#)
+            Entorno.Pulsar(f, "TBtnPegar")
+            Dim copia = Leer("SELECT idAgeCita FROM AgeCita WHERE Fecha='15/03/2027' AND idPaciente=1201")
+            Assert.Equal(1, copia.Rows.Count)
+            Assert.Equal(7, Citas(f).Rows.Count)
+            Assert.Equal(1, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=" & copia.Rows(0)(0)).Rows.Count)
+
+            ' Limpiar deja el hueco sin paciente y sin conceptos.
+            Dim enfocarCopia = Sub() f.GVCitas.FocusedRowHandle = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r("idAgeCita")) = CInt(copia.Rows(0)(0)))
+            enfocarCopia()
+            Entorno.Pulsar(f, "btnLimpiar")
+            Assert.True(Leer("SELECT idPaciente FROM AgeCita WHERE idAgeCita=" & copia.Rows(0)(0)).Rows(0)(0) Is DBNull.Value)
+            Assert.Equal(0, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=" & copia.Rows(0)(0)).Rows.Count)
+
+            enfocarCopia()
+            Entorno.Pulsar(f, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM AgeCita WHERE idAgeCita=" & copia.Rows(0)(0)).Rows.Count)
+            Assert.Equal(6, Citas(f).Rows.Count)
+
+            ' Cortar y pegar en otro día mueve la misma cita.
+            Dia(f, #3/12/2027#)
+            Reservar(f, "12/03/2027", "10:00", 1201)
+            Dim cortada = CInt(f.GVCitas.GetFocusedRowCellValue("idAgeCita"))
+            Entorno.Pulsar(f, "TBtnCortar")
+            Dia(f, #3/16/2027#)
+            Entorno.Pulsar(f, "TBtnPegar")
+            Assert.Equal(#3/16/2027#, CDate(Leer("SELECT Fecha FROM AgeCita WHERE idAgeCita=" & cortada).Rows(0)(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub M3_LiberarUnaCitaOcupadaLaVaciaEnLaBaseDeDatos()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE idAgeCita=1251")
+        Entorno.Datos.EjecutarSQL("INSERT INTO AgeCita (idAgeCita, idTipAgecita, Fecha, HoraInicio, HoraFin, idEntFacturable, idPaciente, idPersonal, idTipSala, idTipRegistro, Recepcionada, Confirmar) VALUES (1251, 1, '19/03/2027', '09:00', '09:30', 1200, 1201, 1, 1, 1, 1, 1)")
+        Entorno.Datos.EjecutarSQL("INSERT INTO AgeConcepto VALUES (1251, 1251, 1200, NULL, NULL, 0, 0)")
+        ' Lo que hacen los botones Liberar de frmCitasOcupadas.
+        Call New PREAgendaMedicoHC.NEGAgendaMedico().LimpiarCita(1251)
+        Dim cita = Leer("SELECT idPaciente, idEntFacturable, idTipAgecita, Confirmar FROM AgeCita WHERE idAgeCita=1251").Rows(0)
+        Assert.True(cita(0) Is DBNull.Value AndAlso cita(1) Is DBNull.Value)
+        Assert.Equal(0, CInt(cita(2)))
+        Assert.Equal(0, CInt(cita(3)))
+        Assert.Equal(0, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=1251").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub M4_ImprimirLasCitasDelDia()
+        Using f = Agenda()
+            Dia(f, #3/17/2027#)
+            Reservar(f, "17/03/2027", "16:00", 1202)
+            Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmImprimirCitas, Sub(p) Entorno.Pulsar(p, "TBtnImprimir"))
+            Entorno.Pulsar(f, "btnImprimir")
+            Entorno.Esperar()
+            Using informe = Application.OpenForms.OfType(Of PREAgendaMedicoHC.frmReport).Last
+                Dim rejilla = Todos(informe).OfType(Of DataGridView).First
+                Dim tabla = CType(rejilla.DataSource, DataTable)
+                Assert.Equal(1, tabla.Rows.Count)
+                Assert.Equal("MARÍA GARCÍA VIDAL", tabla.Rows(0)("Paciente"))
+                Assert.Equal("16:00", tabla.Rows(0)("HoraInicio"))
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
+    End Function
+
+    <Fact>
+    Public Sub M5_DobleClickEnUnaCitaConfirmadaAbreElEpisodioYGuardaLaEvolucion()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1250 OR IdPaciente=1202")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1250, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
+        Using f = Agenda()
+            Dia(f, #3/18/2027#)
+            Reservar(f, "18/03/2027", "09:00", 1202, 1)
+            Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmEpiClinico,
+                Sub(e)
+                    Entorno.Campo(e, "txtEpiEpisodio").Text = "Lumbalgia"
+                    Entorno.Campo(e, "txtEvoExploracion").Text = "Dolor lumbar"
+                    Entorno.Campo(e, "txtEvoEvolucion").Text = "Mejora"
+                    Entorno.Pulsar(e, "TBtnAceptar")
+                End Sub)
+            Lanzar(f, "GVCitas_DoubleClick", f.GVCitas, EventArgs.Empty)
+            Entorno.Esperar()
+            Dim episodio = Leer("SELECT idHCEpisodio, EpisodioClinico, idPersonal FROM HCEpisodio WHERE idHC=1250")
+            Assert.Equal(1, episodio.Rows.Count)
+            Assert.Equal("Lumbalgia", episodio.Rows(0)(1))
+            Assert.Equal(1, CInt(episodio.Rows(0)(2)))
+            Dim evolucion = Leer("SELECT Exploracion, Evolucion FROM HCEpiEvolucion WHERE idHCEpisodio=" & episodio.Rows(0)(0))
+            Assert.Equal("Dolor lumbar", evolucion.Rows(0)(0))
+            Assert.Equal("Mejora", evolucion.Rows(0)(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub M8_AsignarConsultaAlProfesionalDesdeLaAgenda()
+        Using f = Agenda()
+            Dia(f, #3/22/2027#)
+            f.GVPersonal.FocusedRowHandle = 0
+            Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedico.frmConsulta,
+                Sub(c)
+                    CType(Entorno.Campo(c, "cmbTipSala"), ComboBox).SelectedValue = 2
+                    Entorno.Pulsar(c, "TBtnAceptar")
+                End Sub)
+            Lanzar(f, "GVPersonal_DoubleClick", f.GVPersonal, EventArgs.Empty)
+            Entorno.Esperar()
+            Assert.Equal(2, CInt(Leer("SELECT idTipSala FROM PerConsulta WHERE idPersonal=1").Rows(0)(0)))
+            Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idPersonal=1 AND Fecha='22/03/2027' AND idTipSala<>2").Rows(0)(0)))
+            Assert.Equal("Consulta 2", Citas(f).Rows(0)("Lugar"))
+        End Using
+    End Sub
+
+End Class
