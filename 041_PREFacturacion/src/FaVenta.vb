@@ -260,7 +260,6 @@ Public Class FaVenta
     Private _observaciones As String = ""
     Public Property Observaciones() As String
         Get
-            _observaciones = ""
             Return _observaciones
         End Get
         Set(ByVal Value As String)

@@ -143,7 +143,6 @@ Public Class FaVentaLin
     Private _observaciones As String = ""
     Public Property Observaciones() As String
         Get
-            _observaciones = ""
             Return _observaciones
         End Get
         Set(ByVal Value As String)
