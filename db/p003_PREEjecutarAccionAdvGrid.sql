@@ -1,6 +1,6 @@
 -- Almacenes de la pantalla de acciones (003 frmEjecutarAccionAdvGrid): la lista que ofrece su botón de almacén
 -- (FRMBuscar sobre Almacen WHERE activo=1) y el almacén predeterminado de un material (NEGFichas.Almacen).
--- CfgInforme y ConDiseño están en p044 y 01.
+-- CfgInforme y ConDiseño están en 03_CfgInforme y 01.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE Almacen (

@@ -1,6 +1,6 @@
 -- frmTabla (045): el informe de las filas seleccionadas de Procedimientos Prot10 (menú Imprimir; SQLValido recibe
 -- los ids como texto '1 ,3 ') y una segunda consulta de esa tabla, sin definir, para añadirla desde el diálogo
--- de consultas. CfgInforme (p044), Aviso (p043), ConEstilo (p048) y Consulta/ConDiseño (01) ya existen.
+-- de consultas. CfgInforme (03), Aviso (p043), ConEstilo (p048) y Consulta/ConDiseño (01) ya existen.
 USE NC_POLICLINICAS_CD
 GO
 INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, idCfgTipInforme, RutaInforme, SQLValido)

@@ -1,0 +1,41 @@
+-- Facturas de venta (FaVenta), cabecera: columnas de usp_FaVenta_Insert/Update (041 FaVenta.Save/Update) en su orden.
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE FaVenta (
+    idFaVenta int NOT NULL PRIMARY KEY,
+    NumOficial nvarchar(50) NULL,
+    Fecha smalldatetime NULL,
+    idEntFacturable int NULL,
+    idDomicilio int NULL,
+    Direccion nvarchar(255) NULL,
+    Poblacion nvarchar(100) NULL,
+    Provincia nvarchar(100) NULL,
+    CP nvarchar(10) NULL,
+    idCfgContador int NULL,
+    idTipEstadoFaVenta int NULL,
+    idTipFormaPago int NULL,
+    idCnPago int NULL,
+    SubTotal float NULL DEFAULT 0,
+    DescPor float NULL DEFAULT 0,
+    DescEur float NULL DEFAULT 0,
+    BaseImponible float NULL DEFAULT 0,
+    idTipIva int NULL,
+    IvaEuros float NULL DEFAULT 0,
+    RecargEquivPor float NULL DEFAULT 0,
+    RecargEquivEur float NULL DEFAULT 0,
+    RecargFinanPor float NULL DEFAULT 0,
+    RecargFinanEur float NULL DEFAULT 0,
+    Total float NULL DEFAULT 0,
+    idTipDiaPago int NULL,
+    Observaciones nvarchar(4000) NULL,
+    idBanco int NULL,
+    DescProPagoPor float NULL DEFAULT 0,
+    DescProPagoEur float NULL DEFAULT 0,
+    idTipIRPF int NULL,
+    IRPFEur float NULL DEFAULT 0,
+    TotalSinRetencion float NULL DEFAULT 0,
+    Contabilizado bit NOT NULL DEFAULT 0,
+    idPaciente int NULL,
+    PacientePrivado bit NOT NULL DEFAULT 0
+)
+GO
