@@ -1,21 +1,21 @@
--- Líneas de las facturas de venta (FaVentaLin): columnas de usp_FaVentaLin_Insert (041 FaVentaLin.Save) en su orden;
--- idAlVentaLin, el albarán de la línea (013).
+-- Líneas de las facturas de venta: columnas 0..14 en el orden de usp_FaVentaLin_Insert y de los txtfaventalin_0..14
+-- de 042; idAlVentaLin (albarán de origen) lo lee 013.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE FaVentaLin (
     idFaVentaLin int NOT NULL PRIMARY KEY,
-    idFaVenta int NOT NULL,
+    idFaVenta int NULL,
     Orden int NULL,
     idCntFacturable int NULL,
     DesLinea nvarchar(4000) NULL,
-    Cantidad int NULL DEFAULT 1,
-    PreUni float NULL DEFAULT 0,
-    Subtotal float NULL DEFAULT 0,
-    DescPor float NULL DEFAULT 0,
-    DescEur float NULL DEFAULT 0,
+    Cantidad float NULL,
+    PreUni float NULL,
+    Subtotal float NULL,
+    DescPor float NULL,
+    DescEur float NULL,
     idTipIva int NULL,
-    IVAEuros float NULL DEFAULT 0,
-    Total float NULL DEFAULT 0,
+    IVAEuros float NULL,
+    Total float NULL,
     Observaciones nvarchar(4000) NULL,
     idTipEstadoFaVentaLin int NULL,
     idAlVentaLin int NULL
