@@ -60,9 +60,9 @@ Public Class AccionesTests
     End Function
 
     ' El usuario pulsa con el ratón la casilla Seleccion de la fila.
-    Private Shared Sub Marcar(ByVal f As frmEjecutarAccionAdvGrid, ByVal fila As Integer)
+    Private Shared Sub Marcar(ByVal f As frmEjecutarAccionAdvGrid, ByVal fila As Integer, Optional ByVal campo As String = "Seleccion")
         Dim r = Rejilla(f.GC)
-        Dim columna = r.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "Seleccion")
+        Dim columna = r.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = campo)
         Dim celda = r.GetCellDisplayRectangle(columna.Index, fila, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, celda.X + celda.Width \ 2, celda.Y + celda.Height \ 2, 0)
         For Each metodo In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
@@ -103,6 +103,10 @@ Public Class AccionesTests
             Entorno.Pulsar(f, "btnBuscar")
             Assert.Equal({"1301", "1302", "1303"}, Filas(f, "idAgeCita"))
             Assert.Equal({"Sesión de rehabilitación", "1"}, {f.GV.GetRowCellValue(0, "Concepto facturable").ToString, f.GV.GetRowCellValue(0, "Cantidad").ToString})
+            ' Pago con talón: marca la casilla y pulsa Intro.
+            Marcar(f, 1, "Talon")
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Rejilla(f.GC), {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(True, Leer("SELECT Talon FROM AgeConcepto WHERE idAgeConcepto = 1302").Rows(0)(0))
             Marcar(f, 0)
             Marcar(f, 1)
             Ejecutar(f)

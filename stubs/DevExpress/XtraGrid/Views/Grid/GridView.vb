@@ -460,6 +460,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Sub
 
             Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+                ' Enter on a cell with no editor open (a check box) comes here; in a text editor, through ProcessDialogKey.
+                If e.KeyCode = Keys.Enter Then
+                    Vista.LanzarKeyDown(e)
+                    If e.Handled Then Return
+                End If
                 If e.KeyCode = Keys.Down AndAlso Vista.NuevaFila() Then Return
                 Usuario = True
                 Try
