@@ -1,5 +1,4 @@
 Imports NEGPersonal
-Imports NEGFichas
 Imports CLPComboBox
 Imports PREHerramientaBuscar.BuscarAyuda
 Imports PREFormTablaTipo
@@ -105,11 +104,11 @@ Partial Public Class Personal_F_General
     Private Sub cmbperbanco_2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbperbanco_2.SelectedIndexChanged
 
         Try
-            ' Changing the bank replaces this text with column 2 of the new item and empties both
-            ' identification fields.
+            ' Changing the bank replaces this text with column 2 of the new item and empties the
+            ' branch and the control digits, which belong to the old bank.
             txtperbanco_8.Text = cmbperbanco_2.SelectedItem(2)
-            txtperidentificacion_3.Text = ""
-            txtperidentificacion_4.Text = ""
+            txtperbanco_9.Text = ""
+            txtperbanco_10.Text = ""
         Catch ex As Exception
             MessageBox.Show(ex.Message, "cmbperbanco_2_SelectedIndexChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -183,7 +182,7 @@ Partial Public Class Personal_F_General
 
             If (cmbperidentificacion_2.SelectedItem(0) = 1) Or (cmbperidentificacion_2.SelectedItem(0) = 2) Then
                 If txtperidentificacion_3.Text.ToString.Length = 8 Then
-                    NGPersonal.DevolverLetraDNI(txtperidentificacion_3.Text.ToString)
+                    txtperidentificacion_4.Text = NGPersonal.DevolverLetraDNI(txtperidentificacion_3.Text.ToString)
                 End If
             End If
 

@@ -21,7 +21,7 @@ Partial Public Class Personal_F_General
             Else
                 formBuscar = Nothing
             End If
-            NegGeneral.AbrirVentana(formBuscar, Me, NEGGeneral.General.tipoFormulario.busqueda)
+            NegGeneral.AbrirVentana(formBuscar, Me, Global.NEGGeneral.General.tipoFormulario.busqueda)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "LanzarVentanaBusqueda", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

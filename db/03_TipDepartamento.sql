@@ -1,0 +1,12 @@
+-- Departamentos (combos tipdepartamento: id/des; CfgGrupo y PerAnexo los usan; 1 = fisioterapia, los
+-- fisioterapeutas de 038). Fila 0 en blanco.
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE TipDepartamento (
+    idTipDepartamento int NOT NULL PRIMARY KEY,
+    DesTipDepartamento nvarchar(100) NULL
+)
+GO
+INSERT INTO TipDepartamento (idTipDepartamento, DesTipDepartamento) VALUES
+(0, N''), (1, N'Fisioterapia'), (2, N'Medicina'), (3, N'Enfermería'), (4, N'Administración')
+GO

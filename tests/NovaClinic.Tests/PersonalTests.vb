@@ -1,0 +1,77 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' P1: la ficha del personal (052 Personal_F_General sobre FormFicha) desde su tabla del menú
+''' (opPersonal_T_General, tipo de ficha 1, NORMAL), con sus pestañas de relación y sus comprobaciones.
+''' </summary>
+Public Class PersonalTests
+
+    ' Como el clic en la fila de la tabla de relación en la rejilla de pestañas de la ficha.
+    Friend Shared Sub Pestaña(ByVal f As Form, ByVal tablaRel As String)
+        Dim grid = CType(Campo(f, "TDBGridBTN"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        grid.Row = Enumerable.Range(0, CType(grid.DataSource, DataTable).Rows.Count).First(Function(i) grid.Columns(0).CellText(i) = tablaRel)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        Esperar(100)
+    End Sub
+
+    Private Shared Sub Salir(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' P1: un empleado nuevo con un documento (la letra del DNI al salir del número) y un teléfono, grabado, abierto
+    ' otra vez desde la tabla y cambiado.
+    <Fact>
+    Public Sub EmpleadoNuevoConDocumentoYTelefonoGrabadoYCambiado()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim tabla = AbrirTabla(mdi, "Personal_T_General", 511, "NORMAL")
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla)
+            Dim id As Integer = f.idTabla
+            Assert.Equal("PREPersonal.Personal_F_General", f.GetType.FullName)
+
+            Pestaña(f, "peridentificacion")
+            Pulsar(f, "TBtnNuevo")
+            CType(Campo(f, "cmbperidentificacion_2"), ComboBox).SelectedValue = 1
+            Campo(f, "txtperidentificacion_3").Text = "12345678"
+            Salir(Campo(f, "txtperidentificacion_3"))
+            Assert.Equal("Z", Campo(f, "txtperidentificacion_4").Text)
+            Campo(f, "txtperidentificacion_4").Text = "A"
+            Salir(Campo(f, "txtperidentificacion_4"))
+            Assert.Equal("Z", Campo(f, "txtperidentificacion_4").Text)
+            Pulsar(f, "btnAceptar")
+
+            Pestaña(f, "pertelefono")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtpertelefono_2").Text = "942123456"
+            Campo(f, "txtpertelefono_3").Text = "Móvil"
+            Pulsar(f, "btnAceptar")
+
+            Campo(f, "text_1").Text = "LAURA"
+            Campo(f, "text_2").Text = "GÓMEZ"
+            Campo(f, "text_3").Text = "RUIZ"
+            CType(Campo(f, "text_4"), ComboBox).SelectedValue = 1
+            Pulsar(f, "TBtnAceptar")
+            Assert.True(f.IsDisposed)
+            Assert.Equal("LAURA|GÓMEZ|RUIZ|1", String.Join("|", Leer("SELECT Nombre, Apellido1, Apellido2, idTipEstadoPersonal FROM Personal WHERE idPersonal = " & id).Rows(0).ItemArray))
+            Assert.Equal("1|12345678|Z", String.Join("|", Leer("SELECT idTipDocumento, NumIdentificacion, Letra FROM PerIdentificacion WHERE idPersonal = " & id).Rows(0).ItemArray))
+            Assert.Equal("942123456|Móvil", String.Join("|", Leer("SELECT Telefono, Descripcion FROM PerTelefono WHERE idPersonal = " & id).Rows(0).ItemArray))
+            Assert.Contains(id, Filas(tabla))
+
+            f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
+            Assert.Equal("GÓMEZ", Campo(f, "text_2").Text)
+            Campo(f, "text_2").Text = "GÓMEZ PELAYO"
+            Pulsar(f, "TBtnGuardar")
+            Pulsar(f, "TBtnCerrar")
+            Assert.Equal("GÓMEZ PELAYO", Leer("SELECT Apellido1 FROM Personal WHERE idPersonal = " & id).Rows(0)(0))
+            Assert.Empty(Entorno.Mensajes)
+            For Each t In {"PerIdentificacion", "PerTelefono", "Personal"}
+                Datos.EjecutarSQL("DELETE FROM " & t & " WHERE idPersonal = " & id)
+            Next
+        End Using
+    End Sub
+
+End Class
