@@ -44,7 +44,6 @@ Partial Public Class HistoriaClinica_F_General
                         Exit Sub
                     End If
 
-                    Me.NEGHC.actualizarFechaRefTratamientoFarmacologico(txthistratamientofarmacologico_20.Value.ToShortDateString)
                     ' Shown on every accept while _21 is checked and enabled, whatever
                     ' avisoFechaFinTratamiento holds.
                     If Me.txthistratamientofarmacologico_21.Checked And Me.txthistratamientofarmacologico_21.Enabled Then

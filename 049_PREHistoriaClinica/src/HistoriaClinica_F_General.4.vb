@@ -41,8 +41,7 @@ Partial Public Class HistoriaClinica_F_General
     End Sub
 
 
-    Private Sub CMAviso_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
-
+    Private Sub CMAviso_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMAviso.ItemClicked
         Try
 
 
@@ -55,7 +54,7 @@ Partial Public Class HistoriaClinica_F_General
 
     End Sub
 
-    Private Sub CmTBtnImprimir_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CmTBtnImprimir_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmTBtnImprimir.ItemClicked
         ' The item's Name is the report file name and its Tag is the folder. Both are read before
         ' the Try, so an item without a Tag raises outside this handler's catch.
         nomRPT = e.ClickedItem.Name
@@ -93,7 +92,7 @@ Partial Public Class HistoriaClinica_F_General
             'Consulta SQL 
             Sql = "Exec HistoriaClinica_ConsultaExternaMedico_RPT " & idTabla & "," & idTablaRel.ToString
             'Cargar en el DataTable los datos de la consulta
-            vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+            vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
 
             ' The main report gets its data first. Each subreport below is given its own table
             ' afterwards.
@@ -105,13 +104,13 @@ Partial Public Class HistoriaClinica_F_General
                 ' The names passed to Subreports must match the subreport names inside the .rpt
                 ' file.
                 Sql = "Exec HistoriaClinica_ConsultaExternaMedico_SUBDiagnostico_RPT " & idTabla & ""
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Diagnostico").SetDataSource(vData)
 
                 ' The treatment subreport reuses the emergency-referral procedure, so a change to
                 ' that procedure affects both reports.
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBTratamiento_RPT " & idTabla & ""
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Tratamiento").SetDataSource(vData)
 
             Else
@@ -146,7 +145,7 @@ Partial Public Class HistoriaClinica_F_General
             'Consulta SQL 
             Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_RPT '" & idTabla & "', '" & idTablaRel.ToString & "'"
             'Cargar en el DataTable los datos de la consulta
-            vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+            vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
 
             ReportEnfermeria.reportDocument1.SetDataSource(vData)
 
@@ -154,24 +153,24 @@ Partial Public Class HistoriaClinica_F_General
             If Strings.Left(rutaRPT, 2) <> "\\" Then
 
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBAntecedentes_RPT '" & idTabla & "'"
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Antecedentes").SetDataSource(vData)
 
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBAlergias_RPT '" & idTabla & "'"
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Alergias").SetDataSource(vData)
 
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBTratamiento_RPT '" & idTabla & "'"
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Tratamiento").SetDataSource(vData)
 
                 ' Only this subreport receives idTablaRel as well as idTabla.
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBHisDerivacion_RPT '" & idTabla & "'," & idTablaRel.ToString & ""
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("ObservacionDerivacion").SetDataSource(vData)
 
                 Sql = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBDiagnostico_RPT '" & idTabla & "'"
-                vData = NegFicha.EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.Select)
+                vData = NegFicha.EjecutarSelect(Sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 ReportEnfermeria.reportDocument1.Subreports("Diagnostico").SetDataSource(vData)
 
             Else
@@ -194,7 +193,7 @@ Partial Public Class HistoriaClinica_F_General
     End Sub
 
 
-    Private Sub CMTratamiento_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CMTratamiento_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTratDiagnosticoMed.ItemClicked
         Try
             Dim FichaFarmaco As New PreGestionHistoriaClinica.DiagnosticoMedico(idTabla, "hisdiagnosticomedico")
             FichaFarmaco.ShowDialog(Me)
@@ -205,7 +204,7 @@ Partial Public Class HistoriaClinica_F_General
     End Sub
 
 
-    Private Sub CMTratEpisodioClin_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CMTratEpisodioClin_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTratEpisodioClin.ItemClicked
         Try
             Dim FichaEpisodio As New PreGestionHistoriaClinica.EpisodioClinico(idTabla, "HisEpisodioClinico")
             FichaEpisodio.ShowDialog(Me)
@@ -215,8 +214,7 @@ Partial Public Class HistoriaClinica_F_General
 
     End Sub
 
-    Private Sub CMMedicamento_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
-
+    Private Sub CMMedicamento_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMMedicamento.ItemClicked
         Dim Tabla As String
 
         Try
@@ -295,7 +293,7 @@ Partial Public Class HistoriaClinica_F_General
             ' gives invalid SQL and a Nothing result.
             vdataTras = NegFicha.EjecutarSelect(" SELECT idHISANALITICADET  " & _
             " FROM HISANALITICADET  " & _
-            " WHERE ( HISANALITICADET.idHISANALITICA = " & TDBGrid1.Columns("idHisAnalitica").CellText(TDBGrid1.Row) & ")", NEGGeneral.General.tipoAcceso.Select)
+            " WHERE ( HISANALITICADET.idHISANALITICA = " & TDBGrid1.Columns("idHisAnalitica").CellText(TDBGrid1.Row) & ")", Global.NEGGeneral.General.tipoAcceso.Select)
 
             Return vdataTras
         Catch ex As Exception
@@ -430,7 +428,7 @@ Partial Public Class HistoriaClinica_F_General
     End Sub
 
 
-    Private Sub btnCopiarTratamiento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCopiarTratamiento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiarTratamiento.Click
         ' Copying is only allowed on the pharmacological treatment tab.
         If tablaRel.ToUpper <> "HISTRATAMIENTOFARMACOLOGICO" Then
             MessageBox.Show("Para poder copiar un tratamiento farmacológico debe estar posicionado en la opción: Tratamiento Farmacológico", "Copiar tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -493,7 +491,7 @@ Partial Public Class HistoriaClinica_F_General
 
     End Sub
 
-    Private Sub CmTBtnImprimirHistoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmTBtnImprimirHistoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimirHistoria.Click
         ' The menu appears at the current mouse position, not anchored to the button.
         CmTBtnImprimirHistoria.Show(Cursor.Position)
     End Sub

@@ -33,7 +33,7 @@ Partial Public Class HistoriaClinica_F_General
             datos = NegFicha.EjecutarSelect("SELECT      	Oido,  	Nariz,  	FaringoLaringe,  	CavidadOral,  	Cuello " & _
                                 " FROM    HisExploracionClinicaOrl " & _
                                 "WHERE   (HisExploracionClinicaOrl.idHistoriaClinica =" & idHistoria & ")  AND " & _
-                                "	(HisExploracionClinicaOrl.idHisEpisodioClinico = " & idEpisodio & ") ", NEGGeneral.General.tipoAcceso.ModoConsulta)
+                                "	(HisExploracionClinicaOrl.idHisEpisodioClinico = " & idEpisodio & ") ", Global.NEGGeneral.General.tipoAcceso.ModoConsulta)
 
             Dim i As Integer = 0
             For i = 0 To datos.Rows.Count - 1
@@ -58,7 +58,7 @@ Partial Public Class HistoriaClinica_F_General
             Long.TryParse(Text_0.Text, idHistoria)
             datos1 = NegFicha.EjecutarSelect("SELECT     exploracion, ecografia " & _
                                                 "FROM         HisExploracionGinecologica " & _
-                                                "WHERE        (idHistoriaClinica = " & idHistoria & ") ", NEGGeneral.General.tipoAcceso.ModoConsulta)
+                                                "WHERE        (idHistoriaClinica = " & idHistoria & ") ", Global.NEGGeneral.General.tipoAcceso.ModoConsulta)
             ' Each GoTo must come before its TypeText, because the text is typed at the current
             ' selection.
             With oW
@@ -99,7 +99,7 @@ Partial Public Class HistoriaClinica_F_General
             Long.TryParse(Text_0.Text, idHistoria)
             datos1 = NegFicha.EjecutarSelect("SELECT     Peso, Talla, FUR, Ecografia " & _
                                                 "FROM         HisExploracionObstetrica " & _
-                                                "WHERE        (idHistoriaClinica = " & idHistoria & ") ", NEGGeneral.General.tipoAcceso.ModoConsulta)
+                                                "WHERE        (idHistoriaClinica = " & idHistoria & ") ", Global.NEGGeneral.General.tipoAcceso.ModoConsulta)
             With oW
                 If (datos1.Rows.Count <= 0) Then
                     'Peso
@@ -145,7 +145,7 @@ Partial Public Class HistoriaClinica_F_General
             Proceso.Kill()
         Next
     End Sub
-    Private Sub TBtnConsentimientos_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBtnConsentimientos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnConsentimientos.Click
         Try
             ' Only the first row's Ruta is used. With an empty table the click does nothing.
             Dim datos As DataTable = NegFicha.EjecutarSelect("SELECT Ruta FROM CfgProtocolo", 0)
@@ -161,7 +161,7 @@ Partial Public Class HistoriaClinica_F_General
     ''' SoloUnEpisodio is reset on every click so a previous single-episode print never carries
     ''' over. Item names are compared upper-cased, and a name matching no case does nothing.
     ''' </summary>
-    Private Sub CmTBtnImprimirHistoria_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CmTBtnImprimirHistoria_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmTBtnImprimirHistoria.ItemClicked
         SoloUnEpisodio = False
         Select Case e.ClickedItem.Name.ToUpper
             Case "GINECOLOGICATSTRIPMITEM"
@@ -207,7 +207,7 @@ Partial Public Class HistoriaClinica_F_General
         End Select
     End Sub
 
-    Private Sub BtnBuscarEpisodioClinico_prueba_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBuscarEpisodioClinico_prueba_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarEpisodioClinico_prueba.Click
         Try
 
             txthispruebassolicitadas_7.CbBuscarEntidad = "hisepisodioclinico"
@@ -255,14 +255,14 @@ Partial Public Class HistoriaClinica_F_General
                                         "FROM     RlEntPac INNER JOIN " & _
                                         "         EntFacturable ON RlEntPac.idEntFacturable = EntFacturable.idEntFacturable " & _
                                         "WHERE   (RlEntPac.idPaciente = " & idPaciente & ")  AND " & _
-                                        "	(RlEntPac.Activo = 1) ", NEGGeneral.General.tipoAcceso.ModoConsulta)
+                                        "	(RlEntPac.Activo = 1) ", Global.NEGGeneral.General.tipoAcceso.ModoConsulta)
         If datos.Rows.Count > 0 Then
             txtEntidad.Text = datos.Rows(0)(0).ToString
         Else
             txtEntidad.Text = "Sin Entidad Activa"
         End If
     End Sub
-    Private Sub BtnBuscarEpisodioClinico_exploracionORL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBuscarEpisodioClinico_exploracionORL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarEpisodioClinico_exploracionORL.Click
         Try
 
             txthisexploracionclinicaorl_7.CbBuscarEntidad = "hisepisodioclinico"
@@ -289,7 +289,7 @@ Partial Public Class HistoriaClinica_F_General
         End Try
 
     End Sub
-    Private Sub BtnBuscarEpisodioClinico_exploracionGine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBuscarEpisodioClinico_exploracionGine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarEpisodioClinico_exploracionGine.Click
         Try
 
             txthisexploracionginecologica_4.CbBuscarEntidad = "hisepisodioclinico"
@@ -316,7 +316,7 @@ Partial Public Class HistoriaClinica_F_General
         End Try
 
     End Sub
-    Private Sub BtnBuscarEpisodioClinico_exploracionObste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBuscarEpisodioClinico_exploracionObste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarEpisodioClinico_exploracionObste.Click
         Try
 
             txthisexploracionobstetrica_6.CbBuscarEntidad = "hisepisodioclinico"

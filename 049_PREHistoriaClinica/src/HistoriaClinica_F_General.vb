@@ -190,12 +190,8 @@ Partial Public Class HistoriaClinica_F_General
 
 
 #Region "Declaraciones"
-    ''' <summary>
-    ''' Class-level Dim is Private and starts as Nothing. Using any of these business objects before
-    ''' an instance is assigned throws a NullReferenceException.
-    ''' </summary>
-    Dim NegGeneral As NEGGeneral.General
-    Dim NegFicha As NEGFichas.General
+    Dim NegGeneral As New NEGGeneral.General
+    Dim NegFicha As New NEGFichas.General
 
     Dim NEGHC As NEGHistoriaClinica.General
 

@@ -42,7 +42,7 @@ Public Class HistoriaClinica_T_General
             ' A path that starts with "\\" is treated as a UNC share and used as it is. Any other
             ' path is appended to the application folder. For example, "C:\App" & "\Informes\" &
             ' "X.rpt" gives "C:\App\Informes\X.rpt".
-            If Left(rutaRPT, 2) = "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) = "\\" Then
                 fImprimirConsultaExternaAuxiliar.reportDocument1.FileName = rutaRPT & nomRPT
             Else
                 fImprimirConsultaExternaAuxiliar.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString() & rutaRPT & nomRPT
@@ -134,7 +134,7 @@ Public Class HistoriaClinica_T_General
 
             ' rutaRPT is fixed just above, so only the application-folder branch runs here. The
             ' result is the executable's folder & "\RECURSOS\RPT\EtiquetaCubeta.rpt".
-            If Left(rutaRPT, 2) = "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) = "\\" Then
                 fInforme.reportDocument1.FileName = rutaRPT & nombreRPT
             Else
                 fInforme.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString() & rutaRPT & nombreRPT
@@ -163,7 +163,7 @@ Public Class HistoriaClinica_T_General
             ' When rutaRPT starts with "\\", none of the subreports below gets a data source. In
             ' that case FileName is set again to the application-folder path rather than the UNC
             ' path.
-            If Left(rutaRPT, 2) <> "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) <> "\\" Then
 
                 'Subinforme - Diagnóstico
                 procedimiento = "Exec HistoriaClinica_ConsultaExternaMedico_SUBDiagnostico_RPT '" & DevolveridTablaSeleccionada() & "'"
@@ -198,7 +198,7 @@ Public Class HistoriaClinica_T_General
             procedimiento = "Exec RELACIONRESIDENTESDIAGNOSTICOS_RPT  " & DevolveridTablaSeleccionada() & " "
             DtReport = negocioFichas.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.Normal)
             fImprimirRelacionResidentes.reportDocument1.SetDataSource(DtReport)
-            If Left(rutaRPT, 2) <> "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) <> "\\" Then
 
                 'Informe - Episodios
                 procedimiento = "Exec RELACIONRESIDENTESDIAGNOSTICOS_EPISODIOS_RPT " & DevolveridTablaSeleccionada() & ""
@@ -240,7 +240,7 @@ Public Class HistoriaClinica_T_General
             Dim procedimiento As String = "Exec HistoriaClinica_DerivacionUrgenciasAuxiliar_RPT '" & idCaso & "'"
             DtReport = negocioFichas.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.Normal)
             fImprimirDerivacionUrgenciasAuxiliar.reportDocument1.SetDataSource(DtReport)
-            If Left(rutaRPT, 2) <> "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) <> "\\" Then
 
                 'Informe - Antecedentes
                 procedimiento = "Exec HistoriaClinica_DerivacionUrgenciasMedico_SUBAntecedentes_RPT '" & idCaso & "'"
@@ -289,7 +289,7 @@ Public Class HistoriaClinica_T_General
             Dim procedimiento As String = "Exec HistoriaClinica_InformeMedicoEsperanza_RPT '" & idCaso & "'"
             DtReport = negocioFichas.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.Normal)
             fImprimirMedicoResEsperanza.reportDocument1.SetDataSource(DtReport)
-            If Left(rutaRPT, 2) <> "\\" Then
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) <> "\\" Then
 
                 'Informe - Antecedentes personales
                 procedimiento = "Exec HistoriaClinica_InformeMedicoEsperanza_SubHisAntecedentesPersonal_RPT '" & idCaso & "'"

@@ -79,7 +79,7 @@ Partial Public Class frmTratamientoFarmacologico
             ",  " & vbTab & vbTab & "Observaciones='" & Replace(txthistratamientofarmacologico_33.Text, "'", "''") & "'" & _
             ",  " & vbTab & vbTab & "CFarmaco=" & ValorNumerico(txthistratamientofarmacologico_34.Text) & _
             " WHERE idHisTratamientoFarmacologico = " & _
-           ValorNumerico(txthistratamientofarmacologico_0.Text) & "", NEGGeneral.General.tipoAcceso.TSQL)
+           ValorNumerico(txthistratamientofarmacologico_0.Text) & "", Global.NEGGeneral.General.tipoAcceso.TSQL)
         Catch ex As Exception
             ' The error is only shown and nothing is rethrown, so the caller cannot tell that the
             ' save failed.
@@ -96,7 +96,7 @@ Partial Public Class frmTratamientoFarmacologico
         Dim c As New Object
         Try
             dtDatos = NGSQL.EjecutarSelect(" SELECT *  FROM HisTratamientoFarmacologico " & _
-                                                 " WHERE (IDHisTratamientoFarmacologico =" & pIDHisTratamientoFarmacologico & " )", NEGGeneral.General.tipoAcceso.TSQL)
+                                                 " WHERE (IDHisTratamientoFarmacologico =" & pIDHisTratamientoFarmacologico & " )", Global.NEGGeneral.General.tipoAcceso.TSQL)
             ' If no row matches, Rows(0) throws on the first matching control and every field
             ' keeps its previous value.
             For Each c In SplitContainer1.Panel2.Controls

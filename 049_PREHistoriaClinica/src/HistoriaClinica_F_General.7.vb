@@ -1,0 +1,84 @@
+Imports ComponentFactory.Krypton.Toolkit
+
+Partial Public Class HistoriaClinica_F_General
+
+    ''' <summary>
+    ''' Ventana de búsqueda de la entidad del botón, sobre la cabecera o sobre la pestaña en que está el botón.
+    ''' </summary>
+    Public Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As KryptonButton)
+        Try
+            casoBusqueda = nombretabla
+            Dim formBuscar As PREHerramientaBuscar.FRMBuscar
+            If TypeOf boton.Parent Is SplitterPanel Then
+                formBuscar = New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer2, tablaRel, dtSeguridadUsuarioFicha, idUsuario, True, 0, Nothing)
+            ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
+                formBuscar = New PREHerramientaBuscar.FRMBuscar(nombretabla, JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario, 0, Nothing)
+            Else
+                formBuscar = Nothing
+            End If
+            NegGeneral.AbrirVentana(formBuscar, Me, Global.NEGGeneral.General.tipoFormulario.busqueda)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "LanzarVentanaBusqueda", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Recarga el combo con todas las filas de la lista de valores (id&lt;tabla&gt;, des&lt;tabla&gt;).
+    ''' </summary>
+    Private Sub CargarCombo(ByVal tabla As String, ByVal idCampo As String, ByVal desCampo As String, Optional ByVal id As Integer = 0, Optional ByVal combo As CLPComboBox.ComboBoxEx = Nothing, Optional ByVal tipConsulta As Integer = 0, Optional ByVal tipAcceso As Integer = 0)
+        NegFicha.CargarCombo("SELECT * FROM " & tabla, idCampo, desCampo, id, combo, tipConsulta, tipAcceso)
+    End Sub
+
+    ''' <summary>
+    ''' Comprueba las cantidades del tratamiento farmacológico: las casillas numéricas con un valor que no es un
+    ''' número se ponen a 0 y se listan en frmCamposVacios; entonces el tratamiento sigue en edición (False).
+    ''' </summary>
+    Private Function ComprobarTratamientoFarmacologico() As Boolean
+        Dim dtCampos As New DataTable
+        dtCampos.Columns.Add("Casilla")
+        Dim casillas As New Dictionary(Of TextBox, String) From {
+            {txthistratamientofarmacologico_8, "Unidades"},
+            {txthistratamientofarmacologico_10, "Cantidad desayuno"},
+            {txthistratamientofarmacologico_12, "Cantidad comida"},
+            {txthistratamientofarmacologico_14, "Cantidad merienda"},
+            {txthistratamientofarmacologico_16, "Cantidad cena"},
+            {txthistratamientofarmacologico_18, "Cantidad noche"}}
+        Try
+            For Each casilla In casillas
+                If casilla.Key.Text.Trim <> "" AndAlso Not IsNumeric(casilla.Key.Text) Then
+                    dtCampos.Rows.Add(casilla.Value & ": " & casilla.Key.Text)
+                    casilla.Key.Text = "0"
+                End If
+            Next
+            If dtCampos.Rows.Count > 0 Then
+                Dim campos As New frmCamposVacios(dtCampos)
+                campos.ShowDialog(Me)
+                Return False
+            End If
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ComprobarTratamientoFarmacologico", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Gráfica de tensión: abre en Excel el libro GraficaTension.xls de la carpeta del informe.
+    ''' </summary>
+    Private Sub AbrirExcelGraficaTension()
+        Try
+            Dim ruta As String = rutaRPT & "GraficaTension.xls"
+            If Microsoft.VisualBasic.Left(rutaRPT, 2) <> "\\" Then ruta = My.Application.Info.DirectoryPath & ruta
+            oExcel = CreateObject("Excel.Application")
+            objLibroExcel = oExcel.Workbooks.Open(ruta)
+            oExcel.Visible = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "AbrirExcelGraficaTension", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub HistoriaClinica_F_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        TBtnAvisos.ContextMenuStrip = CMAviso
+    End Sub
+
+End Class

@@ -1,0 +1,42 @@
+-- Tratamientos farmacológicos de la historia (pestaña histratamientofarmacologico de 049 y frmTratamientoFarmacologico: orden de los Tag 0..34; FecReferencia la mantiene NEGHistoriaClinica)
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE HisTratamientoFarmacologico (
+    idHisTratamientoFarmacologico int NOT NULL PRIMARY KEY,
+    idHistoriaClinica int NULL,
+    idHisDiagnosticoMedico int NULL,
+    DesDiagCIE10 nvarchar(255) NULL,
+    DesCodigoCIE10 nvarchar(255) NULL,
+    idMedicamento int NULL,
+    NombreMedicamento nvarchar(150) NULL,
+    DescripcionMedicamento nvarchar(255) NULL,
+    Unidades float NULL,
+    Desayuno bit NOT NULL DEFAULT 0,
+    CantDesayuno float NULL,
+    Com bit NOT NULL DEFAULT 0,
+    CantComida float NULL,
+    Mer bit NOT NULL DEFAULT 0,
+    CantMerien float NULL,
+    Cen bit NOT NULL DEFAULT 0,
+    CantCena float NULL,
+    Noc bit NOT NULL DEFAULT 0,
+    CantNoch float NULL,
+    TotalDia float NULL,
+    FecInicio datetime NULL,
+    FecFin datetime NULL,
+    Cronico bit NOT NULL DEFAULT 0,
+    Visado bit NOT NULL DEFAULT 0,
+    FechaInicioVisado datetime NULL,
+    FechaFinVisado datetime NULL,
+    FechaUltimoVisado datetime NULL,
+    idHisEpisodioClinico int NULL,
+    FechaIniEpisodioClinico nvarchar(10) NULL,
+    FechaFinEpisodioClinico nvarchar(10) NULL,
+    DescripcionEpisodioClinico nvarchar(1000) NULL,
+    idTipPeriocidad int NULL,
+    FechaPrevistaFin nvarchar(10) NULL,
+    Observaciones nvarchar(1000) NULL,
+    CFarmaco nvarchar(50) NULL,
+    FecReferencia datetime NULL
+)
+GO

@@ -1,0 +1,13 @@
+-- Departamentos (etiquetas de pacientes)
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE TipDepartamento (
+    idTipDepartamento int NOT NULL PRIMARY KEY,
+    DesTipDepartamento nvarchar(100) NULL
+)
+GO
+INSERT INTO TipDepartamento (idTipDepartamento, DesTipDepartamento) VALUES
+(1, N'Consultas externas'), (2, N'Rehabilitación'), (3, N'Ginecología')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Departamentos', N'SCHEMA', N'dbo', N'TABLE', N'TipDepartamento'
+GO

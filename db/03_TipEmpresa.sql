@@ -1,0 +1,13 @@
+-- Empresas de la clínica (combo tipempresa de la cabecera del paciente)
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE TipEmpresa (
+    idTipEmpresa int NOT NULL PRIMARY KEY,
+    DesTipEmpresa nvarchar(100) NULL
+)
+GO
+INSERT INTO TipEmpresa (idTipEmpresa, DesTipEmpresa) VALUES
+(1, N'Clínica principal')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Empresas de la clínica', N'SCHEMA', N'dbo', N'TABLE', N'TipEmpresa'
+GO

@@ -1,0 +1,13 @@
+-- Tipos de paciente
+USE NC_POLICLINICAS_CD
+GO
+CREATE TABLE TipPaciente (
+    idTipPaciente int NOT NULL PRIMARY KEY,
+    DesTipPaciente nvarchar(100) NULL
+)
+GO
+INSERT INTO TipPaciente (idTipPaciente, DesTipPaciente) VALUES
+(1, N'Privado'), (2, N'Mutua')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de paciente', N'SCHEMA', N'dbo', N'TABLE', N'TipPaciente'
+GO

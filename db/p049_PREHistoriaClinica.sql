@@ -1,0 +1,68 @@
+-- Historias clínicas (049): consulta predefinida del usuario 1 para la tabla del menú y su procedimiento,
+-- procedimientos de cada pestaña (HistoriaClinica_<pestaña> @opcional = id de la historia: columnas en el
+-- orden de los Tag y, detrás, la descripción de cada combo), búsquedas PBuscar_* de la ficha y los informes.
+USE NC_POLICLINICAS_CD
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (1400, 1, N'HistoriaClinica_T_General', N'Todos', 1)
+GO
+CREATE PROCEDURE HistoriaClinica_T_General_Todos
+AS
+SELECT idHistoriaClinica, NumHistoria, Nombre, Apellido1, Apellido2, DNI, NumSegSocial
+FROM HistoriaClinica
+ORDER BY Apellido1, Apellido2, Nombre
+GO
+CREATE PROCEDURE HistoriaClinica_hisdiagnosticomedico @opcional int, @caso nvarchar(50) AS
+SELECT HisDiagnosticoMedico.*, TipDiagnostico.DesTipDiagnostico
+FROM HisDiagnosticoMedico LEFT JOIN TipDiagnostico ON TipDiagnostico.idTipDiagnostico = HisDiagnosticoMedico.idTipDiagnostico
+WHERE HisDiagnosticoMedico.idHistoriaClinica = @opcional ORDER BY HisDiagnosticoMedico.idHisDiagnosticoMedico
+GO
+CREATE PROCEDURE HistoriaClinica_histratamientofarmacologico @opcional int, @caso nvarchar(50) AS
+SELECT HisTratamientoFarmacologico.*, TipPeriocidad.DesTipPeriocidad
+FROM HisTratamientoFarmacologico LEFT JOIN TipPeriocidad ON TipPeriocidad.idTipPeriocidad = HisTratamientoFarmacologico.idTipPeriocidad
+WHERE HisTratamientoFarmacologico.idHistoriaClinica = @opcional ORDER BY HisTratamientoFarmacologico.idHisTratamientoFarmacologico
+GO
+CREATE PROCEDURE HistoriaClinica_hisepisodioclinico @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisEpisodioClinico WHERE idHistoriaClinica = @opcional ORDER BY idHisEpisodioClinico
+GO
+CREATE PROCEDURE HistoriaClinica_hisantecedentespersonal @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisAntecedentesPersonal WHERE idHistoriaClinica = @opcional ORDER BY idHisAntecedentesPersonal
+GO
+CREATE PROCEDURE HistoriaClinica_hisanotacionesinternas @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisAnotacionesInternas WHERE idHistoriaClinica = @opcional ORDER BY idHisAnotacionesInternas
+GO
+CREATE PROCEDURE HistoriaClinica_hisantecedentesginecologicos @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisAntecedentesGinecologicos WHERE idHistoriaClinica = @opcional ORDER BY idHisAntecedentesGinecologicos
+GO
+CREATE PROCEDURE HistoriaClinica_hispruebassolicitadas @opcional int, @caso nvarchar(50) AS
+SELECT HisPruebasSolicitadas.*, TipEspMed.DesTipEspMed, TipHisPrueba.DesTipHisPrueba
+FROM HisPruebasSolicitadas LEFT JOIN TipEspMed ON TipEspMed.idTipEspMed = HisPruebasSolicitadas.idTipEspMed
+     LEFT JOIN TipHisPrueba ON TipHisPrueba.idTipHisPrueba = HisPruebasSolicitadas.idTipHisPrueba
+WHERE HisPruebasSolicitadas.idHistoriaClinica = @opcional ORDER BY HisPruebasSolicitadas.idHisPruebasSolicitadas
+GO
+CREATE PROCEDURE HistoriaClinica_hisexploracionclinicaorl @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisExploracionClinicaOrl WHERE idHistoriaClinica = @opcional ORDER BY idHisExploracionClinicaOrl
+GO
+CREATE PROCEDURE HistoriaClinica_hisexploracionginecologica @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisExploracionGinecologica WHERE idHistoriaClinica = @opcional ORDER BY idHisExploracionGinecologica
+GO
+CREATE PROCEDURE HistoriaClinica_hisexploracionobstetrica @opcional int, @caso nvarchar(50) AS
+SELECT * FROM HisExploracionObstetrica WHERE idHistoriaClinica = @opcional ORDER BY idHisExploracionObstetrica
+GO
+-- Búsquedas de la ficha (EXEC PBuscar_<Tag del botón> <id de la historia o 0>, 0), leídas por posición.
+CREATE PROCEDURE PBuscar_medicamento @opcional nvarchar(128) = NULL, @caso nvarchar(128) = NULL AS
+SELECT idMedicamento, Nombre, Descripcion, Unidades FROM Medicamento ORDER BY Nombre
+GO
+CREATE PROCEDURE PBuscar_hisepisodioclinico @opcional int = 0, @caso nvarchar(128) = NULL AS
+SELECT idHisEpisodioClinico, CONVERT(char(10), FecInicio, 103) AS Inicio, CONVERT(char(10), FecFin, 103) AS Fin, Observaciones
+FROM HisEpisodioClinico WHERE idHistoriaClinica = @opcional ORDER BY FecInicio
+GO
+CREATE PROCEDURE PBuscar_hisdiagnosticomedico @opcional int = 0, @caso nvarchar(128) = NULL AS
+SELECT HisDiagnosticoMedico.idHisDiagnosticoMedico, HisDiagnosticoMedico.DesDiagCIE10, HisDiagnosticoMedico.CodigoCIE10,
+       CONVERT(char(10), HisEpisodioClinico.FecInicio, 103) AS InicioEpisodio, CONVERT(char(10), HisEpisodioClinico.FecFin, 103) AS FinEpisodio,
+       HisEpisodioClinico.Observaciones AS Episodio, HisDiagnosticoMedico.Observaciones, HisDiagnosticoMedico.idHisEpisodioClinico
+FROM HisDiagnosticoMedico LEFT JOIN HisEpisodioClinico ON HisEpisodioClinico.idHisEpisodioClinico = HisDiagnosticoMedico.idHisEpisodioClinico
+WHERE HisDiagnosticoMedico.idHistoriaClinica = @opcional ORDER BY HisDiagnosticoMedico.idHisDiagnosticoMedico
+GO
+CREATE PROCEDURE PBuscar_diagcie10 @opcional nvarchar(128) = NULL, @caso nvarchar(128) = NULL AS
+SELECT idDiagCIE10, DesDiagCIE10, CodigoCIE10 FROM DiagCIE10 ORDER BY CodigoCIE10
+GO
