@@ -23,10 +23,7 @@ Partial Public Class frmEtiquetas
 
     Friend WithEvents cmbentfacturable_1 As CLPComboBox.ComboBoxEx
 
-    ''' <summary>
-    ''' Has no initializer, so it stays Nothing until assigned.
-    ''' </summary>
-    Private NGSQL As NEGFichas.General
+    Private NGSQL As New NEGFichas.General
 
     Private cadenaSQL As String
     ''' <summary>
