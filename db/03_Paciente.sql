@@ -1,4 +1,6 @@
--- Pacientes (051 Paciente_F_General: cabecera text_0..text_4 por posición de columna; 037/036/041/034 leen Nombre y apellidos)
+-- Pacientes (Paciente): nombre y apellidos que leen las citas, historias, tratamientos y facturas (036, 037, 038,
+-- 041, 049) y la empresa del paciente (041 TipEmpresa).
+-- 051 Paciente_F_General lee su cabecera text_0..text_4 por posición de columna.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE Paciente (
