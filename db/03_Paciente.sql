@@ -1,5 +1,6 @@
 -- Pacientes (Paciente): nombre y apellidos que leen las citas, historias, tratamientos y facturas (036, 037, 038,
 -- 041, 049) y la empresa del paciente (041 TipEmpresa).
+-- 051 Paciente_F_General lee su cabecera text_0..text_4 por posición de columna.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE Paciente (
@@ -9,4 +10,7 @@ CREATE TABLE Paciente (
     Apellido2 nvarchar(50) NULL,
     idTipEmpresa int NULL
 )
+GO
+INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2, idTipEmpresa) VALUES
+(1400, N'LUCÍA', N'GARCÍA', N'LÓPEZ', 1), (1401, N'MARIO', N'PÉREZ', N'SANZ', 1)
 GO
