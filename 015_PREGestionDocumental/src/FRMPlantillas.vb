@@ -299,8 +299,8 @@ Public Class FRMPlantillas
                 .Columns("Permiso").ValueItems.AnnotatePicture = False
 
                 .Columns("Permiso").ValueItems.Translate = True
-                .Columns("Permiso").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Permiso").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Permiso").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Permiso").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Permiso").ValueItems.CycleOnClick = True
             End With
 
@@ -530,6 +530,13 @@ Public Class FRMPlantillas
         BtnBuscarConsulta_Consulta.Enabled = False
         DesactivarBotones(False)
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens the documents window with the selected template chosen.
+    ''' </summary>
+    Private Sub TbtnCrearDocumento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbtnCrearDocumento.Click
+        NegGeneral.AbrirVentana(New FRMDocumento(idUsuarioActual, idPlantilla), Me, Global.NEGGeneral.General.tipoFormulario.VentanaEmergente)
     End Sub
 
     Private Sub btnNuevaRela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

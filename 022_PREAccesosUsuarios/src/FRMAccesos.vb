@@ -143,9 +143,9 @@ Public Class FRMAccesos
                     "	" & TablaGrupoUsuario & ".Exportar, " & _
                     "	CfgCampo.ORDEN,     idCfgTipoCampo FROM    " & TablaGrupoUsuario & " INNER JOIN         " & _
                     "CfgCampo ON " & TablaGrupoUsuario & ".idCfgCampo = CfgCampo.idCfgCampo WHERE   (CfgCampo.idCfgCampoPadre = " & idPadre & ")  " & _
-                    "AND (" & TablaGrupoUsuario & ".id" & TablaPrin & " = " & IDGrupoActualAccesos & " ) " & _
+                    "AND (" & TablaGrupoUsuario & ".id" & TablaPrin & " = " & IDActualAccesos() & " ) " & _
                     "UNION ALL SELECT      	-1 ,  	CfgCampo.idCfgCampo,  	CfgCampo.NombreExterno,  	0 Crear,  	0 Modificar, 	 	0 AS Eliminar,  	0 AS Ver,  	0 AS Imprimir,  	0 AS Exportar, 	CfgCampo.ORDEN ,  " & _
-                    "   idCfgTipoCampo FROM    CfgCampo WHERE   (CfgCampo.idCfgCampoPadre = " & idPadre & ")  AND 	(CfgCampo.idCfgCampo not in ( 			SELECT      				" & TablaGrupoUsuario & ".idCfgCampo 			FROM    " & TablaGrupoUsuario & " INNER JOIN 			        CfgCampo ON " & TablaGrupoUsuario & ".idCfgCampo = CfgCampo.idCfgCampo 			WHERE   (CfgCampo.idCfgCampoPadre = " & idPadre & ")  			AND (" & TablaGrupoUsuario & ".id" & TablaPrin & " = " & IDGrupoActualAccesos & " ) )) " & _
+                    "   idCfgTipoCampo FROM    CfgCampo WHERE   (CfgCampo.idCfgCampoPadre = " & idPadre & ")  AND 	(CfgCampo.idCfgCampo not in ( 			SELECT      				" & TablaGrupoUsuario & ".idCfgCampo 			FROM    " & TablaGrupoUsuario & " INNER JOIN 			        CfgCampo ON " & TablaGrupoUsuario & ".idCfgCampo = CfgCampo.idCfgCampo 			WHERE   (CfgCampo.idCfgCampoPadre = " & idPadre & ")  			AND (" & TablaGrupoUsuario & ".id" & TablaPrin & " = " & IDActualAccesos() & " ) )) " & _
                     "ORDER BY idCfgTipoCampo ASC , ORDEN ASC"
 
             DT = NegFichas.EjecutarSelect(Query, Global.NEGGeneral.General.tipoAcceso.VGDatos)
@@ -166,44 +166,44 @@ Public Class FRMAccesos
                 ' Translate shows the stored 0 and 1 as icons read from RECURSOS\IMG under the
                 ' application folder. If a file is missing, Image.FromFile throws, and the Catch
                 ' shows the error after the rest of the formatting has been skipped.
-                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Crear").ValueItems.CycleOnClick = True
                 .Columns("Modificar").ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.Normal
                 .Splits(0).DisplayColumns.Item("Modificar").Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Splits(0).DisplayColumns.Item("Modificar").HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Columns("Modificar").ValueItems.AnnotatePicture = False
                 .Columns("Modificar").ValueItems.Translate = True
-                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Eliminar").ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.Normal
                 .Splits(0).DisplayColumns.Item("Eliminar").Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Splits(0).DisplayColumns.Item("Eliminar").HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Columns("Eliminar").ValueItems.AnnotatePicture = False
                 .Columns("Eliminar").ValueItems.Translate = True
-                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Ver").ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.Normal
                 .Splits(0).DisplayColumns.Item("Ver").Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Splits(0).DisplayColumns.Item("Ver").HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Columns("Ver").ValueItems.AnnotatePicture = False
                 .Columns("Ver").ValueItems.Translate = True
-                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Imprimir").ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.Normal
                 .Splits(0).DisplayColumns.Item("Imprimir").Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Splits(0).DisplayColumns.Item("Imprimir").HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Columns("Imprimir").ValueItems.AnnotatePicture = False
                 .Columns("Imprimir").ValueItems.Translate = True
-                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Columns("Exportar").ValueItems.Presentation = C1.Win.C1TrueDBGrid.PresentationEnum.Normal
                 .Splits(0).DisplayColumns.Item("Exportar").Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Splits(0).DisplayColumns.Item("Exportar").HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
                 .Columns("Exportar").ValueItems.AnnotatePicture = False
                 .Columns("Exportar").ValueItems.Translate = True
-                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/SinPermiso.ico").ToString)))
+                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ConPermiso.ico").ToString)))
                 .Splits(0).DisplayColumns.Item("NombreExterno").Width = 205
                 .Splits(0).DisplayColumns.Item("Orden").Visible = False
                 .Splits(0).DisplayColumns.Item("idCfgTipoCampo").Visible = False
@@ -304,10 +304,9 @@ Public Class FRMAccesos
 
     Private Sub cmbUsuariosGrupoAccesos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUsuariosGrupoAccesos.SelectedIndexChanged
         Try
-            Dim row As System.Data.DataRowView = CType(cmbGruposAccesos.SelectedItem, System.Data.DataRowView)
+            Dim row As System.Data.DataRowView = CType(cmbUsuariosGrupoAccesos.SelectedItem, System.Data.DataRowView)
 
-            IDGrupoActualAccesos = CInt(row.Item(0).ToString)
-            CargarUsuarios(cmbUsuariosGrupoAccesos)
+            If row IsNot Nothing Then IDUsuarioActualAccesos = CInt(row.Item(0).ToString)
             TDBGPermisos.Splits(0).Caption = "Permisos para el Usuario : " & cmbUsuariosGrupoAccesos.Text
 
 
@@ -470,7 +469,7 @@ Public Class FRMAccesos
 
             DtCrear = New DataTable
 
-            QueryCrear = "SELECT     idCfgRGruCam FROM         CfgRGruCam WHERE     (idCfgCampo = " & IDCampo & ") AND (idCfgGrupo = " & IDGrupoActualAccesos & ") "
+            QueryCrear = "SELECT     id" & TablaGrupoUsuario & " FROM         " & TablaGrupoUsuario & " WHERE     (idCfgCampo = " & IDCampo & ") AND (id" & TablaPrin & " = " & IDActualAccesos() & ") "
             DtCrear = NegFichas.EjecutarSelect(QueryCrear, Global.NEGGeneral.General.tipoAcceso.VGDatos)
 
             ' Update the existing permission row when there is one, otherwise insert a new row for
@@ -513,12 +512,19 @@ Public Class FRMAccesos
         Query = "INSERT INTO " & TablaGrupoUsuario & " ( [id" & TablaPrin & "],  [idCfgCampo],  "
         Query = Query & " [" & Columna & "] )"
         Query = Query & "VALUES ( "
-        Query = Query & " " & IDGrupoActualAccesos & " ,   " & IDCampo & " ,  "
+        Query = Query & " " & IDActualAccesos() & " ,   " & IDCampo & " ,  "
         Query = Query & " " & Permiso & " )"
 
         NegFichas.EjecutarSQL(Query, Global.NEGGeneral.General.tipoAcceso.VGDatos)
 
     End Sub
+
+    ''' <summary>
+    ''' The group (group mode) or the user (user mode) whose rights the grid shows and changes.
+    ''' </summary>
+    Private Function IDActualAccesos() As Integer
+        Return If(TablaPrin = "CfgUsuario", IDUsuarioActualAccesos, IDGrupoActualAccesos)
+    End Function
 
     Private Sub KrNuevoGrupo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KrNuevoGrupo.Click
         NuevoGrupo = True
@@ -549,9 +555,8 @@ Public Class FRMAccesos
         txtNombreGrupo.Text = DT.Rows(0).Item(1)
         CargarDepartamentos()
         If Not IsDBNull(DT.Rows(0).Item(2)) Then
-            ' The stored department value is used as a combo index, and Aceptar saves
-            ' SelectedIndex. Both sides must change together, or the department is misread.
-            cmbDepartamento.SelectedIndex = DT.Rows(0).Item(2)
+            ' The stored department id is selected by value, as Aceptar saves SelectedValue.
+            cmbDepartamento.SelectedValue = DT.Rows(0).Item(2)
 
         End If
         SplitContainer6.Panel2Collapsed = False
@@ -581,9 +586,10 @@ Public Class FRMAccesos
     End Sub
 
     Private Sub KrAceptarGrupo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KrAceptarGrupo.Click
-
+        ' The name box is marked required (CbEsRequerido): an empty name is refused with its message.
+        If txtNombreGrupo.validar() Then Exit Sub
         ' Single quotes in the name are doubled for the SQL literal, so a'b is written as 'a''b'.
-        NegFichas.EjecutarSQL("UPDATE CfgGrupo SET Nombre='" & Replace(txtNombreGrupo.Text, "'", "''") & "',    idTipDepartamento=" & cmbDepartamento.SelectedIndex & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", Global.NEGGeneral.General.tipoAcceso.VGDatos)
+        NegFichas.EjecutarSQL("UPDATE CfgGrupo SET Nombre='" & Replace(txtNombreGrupo.Text, "'", "''") & "',    idTipDepartamento=" & cmbDepartamento.SelectedValue & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", Global.NEGGeneral.General.tipoAcceso.VGDatos)
         CargarGrupos(cmbGruposAccesos)
         CargarGrupos(cmbGruposGestion)
         SplitContainer6.Panel2Collapsed = True

@@ -130,8 +130,8 @@ Public Class FRMGestionAvisosAgenda
                 .Columns("Agenda").ValueItems.Translate = True
 
                 ''Activa los dos Valores 0 y 1
-                .Columns("Agenda").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", (System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "\RECURSOS\IMG\SinPermiso.ico").ToString()))))
-                .Columns("Agenda").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", (System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "\RECURSOS\IMG\ConPermiso.ico").ToString()))))
+                .Columns("Agenda").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", (System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "/RECURSOS/IMG/SinPermiso.ico").ToString()))))
+                .Columns("Agenda").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", (System.Drawing.Image.FromFile((My.Application.Info.DirectoryPath.ToString() & "/RECURSOS/IMG/ConPermiso.ico").ToString()))))
                 .Columns("Agenda").ValueItems.CycleOnClick = True
 
                 .Splits(0).DisplayColumns("Nombre Pantalla").Width = 205
@@ -365,7 +365,8 @@ Public Class FRMGestionAvisosAgenda
         ' This relies on idCfgUsuario being the first column of CfgUsuario, since SELECT * is
         ' used.
         AgregarUsuariosCitaAgenda(CInt(TDBGUsuariosDisponibles.Columns(0).CellText(TDBGUsuariosDisponibles.Row)))
-
+        CargarUsuariosDisponibles()
+        CargarUsuariosIncluidos()
 
     End Sub
     Private Sub AgregarUsuariosCitaAgenda(ByVal idUsuario As Integer)

@@ -10,6 +10,7 @@ Public Class TextBoxEx
     Private _fondo, _letra As Color    ' set on the control; Empty is the default colour
     Private _backColorDisabled, _foreColorDisabled As Color
     Private _buscarEntidad As String = ""
+    Private _soloLecturaPrevio As Boolean
 
     Public Property CbFormat As tbFormats
     Public Property CbDecimals As Byte = 2
@@ -28,6 +29,8 @@ Public Class TextBoxEx
     End Property
 
     ' sololectura makes the box read-only; leaving sololectura for another kind makes it editable again.
+    ' OBLIGATORIO (a value the user must type) makes a read-only box editable until another kind is set
+    ' (015 and 016 switch their read-only name boxes to it for Nuevo / Modificar and back afterwards).
     Public Property CbTipoTexto As TipTexto
         Get
             Return _tipo
@@ -35,6 +38,11 @@ Public Class TextBoxEx
         Set(ByVal value As TipTexto)
             If value = TipTexto.sololectura Then
                 [ReadOnly] = True
+            ElseIf value = TipTexto.OBLIGATORIO AndAlso _tipo <> TipTexto.OBLIGATORIO Then
+                _soloLecturaPrevio = [ReadOnly]
+                [ReadOnly] = False
+            ElseIf _tipo = TipTexto.OBLIGATORIO Then
+                [ReadOnly] = _soloLecturaPrevio
             ElseIf _tipo = TipTexto.sololectura Then
                 [ReadOnly] = False
             End If

@@ -1,11 +1,13 @@
 ' Stand-in for Word.Application (ProgId "Word.Application"): it keeps the documents the program makes,
 ' the selection that types at bookmarks, and shows the active document's text in a window when made
-' visible. Closing that window writes the document to the file it was saved as, as saving in Word would.
+' visible, where the user may edit it. Guardar in its menu, or closing it, writes the document to the file it
+' was saved as, as saving in Word would; Quit closes it without saving.
 Namespace Microsoft.Office.Interop.Word
     <System.Runtime.InteropServices.ProgId("Word.Application")>
     Public Class Application
         Private ventana As Form
         Private caja As TextBox
+        Private refrescando, saliendo As Boolean
         Public ReadOnly Property Documents As Documents
         Public ReadOnly Property Selection As Selection
         Public Property WindowState As WdWindowState
@@ -37,9 +39,14 @@ Namespace Microsoft.Office.Interop.Word
             Set(ByVal value As Boolean)
                 If value AndAlso ventana Is Nothing Then
                     ventana = New Form With {.Text = "Word", .Width = 700, .Height = 600}
-                    caja = New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill, .Font = New Font("Courier New", 9)}
+                    caja = New TextBox With {.Multiline = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill, .Font = New Font("Courier New", 9)}
                     ventana.Controls.Add(caja)
-                    AddHandler ventana.FormClosed, Sub() If Activo IsNot Nothing Then Activo.Guardar()
+                    Dim menu As New MenuStrip
+                    menu.Items.Add("Guardar", Nothing, Sub() If Activo IsNot Nothing Then Activo.Guardar())
+                    menu.Items.Add("Cerrar", Nothing, Sub() ventana.Close())
+                    ventana.Controls.Add(menu)
+                    AddHandler ventana.FormClosed, Sub() If Activo IsNot Nothing AndAlso Not saliendo Then Activo.Guardar()
+                    AddHandler caja.TextChanged, Sub() If Activo IsNot Nothing AndAlso Not refrescando Then Activo.Editar(caja.Text)
                 End If
                 If ventana Is Nothing Then Return
                 Refrescar()
@@ -55,7 +62,24 @@ Namespace Microsoft.Office.Interop.Word
         Friend Sub Refrescar()
             If caja Is Nothing OrElse Activo Is Nothing Then Return
             ventana.Text = Activo.Nombre & " - Word"
+            refrescando = True
             caja.Text = Activo.Texto()
+            refrescando = False
+        End Sub
+
+        Friend Sub Cerrar(ByVal documento As Document)
+            If Activo IsNot documento Then Return
+            Activo = Nothing
+            If caja IsNot Nothing Then caja.Clear()
+        End Sub
+
+        ' Ends Word: its window closes and the open documents are left unsaved.
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing, Optional ByVal OriginalFormat As Object = Nothing,
+                        Optional ByVal RouteDocument As Object = Nothing)
+            If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) AndAlso Activo IsNot Nothing Then Activo.Guardar()
+            saliendo = True
+            If ventana IsNot Nothing Then ventana.Close()
+            Activo = Nothing
         End Sub
 
         ' Printing writes the active document out, to the file it was saved as.

@@ -9,6 +9,8 @@ Public Class Traductor
     Private toks As List(Of Token)
     Private enSet As Boolean, enInto As Boolean
     Private noComparar As Integer = -1                   ' the token after "alias =" in a select list
+    Private fuentes As List(Of String)         ' the column each aliased item of the first SELECT names ("" if none)
+    Private hayUnion As Boolean, enOrdenUnion As Boolean
     Public Nombres As List(Of String)          ' output names of the first top-level SELECT (Nothing for *)
     Public Asignaciones As List(Of String)     ' SELECT @v = ...: the variables, in order
     Public Destino As String, NombreDestino As String   ' SELECT ... INTO, CREATE VIEW: the new table or view
@@ -146,6 +148,12 @@ Public Class Traductor
                             sb.Add("VIEW") : enInto = arriba AndAlso toks(0).Es("CREATE")
                         Case "FROM", "WHERE"
                             sb.Add(t.Texto) : enSet = False
+                        Case "UNION", "EXCEPT", "INTERSECT"
+                            sb.Add(t.Texto) : hayUnion = hayUnion OrElse arriba
+                        Case "ORDER"
+                            ' ORDER BY of a UNION may name the column behind an alias of the first SELECT, as
+                            ' SQL Server allows; PostgreSQL takes only output names, so it becomes its position.
+                            sb.Add(t.Texto) : enOrdenUnion = arriba AndAlso hayUnion
                         Case "WITH"
                             If sig.EsSimbolo("(") AndAlso i + 2 < b AndAlso toks(i + 2).Es("NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "NOWAIT", "TABLOCK", "INDEX") Then
                                 i = Cierre(toks, i + 1)
@@ -192,9 +200,10 @@ Public Class Traductor
             If toks(fin).Tipo = "P"c AndAlso FinLista.Contains(toks(fin).Texto) Then Exit While
             fin += 1
         End While
-        Dim items As New List(Of String), lista As New List(Of String), asig As New List(Of String)
+        Dim items As New List(Of String), lista As New List(Of String), asig As New List(Of String), origen As New List(Of String)
         For Each r In Argumentos(k, fin)
             Dim p = r(0), q = r(1)
+            origen.Add("")
             If q = p Then
                 items.Add("") : lista.Add("")
             ElseIf q - p > 2 AndAlso toks(p).Tipo = "V"c AndAlso toks(p + 1).EsSimbolo("=") Then
@@ -204,6 +213,7 @@ Public Class Traductor
                 items.Add(Nivel(p + 2, q, False) & " AS " & Ident(toks(p).Texto, True)) : lista.Add(toks(p).Texto)
             ElseIf q - p > 2 AndAlso toks(q - 2).Es("AS") Then
                 items.Add(Nivel(p, q - 2, False) & " AS " & Ident(toks(q - 1).Texto, True)) : lista.Add(toks(q - 1).Texto)
+                If toks(q - 3).EsNombre AndAlso (q - p = 3 OrElse toks(q - 4).EsSimbolo(".")) Then origen(origen.Count - 1) = toks(q - 3).Texto
             ElseIf q - p >= 2 AndAlso AliasImplicito(toks(q - 1), toks(q - 2)) Then
                 items.Add(Nivel(p, q - 1, False) & " AS " & Ident(toks(q - 1).Texto, True)) : lista.Add(toks(q - 1).Texto)
             Else
@@ -220,6 +230,7 @@ Public Class Traductor
         sb.Add(String.Join(", ", items))
         If arriba AndAlso Nombres Is Nothing Then
             Nombres = lista
+            fuentes = origen
             If asig.Count > 0 Then Asignaciones = asig
         End If
         Return fin
@@ -233,6 +244,11 @@ Public Class Traductor
 
     ' A name chain (db.dbo.table.column, [x].[y]), or a function call.
     Private Function Nombre(i As Integer, b As Integer, sb As List(Of String)) As Integer
+        If enOrdenUnion AndAlso fuentes IsNot Nothing AndAlso Not (i + 1 < b AndAlso toks(i + 1).EsSimbolo(".")) AndAlso
+           Not Nombres.Any(Function(n) String.Equals(n, toks(i).Texto, StringComparison.OrdinalIgnoreCase)) Then
+            Dim pos = fuentes.FindIndex(Function(f) String.Equals(f, toks(i).Texto, StringComparison.OrdinalIgnoreCase))
+            If pos >= 0 Then sb.Add(CStr(pos + 1)) : Return i + 1
+        End If
         Dim partes As New List(Of Token) From {toks(i)}
         Dim k = i + 1
         While k + 1 < b AndAlso toks(k).EsSimbolo(".")
