@@ -304,9 +304,9 @@ Public Class FRMAccesos
 
     Private Sub cmbUsuariosGrupoAccesos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUsuariosGrupoAccesos.SelectedIndexChanged
         Try
-            Dim row As System.Data.DataRowView = CType(cmbUsuariosGrupoAccesos.SelectedItem, System.Data.DataRowView)
+            Dim row As System.Data.DataRowView = CType(cmbGruposAccesos.SelectedItem, System.Data.DataRowView)
 
-            If row IsNot Nothing Then IDUsuarioActualAccesos = CInt(row.Item(0).ToString)
+            IDGrupoActualAccesos = CInt(row.Item(0).ToString)
             TDBGPermisos.Splits(0).Caption = "Permisos para el Usuario : " & cmbUsuariosGrupoAccesos.Text
 
 
@@ -520,10 +520,11 @@ Public Class FRMAccesos
     End Sub
 
     ''' <summary>
-    ''' The group (group mode) or the user (user mode) whose rights the grid shows and changes.
+    ''' The group (group mode) or the user chosen in the user combo (user mode) whose rights the grid shows and
+    ''' changes.
     ''' </summary>
     Private Function IDActualAccesos() As Integer
-        Return If(TablaPrin = "CfgUsuario", IDUsuarioActualAccesos, IDGrupoActualAccesos)
+        Return If(TablaPrin = "CfgUsuario", CInt(cmbUsuariosGrupoAccesos.SelectedValue), IDGrupoActualAccesos)
     End Function
 
     Private Sub KrNuevoGrupo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KrNuevoGrupo.Click
