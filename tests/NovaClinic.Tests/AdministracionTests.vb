@@ -103,6 +103,7 @@ Public Class AdministracionTests
     Public Sub GrupoNuevoModificadoYEliminado()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("INSERT INTO TipDepartamento (idTipDepartamento, DesTipDepartamento) VALUES (1002, 'PRUEBA A2'), (1003, 'PRUEBA A2 BIS')")
         Using f As New PREAccesosUsuarios.FRMAccesos
             f.Show()
             Esperar()
