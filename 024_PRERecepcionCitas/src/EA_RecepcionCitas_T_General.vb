@@ -647,7 +647,7 @@ Public Class EA_RecepcionCitas_T_General
                         End If
                         Me.tieneConcepto(Me.GV.FocusedRowHandle, "Cantidad")
 
-                        If Me.GV.ActiveEditor.Text Is DBNull.Value Then
+                        If Me.GV.ActiveEditor.Text = "" Then
                             Exit Sub
                         End If
 
