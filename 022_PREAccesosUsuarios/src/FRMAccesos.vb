@@ -590,7 +590,7 @@ Public Class FRMAccesos
         ' The name box is marked required (CbEsRequerido): an empty name is refused with its message.
         If txtNombreGrupo.validar() Then Exit Sub
         ' Single quotes in the name are doubled for the SQL literal, so a'b is written as 'a''b'.
-        NegFichas.EjecutarSQL("UPDATE CfgGrupo SET Nombre='" & Replace(txtNombreGrupo.Text, "'", "''") & "',    idTipDepartamento=" & cmbDepartamento.SelectedValue & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", Global.NEGGeneral.General.tipoAcceso.VGDatos)
+        NegFichas.EjecutarSQL("UPDATE CfgGrupo SET Nombre='" & Replace(txtNombreGrupo.Text, "'", "''") & "',    idTipDepartamento=" & CInt(cmbDepartamento.SelectedValue) & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", Global.NEGGeneral.General.tipoAcceso.VGDatos)
         CargarGrupos(cmbGruposAccesos)
         CargarGrupos(cmbGruposGestion)
         SplitContainer6.Panel2Collapsed = True
