@@ -12,5 +12,5 @@ CREATE TABLE CliAnexo (
     idTipIva int NULL
 )
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipEstadoCliente, idTipAgrupacion, idTipDiaPago, idTipFormaPago, idCnPago, idTipIva) VALUES (1801, 1801, 1, 0, 1801, 1, 1801, 1801)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipEstadoCliente, idTipAgrupacion, idTipDiaPago, idTipFormaPago, idCnPago, idTipIva) VALUES (1801, 1801, 1, 0, 3, 1, 1801, 4)
 GO

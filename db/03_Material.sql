@@ -9,5 +9,5 @@ CREATE TABLE Material (
     GestionStock bit NOT NULL DEFAULT 0
 )
 GO
-INSERT INTO Material (idMaterial, Descripcion, Precio, idTipIva, GestionStock) VALUES (1801, N'Muletas', 30, 1801, 1), (1802, N'Collarín', 12.5, 1801, 1)
+INSERT INTO Material (idMaterial, Descripcion, Precio, idTipIva, GestionStock) VALUES (1801, N'Muletas', 30, 4, 1), (1802, N'Collarín', 12.5, 4, 1)
 GO

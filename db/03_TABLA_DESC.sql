@@ -1,12 +1,13 @@
--- dbo.TABLA_DESC: el nombre visible de una tabla (su MS_Description), o el nombre de la tabla si no tiene.
+-- Nombre que ve el usuario de una tabla principal (026 lo pone en sus mensajes de contadores): el de su entrada
+-- de menú op<Tabla>_T_General, o el propio nombre si no la tiene.
 USE NC_POLICLINICAS_CD
 GO
-CREATE FUNCTION TABLA_DESC (@tabla nvarchar(128))
-RETURNS nvarchar(255)
+CREATE FUNCTION TABLA_DESC (@tabla nvarchar(150))
+RETURNS nvarchar(150)
 AS
 BEGIN
-    DECLARE @descripcion nvarchar(255)
-    SELECT @descripcion = CAST(value AS nvarchar(255)) FROM fn_listextendedproperty(N'MS_Description', N'SCHEMA', N'dbo', N'TABLE', @tabla, NULL, NULL)
-    RETURN ISNULL(@descripcion, @tabla)
+    DECLARE @des nvarchar(150)
+    SELECT @des = NombreExterno FROM CfgCampo WHERE NombreInterno = 'op' + @tabla + '_T_General'
+    RETURN ISNULL(@des, @tabla)
 END
 GO

@@ -460,14 +460,6 @@ CREATE TABLE CnPPeriodo (
     Porcentaje float NULL
 )
 GO
-EXEC sp_addextendedproperty N'MS_Description', N'Albaranes de venta', N'SCHEMA', N'dbo', N'TABLE', N'AlVenta'
-GO
-EXEC sp_addextendedproperty N'MS_Description', N'Facturas de venta', N'SCHEMA', N'dbo', N'TABLE', N'FaVenta'
-GO
-EXEC sp_addextendedproperty N'MS_Description', N'Pedidos de compra', N'SCHEMA', N'dbo', N'TABLE', N'PedCompra'
-GO
-EXEC sp_addextendedproperty N'MS_Description', N'Albaranes de compra', N'SCHEMA', N'dbo', N'TABLE', N'AlCompraCab'
-GO
 -- Contadores de la serie general: el documento nuevo toma el contador del destino (CfgContCampo.idCfgCampo =
 -- idCfgCampoDest: 2601 albaranes de venta, 2602 facturas de venta, 2603 albaranes de compra) del mismo tipo
 -- que el contador del documento de origen.
@@ -490,7 +482,7 @@ GO
 -- stock en el almacén general, una factura de compra, la condición de pago a 30 y 60 días (50 % cada una).
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, Periodo, idTipPeriodo, Porcentaje) VALUES (1801, 1801, 30, 1, 50), (1802, 1801, 60, 1, 50)
 GO
-INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipAgrupacion, idTipDiaPago, idCnPago, idTipFormaPago, idTipIva) VALUES (1801, 1801, 0, 1802, 1801, 1, 1801)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipAgrupacion, idTipDiaPago, idCnPago, idTipFormaPago, idTipIva) VALUES (1801, 1801, 0, 5, 1801, 1, 4)
 GO
 INSERT INTO ProBanco (idProBanco, idProveedor, idTipBanco, Predeterminado) VALUES (1801, 1801, 1801, 1)
 GO
@@ -501,21 +493,21 @@ GO
 INSERT INTO PedVenta (idPedVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago, idTipEstadoPedVenta,
     SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur,
     Total, idCfgContador, DescProPagoPor, DescProPagoEur, idCliBanco)
-VALUES (1801, N'PV000001', '01/12/2026', 1801, N'Clínica Norte', N'Clínica Norte S.L.', 1801, 1, 0, 110, 0, 0, 110, 1801, 23.1, 0, 0, 0, 0, 133.1, 1801, 0, 0, 1801)
+VALUES (1801, N'PV000001', '01/12/2026', 1801, N'Clínica Norte', N'Clínica Norte S.L.', 1801, 1, 0, 110, 0, 0, 110, 4, 23.1, 0, 0, 0, 0, 133.1, 1801, 0, 0, 1801)
 GO
 INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, idTipEstadoPedVentaLinea,
     SubTotal, DescPor, DescEur, idTipIva, IVAEuros, Total, idAlmacen, CantServida, CantPteServir, CantPedida, CantPtePedir) VALUES
-(1801, 1801, 1, 1802, 0, N'Collarín', 4, 12.5, 0, 50, 0, 0, 1801, 10.5, 50, 1, 0, 4, 0, 4),
-(1802, 1801, 2, 1802, 0, N'Collarín talla L', 4, 15, 0, 60, 0, 0, 1801, 12.6, 60, 1, 0, 4, 0, 4)
+(1801, 1801, 1, 1802, 0, N'Collarín', 4, 12.5, 0, 50, 0, 0, 4, 10.5, 50, 1, 0, 4, 0, 4),
+(1802, 1801, 2, 1802, 0, N'Collarín talla L', 4, 15, 0, 60, 0, 0, 4, 12.6, 60, 1, 0, 4, 0, 4)
 GO
 INSERT INTO Prestamo (idPrestamo, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur,
     BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, idCliBanco)
-VALUES (1801, N'PR000001', '02/12/2026', 1801, N'Clínica Norte', N'Clínica Norte S.L.', 1801, 1, 90, 0, 0, 90, 1801, 18.9, 0, 0, 0, 0, 108.9, 1805, 0, 0, 1801)
+VALUES (1801, N'PR000001', '02/12/2026', 1801, N'Clínica Norte', N'Clínica Norte S.L.', 1801, 1, 90, 0, 0, 90, 4, 18.9, 0, 0, 0, 0, 108.9, 1805, 0, 0, 1801)
 GO
 INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IVAEuros, Total,
-    idAlmacen, CantServida, CantPteServir) VALUES (1801, 1801, 1, 1801, N'Muletas', 3, 30, 90, 0, 0, 1801, 18.9, 90, 1, 0, 3)
+    idAlmacen, CantServida, CantPteServir) VALUES (1801, 1801, 1, 1801, N'Muletas', 3, 30, 90, 0, 0, 4, 18.9, 90, 1, 0, 3)
 GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur,
     BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, idTipDiaPago)
-VALUES (1801, N'FC-0042', '03/12/2026', 1801, N'Suministros Sur', N'Suministros Sur S.A.', 1801, 1, 100, 0, 0, 100, 1801, 21, 0, 0, 0, 0, 121, NULL, 0, 0, 1802)
+VALUES (1801, N'FC-0042', '03/12/2026', 1801, N'Suministros Sur', N'Suministros Sur S.A.', 1801, 1, 100, 0, 0, 100, 4, 21, 0, 0, 0, 0, 121, NULL, 0, 0, 5)
 GO
