@@ -415,7 +415,8 @@ CREATE TABLE ProAnexo (
     idTipDiaPago int NULL,
     idCnPago int NULL,
     idTipFormaPago int NULL,
-    idTipIva int NULL
+    idTipIva int NULL,
+    Descuento float NULL
 )
 GO
 CREATE TABLE ProBanco (
@@ -423,6 +424,15 @@ CREATE TABLE ProBanco (
     idProveedor int NOT NULL,
     idTipBanco int NULL,
     Predeterminado bit NOT NULL DEFAULT 0
+)
+GO
+-- Precio y descuento de cada material en cada proveedor (Financiero.PrecioProveedor).
+CREATE TABLE RlMatPro (
+    idRlMatPro int NOT NULL PRIMARY KEY,
+    idMaterial int NOT NULL,
+    idProveedor int NOT NULL,
+    Precio float NULL,
+    Descuento float NULL
 )
 GO
 CREATE TABLE TipDomicilioCliente (
@@ -482,11 +492,13 @@ GO
 -- stock en el almacén general, una factura de compra, la condición de pago a 30 y 60 días (50 % cada una).
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, Periodo, idTipPeriodo, Porcentaje) VALUES (1801, 1801, 30, 1, 50), (1802, 1801, 60, 1, 50)
 GO
-INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipAgrupacion, idTipDiaPago, idCnPago, idTipFormaPago, idTipIva) VALUES (1801, 1801, 0, 5, 1801, 1, 4)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipAgrupacion, idTipDiaPago, idCnPago, idTipFormaPago, idTipIva, Descuento) VALUES (1801, 1801, 0, 5, 1801, 1, 4, 0)
+GO
+INSERT INTO RlMatPro (idRlMatPro, idMaterial, idProveedor, Precio, Descuento) VALUES (1801, 1802, 1801, 8, 0)
 GO
 INSERT INTO ProBanco (idProBanco, idProveedor, idTipBanco, Predeterminado) VALUES (1801, 1801, 1801, 1)
 GO
-INSERT INTO CliDomicilio (IDCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, CP, idTipProvincia, Predeterminado) VALUES (1801, 1801, 4, N'Calle Mayor 1', N'Valencia', N'46001', NULL, 1)
+INSERT INTO CliDomicilio (IDCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, CP, idTipProvincia, Predeterminado) VALUES (1801, 1801, 4, N'Calle Mayor 1', N'Valencia', N'46001', 3, 1)
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, Stock, Predeterminado, StockNegativo) VALUES (1801, 1801, 1, 10, 1, 0), (1802, 1802, 1, 20, 1, 0)
 GO

@@ -80,8 +80,8 @@ Public Class General
             If dtUtils.Rows.Count > 0 Then
                 For i = 0 To dtUtils.Rows.Count - 1
                     ' An invoice line with no delivery note line yields a null idAlVenta from the
-                    ' LEFT OUTER JOIN. The cast then throws, the Catch below shows the message,
-                    ' and the remaining delivery notes are not processed.
+                    ' LEFT OUTER JOIN: it has no delivery note to change.
+                    If IsDBNull(dtUtils.Rows(i)("idAlVenta")) Then Continue For
                     idalventa = CType(dtUtils.Rows(i)("idAlVenta"), Integer)
                     dtfaventalin = New DataTable
                     ' Counts the distinct invoices that draw on this delivery note. The invoice
@@ -218,8 +218,8 @@ Public Class General
                                    "GROUP BY PedVentaLinea.idPedVenta, AlVentaLin.idAlVenta ", NEGGeneral.General.tipoAcceso.Normal)
             If dtUtils.Rows.Count > 0 Then
                 For i = 0 To dtUtils.Rows.Count - 1
-                    ' A delivery note line without an order line gives a null idPedVenta here. The
-                    ' cast throws and the Catch ends the loop.
+                    ' A delivery note line without an order line (a loan) gives a null idPedVenta here.
+                    If IsDBNull(dtUtils.Rows(i)("idPedVenta")) Then Continue For
                     idpedventa = CType(dtUtils.Rows(i)("idPedVenta"), Integer)
                     dtalventalin = New DataTable
 
@@ -280,14 +280,13 @@ Public Class General
         Dim j As Integer
         Try
             dtallin = New DataTable
-            ' The LEFT OUTER JOIN keeps delivery note lines that have no order line. Their null
-            ' order quantities make the cast throw, and the Catch then ends the loop for the
-            ' remaining lines.
+            ' The LEFT OUTER JOIN keeps delivery note lines that have no order line; they are skipped.
             dtallin = ngFicha.EjecutarSelect("SELECT AlVentaLin.idAlVentaLin, AlVentaLin.Cantidad, PedVentaLinea.idPedVentaLinea, PedVentaLinea.CantPteServir, PedVentaLinea.CantServida " & _
                                              "FROM AlVentaLin LEFT OUTER JOIN PedVentaLinea ON AlVentaLin.idPedVentaLinea = PedVentaLinea.idPedVentaLinea " & _
                                              "WHERE AlVentaLin.idAlVenta =" & pidTabla, NEGGeneral.General.tipoAcceso.Normal)
             If dtallin.Rows.Count > 0 Then
                 For j = 0 To dtallin.Rows.Count - 1
+                    If IsDBNull(dtallin.Rows(j)("idPedVentaLinea")) Then Continue For
                     cantidad = CType(dtallin.Rows(j)("Cantidad"), Double)
                     cantPteServir = CType(dtallin.Rows(j)("CantPteServir"), Double)
                     cantServida = CType(dtallin.Rows(j)("CantServida"), Double)
@@ -298,7 +297,7 @@ Public Class General
                     pteservir = cantPteServir + cantidad
                     servida = cantServida - cantidad
 
-                    ngFicha.EjecutarSQL("UPDATE PedVentaLinea SET CantPteServir=" & pteservir & ", CantServida=" & servida _
+                    ngFicha.EjecutarSQL("UPDATE PedVentaLinea SET CantPteServir=" & ngFicha.FormatoSql(pteservir) & ", CantServida=" & ngFicha.FormatoSql(servida) _
                                         & " WHERE idPedVentaLinea=" & dtallin.Rows(j)("idPedVentaLinea"), NEGGeneral.General.tipoAcceso.Normal)
                 Next
             End If

@@ -197,14 +197,14 @@ Public Class FinancieroEA
         Try
             ' Only EvaluateException is caught by the outer handler. An empty dtPresupuesto, a
             ' DBNull value or a missing TipIva row propagates to the caller.
-            idTipIva = dtPresupuesto.Rows(0)("idTipIva")
+            idTipIva = dtPresupuesto.Rows(fila)("idTipIva")
             ' DescEur first holds the header discount percentage and is passed in that role. It is
             ' then overwritten with the euro amount that CalcularCabeceraFinanciero returns.
-            DescEur = dtPresupuesto.Rows(0)("DescPor")
-            REPor = dtPresupuesto.Rows(0)("RecargEquivPor")
-            RFPor = dtPresupuesto.Rows(0)("RecargFinanPor")
-            PorDescPPago = dtPresupuesto.Rows(0)("DescProPagoPor")
-            TotalCab = dtPresupuesto.Rows(0)("Total")
+            DescEur = dtPresupuesto.Rows(fila)("DescPor")
+            REPor = dtPresupuesto.Rows(fila)("RecargEquivPor")
+            RFPor = dtPresupuesto.Rows(fila)("RecargFinanPor")
+            PorDescPPago = dtPresupuesto.Rows(fila)("DescProPagoPor")
+            TotalCab = dtPresupuesto.Rows(fila)("Total")
 
             dtcalculo = New DataTable
 
@@ -252,7 +252,7 @@ Public Class FinancieroEA
     End Sub
     ''' <summary>
     ''' Same header recalculation, but the tax, surcharge and discount values come from the
-    ''' parameters instead of from row 0 of the table.
+    ''' parameters instead of from the given row of the table.
     ''' </summary>
     Protected Sub RecalcularTotal(ByVal pidCabCalcular As Integer, ByVal dtPresupuesto As DataTable, ByVal fila As Integer, _
                                   ByVal pidTipIva As Double, ByVal pRecargFinanPor As Double, ByVal pRecargEquivPor As Double, ByVal pDescProPagoPor As Double, ByVal pDescProveedorPor As Double)
@@ -371,7 +371,7 @@ Public Class FinancieroEA
         Try
             'llamo a la funcion que obtiene el numero del contador
             Contador = NegFichas.Contador(pidCfgContador, p_tablaCabDest)
-            Select Case idCfgContador
+            Select Case pidCfgContador
                 Case -1
                     MessageBox.Show("La tabla " & tablaDest & " no tiene ningún contador del tipo " & NegFichas.ContadorTipoDescripcion(pidCfgContador, True) & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return "ERROR"

@@ -165,7 +165,7 @@ Public Class Pagos
                                  " Nombre," & _
                                  " RazonSocial," & _
                                  " " & idProBanco & ", " & _
-                                 "' " & Replace(strBanco, "'", "''") & "', " & _
+                                 "'" & Replace(strBanco, "'", "''") & "', " & _
                                  " " & idProBanCfg & ", " & _
                                   " 0, " & _
                                   " " & Replace(dblImporte.ToString, ",", ".") & ", " & _

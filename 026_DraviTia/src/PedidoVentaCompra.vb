@@ -181,8 +181,8 @@ Public Class PedidoVentaCompra
                         " ) " & _
                         "   SELECT  " & idCabeceraNuevo & ", '" & nombreContador & "', '" & fechaPedido.ToShortDateString & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " & _
                                " SubTotal, " & Me.NegFichas.FormatoSql(desCuentoPro.ToString("#,##0.00")) & ", 0, " & _
-                               " BaseImponible,  " & dtIvaProveedor.Rows(0)(0).ToString & ", " & dtIvaProveedor.Rows(0)(1).ToString & ",  " & _
-                               " " & dtIvaProveedor.Rows(0)(2).ToString & ", RecargEquivEur, RecargFinanPor,  " & _
+                               " BaseImponible,  " & dtIvaProveedor.Rows(0)(0).ToString & ", " & Me.NegFichas.FormatoSql(dtIvaProveedor.Rows(0)(1).ToString) & ",  " & _
+                               " " & Me.NegFichas.FormatoSql(dtIvaProveedor.Rows(0)(2).ToString) & ", RecargEquivEur, RecargFinanPor,  " & _
                                " RecargFinanEur, Total," & idCfgContadorPedCompra & _
                                "  FROM " & ptablaCabOri & "  WHERE id" & ptablaCabOri & "= " & pidCabOri & " "
                 Me.NegFichas.EjecutarSQL(sql, NEGGeneral.General.tipoAcceso.Normal)

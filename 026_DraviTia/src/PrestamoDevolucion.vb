@@ -36,7 +36,7 @@ Public Class PrestamoDevolucion : Inherits DraviTia.FinancieroEA
                 ' The returned quantity is subtracted from the stored value, e.g. 10 pending minus
                 ' 4 returned leaves 6.
                 Me.cadenaSQL = " UPDATE PRSLINEA " & _
-                               " SET CantPteServir= ( CantPteServir - " & cantDevuelto & " )  " & _
+                               " SET CantPteServir= ( CantPteServir - " & NegFichas.FormatoSql(cantDevuelto) & " )  " & _
                                " WHERE idPrsLinea= " & idLinea & " "
                 NegFichas.EjecutarSQL(Me.cadenaSQL, General.tipoAcceso.Escritura)
                 negocioAlmacen.ActualizarStock(idMaterial, CStr(fila("DesLinea")), idAlmacen, cantDevuelto)

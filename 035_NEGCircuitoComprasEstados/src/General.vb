@@ -321,7 +321,7 @@ Public Class General
                     nuevoCantidadServida = cantidadServida - cantidadAlCompraLin
 
                     ngFicha.EjecutarSQL("UPDATE pedcompralinea " & _
-                                        "SET CantPteServir=" & nuevoCantidadPendiente & ", CantServida=" & nuevoCantidadServida & " " & _
+                                        "SET CantPteServir=" & ngFicha.FormatoSql(nuevoCantidadPendiente) & ", CantServida=" & ngFicha.FormatoSql(nuevoCantidadServida) & " " & _
                                         "WHERE pedcompralinea.idpedcompralinea=" & tabla.Rows(i).Item("idpedcompralinea"), NEGGeneral.General.tipoAcceso.clsAccesoDB)
                 Next
             End If
