@@ -203,7 +203,7 @@ Public Class Compras
             ' The last row closes the document that is still open, because no later row will
             ' trigger the header-change branch.
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
+                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila)
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
             End If
 

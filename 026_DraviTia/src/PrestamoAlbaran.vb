@@ -199,7 +199,7 @@ Public Class PrestamoAlbaran
                 InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
             End If
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0) ' Para actualizar los totales de Factura
+                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila) ' Para actualizar los totales de Factura
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
             End If
 

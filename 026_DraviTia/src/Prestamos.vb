@@ -225,7 +225,7 @@ Public Class Prestamos
                 End If
             End If
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
+                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila)
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
             End If
 

@@ -168,7 +168,7 @@ Public Class Ventas
                 InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
             End If
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-                RecalcularTotal(Me.idCabeceraNuevo, pdtFilasSeleccionadas, 0)
+                RecalcularTotal(Me.idCabeceraNuevo, pdtFilasSeleccionadas, pnFila)
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, Me.idCabOri, tablaLinDest)
             End If
         Catch ex As Exception
