@@ -498,7 +498,7 @@ INSERT INTO RlMatPro (idRlMatPro, idMaterial, idProveedor, Precio, Descuento) VA
 GO
 INSERT INTO ProBanco (idProBanco, idProveedor, idTipBanco, Predeterminado) VALUES (1801, 1801, 1801, 1)
 GO
-INSERT INTO CliDomicilio (IDCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, CP, idTipProvincia, Predeterminado) VALUES (1801, 1801, 4, N'Calle Mayor 1', N'Valencia', N'46001', 3, 1)
+INSERT INTO CliDomicilio (IDCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, CP, idTipProvincia, Predeterminado) VALUES (1801, 1801, 4, N'Calle Mayor 1', N'Valencia', N'46001', 46, 1)
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, Stock, Predeterminado, StockNegativo) VALUES (1801, 1801, 1, 10, 1, 0), (1802, 1802, 1, 20, 1, 0)
 GO
