@@ -1,5 +1,5 @@
--- Departamentos (combos tipdepartamento: id/des; CfgGrupo y PerAnexo los usan; 1 = fisioterapia, los
--- fisioterapeutas de 038). Fila 0 en blanco.
+-- Departamentos (combos tipdepartamento: id/des; CfgGrupo (022 grupos de usuarios), PerAnexo y las etiquetas de
+-- pacientes los usan; 1 = fisioterapia, los fisioterapeutas de 038). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipDepartamento (
