@@ -15,3 +15,5 @@ CREATE TABLE EmpBanco (
     idTipBanco int NULL
 )
 GO
+INSERT INTO EmpBanco (idEmpBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado, idTipBanco) VALUES (1801, N'2100', N'0002', N'00', N'0000000002', 1, 1801)
+GO

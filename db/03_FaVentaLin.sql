@@ -1,5 +1,6 @@
 -- Líneas de las facturas de venta: columnas 0..14 en el orden de usp_FaVentaLin_Insert y de los txtfaventalin_0..14
--- de 042; idAlVentaLin (albarán de origen) lo lee 013.
+-- de 042; idAlVentaLin (albarán de origen) lo lee 013;
+-- el material, la tarifa y el almacén los copia 026 del albarán.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE FaVentaLin (
@@ -18,6 +19,11 @@ CREATE TABLE FaVentaLin (
     Total float NULL,
     Observaciones nvarchar(4000) NULL,
     idTipEstadoFaVentaLin int NULL,
-    idAlVentaLin int NULL
+    idAlVentaLin int NULL,
+    idMaterial int NULL,
+    NombreTarifa nvarchar(100) NULL,
+    SeguimientoPrecio nvarchar(100) NULL,
+    idAlmacen int NULL,
+    idTipEstadoStock int NULL
 )
 GO

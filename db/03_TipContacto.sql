@@ -1,4 +1,4 @@
--- Formas de contacto (combos tipcontacto: id/des: teléfono, móvil, correo). Fila 0 en blanco.
+-- Formas de contacto (combos tipcontacto: id/des). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipContacto (
@@ -7,7 +7,8 @@ CREATE TABLE TipContacto (
 )
 GO
 INSERT INTO TipContacto (idTipContacto, DesTipContacto) VALUES
-(0, N''), (1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax')
+(0, N''), (1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax'), (1601, N'Teléfono'), (1602, N'Móvil'), (1603, N'Fax'),
+(1604, N'Email'), (1605, N'Web')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de contacto', N'SCHEMA', N'dbo', N'TABLE', N'TipContacto'
 GO

@@ -8,8 +8,7 @@ CREATE TABLE TipDomicilio (
 )
 GO
 INSERT INTO TipDomicilio (idTipDomicilio, DesTipDomicilio) VALUES
-(0, N''), (1, N'Habitual'), (2, N'Segunda residencia'), (3, N'Facturación entidad'), (4, N'Facturación'), (5, N'Envío'),
-(6, N'Trabajo')
+(0, N''), (1, N'Particular'), (2, N'Trabajo'), (3, N'Facturación entidad'), (4, N'Facturación'), (5, N'Envío')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de domicilio', N'SCHEMA', N'dbo', N'TABLE', N'TipDomicilio'
 GO
