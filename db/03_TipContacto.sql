@@ -7,8 +7,7 @@ CREATE TABLE TipContacto (
 )
 GO
 INSERT INTO TipContacto (idTipContacto, DesTipContacto) VALUES
-(0, N''), (1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax'), (1601, N'Teléfono'), (1602, N'Móvil'), (1603, N'Fax'),
-(1604, N'Email'), (1605, N'Web')
+(0, N''), (1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de contacto', N'SCHEMA', N'dbo', N'TABLE', N'TipContacto'
 GO
