@@ -1,5 +1,5 @@
--- Facturas de venta: columnas 0..34 en el orden de usp_FaVenta_Insert y de los text_0..34 de 042; RazonSocial y
--- Nombre del destinatario los lee 026 (cobros).
+-- Facturas de venta: columnas 0..34 en el orden de usp_FaVenta_Insert y de los text_0..34 de 042; RazonSocial,
+-- Nombre, el cliente, su domicilio y su banco los escribe y lee 026 (facturas desde albaranes, cobros).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE FaVenta (
@@ -39,6 +39,9 @@ CREATE TABLE FaVenta (
     idPaciente int NULL,
     PacientePrivado bit NOT NULL DEFAULT 0,
     RazonSocial nvarchar(200) NULL,
-    Nombre nvarchar(200) NULL
+    Nombre nvarchar(200) NULL,
+    idCliente int NULL,
+    IDCliDomicilio int NULL,
+    idCliBanco int NULL
 )
 GO

@@ -1,4 +1,5 @@
--- Intervalos de agenda que ocupa cada tipo de cita para cada profesional (pestaña percfgagecita de 052; 037).
+-- Intervalos que ocupa cada tipo de cita de un médico (pestaña percfgagecita de 052; la agenda médica, 036/037,
+-- lee NumIntervalosOcupar).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PerCfgAgeCita (

@@ -1,17 +1,17 @@
--- Horario de agenda de cada profesional por día de la semana (idTipDia = DayOfWeek, 0 domingo): mañana y tarde
--- con su intervalo en minutos; horas como texto HH:mm (pestaña perhorario de 052, agenda médica 037).
+-- Horario del personal por día de la semana (pestaña perhorario de 052, columnas en el orden de sus Tag; la
+-- agenda médica, 036/037, lee los intervalos y las horas de mañana y tarde, 'HH:mm').
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PerHorario (
     idPerHorario int NOT NULL PRIMARY KEY,
     idPersonal int NULL,
     idTipDia int NULL,
+    MaIntervalo int NULL,
     HoraMaInicio nvarchar(5) NULL,
     HoraMaFin nvarchar(5) NULL,
-    MaIntervalo int NULL,
+    TaIntervalo int NULL,
     HoraTaInicio nvarchar(5) NULL,
     HoraTaFin nvarchar(5) NULL,
-    TaIntervalo int NULL,
-    Observaciones nvarchar(255) NULL
+    IntervalosLibres int NULL
 )
 GO

@@ -1,4 +1,5 @@
--- Ausencias del profesional (pestaña perincidencia de 052; el calendario de la agenda 037 marca NumDias desde FecInicio).
+-- Incidencias del personal (bajas, vacaciones: pestaña perincidencia de 052, columnas en el orden de sus Tag;
+-- la agenda médica, 037, lee FecInicio, FecFin y NumDias).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PerIncidencia (
@@ -7,6 +8,8 @@ CREATE TABLE PerIncidencia (
     FecInicio datetime NULL,
     FecFin datetime NULL,
     NumDias int NULL,
-    Descripcion nvarchar(255) NULL
+    idTipIncidencia int NULL,
+    idTipEstadoIncidencia int NULL,
+    Observaciones nvarchar(500) NULL
 )
 GO

@@ -1,5 +1,5 @@
--- Leyendas de agenda de cada profesional (005 PerLeyenda, 037): nombre, colores ARGB de fondo y letra por tipo de
--- cita; el orden de las columnas es el del INSERT sin lista de 005.
+-- Leyendas de la agenda de cada persona (005 PerLeyenda: id, persona, nombre, colores de fondo y de letra como
+-- ARGB, tipo de cita; 037 las lista; 052 muestra la pestaña perleyenda como ventana interna).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PerLeyenda (

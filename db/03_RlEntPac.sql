@@ -1,5 +1,4 @@
--- Entidades facturables de cada paciente (RlEntPac): una activa (Activo=1) con su tarjeta; la cita (036/037) la
--- busca, cambia y guarda la tarjeta; pestañas rlentpac de pacientes (051) y entidades (040). Filas 1200..1299.
+-- Relación entidad facturable - paciente (038 inserta con VALUES en este orden; 036/037/042 leen Tarjeta y Activo; las fichas de paciente y de entidad la editan en su pestaña rlentpac)
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE RlEntPac (
@@ -7,7 +6,8 @@ CREATE TABLE RlEntPac (
     idEntFacturable int NULL,
     idPaciente int NULL,
     FecInicio datetime NULL,
-    Activo bit NOT NULL DEFAULT 0,
-    Tarjeta nvarchar(50) NULL
+    FecFin datetime NULL,
+    Tarjeta nvarchar(50) NULL,
+    Activo bit NOT NULL DEFAULT 1
 )
 GO

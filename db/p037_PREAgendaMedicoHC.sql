@@ -118,11 +118,13 @@ INSERT INTO PerHorario (idPerHorario, idPersonal, idTipDia, HoraMaInicio, HoraMa
 (1214, 1200, 4, N'10:00', N'12:00', 20, NULL, NULL, 0), (1215, 1200, 5, N'10:00', N'12:00', 20, NULL, NULL, 0),
 (1216, 1200, 6, N'10:00', N'12:00', 20, NULL, NULL, 0)
 GO
-INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1200, 1, 2, 2), (1201, 1200, 2, 2)
+INSERT INTO TipAgeCita (idTipAgeCita, DesTipAgeCita, FirmaDigital) VALUES (1200, N'Consentimiento firmado', 1)
+GO
+INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1200, 1, 11, 2), (1201, 1200, 11, 2)
 GO
 INSERT INTO PerLeyenda (idPerLeyenda, idPersonal, NomLeyenda, ColorFondo, ColorLetra, idTipCita) VALUES
 (1200, 1, N'Libre', -7278960, -16777216, 0), (1201, 1, N'Consulta', -7876870, -16777216, 1),
-(1202, 1, N'Revisión', -23296, -16777216, 2), (1203, 1, N'Consentimiento', -2252579, -16777216, 3)
+(1202, 1, N'Revisión', -23296, -16777216, 11), (1203, 1, N'Consentimiento', -2252579, -16777216, 1200)
 GO
 INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES
 (1200, N'ANA', N'MARTÍN', N'LÓPEZ'), (1201, N'JUAN', N'PÉREZ', N'SANZ'), (1202, N'MARÍA', N'GARCÍA', N'VIDAL')
