@@ -120,6 +120,27 @@ Public Class AccionesTests
         End Using
     End Sub
 
+    ' M6: una cita marcada sin concepto facturable no se recepciona y el aviso la nombra; las demás, sí.
+    <Fact>
+    Public Sub NoRecepcionaLaCitaSinConcepto()
+        Preparar()
+        Using mdi = NuevoMdi()
+            Dim f = Abrir(Of PRERecepcionCitas.EA_RecepcionCitas_T_General)(mdi, 112)
+            CType(Entorno.Campo(f, "dtFecInicio"), DateTimePicker).Value = Dia
+            CType(Entorno.Campo(f, "dtFecFin"), DateTimePicker).Value = Dia
+            Entorno.Pulsar(f, "btnBuscar")
+            Marcar(f, 0)
+            Marcar(f, 2)
+            Ejecutar(f)
+            Assert.Equal({"1301|True", "1302|False", "1303|False"},
+                         Leer("SELECT idAgeCita, Recepcionada FROM AgeCita WHERE idAgeCita BETWEEN 1301 AND 1303 ORDER BY idAgeCita").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & r(1).ToString))
+            Assert.Single(Entorno.Mensajes)
+            Assert.StartsWith("Citas no recepcionadas: Las siguientes citas no se han podido recepcionar", Entorno.Mensajes(0))
+            Assert.Contains("- Luis Pardo Sanz, día 10/11/2026", Entorno.Mensajes(0))
+            Assert.DoesNotContain("Ana Ruiz Gil", Entorno.Mensajes(0))
+        End Using
+    End Sub
+
     ' M7: las citas de un paciente elegido en la búsqueda y, sin paciente, las de todos; los dos informes en el visor.
     <Fact>
     Public Sub HistoricoDeUnPacienteYDeTodosConSusInformes()
@@ -228,5 +249,28 @@ Public Class AccionesTests
             Assert.Equal(0, Leer("SELECT * FROM FaVenta WHERE idFaVenta = 1301").Rows.Count)
         End Using
         Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Eliminar lineas de factura:")))
+    End Sub
+
+    ' B5 con el IVA por línea (la cabecera sin IVA, como la deja 041): la cabecera se rehace con el IVA de las líneas que quedan.
+    <Fact>
+    Public Sub RecalculaLaFacturaConElIvaPorLinea()
+        Preparar()
+        For Each orden In {"INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idEntFacturable, idTipIva, SubTotal, DescPor, BaseImponible, IvaEuros, Total, idPaciente) VALUES (1303, 'F-1303', '15/11/2026', 1302, 0, 55, 0, 50, 0, 55, -1)",
+                           "INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, IVAEuros, Total) VALUES " &
+                           "(1307, 1303, 1, 1301, 'Sesión A', 1, 25, 25, 2.5, 27.5), (1308, 1303, 2, 1301, 'Sesión B', 1, 25, 25, 2.5, 27.5)"}
+            Datos.EjecutarSQL(orden)
+        Next
+        Entorno.Responder(DialogResult.Yes)
+        Using mdi = NuevoMdi()
+            Dim f = Abrir(Of PREEAEliminarFacturas.EA_EliminarFacturas_T_General)(mdi, 413)
+            ElegirEnBusqueda(1302)
+            Entorno.Pulsar(f, "btnBuscarEntidad")
+            Entorno.Pulsar(f, "btnBuscar")
+            Assert.Equal({"Sesión A", "Sesión B"}, Filas(f, "Concepto"))
+            Marcar(f, 0)
+            Ejecutar(f)
+        End Using
+        Dim cabecera = Leer("SELECT SubTotal, BaseImponible, IvaEuros, Total FROM FaVenta WHERE idFaVenta = 1303").Rows(0)
+        Assert.Equal({25.0, 25.0, 0.0, 27.5}, cabecera.ItemArray.Select(Function(v) CDbl(v)))
     End Sub
 End Class
