@@ -82,9 +82,9 @@ Partial Public Class Empresa_F_General
             CuentaResu = (CuentaResu * 10) + suma
 
             If txtempbanco_2.Text = "" Then
-                txtempbanco_2.Text = Left(banco, 4)
+                txtempbanco_2.Text = Strings.Left(banco, 4)
             End If
-            txtempbanco_3.Text = Right(banco, 4)
+            txtempbanco_3.Text = Strings.Right(banco, 4)
             txtempbanco_4.Text = numerocuenta
             txtempbanco_5.Text = sucursal
             ' validarCuenta changes only when this comparison runs. If an exception is thrown
@@ -156,8 +156,6 @@ Partial Public Class Empresa_F_General
                         ' Single quotes in the text are doubled so the values stay inside their
                         ' SQL literals. Predeterminado is always written as 1.
                         NGFichas.EjecutarSQL("INSERT INTO  EmpDireccion (           idEmpdireccion,            idEmpresa,            Direccion,            Poblacion,            cp,            idTipProvincia,            Predeterminado,            ApdoCorreos,            idTipDomicilio)                VALUES ( " & iddireccion.ToString & ", " & idTabla.ToString & ", " & "'" & b.Replace("'", "''") & "'" & ", " & "'" & c.Replace("'", "''") & "'" & ", " & "'" & e.Replace("'", "''") & "'" & ", " & "'" & d & "'" & ", " & "1" & ", " & "'" & f.Replace("'", "''") & "'" & ", " & a & ")", Global.NEGGeneral.General.tipoAcceso.curso)
-                        ' The grid is reloaded so the new address shows at once.
-                        RefrescarGrid()
                     End If
                 End If
             End If
@@ -181,7 +179,6 @@ Partial Public Class Empresa_F_General
             chkempbanco_8.Checked = True
         End If
 
-        RefrescarGrid()
     End Sub
 
     Private Sub ActualizarCheckDomicilio()
@@ -200,7 +197,6 @@ Partial Public Class Empresa_F_General
             chkempdireccion_6.Checked = True
             comprobarDirecciones()
         End If
-        RefrescarGrid()
     End Sub
     Private Sub ActualizarCheckContacto()
         NGEmpresa = New NEGEmpresa.General(idTabla, idTablaRel)
@@ -213,7 +209,6 @@ Partial Public Class Empresa_F_General
         Else
             chkempcontacto_5.Checked = True
         End If
-        RefrescarGrid()
     End Sub
     Private Sub ActualizarCheckLogo()
         NGEmpresa = New NEGEmpresa.General(idTabla, idTablaRel)
@@ -228,7 +223,6 @@ Partial Public Class Empresa_F_General
         Else
             chkemplogo_3.Checked = True
         End If
-        RefrescarGrid()
     End Sub
 
     Private Sub Banco_Entidad(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbempbanco_9.SelectedIndexChanged
@@ -455,6 +449,7 @@ Partial Public Class Empresa_F_General
         Dim vacio As Boolean = False
         Dim CadCamposVacios As String = ""
         Try
+            ValidarCabecera = True
 
             If text_1.Text = "" Then
                 vacio = True
@@ -492,8 +487,8 @@ Partial Public Class Empresa_F_General
         Dim resul_antiguo As Boolean = True
 
         Try
-            ' Besides validating, the check-update branches write to the database and refresh the
-            ' grid, so they run each time this tab is validated.
+            ' Besides validating, the check-update branches write to the database (the grid is
+            ' reloaded after the save), so they run each time this tab is validated.
             Select Case tablaRel.ToUpper
                 Case "EMPANEXO"
                     ' The tax ID is the only required field for this tab.
