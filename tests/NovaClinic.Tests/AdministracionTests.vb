@@ -211,7 +211,16 @@ Public Class AdministracionTests
             Dim fichero = CType(Leer("SELECT Plantilla FROM Plantilla WHERE idPlantilla = " & id).Rows(0)(0), Byte())
             Assert.StartsWith("Estimado paciente:", Encoding.UTF8.GetString(fichero).TrimStart(ChrW(&HFEFF)))
 
+            ' Modificar: Word abre el fichero guardado, con los datos de la consulta traídos de nuevo (una sola vez).
             Celda(Rejilla(f, "TDBGPlantillas"), "idPlantilla", id, "Nombre")
+            Pulsar(f, "TBtnEditar")
+            Pulsar(f, "btnAceptar")
+            caja = Word().Controls.OfType(Of TextBox).Single
+            Assert.StartsWith("Estimado paciente:", caja.Text)
+            Assert.Equal(1, caja.Text.Split({"=== Consulta: "}, StringSplitOptions.None).Length - 1)
+            Word().Close()
+            Pulsar(f, "TBtnCancelar")
+
             Dim grupos = Rejilla(f, "TDBGGrupos")
             Celda(grupos, "IDGrupo", 1, "Grupo")
             DobleClic(grupos)
