@@ -38,7 +38,7 @@ Public Class frmConfiguracionHabitacion
             CargarPlazasLibres()
         Else
             If MessageBox.Show("No hay habitaciones libres en la Residencia,no se va poder ubicar en otra habitación a ese Residente." & vbCrLf & "¿Aún desea liberar esa plaza y dejar a " & Residente & " sin plaza en la Residencia?", "Asignación de Residentes", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                ActualizarPlaza(idResidenteAsignar, idCfgPlaHabitacionPlaza, EstadoPlaza.Ocupada)
+                NGHistoricoMovimiento.LiberarHabitacion(idCfgPlaHabitacionPlaza)
             End If
             ' The form closes whether or not the user confirms, so it is never shown with an empty
             ' grid.
