@@ -297,7 +297,7 @@ Partial Public Class frmCrearTratamientoNuevo
         Me.btnBuscarEpisodio.StateNormal.Back.Image = CType(resources.GetObject("btnBuscarEpisodio.StateNormal.Back.Image"), System.Drawing.Image)
         Me.btnBuscarEpisodio.StateNormal.Back.ImageAlign = ComponentFactory.Krypton.Toolkit.PaletteRectangleAlign.Control
         Me.btnBuscarEpisodio.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.CenterMiddle
-        Me.btnBuscarEpisodio.StateNormal.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.btnBuscarEpisodio.StateNormal.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.btnBuscarEpisodio.StateNormal.Border.Image = CType(resources.GetObject("btnBuscarEpisodio.StateNormal.Border.Image"), System.Drawing.Image)
@@ -584,7 +584,7 @@ Partial Public Class frmCrearTratamientoNuevo
         Me.btnBuscarMedico.StateNormal.Back.Image = CType(resources.GetObject("btnBuscarMedico.StateNormal.Back.Image"), System.Drawing.Image)
         Me.btnBuscarMedico.StateNormal.Back.ImageAlign = ComponentFactory.Krypton.Toolkit.PaletteRectangleAlign.Control
         Me.btnBuscarMedico.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.CenterMiddle
-        Me.btnBuscarMedico.StateNormal.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.btnBuscarMedico.StateNormal.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.btnBuscarMedico.StateNormal.Border.Image = CType(resources.GetObject("btnBuscarMedico.StateNormal.Border.Image"), System.Drawing.Image)
@@ -649,7 +649,7 @@ Partial Public Class frmCrearTratamientoNuevo
         Me.btnBuscarFisio.StateNormal.Back.Image = CType(resources.GetObject("btnBuscarFisio.StateNormal.Back.Image"), System.Drawing.Image)
         Me.btnBuscarFisio.StateNormal.Back.ImageAlign = ComponentFactory.Krypton.Toolkit.PaletteRectangleAlign.Control
         Me.btnBuscarFisio.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.CenterMiddle
-        Me.btnBuscarFisio.StateNormal.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.btnBuscarFisio.StateNormal.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.btnBuscarFisio.StateNormal.Border.Image = CType(resources.GetObject("btnBuscarFisio.StateNormal.Border.Image"), System.Drawing.Image)
@@ -714,7 +714,7 @@ Partial Public Class frmCrearTratamientoNuevo
         Me.btnBuscarConcepto.StateNormal.Back.Image = CType(resources.GetObject("btnBuscarConcepto.StateNormal.Back.Image"), System.Drawing.Image)
         Me.btnBuscarConcepto.StateNormal.Back.ImageAlign = ComponentFactory.Krypton.Toolkit.PaletteRectangleAlign.Control
         Me.btnBuscarConcepto.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.CenterMiddle
-        Me.btnBuscarConcepto.StateNormal.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.btnBuscarConcepto.StateNormal.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.btnBuscarConcepto.StateNormal.Border.Image = CType(resources.GetObject("btnBuscarConcepto.StateNormal.Border.Image"), System.Drawing.Image)
