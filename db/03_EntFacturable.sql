@@ -5,7 +5,8 @@ GO
 CREATE TABLE EntFacturable (
     idEntFacturable int NOT NULL PRIMARY KEY,
     RazonSocial nvarchar(200) NULL,
-    Contacto nvarchar(200) NULL
+    Contacto nvarchar(200) NULL,
+    idTipIva int NULL
 )
 GO
 INSERT INTO EntFacturable (idEntFacturable, RazonSocial, Contacto) VALUES

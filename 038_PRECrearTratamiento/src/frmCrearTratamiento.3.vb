@@ -203,7 +203,7 @@ Partial Public Class frmCrearTratamiento
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                         " END, " & _
                         " HORAFIN=CASE WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='LUNES' THEN '" & dtLunes.Text & "' " & _
@@ -211,7 +211,7 @@ Partial Public Class frmCrearTratamiento
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                         " END " & _
                         " FROM AgeCita INNER JOIN  PerAnexo ON AgeCita.idPersonal = PerAnexo.idPersonal " & _

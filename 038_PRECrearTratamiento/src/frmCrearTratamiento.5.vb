@@ -266,7 +266,7 @@ Partial Public Class frmCrearTratamiento
             If JTab.SelectedTab Is UiTabPage2 Then
                 If txtNuevoRazonSoc.Text = "" Then Exit Sub
                 id = NegFicha.CalcularIdMaximo("EntFacturable", NEGGeneral.General.tipoAcceso.Normal)
-                EjecutarConParametros("INSERT INTO EntFacturable (idEntFacturable, RazonSocial, Contacto, idTipIVA) VALUES (@p0, @p1, @p2, @p3)",
+                EjecutarConParametros("INSERT INTO EntFacturable (idEntFacturable, RazonSocial, Contacto, idTipIva) VALUES (@p0, @p1, @p2, @p3)",
                     id, txtNuevoRazonSoc.Text, txtContactoEntidad.Text, cmbIVA.SelectedValue)
                 idEntidad = id : txtEntidad.Text = txtNuevoRazonSoc.Text
                 idRlEntCnt = -1 : idConcepto = -1 : txtConcepto.Text = ""

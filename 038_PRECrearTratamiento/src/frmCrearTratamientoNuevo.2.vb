@@ -18,8 +18,7 @@ Partial Public Class frmCrearTratamientoNuevo
         Dim idTipo As Integer
         Dim pTipo As String
         dtCita = dtFecIni.Value
-        ' The first row carries code 2 only if the start date itself falls on a checked day.
-        ' Otherwise the step at 153 switches the code to 24 before the first row is added.
+        ' The first row carries code 2 (INICIO), whether or not the start date is a checked day.
         idTipo = 2
         pTipo = "INICIO"
         Try
@@ -116,7 +115,7 @@ Partial Public Class frmCrearTratamientoNuevo
                 ' sessions, Monday and Wednesday checked, start on a Monday gives Monday INICIO 2,
                 ' Wednesday SESION 7, and the next Monday FIN 4.
                 If iSize = 0 Then
-                    idTipo = 24
+                    idTipo = 2
                     pTipo = "INICIO"
                 Else
 
@@ -486,7 +485,7 @@ Partial Public Class frmCrearTratamientoNuevo
 
         Try
 
-            ' The CASE has no ELSE, so codes outside 1, 2, 4, 7 and 11, such as 24, come back with
+            ' The CASE has no ELSE, so codes outside 1, 2, 4, 7 and 11 come back with
             ' a NULL TIPO. With no ORDER BY, row order is whatever the server returns.
             SQL = "SELECT FECHA, case  " & _
                  vbTab & "WHEN idTipAgecita=1 THEN 'CONSULTA' " & _

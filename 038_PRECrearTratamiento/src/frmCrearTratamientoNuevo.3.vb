@@ -33,7 +33,7 @@ Partial Public Class frmCrearTratamientoNuevo
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                 " END, " & _
                 " HORAFIN=CASE WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='LUNES' THEN '" & dtLunes.Text & "' " & _
@@ -41,7 +41,7 @@ Partial Public Class frmCrearTratamientoNuevo
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                 " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                 " END " & _
                 " FROM AgeCita INNER JOIN " & _

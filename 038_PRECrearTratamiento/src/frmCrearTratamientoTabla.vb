@@ -151,6 +151,10 @@ Public Class frmCrearTratamientoTabla
         Else
             If MessageBox.Show("Se va a eliminar el tratamiento y todas sus citas vinculadas." & vbCrLf & vbCrLf & _
                                "¿Desea continuar?", "Eliminar tratamiento", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+                ' Sus citas y los conceptos de ellas se van con el tratamiento.
+                Dim conexion As New DATConSQLServer.ConexionSQLSERVER
+                conexion.AgregarParametro("id", idTratamiento)
+                conexion.EjecutarSQL("DELETE FROM AgeConcepto WHERE idAgeCita IN (SELECT idAgeCita FROM AgeCita WHERE idTratamiento = @id); DELETE FROM AgeCita WHERE idTratamiento = @id", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
                 SQL = "DELETE FROM TRATAMIENTO WHERE IDTRATAMIENTO=" & idTratamiento & ""
                 ngFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
                 MessageBox.Show("El tratamiento se ha eliminado correctamente", "Eliminar tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Information)

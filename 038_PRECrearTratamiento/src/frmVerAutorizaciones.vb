@@ -22,7 +22,7 @@ Public Class frmVerAutorizaciones
             GCCitas.DataSource = NGFicha.EjecutarSelect("SELECT   idTraAutorizacion, " & _
                              "FechaAutorizacion, NumSesiones " & _
                              "FROM     TraAutorizacion " & _
-                             "WHERE   (idTraAutorizacion = " & idTratamiento & ") ", tipoAcceso.ficha)
+                             "WHERE   (idTratamiento = " & idTratamiento & ") ", tipoAcceso.ficha)
             ' Column 0 is idTraAutorizacion only while it stays first in the SELECT list.
             GVCitas.Columns(0).Visible = False
 
@@ -63,8 +63,7 @@ Public Class frmVerAutorizaciones
                             MsgBox("No tiene suficientes citas sin confirmar para poder eliminar la autorizacion." & vbCrLf & _
                               "  Si quiere eliminar está autorizacion, vaya a la agenda y quite la marca de CONFIRMADA a las citas que quiera eliminar", MsgBoxStyle.Information, "Autorizaciones")
                         Else
-
-
+                            eliminarAutorizacion(CInt(GVCitas.GetFocusedRowCellValue("idTraAutorizacion")), totalTra)
                         End If
 
                     End If
@@ -77,5 +76,24 @@ Public Class frmVerAutorizaciones
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Borra la autorización, sus pNumSesiones últimas citas de sesión sin confirmar (y sus conceptos) y las
+    ''' descuenta del tratamiento.
+    ''' </summary>
+    Private Sub eliminarAutorizacion(ByVal pidTraAutorizacion As Integer, ByVal pNumSesiones As Integer)
+        Dim conexion As New DATConSQLServer.ConexionSQLSERVER
+        conexion.AgregarParametro("id", idTratamiento)
+        Dim citas As DataTable = conexion.CargarDataTable("SELECT idAgeCita FROM AgeCita WHERE idTratamiento = @id AND idTipAgecita IN (2, 4, 7) AND Confirmar = 0 ORDER BY Fecha DESC", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+        For i As Integer = 0 To Math.Min(pNumSesiones, citas.Rows.Count) - 1
+            conexion.AgregarParametro("cita", citas.Rows(i)(0))
+            conexion.EjecutarSQL("DELETE FROM AgeConcepto WHERE idAgeCita = @cita; DELETE FROM AgeCita WHERE idAgeCita = @cita", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+        Next
+        conexion.AgregarParametro("id", idTratamiento)
+        conexion.AgregarParametro("num", pNumSesiones)
+        conexion.AgregarParametro("aut", pidTraAutorizacion)
+        conexion.EjecutarSQL("UPDATE Tratamiento SET NumSesiones = NumSesiones - @num WHERE idTratamiento = @id; DELETE FROM TraAutorizacion WHERE idTraAutorizacion = @aut", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+        frmVerAutorizaciones_Load(Me, EventArgs.Empty)
     End Sub
 End Class

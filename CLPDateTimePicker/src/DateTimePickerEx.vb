@@ -25,6 +25,31 @@ Public Class DateTimePickerEx
         End Set
     End Property
 
+    ' As on .NET, text given to the picker is read with the current culture, a date with its time too
+    ' ("20/12/2026 0:00:00"); Mono's picker only reads it in its own display format.
+    Public Overrides Property Text As String
+        Get
+            Return MyBase.Text
+        End Get
+        Set(ByVal value As String)
+            Dim fecha As Date
+            If Date.TryParse(value, fecha) Then Me.Value = fecha Else MyBase.Text = value
+        End Set
+    End Property
+
+    ' As on .NET, ticking or clearing the check box by mouse or keyboard raises ValueChanged; Mono's picker does not.
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        Dim antes As Boolean = Checked
+        MyBase.OnMouseDown(e)
+        If antes <> Checked Then OnValueChanged(EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        Dim antes As Boolean = Checked
+        MyBase.OnKeyDown(e)
+        If antes <> Checked Then OnValueChanged(EventArgs.Empty)
+    End Sub
+
     Public Property BackColorDisabled As Color
         Get
             Return _backColorDisabled

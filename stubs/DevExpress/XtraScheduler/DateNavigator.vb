@@ -1,5 +1,6 @@
 ' Stand-in for DevExpress.XtraScheduler.DateNavigator: as many months as fit, with arrows to move them; a click
-' on a day selects it and raises EditDateModified; each day cell can be painted by CustomDrawDayNumberCell.
+' on a day selects it and raises EditDateModified when pressed (before MouseDown) and again when released (the
+' selection is finished); each day cell can be painted by CustomDrawDayNumberCell.
 Imports System.ComponentModel
 Imports System.Globalization
 Imports DevExpress.XtraEditors.Calendar
@@ -78,10 +79,12 @@ Namespace DevExpress.XtraScheduler
             Return New CalendarHitInfo(CalendarHitInfoType.Unknown, Date.MinValue)
         End Function
 
+        Private mPulsado As Boolean
+
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            MyBase.OnMouseDown(e)
             Dim info As CalendarHitInfo = GetHitInfo(e.Location)
-            If info.InfoType = CalendarHitInfoType.Day Then
+            mPulsado = info.InfoType = CalendarHitInfoType.Day
+            If mPulsado Then
                 mFecha = info.HitDate
                 Selection.Clear()
                 Selection.Add(info.HitDate)
@@ -89,6 +92,14 @@ Namespace DevExpress.XtraScheduler
             ElseIf e.Y < ZonaMes(0).Y + AltoDia Then
                 mPrimerMes = mPrimerMes.AddMonths(If(e.X < Width \ 2, -1, 1))
             End If
+            MyBase.OnMouseDown(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If mPulsado Then RaiseEvent EditDateModified(Me, EventArgs.Empty)
+            mPulsado = False
             Invalidate()
         End Sub
 
