@@ -1,5 +1,6 @@
--- Citas de la agenda (036/037 agenda médica, 024 recepción, 038 citas de los tratamientos). Columnas en el
--- orden en que 037 (INSERT ... SELECT sin lista) las copia; horas 'HH:mm' como texto.
+-- Citas de la agenda (AgeCita): una fila por cita o hueco de un profesional. El orden de las columnas es el que
+-- escriben los INSERT sin lista de columnas (036/037 frmCita, PegarCita, frmCambiarFecha); las horas son texto HH:mm
+-- (036 las compara como texto); Recepcionada y Confirmar reciben CInt(Boolean) (-1 o 0).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE AgeCita (
@@ -13,10 +14,10 @@ CREATE TABLE AgeCita (
     idPersonal int NULL,
     idTipSala int NULL,
     idTipRegistro int NULL,
-    Observaciones nvarchar(1000) NULL,
-    Documentacion nvarchar(1000) NULL,
-    Recepcionada int NULL DEFAULT 0,
-    Confirmar int NULL DEFAULT 0,
+    Observaciones nvarchar(max) NULL,
+    Documentacion nvarchar(max) NULL,
+    Recepcionada bit NOT NULL DEFAULT 0,
+    Confirmar bit NOT NULL DEFAULT 0,
     idAgeTratamiento int NULL,
     HoraInicioAuto nvarchar(5) NULL,
     HoraFinAuto nvarchar(5) NULL,

@@ -1,14 +1,14 @@
--- Domicilios del paciente (038 alta en línea).
+-- Domicilios del paciente, pestaña pacdomicilio de 051 (orden de los Tag)
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PacDomicilio (
     idPacDomicilio int NOT NULL PRIMARY KEY,
     idPaciente int NULL,
-    Domicilio nvarchar(200) NULL,
-    Poblacion nvarchar(100) NULL,
-    CP nvarchar(10) NULL,
-    idTipProvincia int NULL,
     idTipDomicilio int NULL,
-    Predeterminado int NULL DEFAULT 0
+    Domicilio nvarchar(150) NULL,
+    Poblacion nvarchar(100) NULL,
+    idTipProvincia int NULL,
+    CP nvarchar(10) NULL,
+    Predeterminado bit NOT NULL DEFAULT 0
 )
 GO

@@ -1,4 +1,4 @@
--- Entidad facturable de cada paciente (038 vincular entidad: INSERT por posición; Activo = la vigente).
+-- Relación entidad facturable - paciente (038 inserta con VALUES en este orden; 036/037/042 leen Tarjeta y Activo; las fichas de paciente y de entidad la editan en su pestaña rlentpac)
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE RlEntPac (
@@ -8,8 +8,8 @@ CREATE TABLE RlEntPac (
     FecInicio datetime NULL,
     FecFin datetime NULL,
     Tarjeta nvarchar(50) NULL,
-    Activo int NULL DEFAULT 1
+    Activo bit NOT NULL DEFAULT 1
 )
 GO
-INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente, FecInicio, Activo) VALUES (1500, 1701, 1500, '2026-01-01', 1)
+INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente, FecInicio, Activo) VALUES (1500, 1701, 1500, '01/01/2026', 1)
 GO

@@ -1,4 +1,4 @@
--- Tipos de contacto (combos de 051 y 038: SELECT * FROM TipContacto, idTipContacto / DesTipContacto).
+-- Tipos de contacto (teléfono, móvil, correo)
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipContacto (
@@ -6,5 +6,8 @@ CREATE TABLE TipContacto (
     DesTipContacto nvarchar(100) NULL
 )
 GO
-INSERT INTO TipContacto (idTipContacto, DesTipContacto) VALUES (0, N''), (1500, N'Teléfono'), (1501, N'Móvil'), (1502, N'Correo electrónico')
+INSERT INTO TipContacto (idTipContacto, DesTipContacto) VALUES
+(1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de contacto', N'SCHEMA', N'dbo', N'TABLE', N'TipContacto'
 GO

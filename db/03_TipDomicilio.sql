@@ -1,4 +1,4 @@
--- Tipos de domicilio (combos de 051 y 038: SELECT * FROM TipDomicilio, idTipDomicilio / DesTipDomicilio).
+-- Tipos de domicilio
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipDomicilio (
@@ -6,5 +6,8 @@ CREATE TABLE TipDomicilio (
     DesTipDomicilio nvarchar(100) NULL
 )
 GO
-INSERT INTO TipDomicilio (idTipDomicilio, DesTipDomicilio) VALUES (0, N''), (1500, N'Habitual'), (1501, N'Temporal')
+INSERT INTO TipDomicilio (idTipDomicilio, DesTipDomicilio) VALUES
+(1, N'Habitual'), (2, N'Segunda residencia'), (3, N'Trabajo')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de domicilio', N'SCHEMA', N'dbo', N'TABLE', N'TipDomicilio'
 GO

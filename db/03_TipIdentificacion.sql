@@ -1,4 +1,4 @@
--- Tipos de documento de identidad (combos de 051 y 038: SELECT * FROM TipIdentificacion, idTipIdentificacion / DesTipIdentificacion).
+-- Tipos de documento de identidad (combo tipidentificacion de pacientes; 1 DNI y 2 NIF llevan letra de control)
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipIdentificacion (
@@ -6,5 +6,8 @@ CREATE TABLE TipIdentificacion (
     DesTipIdentificacion nvarchar(100) NULL
 )
 GO
-INSERT INTO TipIdentificacion (idTipIdentificacion, DesTipIdentificacion) VALUES (0, N''), (1500, N'DNI'), (1501, N'NIE'), (1502, N'Pasaporte')
+INSERT INTO TipIdentificacion (idTipIdentificacion, DesTipIdentificacion) VALUES
+(0, N''), (1, N'DNI'), (2, N'NIF'), (3, N'NIE'), (4, N'Pasaporte')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de documento de identidad', N'SCHEMA', N'dbo', N'TABLE', N'TipIdentificacion'
 GO

@@ -1,4 +1,4 @@
--- Provincias (combos de 051 y 038: SELECT * FROM TipProvincia, idTipProvincia / DesTipProvincia).
+-- Provincias
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipProvincia (
@@ -6,5 +6,8 @@ CREATE TABLE TipProvincia (
     DesTipProvincia nvarchar(100) NULL
 )
 GO
-INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES (0, N''), (1500, N'Madrid'), (1501, N'Barcelona'), (1502, N'Valencia')
+INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES
+(1, N'Madrid'), (2, N'Barcelona'), (3, N'Valencia'), (4, N'Sevilla')
+GO
+EXEC sp_addextendedproperty N'MS_Description', N'Provincias', N'SCHEMA', N'dbo', N'TABLE', N'TipProvincia'
 GO

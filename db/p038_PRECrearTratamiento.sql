@@ -52,7 +52,7 @@ ORDER BY Tratamiento.FecInicio DESC
 GO
 -- Búsquedas de frmCrearTratamiento: @tipo es el Tag de la lupa en mayúsculas, @id aquello de lo que depende
 -- (-1 = sin filtro): PACIENTE (de la entidad @id), PACIENTETODOS, ENTFACTURABLE, CNTFACTURABLE (de la entidad @id),
--- EPISODIO (del paciente @id), PERSONAL (del departamento @id; 1 = fisioterapia). Columna 0 = id, 1 = nombre.
+-- EPISODIO (de la historia clínica del paciente @id), PERSONAL (del departamento @id; 1 = fisioterapia). Columna 0 = id, 1 = nombre.
 CREATE PROCEDURE PBuscar_CrearTratamiento
     @id int = -1,
     @tipo nvarchar(50) = NULL
@@ -72,7 +72,10 @@ ELSE IF @tipo = 'CNTFACTURABLE'
     WHERE RlEntCnt.idEntFacturable = @id
     ORDER BY CntFacturable.Descripcion
 ELSE IF @tipo = 'EPISODIO'
-    SELECT idHisEpisodioClinico, Observaciones AS Episodio, FecInicio FROM HisEpisodioClinico WHERE idPaciente = @id ORDER BY FecInicio DESC
+    SELECT HisEpisodioClinico.idHisEpisodioClinico, HisEpisodioClinico.Observaciones AS Episodio, HisEpisodioClinico.FecInicio
+    FROM HisEpisodioClinico INNER JOIN HistoriaClinica ON HisEpisodioClinico.idHistoriaClinica = HistoriaClinica.idHistoriaClinica
+    WHERE HistoriaClinica.idPaciente = @id
+    ORDER BY HisEpisodioClinico.FecInicio DESC
 ELSE IF @tipo = 'PERSONAL'
     SELECT idPersonal, ISNULL(Nombre, '') + ' ' + ISNULL(Apellido1, '') + ' ' + ISNULL(Apellido2, '') AS Personal
     FROM Personal

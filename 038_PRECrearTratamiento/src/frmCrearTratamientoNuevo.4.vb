@@ -263,8 +263,13 @@ Partial Public Class frmCrearTratamientoNuevo
                 idEpClinico = -1 : txtEpisodioClinico.Text = ""
             ElseIf JTab.SelectedTab Is UiTabPage3 Then
                 If Not RequierePaciente() Then Exit Sub
+                ' El episodio cuelga de la historia clínica del paciente; si no tiene, se le abre (su id es el del paciente, como en 037).
+                EjecutarConParametros("IF NOT EXISTS (SELECT idHistoriaClinica FROM HistoriaClinica WHERE idPaciente = @p0) " &
+                    "INSERT INTO HistoriaClinica (idHistoriaClinica, Nombre, Apellido1, Apellido2, idPaciente, NumHistoria) " &
+                    "SELECT idPaciente, Nombre, Apellido1, Apellido2, idPaciente, idPaciente FROM Paciente WHERE idPaciente = @p0", idPaciente)
                 id = NegFicha.CalcularIdMaximo("HisEpisodioClinico", NEGGeneral.General.tipoAcceso.Normal)
-                EjecutarConParametros("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idPaciente, Observaciones, FecInicio, FecFin, Cronico) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+                EjecutarConParametros("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, Observaciones, FecInicio, FecFin, Cronico) " &
+                    "SELECT @p0, MIN(idHistoriaClinica), @p2, @p3, @p4, @p5 FROM HistoriaClinica WHERE idPaciente = @p1",
                     id, idPaciente, txtDesEpisodio.Text, Fecha(dtFecIniEpisodio), Fecha(dtFecFinEpisodio), chkCronico.Checked)
                 idEpClinico = id : txtEpisodioClinico.Text = txtDesEpisodio.Text
             ElseIf JTab.SelectedTab Is UiTabPage4 Then
@@ -274,7 +279,7 @@ Partial Public Class frmCrearTratamientoNuevo
                     cmbTipProvinciaDom.SelectedValue, cmbTipDomicilio.SelectedValue, chkPredeterminado.Checked)
             ElseIf JTab.SelectedTab Is UiTabPage5 Then
                 If Not RequierePaciente() Then Exit Sub
-                EjecutarConParametros("INSERT INTO PacContacto (idPacContacto, idPaciente, idTipContacto, Contacto, Observaciones) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                EjecutarConParametros("INSERT INTO PacContacto (idPacContacto, idPaciente, idTipContacto, Opcion, Observaciones) VALUES (@p0, @p1, @p2, @p3, @p4)",
                     NegFicha.CalcularIdMaximo("PacContacto", NEGGeneral.General.tipoAcceso.Normal), idPaciente, cmbTipContacto.SelectedValue, txtContacto.Text, txtObservacionesContacto.Text)
             ElseIf JTab.SelectedTab Is UiTabPage6 Then
                 guardarVincularEntidad()

@@ -28,7 +28,9 @@ Public Class TratamientoTests
         Datos.EjecutarSQL("INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (" & e.Paciente & ", 'EVA', 'PRUEBA', 'UNO')")
         Datos.EjecutarSQL("INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente, Activo) VALUES (" & NuevoId("RlEntPac") & ", " & e.Entidad & ", " & e.Paciente & ", 1)")
         e.Episodio = NuevoId("HisEpisodioClinico")
-        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idPaciente, Observaciones) VALUES (" & e.Episodio & ", " & e.Paciente & ", 'Esguince')")
+        Dim historia = e.Paciente ' como 037: la historia clínica lleva el id del paciente
+        Datos.EjecutarSQL("INSERT INTO HistoriaClinica (idHistoriaClinica, idPaciente) VALUES (" & historia & ", " & e.Paciente & ")")
+        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, Observaciones) VALUES (" & e.Episodio & ", " & historia & ", 'Esguince')")
         e.Medico = NuevoId("Personal")
         e.Fisio = e.Medico + 1
         Datos.EjecutarSQL("INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (" & e.Medico & ", 'MEDICO', 'DE', 'PRUEBA'), (" & e.Fisio & ", 'FISIO', 'DE', 'PRUEBA')")
@@ -138,7 +140,7 @@ Public Class TratamientoTests
         Campo(f, "txtDesEpisodio").Text = "Tendinitis"
         Pulsar(f, "btnAceptar")
         Assert.Equal("Tendinitis", Campo(f, "txtEpisodioClinico").Text)
-        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM HisEpisodioClinico WHERE idPaciente = " & paciente & " AND Observaciones = 'Tendinitis'").Rows(0)(0)))
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM HisEpisodioClinico INNER JOIN HistoriaClinica ON HisEpisodioClinico.idHistoriaClinica = HistoriaClinica.idHistoriaClinica WHERE idPaciente = " & paciente & " AND Observaciones = 'Tendinitis'").Rows(0)(0)))
         Pulsar(f, "btnNuevoDomicilio")
         Campo(f, "txtDomicilio").Text = "Calle Mayor 1"
         Pulsar(f, "btnAceptar")
@@ -146,7 +148,7 @@ Public Class TratamientoTests
         Campo(f, "txtContacto").Text = "600000000"
         Pulsar(f, "btnAceptar")
         Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM PacDomicilio WHERE idPaciente = " & paciente & " AND Domicilio = 'Calle Mayor 1'").Rows(0)(0)))
-        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM PacContacto WHERE idPaciente = " & paciente & " AND Contacto = '600000000'").Rows(0)(0)))
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM PacContacto WHERE idPaciente = " & paciente & " AND Opcion = '600000000'").Rows(0)(0)))
         ' Vincular entidad: el paciente del escenario pasa a la entidad nueva y su vínculo anterior queda inactivo.
         Pulsar(f, "btnVincularEntidad")
         Elegir(f, "btnBuscarTodosPacientes", e.Paciente)
