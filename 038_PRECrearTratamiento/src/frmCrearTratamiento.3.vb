@@ -52,7 +52,7 @@ Partial Public Class frmCrearTratamiento
         End If
         'HE DEJADO ABIERTO LO DEL FIN PARA PODER AMPLIAR EL TRATAMIENTO
         Dim fecalen As New frmCalendario(CInt(txtNumSesiones.Text), dtLunes.Checked, dtMartes.Checked, dtMiercoles.Checked, dtJueves.Checked, dtViernes.Checked, dtSabado.Checked, dtDomingo.Checked, True)
-        If dtFechas.Rows.Count > 0 Then fecalen.dtFechas = dtFechas
+        If dtFechas.Rows.Count > 0 Then fecalen.dtFechas = dtFechas.Copy
         fecalen.ShowDialog(Me)
     End Sub
 

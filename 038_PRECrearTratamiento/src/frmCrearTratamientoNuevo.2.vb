@@ -331,10 +331,9 @@ Partial Public Class frmCrearTratamientoNuevo
         End If
 
         Dim frmcalen As New frmCalendario(CInt(txtNumSesiones.Text), dtLunes.Checked, dtMartes.Checked, dtMiercoles.Checked, dtJueves.Checked, dtViernes.Checked, dtSabado.Checked, dtDomingo.Checked, True)
-        ' frmCalendario receives the same DataTable instance, so rows it changes are the rows this
-        ' form uses.
+        ' frmCalendario only shows the dates here, so it receives a copy that its clicks cannot change.
         If dtFechas.Rows.Count > 0 Then
-            frmcalen.dtFechas = dtFechas
+            frmcalen.dtFechas = dtFechas.Copy
         End If
         frmcalen.ShowDialog(Me)
 
