@@ -56,7 +56,10 @@ Public Class TratamientoTests
 
     ' Ficha nueva con las seis búsquedas hechas, n sesiones los lunes y miércoles a las 10:30 desde el lunes dado.
     Private Shared Function Ficha(ByVal e As Escenario, ByVal n As Integer, ByVal lunes As Date) As frmCrearTratamiento
-        Dim f As New frmCrearTratamiento(-1, True, False)
+        Return CType(Rellenar(New frmCrearTratamiento(-1, True, False), e, n, lunes), frmCrearTratamiento)
+    End Function
+
+    Private Shared Function Rellenar(ByVal f As Form, ByVal e As Escenario, ByVal n As Integer, ByVal lunes As Date) As Form
         f.Show()
         Esperar()
         Elegir(f, "btnBuscarEntidad", e.Entidad)
@@ -99,6 +102,19 @@ Public Class TratamientoTests
         Assert.All(citas.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(e.Fisio, CInt(r(3))))
         Assert.Equal(3, CInt(Leer("SELECT COUNT(*) FROM AgeConcepto WHERE idRlEntCnt = " & e.Concepto).Rows(0)(0)))
         Assert.False(f.Visible)
+    End Sub
+
+    ' TR2: la ficha nueva de la entrada de menú "Nuevo tratamiento" (MenuMDI.CrearEnsamblado, sin argumentos) crea igual.
+    <Fact>
+    Public Sub NuevoTratamientoDesdeElMenu()
+        Dim e = Crear()
+        Responder()
+        Dim f = CType(Activator.CreateInstance(Reflection.Assembly.LoadFrom(IO.Path.Combine(Entorno.Carpeta, "DLLEXTERNAS", "PRECrearTratamiento.dll")).GetType("PRECrearTratamiento.frmCrearTratamientoNuevo")), Form)
+        Rellenar(f, e, 2, New Date(2027, 4, 5))
+        Pulsar(f, "btnCrearTratamiento")
+        Dim t = UltimoTratamiento()
+        Assert.Equal(e.Paciente, CInt(t("idPaciente")))
+        Assert.Equal({2, 4}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & CInt(t("idTratamiento")) & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
     ' TR2: sin paciente no se crea nada y el mensaje lo pide.
@@ -179,9 +195,7 @@ Public Class TratamientoTests
                        Sub(x)
                            Dim nav = CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator)
                            For Each d In {New Date(2027, 2, 15), New Date(2027, 2, 22)}
-                               nav.DateTime = d
-                               Dim p = Enumerable.Range(0, nav.Width * nav.Height).Select(Function(i) New Drawing.Point(i Mod nav.Width, i \ nav.Width)).First(Function(q) nav.GetHitInfo(q).InfoType = DevExpress.XtraEditors.Calendar.CalendarHitInfoType.Day AndAlso nav.GetHitInfo(q).HitDate = d)
-                               ClicEn(nav, p)
+                               ClicEnDia(nav, d)
                            Next
                            Pulsar(x, "TBtnAceptar")
                        End Sub)
@@ -189,6 +203,16 @@ Public Class TratamientoTests
         Esperar()
         Assert.Equal(4, f.dtFechas.Rows.Count)
         Assert.Equal(New Date(2027, 2, 22), Dia(f, "dtFecFin").Value.Date)
+        ' "Ver citas" solo enseña el calendario: un clic en él no cambia las fechas del tratamiento.
+        Entorno.Cuando(Function(x) TypeOf x Is frmCalendario,
+                       Sub(x)
+                           Dim nav = CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator)
+                           ClicEnDia(nav, New Date(2027, 3, 1))
+                           Pulsar(x, "TBtnCerrar")
+                       End Sub)
+        Pulsar(f, "btnVerCitas")
+        Esperar()
+        Assert.Equal(4, f.dtFechas.Rows.Count)
         f.Close()
     End Sub
 
@@ -197,6 +221,12 @@ Public Class TratamientoTests
         Dim t = GetType(Control)
         t.GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {a})
         t.GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {a})
+    End Sub
+
+    ' Un clic del usuario en el día dado del calendario.
+    Private Shared Sub ClicEnDia(ByVal nav As DevExpress.XtraScheduler.DateNavigator, ByVal d As Date)
+        nav.DateTime = d
+        ClicEn(nav, Enumerable.Range(0, nav.Width * nav.Height).Select(Function(i) New Drawing.Point(i Mod nav.Width, i \ nav.Width)).First(Function(q) nav.GetHitInfo(q).HitDate = d))
     End Sub
 
     ' Tratamiento creado desde la ficha (3 sesiones desde el lunes 1/3/2027); devuelve su id.
@@ -220,8 +250,7 @@ Public Class TratamientoTests
                        Sub(x)
                            Dim nav = CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator)
                            For Each d In {New Date(2027, 3, 15), New Date(2027, 3, 17)}
-                               nav.DateTime = d
-                               ClicEn(nav, Enumerable.Range(0, nav.Width * nav.Height).Select(Function(i) New Drawing.Point(i Mod nav.Width, i \ nav.Width)).First(Function(q) nav.GetHitInfo(q).HitDate = d))
+                               ClicEnDia(nav, d)
                            Next
                            Pulsar(x, "TBtnAceptar")
                        End Sub)
