@@ -139,7 +139,9 @@ Partial Public Class frmCrearTratamiento
         valorHoras()
         If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
         If Not comprobarCitasTratamientoCreadas(soloSesiones) Then Exit Sub
-        If NuevoTratamiento OrElse NegFicha.EjecutarSelect("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento=" & idTratamiento, NEGGeneral.General.tipoAcceso.Normal).Rows(0)(0) = 0 Then
+        ' Un tratamiento nuevo, o uno cuyas citas se han vuelto a crear todas (comprobarCitasTratamientoCreadas lo borra), se inserta.
+        conexion.AgregarParametro("id", idTratamiento)
+        If NuevoTratamiento OrElse CInt(conexion.CargarDataTable("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento = @id", ConexionSQLSERVER.tipoConsulta.SQL, ConexionSQLSERVER.tipoAcceso.D).Rows(0)(0)) = 0 Then
             guardarTratamiento()
         Else
             actualizarTratamiento()
