@@ -24,3 +24,5 @@ GO
 INSERT INTO PacAnexo (idPacAnexo, idPaciente, Fecha, Edad, idTipIdentificacion, NumIdentificador, Letra, Letra2, idTipSexo, idTipPaciente, NumSS, CIP, Observaciones, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago) VALUES
 (1400, 1400, '12/03/1980', 46, 1, N'12345678', N'Z', NULL, 2, 1, N'281234567890', NULL, NULL, 0, 0, 0, 0)
 GO
+INSERT INTO PacAnexo (idPacAnexo, idPaciente, idTipIdentificacion, NumIdentificador, Letra, NumSS, CIP) VALUES (1500, 1500, 1, N'12345678', N'Z', N'280012345678', N'CIP1500')
+GO
