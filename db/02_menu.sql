@@ -1,14 +1,15 @@
--- Menú principal (CfgCampo): pestañas, grupos, pantallas y relaciones de las fichas; permisos completos para el grupo ADMINISTRADORES.
+-- Menú principal (CfgCampo): la raíz menuhorizontal (0, la que abren los árboles de 022 y 046), sus pestañas, grupos, pantallas y relaciones de las fichas; permisos completos para el grupo ADMINISTRADORES.
 USE NC_POLICLINICAS_CD
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, idCfgTipoFicha, NombreEnsamblado, CargaTabla, Orden, Nivel) VALUES
-(1, N'mnuAgenda', N'Agenda', NULL, 8, NULL, NULL, 0, 1, 0),
-(2, N'mnuPacientes', N'Pacientes', NULL, 8, NULL, NULL, 0, 2, 0),
-(3, N'mnuTratamientos', N'Tratamientos', NULL, 8, NULL, NULL, 0, 3, 0),
-(4, N'mnuFacturacion', N'Facturación', NULL, 8, NULL, NULL, 0, 4, 0),
-(5, N'mnuConfiguracion', N'Configuración', NULL, 8, NULL, NULL, 0, 5, 0),
-(6, N'mnuAdministracion', N'Administración', NULL, 8, NULL, NULL, 0, 6, 0),
-(7, N'mnuVentana', N'Ventana', NULL, 8, NULL, NULL, 0, 7, 0),
+(0, N'menuhorizontal', N'Menú', NULL, 8, NULL, NULL, 0, 0, 0),
+(1, N'mnuAgenda', N'Agenda', 0, 8, NULL, NULL, 0, 1, 0),
+(2, N'mnuPacientes', N'Pacientes', 0, 8, NULL, NULL, 0, 2, 0),
+(3, N'mnuTratamientos', N'Tratamientos', 0, 8, NULL, NULL, 0, 3, 0),
+(4, N'mnuFacturacion', N'Facturación', 0, 8, NULL, NULL, 0, 4, 0),
+(5, N'mnuConfiguracion', N'Configuración', 0, 8, NULL, NULL, 0, 5, 0),
+(6, N'mnuAdministracion', N'Administración', 0, 8, NULL, NULL, 0, 6, 0),
+(7, N'mnuVentana', N'Ventana', 0, 8, NULL, NULL, 0, 7, 0),
 (11, N'grpAgenda', N'Agenda', 1, 8, NULL, NULL, 0, 1, 1),
 (12, N'grpComunicaciones', N'Comunicaciones', 1, 8, NULL, NULL, 0, 2, 1),
 (21, N'grpPacientes', N'Pacientes', 2, 8, NULL, NULL, 0, 1, 1),

@@ -34,7 +34,7 @@ Public Class General
             NavBar.Groups.Clear()
             NavBar.Items.Clear()
             ' Los grupos van antes que las páginas: al añadir la primera página se selecciona y muestra los suyos.
-            For Each fila As DataRow In dt.Select("Ver = 1 AND idCfgCampoPadre IS NULL", "Orden")
+            For Each fila As DataRow In dt.Select("Ver = 1 AND idCfgCampoPadre = 0", "Orden")
                 For Each carpeta As DataRow In dt.Select("Ver = 1 AND idCfgTipoCampo = 8 AND idCfgCampoPadre = " & fila("idCfgCampo").ToString, "Orden")
                     grupo = NavBar.Groups.Add(New NavBarGroup(carpeta("NombreExterno").ToString))
                     grupo.Name = carpeta("NombreInterno").ToString
@@ -49,7 +49,7 @@ Public Class General
                     Next
                 Next
             Next
-            For Each fila As DataRow In dt.Select("Ver = 1 AND idCfgCampoPadre IS NULL", "Orden")
+            For Each fila As DataRow In dt.Select("Ver = 1 AND idCfgCampoPadre = 0", "Orden")
                 Dim pagina As New KryptonPage
                 pagina.Text = fila("NombreExterno").ToString
                 pagina.Name = fila("NombreInterno").ToString

@@ -56,13 +56,13 @@ Public Class AdministracionTests
         Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1090, 'PRUEBA A1')")
         Datos.EjecutarSQL("INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password) VALUES (1090, 'PRUEBAA1', 'X')")
         Datos.EjecutarSQL("INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1090, 1090, 1090)")
-        ' La pestaña misma no tiene fila en la rejilla (ningún nodo es el menú horizontal): se da aquí.
+        ' La pestaña (bajo la raíz menuhorizontal) se da aquí; la prueba empieza en sus entradas.
         Datos.EjecutarSQL("INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Ver) VALUES (1090, 6, 1)")
         Using f As New PREAccesosUsuarios.FRMAccesos
             f.Show()
             Esperar()
             CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1090
-            Nodo(f, 6)
+            Nodo(f, 0, 6)
             Dim permisos = Rejilla(f, "TDBGPermisos")
             Celda(permisos, "idCfgCampo", 62, "Ver")
             DobleClic(permisos)
@@ -72,7 +72,7 @@ Public Class AdministracionTests
             ' Dar Crear a un usuario da también Ver, en su tabla y en cascada.
             CType(Campo(f, "rbUsuario"), RadioButton).Checked = True
             CType(Campo(f, "cmbUsuariosGrupoAccesos"), ComboBox).SelectedValue = 1090
-            Nodo(f, 6)
+            Nodo(f, 0, 6)
             Celda(permisos, "idCfgCampo", 61, "Crear")
             DobleClic(permisos)
             Assert.Equal({61, 611}, Ids("SELECT idCfgCampo FROM CfgRUsuCam WHERE idCfgUsuario = 1090 AND Crear = 1 AND Ver = 1 ORDER BY idCfgCampo"))
@@ -81,8 +81,8 @@ Public Class AdministracionTests
             ' Quitar el Ver del grupo quita los demás permisos y los de las subentradas (la rejilla se recarga al
             ' elegir otra entrada del árbol).
             CType(Campo(f, "rbTodoElGrupo"), RadioButton).Checked = True
-            Nodo(f, 5)
-            Nodo(f, 6)
+            Nodo(f, 0, 5)
+            Nodo(f, 0, 6)
             Celda(permisos, "idCfgCampo", 62, "Ver")
             DobleClic(permisos)
             Assert.Empty(Ids("SELECT idCfgCampo FROM CfgRGruCam WHERE idCfgGrupo = 1090 AND Ver = 1 AND idCfgCampo <> 6"))
@@ -296,7 +296,7 @@ Public Class AdministracionTests
             f.Show()
             Esperar()
             CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1096
-            Nodo(f, 2, 21, 211)
+            Nodo(f, 0, 2, 21, 211)
             Dim avisos = Rejilla(f, "TDBGPermisos")
             Celda(avisos, "idCfgCampo", 21102, "Agenda")
             DobleClic(avisos)
@@ -310,7 +310,7 @@ Public Class AdministracionTests
             f.Show()
             Esperar()
             CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1096
-            Nodo(f, 2, 21, 211)
+            Nodo(f, 0, 2, 21, 211)
             Dim avisos = Rejilla(f, "TDBGPermisos")
             Dim fila = CType(avisos.DataSource, DataTable).Select("idCfgCampo = 21102")(0)
             Assert.Equal(1, CInt(fila("Agenda")))
