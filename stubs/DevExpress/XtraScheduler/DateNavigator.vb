@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraScheduler.DateNavigator: as many months as fit, with arrows to move them; a click
-' on a day selects it and raises EditDateModified when pressed (before MouseDown) and again when released (the
+' on a day selects it and raises EditDateModified when pressed (after MouseDown) and again when released (the
 ' selection is finished); each day cell can be painted by CustomDrawDayNumberCell.
 Imports System.ComponentModel
 Imports System.Globalization
@@ -82,6 +82,7 @@ Namespace DevExpress.XtraScheduler
         Private mPulsado As Boolean
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
             Dim info As CalendarHitInfo = GetHitInfo(e.Location)
             mPulsado = info.InfoType = CalendarHitInfoType.Day
             If mPulsado Then
@@ -92,7 +93,6 @@ Namespace DevExpress.XtraScheduler
             ElseIf e.Y < ZonaMes(0).Y + AltoDia Then
                 mPrimerMes = mPrimerMes.AddMonths(If(e.X < Width \ 2, -1, 1))
             End If
-            MyBase.OnMouseDown(e)
             Invalidate()
         End Sub
 
