@@ -78,6 +78,10 @@ Public Class frmVerAutorizaciones
         End Try
     End Sub
 
+    Private Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' Borra la autorización, sus pNumSesiones últimas citas de sesión sin confirmar (y sus conceptos) y las
     ''' descuenta del tratamiento.

@@ -273,7 +273,8 @@ Public Class TratamientoTests
         Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM TraAutorizacion WHERE idTratamiento = " & id).Rows(0)(0)))
         Assert.Equal(3, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idTratamiento = " & id).Rows(0)(0)))
         Assert.Equal(3, CInt(Leer("SELECT NumSesiones FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
-        v.Close()
+        Pulsar(v, "TBtnCerrar")
+        Assert.False(v.Visible)
         ' Crear solo sesiones conserva la consulta del tratamiento.
         Datos.EjecutarSQL("INSERT INTO AgeCita (idAgeCita, idTipAgecita, Fecha, idTratamiento, Recepcionada, Confirmar) VALUES (" & NuevoId("AgeCita") & ", 1, '2027-03-02', " & id & ", 0, 0)")
         Dim g As New frmCrearTratamiento(id, False, False)
@@ -326,7 +327,7 @@ Public Class TratamientoTests
     End Sub
 
     ' TR7 + TR1: la lista por fechas y todos; Modificar abre la ficha, Aceptar guarda, y el borrado se niega con citas
-    ' facturadas y, sin ellas, se lleva las citas.
+    ' facturadas o recepcionadas y, sin ellas, se lleva las citas.
     <Fact>
     Public Sub ListaModificarYEliminar()
         Dim e = Crear()
@@ -365,8 +366,16 @@ Public Class TratamientoTests
         Pulsar(l, "TBtnEliminar")
         Assert.Contains(Mensajes, Function(m) m.Contains("1 citas facturadas"))
         Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
-        ' Sin factura se borra con sus citas.
+        ' Una cita recepcionada: tampoco.
         Datos.EjecutarSQL("UPDATE AgeConcepto SET idFaVenta = NULL WHERE idRlEntCnt = " & e.Concepto)
+        Datos.EjecutarSQL("UPDATE AgeCita SET Recepcionada = 1 WHERE idAgeCita = (SELECT MIN(idAgeCita) FROM AgeCita WHERE idTratamiento = " & id & ")")
+        Pulsar(l, "btnTodos")
+        Enfocar(l, ids().IndexOf(id))
+        Pulsar(l, "TBtnEliminar")
+        Assert.Contains(Mensajes, Function(m) m.Contains("1 citas recepcionadas"))
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
+        ' Sin factura ni recepción se borra con sus citas.
+        Datos.EjecutarSQL("UPDATE AgeCita SET Recepcionada = 0 WHERE idTratamiento = " & id)
         Pulsar(l, "btnTodos")
         Enfocar(l, ids().IndexOf(id))
         Pulsar(l, "TBtnEliminar")
