@@ -1,14 +1,14 @@
 -- Conceptos facturables de cada entidad con su precio pactado (pestaña rlentcnt de 040, herramienta de precios 039,
--- conceptos de las citas AgeConcepto.idRlEntCnt que factura 041).
+-- conceptos de las citas AgeConcepto.idRlEntCnt que factura 041); columnas en el orden de los Tag de la pestaña.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE RlEntCnt (
     idRlEntCnt int NOT NULL PRIMARY KEY,
     idEntFacturable int NULL,
     idCntFacturable int NULL,
-    Concepto nvarchar(200) NULL,
     Precio float NULL,
-    NumSesiones int NULL
+    NumSesiones int NULL,
+    Concepto nvarchar(200) NULL
 )
 GO
 INSERT INTO RlEntCnt (idRlEntCnt, idEntFacturable, idCntFacturable, Concepto, Precio, NumSesiones) VALUES

@@ -151,3 +151,72 @@ Public Class FacturacionTests
     End Sub
 
 End Class
+
+Public Class EntFacturableTests
+
+    ' Como el clic en la fila de la relación en la rejilla de pestañas de la ficha.
+    Private Shared Sub Pestaña(ByVal f As Form, ByVal relacion As String)
+        Dim botones = CType(Campo(f, "TDBGridBTN"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        botones.Row = CType(botones.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) r(0).ToString = relacion)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(botones, {EventArgs.Empty})
+        Entorno.Esperar(100)
+    End Sub
+
+    ' En la búsqueda (047 FRMBuscar) que se abra, doble clic en la fila cuyo id (columna 0) es el dado.
+    Private Shared Sub ElegirEnBuscar(ByVal id As Integer)
+        Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
+                       Sub(x)
+                           Dim grid = CType(Campo(x, "TDBGBuscar"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                           grid.Row = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
+                           GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                       End Sub)
+    End Sub
+
+    ' B4: una entidad facturable nueva desde su tabla del menú, con un concepto (búsqueda de conceptos) y un documento
+    ' (el fichero elegido en el diálogo).
+    <Fact>
+    Public Sub EntidadNuevaConConceptoYDocumento()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Dim documento = IO.Path.Combine(IO.Path.GetTempPath, "contrato_prueba.pdf")
+        IO.File.WriteAllText(documento, "contrato")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1100, .Height = 850}
+            mdi.Show()
+            Dim tabla = AbrirTabla(mdi, "EntFacturable_T_General", 421, "NORMAL")
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla)
+            Dim id As Integer = f.idTabla
+            Assert.Equal("PREEntFacturable.EntFacturable_F_General", f.GetType.FullName)
+            Campo(f, "text_1").Text = "ENTIDAD NUEVA PRUEBA"
+
+            Pestaña(f, "rlentcnt")
+            Pulsar(f, "TBtnNuevo")
+            ElegirEnBuscar(1701)
+            Pulsar(f, "BtnCntFacturable")
+            Assert.Equal({"1701", "Sesión de fisioterapia"}, {Campo(f, "txtrlentcnt_2").Text, Campo(f, "txtrlentcnt_5").Text})
+            Campo(f, "txtrlentcnt_3").Text = "27"
+            Campo(f, "txtrlentcnt_4").Text = "10"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("1701|27|10|Sesión de fisioterapia", String.Join("|", Leer("SELECT idCntFacturable, Precio, NumSesiones, Concepto FROM RlEntCnt WHERE idEntFacturable = " & id).Rows(0).ItemArray))
+
+            Pestaña(f, "entdocumento")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtentdocumento_3").Text = "Contrato"
+            ' El diálogo de Mono (DialogForm): el nombre del fichero escrito en su caja y Abrir.
+            Dim dialogo = CType(f.GetType.GetProperty("OFFichero", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FileDialog)
+            Entorno.Cuando(Function(x) x.GetType.Name = "DialogForm",
+                           Sub(x)
+                               CType(GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogo), ComboBox).Text = documento
+                               CType(x.AcceptButton, Button).PerformClick()
+                           End Sub)
+            Pulsar(f, "btnBuscarFichero")
+            Assert.Equal(documento, Campo(f, "txtentdocumento_4").Text)
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("Contrato|" & documento, String.Join("|", Leer("SELECT Descripcion, Ruta FROM EntDocumento WHERE idEntFacturable = " & id).Rows(0).ItemArray))
+
+            Pulsar(f, "TBtnAceptar")
+            Assert.Equal("ENTIDAD NUEVA PRUEBA", Leer("SELECT RazonSocial FROM EntFacturable WHERE idEntFacturable = " & id).Rows(0)(0))
+            Assert.Contains(id, Filas(tabla))
+        End Using
+    End Sub
+
+End Class
