@@ -1,9 +1,5 @@
-<<<<<<< HEAD
 -- Tipos de domicilio (combos tipdomicilio: id/des). 3 es el de facturación de las entidades (041, 042); 4 y 5
 -- la dirección de facturación y la de envío de la empresa (002 crea una a partir de la otra). Fila 0 en blanco.
-=======
--- Tipos de domicilio
->>>>>>> 1a4493012c5cfa8f559295ec5cd4d2a6654ae85f
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipDomicilio (
@@ -12,11 +8,7 @@ CREATE TABLE TipDomicilio (
 )
 GO
 INSERT INTO TipDomicilio (idTipDomicilio, DesTipDomicilio) VALUES
-<<<<<<< HEAD
 (0, N''), (1, N'Particular'), (2, N'Trabajo'), (3, N'Facturación entidad'), (4, N'Facturación'), (5, N'Envío')
-=======
-(1, N'Habitual'), (2, N'Segunda residencia'), (3, N'Trabajo')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de domicilio', N'SCHEMA', N'dbo', N'TABLE', N'TipDomicilio'
->>>>>>> 1a4493012c5cfa8f559295ec5cd4d2a6654ae85f
 GO

@@ -1,8 +1,4 @@
-<<<<<<< HEAD
 -- Provincias (combos tipprovincia de las fichas: id/des), con el código INE como id. Fila 0 en blanco.
-=======
--- Provincias
->>>>>>> 1a4493012c5cfa8f559295ec5cd4d2a6654ae85f
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipProvincia (
@@ -11,7 +7,6 @@ CREATE TABLE TipProvincia (
 )
 GO
 INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES
-<<<<<<< HEAD
 (0, N''), (1, N'Álava'), (2, N'Albacete'), (3, N'Alicante'), (4, N'Almería'), (5, N'Ávila'), (6, N'Badajoz'),
 (7, N'Baleares'), (8, N'Barcelona'), (9, N'Burgos'), (10, N'Cáceres'), (11, N'Cádiz'), (12, N'Castellón'),
 (13, N'Ciudad Real'), (14, N'Córdoba'), (15, N'A Coruña'), (16, N'Cuenca'), (17, N'Girona'), (18, N'Granada'),
@@ -21,9 +16,6 @@ INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES
 (37, N'Salamanca'), (38, N'Santa Cruz de Tenerife'), (39, N'Cantabria'), (40, N'Segovia'), (41, N'Sevilla'),
 (42, N'Soria'), (43, N'Tarragona'), (44, N'Teruel'), (45, N'Toledo'), (46, N'Valencia'), (47, N'Valladolid'),
 (48, N'Vizcaya'), (49, N'Zamora'), (50, N'Zaragoza'), (51, N'Ceuta'), (52, N'Melilla')
-=======
-(1, N'Madrid'), (2, N'Barcelona'), (3, N'Valencia'), (4, N'Sevilla')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Provincias', N'SCHEMA', N'dbo', N'TABLE', N'TipProvincia'
->>>>>>> 1a4493012c5cfa8f559295ec5cd4d2a6654ae85f
 GO
