@@ -71,6 +71,70 @@ Public Class FacturacionTests
         Return Leer("SELECT idCntFacturable, Precio FROM RlEntCnt WHERE idEntFacturable = " & idEntidad & " ORDER BY idCntFacturable").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & ":" & CDbl(r(1)).ToString("0.00")).ToArray
     End Function
 
+    ' Dos citas de noviembre de dos pacientes de la entidad 1790 (facturación por entidad, IVA en la cabecera al 21 %),
+    ' cada una con un concepto; el banco propio predeterminado de la empresa.
+    Private Shared Sub Citas()
+        Entidades()
+        Ejecutar("DELETE FROM AgeConcepto WHERE idAgeConcepto IN (1790, 1791)", "DELETE FROM AgeCita WHERE idAgeCita IN (1790, 1791)",
+                 "DELETE FROM Paciente WHERE idPaciente IN (1790, 1791)", "DELETE FROM EntCnfFactura WHERE idEntCnfFactura = 1790",
+                 "DELETE FROM EntAnexo WHERE idEntAnexo = 1790", "DELETE FROM EntDomicilio WHERE idEntDomicilio = 1790", "DELETE FROM EntBanco WHERE idEntBanco = 1790", "DELETE FROM EmpBanco WHERE idEmpBanco = 1790",
+                 "DELETE FROM FaVentaLin WHERE idFaVenta IN (SELECT idFaVenta FROM FaVenta WHERE idEntFacturable = 1790)", "DELETE FROM FaVenta WHERE idEntFacturable = 1790",
+                 "INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1790, 'ANA', 'PRUEBA', 'UNO'), (1791, 'LUIS', 'PRUEBA', 'DOS')",
+                 "INSERT INTO EntCnfFactura (idEntCnfFactura, idEntFacturable, idTipSistemaFacturacion, idTipCodificacion, idTipAplicacionIVA) VALUES (1790, 1790, 4, 1, 0)",
+                 "INSERT INTO EntAnexo (idEntAnexo, idEntFacturable, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago) VALUES (1790, 1790, 4, 2, 2, 1)",
+                 "INSERT INTO EntDomicilio (idEntDomicilio, idEntFacturable, idTipDomicilio, Domicilio, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (1790, 1790, 3, 'Calle Prueba 1', 'Santander', 39, '39001', 1)",
+                 "INSERT INTO EntBanco (idEntBanco, idEntFacturable, idTipBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado) VALUES (1790, 1790, 1602, '0182', '0002', '11', '0987654321', 1)",
+                 "UPDATE EmpBanco SET Predeterminado = 0",
+                 "INSERT INTO EmpBanco (idEmpBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado, idTipBanco) VALUES (1790, '0049', '0001', '00', '1234567890', 1, 1601)",
+                 "INSERT INTO AgeCita (idAgeCita, Fecha, HoraInicio, idEntFacturable, idPaciente) VALUES (1790, '03/11/2026', '10:00', 1790, 1790), (1791, '04/11/2026', '11:00', 1790, 1791)",
+                 "INSERT INTO AgeConcepto (idAgeConcepto, idAgeCita, idRlEntCnt) VALUES (1790, 1790, 1790), (1791, 1791, 1791)")
+    End Sub
+
+    ' B1: las citas facturables de noviembre; sin contador, sin filas marcadas y con las dos citas marcadas: una factura
+    ' de la entidad con sus dos líneas, el banco propio en su anexo y las citas facturadas, que ya no salen.
+    <Fact>
+    Public Sub FacturaLasCitasMarcadasDeLaEntidad()
+        Citas()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
+            Assert.Equal("BANCO SANTANDER 0049-0001-00-1234567890", Campo(f, "txtBanco").Text.ToUpper)
+            CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
+            CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
+            CType(Campo(f, "dtFecFactura"), DateTimePicker).Value = #11/30/2026#
+            Pulsar(f, "btnBuscar")
+            Assert.Equal({1790, 1791}, CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgecita"))).ToArray)
+
+            EjecutarOpcion(f, "ActualizarDatos")
+            Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Comprobar datos: ") AndAlso m.Contains(" - Contador"))
+            Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
+                           Sub(x)
+                               Dim grid = CType(Campo(x, "TDBGBuscar"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                               grid.Row = 0
+                               GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                           End Sub)
+            Pulsar(f, "BtnBuscarContador")
+            Assert.Equal("1", Campo(f, "txtIdCfgContador").Text)
+            Entorno.Mensajes.Clear()
+            EjecutarOpcion(f, "ActualizarDatos", False)
+            Assert.Single(Entorno.Mensajes, Function(m) m.StartsWith("EjecutarProceso: "))
+            Assert.Equal(0, Leer("SELECT * FROM FaVenta WHERE idEntFacturable = 1790").Rows.Count)
+
+            Entorno.Mensajes.Clear()
+            EjecutarOpcion(f, "ActualizarDatos")
+            Assert.Equal({"Facturación: La facturación se ha realizado correctamente"}, Entorno.Mensajes)
+            Dim factura = Leer("SELECT idFaVenta, NumOficial, SubTotal, IvaEuros, Total, Direccion, idCnPago, idBanco FROM FaVenta WHERE idEntFacturable = 1790").Rows.Cast(Of DataRow).Single
+            Assert.StartsWith("FV", factura("NumOficial").ToString)
+            Assert.Equal("60|12,6|72,6|Calle Prueba 1|2|1790", String.Join("|", CDbl(factura("SubTotal")), CDbl(factura("IvaEuros")), CDbl(factura("Total")), factura("Direccion"), factura("idCnPago"), factura("idBanco")))
+            Assert.Equal({"Consulta médica|40", "Sesión de fisioterapia|20"}, Leer("SELECT DesLinea, PreUni FROM FaVentaLin WHERE idFaVenta = " & factura("idFaVenta").ToString & " ORDER BY DesLinea").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & CDbl(r(1)).ToString))
+            Assert.Equal(1790, CInt(Leer("SELECT idEmpBanco FROM FaVentaAnexo WHERE idFaVenta = " & factura("idFaVenta").ToString).Rows(0)(0)))
+            Assert.Equal(2, Leer("SELECT * FROM AgeConcepto WHERE idFaVenta = " & factura("idFaVenta").ToString & " AND idFaVentaLin IS NOT NULL").Rows.Count)
+            Assert.True(CBool(Leer("SELECT Recepcionada FROM AgeCita WHERE idAgeCita = 1790").Rows(0)(0)))
+            Assert.Equal(0, f.GV.RowCount)
+        End Using
+    End Sub
+
     ' B7: copiar los conceptos de una entidad a otra; subir sus precios en euros y en porcentaje.
     <Fact>
     Public Sub HerramientaPreciosCopiaConceptosYSubePrecios()
