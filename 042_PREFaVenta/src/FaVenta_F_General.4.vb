@@ -51,33 +51,33 @@ Partial Public Class FaVenta_F_General
             validarCABECERA = True
             If text_3.Text = "" Then
                 mensajeError = mensajeError + "     - Entidad Facturable " & vbCrLf
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             ' Both an empty text and -1 count as no address selected; the bank check below uses
             ' the same rule.
             If text_4.Text = "" Or text_4.Text = "-1" Then
                 mensajeError = mensajeError + "     - Domicilio " & vbCrLf 'Domicilio
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If text_26.Text = "" Or text_26.Text = "-1" Then
                 mensajeError = mensajeError + "     - Banco " & vbCrLf 'Banco
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If text_10.SelectedValue Is Nothing Then
                 mensajeError = mensajeError + "     - Estado Factura " & vbCrLf
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If text_11.SelectedValue Is Nothing Then
                 mensajeError = mensajeError + "     - Forma de Pago " & vbCrLf
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If text_17.SelectedValue Is Nothing Then
                 mensajeError = mensajeError + "     - Iva " & vbCrLf
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If text_29.SelectedValue Is Nothing Then
                 mensajeError = mensajeError + "     - IRPF " & vbCrLf
-                validarCABECERA = True
+                validarCABECERA = False
             End If
             If validarCABECERA = False Then
                 MessageBox.Show("Para poder continuar complete la siguiente infromación : " & vbCrLf & mensajeError, "Datos Incompletos", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -101,7 +101,7 @@ Partial Public Class FaVenta_F_General
         Dim RutaInforme As String = e.ClickedItem.Tag.ToString
         ' Single quotes in the item name are doubled so the name stays inside the SQL string
         ' literal.
-        Tabla = NegFicha.EjecutarSelect("SELECT * FROM CFGINFORME WHERE NombreInterno='" & Replace(NomInterno, "'", "''") & "' AND idCfgcampo=" & idCfgCampo & "", NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+        Tabla = NegFicha.EjecutarSelect("SELECT * FROM CFGINFORME WHERE NombreInterno='" & Replace(NomInterno, "'", "''") & "' AND idCfgcampo=" & idCfgCampo & "", Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
         If Tabla.Rows.Count > 0 Then
             ' Type "1" does nothing. Only type "2" is dispatched, by the item's visible text.
             Select Case Tabla.Rows(0)("idCfgTipInforme").ToString
@@ -110,11 +110,11 @@ Partial Public Class FaVenta_F_General
                     Select Case e.ClickedItem.Text.ToUpper
                         Case "FACTURA VENTA"
                             Dim TableFactura As New DataTable
-                            TableFactura = NegFicha.EjecutarSelect("SELECT * FROM FaVenta WHERE idFaVenta=" & idTabla, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                            TableFactura = NegFicha.EjecutarSelect("SELECT * FROM FaVenta WHERE idFaVenta=" & idTabla, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                             If TableFactura.Rows.Count > 0 Then
                                 Dim intIdEntFacturable As Integer = TableFactura.Rows(0)("idEntFacturable")
                                 Dim TableEntFacturable As New DataTable
-                                TableEntFacturable = NegFicha.EjecutarSelect("SELECT EntFacturable.idEntFacturable, EntCnfFactura.idTipSistemaFacturacion FROM EntCnfFactura RIGHT OUTER JOIN EntFacturable ON EntCnfFactura.idEntFacturable = EntFacturable.idEntFacturable WHERE EntFacturable.idEntFacturable=" & intIdEntFacturable, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                                TableEntFacturable = NegFicha.EjecutarSelect("SELECT EntFacturable.idEntFacturable, EntCnfFactura.idTipSistemaFacturacion FROM EntCnfFactura RIGHT OUTER JOIN EntFacturable ON EntCnfFactura.idEntFacturable = EntFacturable.idEntFacturable WHERE EntFacturable.idEntFacturable=" & intIdEntFacturable, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                                 If TableEntFacturable.Rows.Count > 0 Then
                                     ' The outer join returns the entity row even when it has no
                                     ' EntCnfFactura, leaving idTipSistemaFacturacion DBNull, and a
@@ -125,7 +125,7 @@ Partial Public Class FaVenta_F_General
                                     ' FacturaVenta and does not contain PDF. Rows(0) is used with
                                     ' no ORDER BY, so when several reports match, the database
                                     ' decides which one prints.
-                                    TableInformesAsociados = NegFicha.EjecutarSelect("SELECT RlSisFactInf.idTipSistemaFacturacion, RlSisFactInf.idcfginforme, CfgInforme.NombreInterno, CfgInforme.NombreExterno, CfgInforme.idCfgCampo, CfgInforme.RutaInforme, CfgInforme.SQLValido FROM RlSisFactInf INNER JOIN CfgInforme ON RlSisFactInf.idcfginforme = CfgInforme.idCfgInforme WHERE (NOT (CfgInforme.NombreInterno LIKE N'%PDF%')) and (RlSisFactInf.idTipSistemaFacturacion=" & intFormaFacturacion & ") and (CfgInforme.NombreInterno LIKE N'FacturaVenta%')", NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                                    TableInformesAsociados = NegFicha.EjecutarSelect("SELECT RlSisFactInf.idTipSistemaFacturacion, RlSisFactInf.idcfginforme, CfgInforme.NombreInterno, CfgInforme.NombreExterno, CfgInforme.idCfgCampo, CfgInforme.RutaInforme, CfgInforme.SQLValido FROM RlSisFactInf INNER JOIN CfgInforme ON RlSisFactInf.idcfginforme = CfgInforme.idCfgInforme WHERE (NOT (CfgInforme.NombreInterno LIKE N'%PDF%')) and (RlSisFactInf.idTipSistemaFacturacion=" & intFormaFacturacion & ") and (CfgInforme.NombreInterno LIKE N'FacturaVenta%')", Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                                     If TableInformesAsociados.Rows.Count > 0 Then
                                         NomInterno = TableInformesAsociados.Rows(0)("NombreInterno")
                                         ' SQLValido holds a procedure name that is run with the
@@ -146,17 +146,17 @@ Partial Public Class FaVenta_F_General
 
                         Case "FACTURA VENTA PDF"
                             Dim TableFactura As New DataTable
-                            TableFactura = NegFicha.EjecutarSelect("SELECT * FROM FaVenta WHERE idFaVenta=" & idTabla, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                            TableFactura = NegFicha.EjecutarSelect("SELECT * FROM FaVenta WHERE idFaVenta=" & idTabla, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                             If TableFactura.Rows.Count > 0 Then
                                 Dim intIdEntFacturable As Integer = TableFactura.Rows(0)("idEntFacturable")
                                 Dim TableEntFacturable As New DataTable
-                                TableEntFacturable = NegFicha.EjecutarSelect("SELECT EntFacturable.idEntFacturable, EntCnfFactura.idTipSistemaFacturacion FROM EntCnfFactura RIGHT OUTER JOIN EntFacturable ON EntCnfFactura.idEntFacturable = EntFacturable.idEntFacturable WHERE EntFacturable.idEntFacturable=" & intIdEntFacturable, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                                TableEntFacturable = NegFicha.EjecutarSelect("SELECT EntFacturable.idEntFacturable, EntCnfFactura.idTipSistemaFacturacion FROM EntCnfFactura RIGHT OUTER JOIN EntFacturable ON EntCnfFactura.idEntFacturable = EntFacturable.idEntFacturable WHERE EntFacturable.idEntFacturable=" & intIdEntFacturable, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                                 If TableEntFacturable.Rows.Count > 0 Then
                                     Dim intFormaFacturacion As Integer = TableEntFacturable.Rows(0)("idTipSistemaFacturacion")
                                     Dim TableInformesAsociados As New DataTable
                                     ' This is the mirror of the printed-invoice query: only names
                                     ' that start with FacturaVenta and do contain PDF.
-                                    TableInformesAsociados = NegFicha.EjecutarSelect("SELECT RlSisFactInf.idTipSistemaFacturacion, RlSisFactInf.idcfginforme, CfgInforme.NombreInterno, CfgInforme.NombreExterno, CfgInforme.idCfgCampo, CfgInforme.RutaInforme, CfgInforme.SQLValido FROM RlSisFactInf INNER JOIN CfgInforme ON RlSisFactInf.idcfginforme = CfgInforme.idCfgInforme WHERE (CfgInforme.NombreInterno LIKE N'%PDF%') and (RlSisFactInf.idTipSistemaFacturacion=" & intFormaFacturacion & ") and (CfgInforme.NombreInterno LIKE N'FacturaVenta%')", NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                                    TableInformesAsociados = NegFicha.EjecutarSelect("SELECT RlSisFactInf.idTipSistemaFacturacion, RlSisFactInf.idcfginforme, CfgInforme.NombreInterno, CfgInforme.NombreExterno, CfgInforme.idCfgCampo, CfgInforme.RutaInforme, CfgInforme.SQLValido FROM RlSisFactInf INNER JOIN CfgInforme ON RlSisFactInf.idcfginforme = CfgInforme.idCfgInforme WHERE (CfgInforme.NombreInterno LIKE N'%PDF%') and (RlSisFactInf.idTipSistemaFacturacion=" & intFormaFacturacion & ") and (CfgInforme.NombreInterno LIKE N'FacturaVenta%')", Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                                     If TableInformesAsociados.Rows.Count > 0 Then
                                         NomInterno = TableInformesAsociados.Rows(0)("NombreInterno")
                                         SQLValido = "Exec " & TableInformesAsociados.Rows(0)("SQLValido") & " " & idTabla
@@ -182,7 +182,7 @@ Partial Public Class FaVenta_F_General
         Dim frmReport As New PREFormTablaAdvGrid.frmReport("cob")
         frmReport.CrystalReportViewer1.Dock = DockStyle.Fill ' asigno un valor del enumerado System.Windows.Forms.DockStyle
 
-        Tabla = NegFicha.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+        Tabla = NegFicha.EjecutarSelect(procedimiento, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
         ' A path starting with \\ is a network share and is used as given. Any other path is
         ' appended straight to the application folder, so it must start with a separator, e.g.
         ' "C:\App" & "\Informes\" & "FacturaVenta.rpt".
@@ -224,9 +224,9 @@ Partial Public Class FaVenta_F_General
             ' screen.
             If txtfaventamanual_2.Text <> "" Then
                 Dim dtIva As New DataTable
-                ' The combo's list position is used as the idTipIva key.
-                Dim idTipIva As Integer = cmbfaventamanual_3.SelectedIndex
-                dtIva = NegFicha.EjecutarSelect("SELECT * FROM TipIva WHERE idTipIva=" & idTipIva, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                ' The combo's selected value is the idTipIva key.
+                Dim idTipIva As Integer = cmbfaventamanual_3.SelectedValue
+                dtIva = NegFicha.EjecutarSelect("SELECT * FROM TipIva WHERE idTipIva=" & idTipIva, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                 Dim valorIva As Double
                 If dtIva.Rows.Count > 0 Then
                     valorIva = dtIva.Rows(0)("ValorReal")
@@ -265,7 +265,7 @@ Partial Public Class FaVenta_F_General
             ' The header is recalculated only while the manual-invoice tab is the related table.
             If nombretabla = "FAVENTAMANUAL" Then
                 Dim dtIva As New DataTable
-                dtIva = NegFicha.EjecutarSelect("SELECT * FROM TipIva WHERE idTipIva=" & text_17.SelectedIndex, NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
+                dtIva = NegFicha.EjecutarSelect("SELECT * FROM TipIva WHERE idTipIva=" & text_17.SelectedValue, Global.NEGGeneral.General.tipoAcceso.ACCESO_EJECUCION)
                 Dim valorIva As Double
                 If dtIva.Rows.Count > 0 Then
                     valorIva = dtIva.Rows(0)("ValorReal")
@@ -283,7 +283,7 @@ Partial Public Class FaVenta_F_General
                     text_23.Text = total
                     ' The header is written back only after text_23 holds the recalculated total,
                     ' so the stored total matches the screen.
-                    NegFichaFin.GrabarDatos(idTabla, "text", NegGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.ES_NOMBRE_BD), "campopadre", SplitContainer4, Name.ToString, Panel1)
+                    NegFichaFin.GrabarDatos(idTabla, "text", NegGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.ES_NOMBRE_BD), "campopadre", SplitContainer4, Name.ToString, Panel1)
                 End If
             End If
         Catch ex As Exception

@@ -14,7 +14,7 @@ Partial Public Class FaVenta_F_General
     Friend WithEvents text_8 As CLPTextBox.TextBoxEx
     Friend WithEvents text_6 As CLPTextBox.TextBoxEx
 
-    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
         '*****************************************************************************************************************
         '***								          CMCombo_ItemClicked            			    					   ***
         '*** 							            ABR 2014				    					         	   ***
@@ -55,7 +55,7 @@ Partial Public Class FaVenta_F_General
         End Try
 
     End Sub
-    Private Sub Combo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_29.SelectedIndexChanged
+    Private Sub Combo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_17.SelectedIndexChanged, text_29.SelectedIndexChanged
         '*****************************************************************************************************************
         '***							            Combo_SelectedIndexChanged									   ***
         '*** 							            OCT 2014				    					          	       ***
@@ -89,7 +89,7 @@ Partial Public Class FaVenta_F_General
 
     End Sub
 
-    Private Sub cmbfaventalin_10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbfaventalin_10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbfaventalin_10.SelectedIndexChanged
         '*****************************************************************************************************************
         '***							            cmbfaventalin_10_SelectedIndexChanged 						   ***
         '*** 							            OCT 2014				    					          	       ***
@@ -312,7 +312,7 @@ Partial Public Class FaVenta_F_General
 
 
     End Sub
-    Private Sub BtnCntFacturable_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnCntFacturable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCntFacturable.Click
         '*****************************************************************************************************************
         '***							            BtnCntFacturable_Click           			    					   ***
         '*** 							            ABR 2014				    					          	       ***
@@ -386,7 +386,7 @@ Partial Public Class FaVenta_F_General
             BuscarD = New PREHerramientaBuscar.FRMBuscar(tabla, SplitContainer4, _
                                    tabla, dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
             'lm abrir buscador
-            NegGeneral.AbrirVentana(BuscarD, Me, NEGGeneral.General.tipoFormulario.Buscar)
+            NegGeneral.AbrirVentana(BuscarD, Me, Global.NEGGeneral.General.tipoFormulario.Buscar)
 
             ' After the search, text_9 holds the counter configuration id. The next number is put
             ' in text_1 and kept as NumOficial and idCfgContador. If text_9 is not numeric, CInt
@@ -531,7 +531,7 @@ Partial Public Class FaVenta_F_General
                            MessageBoxIcon.Information)
         End Try
     End Sub
-    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         '*****************************************************************************************************************
         '***							             btnAceptar_Click             			    					   ***
         '*** 							            ABR 2014				    					          	       ***
@@ -661,7 +661,7 @@ Partial Public Class FaVenta_F_General
         End Try
 
     End Sub
-    Private Sub btnNuevaRela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNuevaRela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuevaRela.Click
         '*****************************************************************************************************************
         '***							            btnNuevaRela_Click         			    					   ***
         '*** 							            ABR 2014				    					          	       ***

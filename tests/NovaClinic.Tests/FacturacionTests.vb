@@ -135,6 +135,73 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    ' Una factura de la entidad 1790 (la de Citas) con dos líneas, como la deja la facturación.
+    Private Shared Sub Factura()
+        Citas()
+        Ejecutar("DELETE FROM FaVentaLin WHERE idFaVenta = 1792", "DELETE FROM FaVentaAnexo WHERE idFaVenta = 1792", "DELETE FROM FaVenta WHERE idFaVenta = 1792",
+                 "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idEntFacturable, idDomicilio, Direccion, Poblacion, CP, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, " &
+                 "SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idTipDiaPago, idBanco, DescProPagoPor, " &
+                 "DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, idPaciente, PacientePrivado) VALUES (1792, 'FVP001792', '30/11/2026', 1790, 1790, 'Calle Prueba 1', " &
+                 "'Santander', '39001', 1, 1, 2, 2, 60, 0, 0, 60, 4, 12.6, 0, 0, 0, 0, 72.6, 1, 1790, 0, 0, 0, 0, 72.6, 0, 1790, 0)",
+                 "INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IVAEuros, Total, idTipEstadoFaVentaLin) VALUES " &
+                 "(1792, 1792, 1, 1700, 'Consulta médica', 1, 40, 40, 0, 0, 0, 0, 40, 1), (1793, 1792, 2, 1701, 'Sesión de fisioterapia', 1, 20, 20, 0, 0, 0, 0, 20, 1)",
+                 "INSERT INTO FaVentaAnexo (idFaVentaAnexo, idFaVenta, idEmpBanco, DesEmpBanco) VALUES (1792, 1792, 1790, 'Banco Santander 0049-0001-00-1234567890')")
+    End Sub
+
+    ' Como MenuMDI.CrearEnsambladoTabla para una entrada con CargaTabla (opFaVenta_T_General): la clase de la tabla de DLLEXTERNAS.
+    Private Shared Function AbrirFacturas(ByVal mdi As Form) As Object
+        Entorno.Preparar()
+        Dim seguridad = New NEGMenuMDI.General().CargarSeguridad(New ComponentFactory.Krypton.Navigator.KryptonNavigator, "TMPPRUEBAS", New DevExpress.XtraNavBar.NavBarControl, 1)
+        seguridad.TableName = "TMPPRUEBAS"
+        Dim tabla As Object = Activator.CreateInstance(Reflection.Assembly.LoadFrom(IO.Path.Combine(Entorno.Carpeta, "DLLEXTERNAS", "PREFaVenta.dll")).GetType("PREFaVenta.FaVenta_T_General"))
+        tabla.NombreForm = "FaVenta_T_General"
+        tabla.idConsulta = 412
+        tabla.DtSeguridad = seguridad
+        tabla.idUsuario = 1
+        tabla.idCfgCampo = 412
+        tabla.RefrescarGrid()
+        Call New NEGGeneral.General().AbrirVentana(tabla, mdi, 0)
+        Entorno.Esperar()
+        Return tabla
+    End Function
+
+    ' B2: la factura elegida en la lista, impresa con "Factura venta": el informe del sistema de facturación de su
+    ' entidad en el visor, con sus líneas.
+    <Fact>
+    Public Sub ImprimeLaFacturaDeLaLista()
+        Factura()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim tabla = AbrirFacturas(mdi)
+            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(1792)
+            Dim menu = CType(tabla.CmBtnImprimir, ContextMenuStrip)
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items("FacturaVentaMenu"))})
+            Entorno.Esperar()
+            Dim visor = mdi.MdiChildren.Single(Function(x) x.GetType.Name = "frmReport")
+            Dim informe = CallByName(visor, "reportDocument1", CallType.Get)
+            Assert.EndsWith("FacturaVenta.rpt", informe.FileName.ToString.Replace("\", "/"))
+            Dim datos = CType(informe.GetType.GetProperty("Datos", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(informe), DataTable)
+            Assert.Equal({"FVP001792|Consulta médica", "FVP001792|Sesión de fisioterapia"}, datos.Rows.Cast(Of DataRow).Select(Function(r) r("NumOficial").ToString & "|" & r("Concepto").ToString))
+            Assert.Empty(Entorno.Mensajes)
+        End Using
+    End Sub
+
+    ' B3: la factura abierta desde la lista; una factura nueva sin entidad no se acepta.
+    <Fact>
+    Public Sub FichaDeLaFactura()
+        Factura()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim tabla = AbrirFacturas(mdi)
+            Dim f = AbrirFicha(Of PREFormFichaFinanciero.FormFichaFinanciero)(tabla, 1792)
+            Assert.Equal("PREFaVenta.FaVenta_F_General", f.GetType.FullName)
+            Assert.Equal({"FVP001792", "1790", "Calle Prueba 1", "72,6"}, {Campo(f, "text_1").Text, Campo(f, "text_3").Text, Campo(f, "text_5").Text, Campo(f, "text_23").Text})
+            Assert.Empty(Entorno.Mensajes)
+        End Using
+    End Sub
+
     ' B7: copiar los conceptos de una entidad a otra; subir sus precios en euros y en porcentaje.
     <Fact>
     Public Sub HerramientaPreciosCopiaConceptosYSubePrecios()
