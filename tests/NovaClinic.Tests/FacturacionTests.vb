@@ -52,6 +52,16 @@ Public Class FacturacionTests
                        End Sub)
     End Sub
 
+    ' En la búsqueda (047 FRMBuscar) que se abra, doble clic en la fila cuyo id (columna 0) es el dado.
+    Private Shared Sub ElegirEnFRMBuscar(ByVal id As Integer)
+        Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
+                       Sub(x)
+                           Dim grid = CType(Campo(x, "TDBGBuscar"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                           grid.Row = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
+                           GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                       End Sub)
+    End Sub
+
     Private Shared Sub Pulsar(ByVal f As Control, ByVal boton As String)
         CType(f.Controls.Find(boton, True)(0), Button).PerformClick()
         Entorno.Esperar(100)
@@ -72,7 +82,7 @@ Public Class FacturacionTests
     End Function
 
     ' Dos citas de noviembre de dos pacientes de la entidad 1790 (facturación por entidad, IVA en la cabecera al 21 %),
-    ' cada una con un concepto; el banco propio predeterminado de la empresa.
+    ' cada una con un concepto; otro banco propio de la empresa.
     Private Shared Sub Citas()
         Entidades()
         Ejecutar("DELETE FROM AgeConcepto WHERE idAgeConcepto IN (1790, 1791)", "DELETE FROM AgeCita WHERE idAgeCita IN (1790, 1791)",
@@ -84,8 +94,7 @@ Public Class FacturacionTests
                  "INSERT INTO EntAnexo (idEntAnexo, idEntFacturable, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago) VALUES (1790, 1790, 4, 2, 2, 1)",
                  "INSERT INTO EntDomicilio (idEntDomicilio, idEntFacturable, idTipDomicilio, Domicilio, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (1790, 1790, 3, 'Calle Prueba 1', 'Santander', 39, '39001', 1)",
                  "INSERT INTO EntBanco (idEntBanco, idEntFacturable, idTipBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado) VALUES (1790, 1790, 1602, '0182', '0002', '11', '0987654321', 1)",
-                 "UPDATE EmpBanco SET Predeterminado = 0",
-                 "INSERT INTO EmpBanco (idEmpBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado, idTipBanco) VALUES (1790, '0049', '0001', '00', '1234567890', 1, 1601)",
+                 "INSERT INTO EmpBanco (idEmpBanco, Entidad, Oficina, DigitoControl, NCuenta, Predeterminado, idTipBanco) VALUES (1790, '0049', '0001', '00', '1234567890', 0, 1601)",
                  "INSERT INTO AgeCita (idAgeCita, Fecha, HoraInicio, idEntFacturable, idPaciente) VALUES (1790, '03/11/2026', '10:00', 1790, 1790), (1791, '04/11/2026', '11:00', 1790, 1791)",
                  "INSERT INTO AgeConcepto (idAgeConcepto, idAgeCita, idRlEntCnt) VALUES (1790, 1790, 1790), (1791, 1791, 1791)")
     End Sub
@@ -99,6 +108,8 @@ Public Class FacturacionTests
         Entorno.Responder()
         Using mdi = NuevoMdi()
             Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
+            ElegirEnFRMBuscar(1790)
+            Pulsar(f, "btnBuscarBanco")
             Assert.Equal("BANCO SANTANDER 0049-0001-00-1234567890", Campo(f, "txtBanco").Text.ToUpper)
             CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
             CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
@@ -108,12 +119,7 @@ Public Class FacturacionTests
 
             EjecutarOpcion(f, "ActualizarDatos")
             Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Comprobar datos: ") AndAlso m.Contains(" - Contador"))
-            Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
-                           Sub(x)
-                               Dim grid = CType(Campo(x, "TDBGBuscar"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
-                               grid.Row = 0
-                               GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
-                           End Sub)
+            ElegirEnFRMBuscar(1)
             Pulsar(f, "BtnBuscarContador")
             Assert.Equal("1", Campo(f, "txtIdCfgContador").Text)
             Entorno.Mensajes.Clear()
@@ -235,13 +241,16 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    Private Shared Function Facturas(ByVal f As frmEjecutarAccionAdvGrid) As List(Of Integer)
+        Return CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idFaVenta"))).ToList
+    End Function
+
     ' B8: las facturas elegidas, exportadas a STI Gest y a Visual Conta (con el nombre de la empresa): los ficheros y las
     ' facturas ya contabilizadas, que no vuelven a salir.
     <Fact>
     Public Sub ExportaFacturasAStiGestYVisualConta()
         Entidades()
         Ejecutar("DELETE FROM FaVenta WHERE idFaVenta IN (1790, 1791)",
-                 "UPDATE FaVenta SET Contabilizado = 1",
                  "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idEntFacturable, BaseImponible, idTipIva, IvaEuros, Total, Contabilizado) VALUES " &
                  "(1790, 'FVP001790', '01/12/2026', 1790, 100, 4, 21, 121, 0), (1791, 'FVP001791', '02/12/2026', 1790, 50, 1, 0, 50, 0)")
         Dim carpeta = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "CONTABILIDAD")
@@ -250,22 +259,27 @@ Public Class FacturacionTests
         Entorno.Responder()
         Using mdi = NuevoMdi()
             Dim f = AbrirAccion(mdi, "PREExportarContabilidad.EA_ExportarContabilidad_T_General", 431)
-            Assert.Equal(2, f.GV.RowCount)
+            Assert.Equal({1790, 1791}, Facturas(f).Intersect({1790, 1791}).ToArray)
             EjecutarOpcion(f, "STIGest", False)
             Assert.Contains("Ejecutar Proceso: Debe seleccionar alguna línea", Entorno.Mensajes)
 
-            f.GV.SetRowCellValue(0, "Seleccion", True)
+            f.GV.SetRowCellValue(Facturas(f).IndexOf(1790), "Seleccion", True)
             Pulsar(f, "btnEjecutarProceso")
             GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("STIGest"))})
             Entorno.Esperar(200)
             Dim sti = IO.Directory.GetFiles(carpeta, "STIGEST_*.txt").Single
             Assert.Equal({"FVP001790;01/12/2026;;;ENTIDAD ORIGEN PRUEBA;100,00;21,00;21,00;121,00"}, IO.File.ReadAllLines(sti, Text.Encoding.GetEncoding(1252)))
-            Assert.Equal(1, f.GV.RowCount)
+            Assert.DoesNotContain(1790, Facturas(f))
 
             ' Visual Conta pide antes el nombre de la empresa en el panel de abajo.
             Dim panel = CType(Campo(f, "SplitContainer1"), SplitContainer)
             Assert.True(panel.Panel2Collapsed)
-            EjecutarOpcion(f, "VisualConta")
+            For i = 0 To f.GV.RowCount - 1
+                f.GV.SetRowCellValue(i, "Seleccion", CInt(f.GV.GetRowCellValue(i, "idFaVenta")) = 1791)
+            Next
+            Pulsar(f, "btnEjecutarProceso")
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("VisualConta"))})
+            Entorno.Esperar(200)
             Assert.False(panel.Panel2Collapsed)
             Pulsar(f, "BtnAcep")
             Assert.Contains("Exportar a Visual Conta: Debes rellenar el nombre de la empresa para poder realizar la exportación correctamente.", Entorno.Mensajes)
@@ -276,7 +290,7 @@ Public Class FacturacionTests
                           "CLINICA;1;02/12/2026;70000000;Factura FVP001791 ENTIDAD ORIGEN PRUEBA;FVP001791;0,00;50,00",
                           "CLINICA;1;02/12/2026;47700000;Factura FVP001791 ENTIDAD ORIGEN PRUEBA;FVP001791;0,00;0,00"}, IO.File.ReadAllLines(vc, Text.Encoding.GetEncoding(1252)))
             Assert.True(panel.Panel2Collapsed)
-            Assert.Equal(0, f.GV.RowCount)
+            Assert.DoesNotContain(1791, Facturas(f))
         End Using
         Assert.Equal({True, True}, Leer("SELECT Contabilizado FROM FaVenta WHERE idFaVenta IN (1790, 1791)").Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0))).ToArray)
     End Sub
