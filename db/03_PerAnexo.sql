@@ -20,3 +20,5 @@ CREATE TABLE PerAnexo (
     idTipEstadoPersonal int NULL DEFAULT 1
 )
 GO
+INSERT INTO PerAnexo (idPerAnexo, idPersonal, idTipDepartamento, idTipEstadoPersonal) VALUES (1500, 1500, 1, 1), (1501, 1501, 2, 1)
+GO
