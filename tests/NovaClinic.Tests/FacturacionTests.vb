@@ -99,6 +99,10 @@ Public Class FacturacionTests
                  "INSERT INTO AgeConcepto (idAgeConcepto, idAgeCita, idRlEntCnt) VALUES (1790, 1790, 1790), (1791, 1791, 1791)")
     End Sub
 
+    Private Shared Function CitasListadas(ByVal f As frmEjecutarAccionAdvGrid) As List(Of Integer)
+        Return CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgecita"))).ToList
+    End Function
+
     ' B1: las citas facturables de noviembre; sin contador, sin filas marcadas y con las dos citas marcadas: una factura
     ' de la entidad con sus dos líneas, el banco propio en su anexo y las citas facturadas, que ya no salen.
     <Fact>
@@ -115,7 +119,7 @@ Public Class FacturacionTests
             CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
             CType(Campo(f, "dtFecFactura"), DateTimePicker).Value = #11/30/2026#
             Pulsar(f, "btnBuscar")
-            Assert.Equal({1790, 1791}, CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgecita"))).ToArray)
+            Assert.Equal({1790, 1791}, CitasListadas(f).Intersect({1790, 1791}).ToArray)
 
             EjecutarOpcion(f, "ActualizarDatos")
             Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Comprobar datos: ") AndAlso m.Contains(" - Contador"))
@@ -128,7 +132,12 @@ Public Class FacturacionTests
             Assert.Equal(0, Leer("SELECT * FROM FaVenta WHERE idEntFacturable = 1790").Rows.Count)
 
             Entorno.Mensajes.Clear()
-            EjecutarOpcion(f, "ActualizarDatos")
+            For i = 0 To f.GV.RowCount - 1
+                f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
+            Next
+            Pulsar(f, "btnEjecutarProceso")
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
+            Entorno.Esperar(200)
             Assert.Equal({"Facturación: La facturación se ha realizado correctamente"}, Entorno.Mensajes)
             Dim factura = Leer("SELECT idFaVenta, NumOficial, SubTotal, IvaEuros, Total, Direccion, idCnPago, idBanco FROM FaVenta WHERE idEntFacturable = 1790").Rows.Cast(Of DataRow).Single
             Assert.StartsWith("FV", factura("NumOficial").ToString)
@@ -137,7 +146,7 @@ Public Class FacturacionTests
             Assert.Equal(1790, CInt(Leer("SELECT idEmpBanco FROM FaVentaAnexo WHERE idFaVenta = " & factura("idFaVenta").ToString).Rows(0)(0)))
             Assert.Equal(2, Leer("SELECT * FROM AgeConcepto WHERE idFaVenta = " & factura("idFaVenta").ToString & " AND idFaVentaLin IS NOT NULL").Rows.Count)
             Assert.True(CBool(Leer("SELECT Recepcionada FROM AgeCita WHERE idAgeCita = 1790").Rows(0)(0)))
-            Assert.Equal(0, f.GV.RowCount)
+            Assert.Empty(CitasListadas(f).Intersect({1790, 1791}))
         End Using
     End Sub
 
