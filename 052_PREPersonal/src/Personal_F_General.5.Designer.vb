@@ -67,7 +67,7 @@ Partial Class Personal_F_General
         '
         Me.cmbpercfgagecita_2.BackColor = System.Drawing.Color.White
         Me.cmbpercfgagecita_2.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
-        Me.cmbpercfgagecita_2.CbBuscarEntidad = Nothing
+        Me.cmbpercfgagecita_2.CbBuscarEntidad = "tipagecita"
         Me.cmbpercfgagecita_2.CbBuscarPosicion = 0
         Me.cmbpercfgagecita_2.CbTipoTexto = CLPComboBox.ComboBoxEx.TipTexto.Mayusculas
         Me.cmbpercfgagecita_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -20,10 +20,10 @@ Public Class PersonalTests
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' P1: un empleado nuevo con un documento (la letra del DNI al salir del número) y un teléfono, grabado, abierto
-    ' otra vez desde la tabla y cambiado.
+    ' P1: un empleado nuevo con un documento (la letra del DNI al salir del número) y una configuración de citas,
+    ' grabado, abierto otra vez desde la tabla y cambiado.
     <Fact>
-    Public Sub EmpleadoNuevoConDocumentoYTelefonoGrabadoYCambiado()
+    Public Sub EmpleadoNuevoConDocumentoYCitasGrabadoYCambiado()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
@@ -44,10 +44,11 @@ Public Class PersonalTests
             Assert.Equal("Z", Campo(f, "txtperidentificacion_4").Text)
             Pulsar(f, "btnAceptar")
 
-            Pestaña(f, "pertelefono")
+            ' Cuántos intervalos ocupa una sesión (el combo de tipos de cita se llena de TipAgeCita).
+            Pestaña(f, "percfgagecita")
             Pulsar(f, "TBtnNuevo")
-            Campo(f, "txtpertelefono_2").Text = "942123456"
-            Campo(f, "txtpertelefono_3").Text = "Móvil"
+            CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedValue = 7
+            Campo(f, "txtpercfgagecita_3").Text = "2"
             Pulsar(f, "btnAceptar")
 
             Campo(f, "text_1").Text = "LAURA"
@@ -58,7 +59,7 @@ Public Class PersonalTests
             Assert.True(f.IsDisposed)
             Assert.Equal("LAURA|GÓMEZ|RUIZ|1", String.Join("|", Leer("SELECT Nombre, Apellido1, Apellido2, idTipEstadoPersonal FROM Personal WHERE idPersonal = " & id).Rows(0).ItemArray))
             Assert.Equal("1|12345678|Z", String.Join("|", Leer("SELECT idTipDocumento, NumIdentificacion, Letra FROM PerIdentificacion WHERE idPersonal = " & id).Rows(0).ItemArray))
-            Assert.Equal("942123456|Móvil", String.Join("|", Leer("SELECT Telefono, Descripcion FROM PerTelefono WHERE idPersonal = " & id).Rows(0).ItemArray))
+            Assert.Equal("7|2", String.Join(",", Leer("SELECT idTipAgeCita, NumIntervalosOcupar FROM PerCfgAgeCita WHERE idPersonal = " & id).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
             Assert.Contains(id, Filas(tabla))
 
             f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
@@ -68,7 +69,7 @@ Public Class PersonalTests
             Pulsar(f, "TBtnCerrar")
             Assert.Equal("GÓMEZ PELAYO", Leer("SELECT Apellido1 FROM Personal WHERE idPersonal = " & id).Rows(0)(0))
             Assert.Empty(Entorno.Mensajes)
-            For Each t In {"PerIdentificacion", "PerTelefono", "Personal"}
+            For Each t In {"PerIdentificacion", "PerCfgAgeCita", "Personal"}
                 Datos.EjecutarSQL("DELETE FROM " & t & " WHERE idPersonal = " & id)
             Next
         End Using
