@@ -1,4 +1,4 @@
--- Bancos
+-- Bancos. Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipBanco (
@@ -7,7 +7,7 @@ CREATE TABLE TipBanco (
 )
 GO
 INSERT INTO TipBanco (idTipBanco, DesTipBanco) VALUES
-(1, N'Banco Uno'), (2, N'Caja Dos')
+(0, N''), (1, N'Banco Uno'), (2, N'Caja Dos')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Bancos', N'SCHEMA', N'dbo', N'TABLE', N'TipBanco'
 GO

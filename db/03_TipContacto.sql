@@ -1,4 +1,4 @@
--- Tipos de contacto (teléfono, móvil, correo)
+-- Tipos de contacto (teléfono, móvil, correo). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipContacto (
@@ -7,7 +7,7 @@ CREATE TABLE TipContacto (
 )
 GO
 INSERT INTO TipContacto (idTipContacto, DesTipContacto) VALUES
-(1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax')
+(0, N''), (1, N'Teléfono'), (2, N'Móvil'), (3, N'Correo electrónico'), (4, N'Fax')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de contacto', N'SCHEMA', N'dbo', N'TABLE', N'TipContacto'
 GO

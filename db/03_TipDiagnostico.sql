@@ -1,4 +1,4 @@
--- Tipos de diagnóstico (combo tipdiagnostico de la historia clínica)
+-- Tipos de diagnóstico (combo tipdiagnostico de la historia clínica). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipDiagnostico (
@@ -7,7 +7,7 @@ CREATE TABLE TipDiagnostico (
 )
 GO
 INSERT INTO TipDiagnostico (idTipDiagnostico, DesTipDiagnostico) VALUES
-(1, N'Principal'), (2, N'Secundario'), (3, N'De sospecha')
+(0, N''), (1, N'Principal'), (2, N'Secundario'), (3, N'De sospecha')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de diagnóstico', N'SCHEMA', N'dbo', N'TABLE', N'TipDiagnostico'
 GO

@@ -1,4 +1,4 @@
--- Especialidades médicas (combo tipespmed de las pruebas solicitadas)
+-- Especialidades médicas (combo tipespmed de las pruebas solicitadas). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipEspMed (
@@ -7,7 +7,7 @@ CREATE TABLE TipEspMed (
 )
 GO
 INSERT INTO TipEspMed (idTipEspMed, DesTipEspMed) VALUES
-(1, N'Medicina general'), (2, N'Ginecología'), (3, N'Otorrinolaringología'), (4, N'Traumatología')
+(0, N''), (1, N'Medicina general'), (2, N'Ginecología'), (3, N'Otorrinolaringología'), (4, N'Traumatología')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Especialidades médicas', N'SCHEMA', N'dbo', N'TABLE', N'TipEspMed'
 GO

@@ -1,4 +1,4 @@
--- Pruebas que se solicitan (combo tiphisprueba de la historia clínica)
+-- Pruebas que se solicitan (combo tiphisprueba de la historia clínica). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipHisPrueba (
@@ -7,7 +7,7 @@ CREATE TABLE TipHisPrueba (
 )
 GO
 INSERT INTO TipHisPrueba (idTipHisPrueba, DesTipHisPrueba) VALUES
-(1, N'Analítica'), (2, N'Radiografía'), (3, N'Ecografía'), (4, N'Audiometría')
+(0, N''), (1, N'Analítica'), (2, N'Radiografía'), (3, N'Ecografía'), (4, N'Audiometría')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Pruebas que se solicitan', N'SCHEMA', N'dbo', N'TABLE', N'TipHisPrueba'
 GO

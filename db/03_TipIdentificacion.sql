@@ -1,4 +1,4 @@
--- Tipos de documento de identidad (combo tipidentificacion de pacientes; 1 DNI y 2 NIF llevan letra de control)
+-- Tipos de documento de identidad (combo tipidentificacion de pacientes; 1 DNI y 2 NIF llevan letra de control). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipIdentificacion (
@@ -7,7 +7,7 @@ CREATE TABLE TipIdentificacion (
 )
 GO
 INSERT INTO TipIdentificacion (idTipIdentificacion, DesTipIdentificacion) VALUES
-(1, N'DNI'), (2, N'NIF'), (3, N'NIE'), (4, N'Pasaporte')
+(0, N''), (1, N'DNI'), (2, N'NIF'), (3, N'NIE'), (4, N'Pasaporte')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de documento de identidad', N'SCHEMA', N'dbo', N'TABLE', N'TipIdentificacion'
 GO

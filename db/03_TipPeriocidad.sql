@@ -1,4 +1,4 @@
--- Periodicidad de los envases de un tratamiento (combo tipperiocidad; Factor = días que cubre cada unidad del envase)
+-- Periodicidad de los envases de un tratamiento (combo tipperiocidad; Factor = días que cubre cada unidad del envase). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipPeriocidad (
@@ -8,7 +8,7 @@ CREATE TABLE TipPeriocidad (
 )
 GO
 INSERT INTO TipPeriocidad (idTipPeriocidad, DesTipPeriocidad, Factor) VALUES
-(1, N'Diaria', 1), (2, N'Semanal', 7), (3, N'Mensual', 30)
+(0, N'', 0), (1, N'Diaria', 1), (2, N'Semanal', 7), (3, N'Mensual', 30)
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Periodicidad de los envases de un tratamiento', N'SCHEMA', N'dbo', N'TABLE', N'TipPeriocidad'
 GO

@@ -1,4 +1,4 @@
--- Provincias
+-- Provincias. Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipProvincia (
@@ -7,7 +7,7 @@ CREATE TABLE TipProvincia (
 )
 GO
 INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES
-(1, N'Madrid'), (2, N'Barcelona'), (3, N'Valencia'), (4, N'Sevilla')
+(0, N''), (1, N'Madrid'), (2, N'Barcelona'), (3, N'Valencia'), (4, N'Sevilla')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Provincias', N'SCHEMA', N'dbo', N'TABLE', N'TipProvincia'
 GO

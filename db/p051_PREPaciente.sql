@@ -76,7 +76,7 @@ GO
 INSERT INTO EtiquetaPosicion (Posicion) VALUES (1), (2), (3), (4), (5), (6), (7), (8), (9), (10), (11), (12),
 (13), (14), (15), (16), (17), (18), (19), (20), (21), (22), (23), (24)
 GO
--- El informe de etiquetas de la ficha del paciente (frmEtiquetas lo busca por nombre y por la pestaña).
+-- El informe de etiquetas de la ficha del paciente (frmEtiquetas lo busca por nombre y por la pestaña Contacto, donde está su botón).
 INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, idCfgTipInforme, RutaInforme, SQLValido)
-VALUES (1400, N'EtiquetasHisCliDep.rpt', N'Etiquetas del paciente', 21101, 2, N'\RECURSOS\RPT\', N'PETIQUETAS_RPT')
+VALUES (1400, N'EtiquetasHisCliDep.rpt', N'Etiquetas del paciente', 21103, 2, N'\RECURSOS\RPT\', N'PETIQUETAS_RPT')
 GO

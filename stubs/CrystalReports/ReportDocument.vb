@@ -65,6 +65,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim documento As PrintDocument = Impresion()
+            documento.PrintController = New StandardPrintController    ' straight to the printer, with no progress window
             documento.PrinterSettings.Copies = CShort(nCopies)
             documento.PrinterSettings.Collate = collated
             documento.Print()

@@ -1,0 +1,139 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' H9, H10: la ficha del paciente (051 Paciente_F_General sobre FormFicha) desde su tabla del menú
+''' (opPaciente_T_General, tipo de ficha 1, NORMAL) y sus etiquetas (frmEtiquetas).
+''' </summary>
+Public Class PacienteTests
+
+    Friend Shared Sub Evento(ByVal c As Control, ByVal metodo As String)
+        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Esperar(100)
+    End Sub
+
+    ' Elige la pestaña en la rejilla de relaciones de la ficha, como el clic del usuario.
+    Friend Shared Sub Pestaña(ByVal f As Form, ByVal tablaRel As String)
+        Dim grid = CType(Campo(f, "TDBGridBTN"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        grid.Row = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) r(0).ToString = tablaRel)
+        Evento(grid, "OnClick")
+    End Sub
+
+    ' H9: paciente nuevo; el DNI 12345678 recibe su letra al salir de la casilla y una letra equivocada se avisa;
+    ' la edad sigue a la fecha de nacimiento; anexo, domicilio, contacto, banco y entidad se graban.
+    <Fact>
+    Public Sub PacienteNuevoConLetraDelDNIEdadYPestañas()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim tabla = AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL")
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla)
+            Dim id As Integer = f.idTabla
+            Assert.Equal("PREPaciente.Paciente_F_General", f.GetType.FullName)
+            Campo(f, "text_1").Text = "ANA"
+            Campo(f, "text_2").Text = "RUIZ"
+            Campo(f, "text_3").Text = "MORA"
+
+            ' Anexo: DNI 12345678 → Z; la letra A se avisa.
+            Pestaña(f, "pacanexo")
+            Pulsar(f, "TBtnNuevo")
+            CType(Campo(f, "cmbpacanexo_4"), ComboBox).SelectedValue = 1
+            Campo(f, "txtpacanexo_5").Text = "12345678"
+            Evento(Campo(f, "txtpacanexo_5"), "OnLeave")
+            Assert.Equal("Z", Campo(f, "txtpacanexo_6").Text)
+            Campo(f, "txtpacanexo_6").Text = "a"
+            Evento(Campo(f, "txtpacanexo_6"), "OnLeave")
+            Assert.Single(Entorno.Mensajes, Function(m) m.StartsWith("Letra del D.N.I.") AndAlso m.Contains("debe ser Z"))
+            Campo(f, "txtpacanexo_6").Text = "Z"
+            CType(Campo(f, "txtpacanexo_2"), DateTimePicker).Value = Date.Today.AddYears(-40).AddDays(1)
+            Assert.Equal("39", Campo(f, "txtpacanexo_3").Text)
+            Pulsar(f, "btnAceptar")
+            Dim anexo = Leer("SELECT idTipIdentificacion, NumIdentificador, Letra, Edad FROM PacAnexo WHERE idPaciente = " & id).Rows(0)
+            Assert.Equal("1|12345678|Z|39", String.Join("|", anexo.ItemArray))
+
+            ' Domicilio, contacto y banco.
+            Pestaña(f, "pacdomicilio")
+            Pulsar(f, "TBtnNuevo")
+            CType(Campo(f, "cmbpacdomicilio_2"), ComboBox).SelectedValue = 1
+            Campo(f, "txtpacdomicilio_3").Text = "Calle Mayor 1"
+            Campo(f, "txtpacdomicilio_4").Text = "Madrid"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("Calle Mayor 1|Madrid|1", String.Join("|", Leer("SELECT Domicilio, Poblacion, idTipDomicilio FROM PacDomicilio WHERE idPaciente = " & id).Rows(0).ItemArray))
+            Pestaña(f, "paccontacto")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtpaccontacto_2").Text = "600000001"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("600000001", Leer("SELECT Opcion FROM PacContacto WHERE idPaciente = " & id).Rows(0)(0))
+            Pestaña(f, "pacbanco")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtpacbanco_3").Text = "2100"
+            Campo(f, "txtpacbanco_6").Text = "0123456789"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("2100|0123456789", String.Join("|", Leer("SELECT Entidad, Cuenta FROM PacBanco WHERE idPaciente = " & id).Rows(0).ItemArray))
+
+            ' Entidad: la búsqueda (FRMBuscar de entfacturable) rellena la entidad elegida.
+            Dim idEntidad As Integer = CInt(Leer("SELECT MIN(idEntFacturable) FROM EntFacturable WHERE idEntFacturable > 0").Rows(0)(0))
+            Pestaña(f, "rlentpac")
+            Pulsar(f, "TBtnNuevo")
+            Entorno.Cuando(Function(x) x.GetType.Name = "FRMBuscar",
+                           Sub(x)
+                               Dim grid = CType(Campo(x, "TDBGBuscar"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                               grid.Row = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = idEntidad)
+                               Evento(grid, "OnDoubleClick")
+                           End Sub)
+            Pulsar(f, "BtnEntidad")
+            Esperar(500)
+            Assert.Equal(idEntidad.ToString, Campo(f, "txtrlentpac_2").Text)
+            Campo(f, "txtrlentpac_5").Text = "T-1"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal(idEntidad & "|T-1", String.Join("|", Leer("SELECT idEntFacturable, Tarjeta FROM RlEntPac WHERE idPaciente = " & id).Rows(0).ItemArray))
+
+            Pulsar(f, "TBtnAceptar")
+            Assert.Equal("ANA|RUIZ|MORA", String.Join("|", Leer("SELECT Nombre, Apellido1, Apellido2 FROM Paciente WHERE idPaciente = " & id).Rows(0).ItemArray))
+            Assert.Equal("Letra del D.N.I.", String.Join(" || ", Entorno.Mensajes.Select(Function(m) m.Split(":"c)(0))))
+        End Using
+    End Sub
+
+    ' H10: "Imprimir Etiquetas" de la pestaña Contacto abre las etiquetas del paciente; las casillas 3:2 (inicio) y
+    ' 8:3 (fin) fijan las posiciones 8 y 24 y las etiquetas se imprimen sin error.
+    <Fact>
+    Public Sub EtiquetasDesdeLaPosicionElegida()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM Paciente WHERE idPaciente = 1490")
+        Datos.EjecutarSQL("INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1490, 'EVA', 'SOL', 'PAZ')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim tabla = AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL")
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, 1490)
+            Pestaña(f, "paccontacto")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtpaccontacto_2").Text = "600000002"
+            Dim etiquetas As Form = Nothing
+            Entorno.Cuando(Function(x) x.GetType.Name = "frmEtiquetas",
+                           Sub(x)
+                               etiquetas = x
+                               Assert.Equal("SOL PAZ, EVA", Campo(x, "txtPaciente").Text)
+                               CType(Campo(x, "RadioButton1"), RadioButton).Checked = True
+                               CType(Campo(x, "btnEt32"), Button).PerformClick()
+                               CType(Campo(x, "btnEt83"), Button).PerformClick()
+                               Assert.Equal("3:2|8:3", Campo(x, "TxtIniEti").Text & "|" & Campo(x, "TxtFinEti").Text)
+                               Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonStyle.Command, CType(Campo(x, "btnEt31"), ComponentFactory.Krypton.Toolkit.KryptonButton).ButtonStyle)
+                               Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonStyle.Standalone, CType(Campo(x, "btnEt83"), ComponentFactory.Krypton.Toolkit.KryptonButton).ButtonStyle)
+                               ' Imprimir fuera del temporizador de Entorno, que así sigue contestando los mensajes.
+                               x.BeginInvoke(New Action(Sub()
+                                                            CType(Campo(x, "TBtnImprimirEtiquetas"), Button).PerformClick()
+                                                            CType(Campo(x, "TBtnCancelar"), Button).PerformClick()
+                                                        End Sub))
+                           End Sub)
+            Pulsar(f, "btnimpetiquetas")
+            Assert.NotNull(etiquetas)
+            Assert.True(etiquetas.IsDisposed OrElse Not etiquetas.Visible)
+            ' Aquí no hay impresora: las etiquetas llegan a PrintToPrinter, que avisa de ello; ningún otro mensaje.
+            Assert.Equal("PREPaciente: No printers are installed.", String.Join(" || ", Entorno.Mensajes))
+        End Using
+    End Sub
+
+End Class
