@@ -17,5 +17,5 @@ CREATE TABLE HistoriaClinica (
     idResidente int NULL
 )
 GO
-INSERT INTO HistoriaClinica (idHistoriaClinica, Nombre, Apellido1, Apellido2, idPaciente, NumHistoria) VALUES (1400, N'LUCÍA', N'GARCÍA', N'LÓPEZ', 1400, 1400)
+INSERT INTO HistoriaClinica (idHistoriaClinica, Nombre, Apellido1, Apellido2, idPaciente, NumHistoria, idResidente) VALUES (1400, N'LUCÍA', N'GARCÍA', N'LÓPEZ', 1400, 1400, 1400)
 GO

@@ -66,3 +66,58 @@ GO
 CREATE PROCEDURE PBuscar_diagcie10 @opcional nvarchar(128) = NULL, @caso nvarchar(128) = NULL AS
 SELECT idDiagCIE10, DesDiagCIE10, CodigoCIE10 FROM DiagCIE10 ORDER BY CodigoCIE10
 GO
+-- Informes del menú Imprimir de la tabla de historias (221; tipo 2: EtiquetaCubeta abre el panel de las etiquetas
+-- de cubeta, uno o todos; ConsultaExternaMedico sale de la historia elegida; los demás piden dos fechas, que
+-- reciben en @opcional y @caso) y de la pestaña de episodios de la ficha (22103: item por nombre de fichero).
+INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, idCfgTipInforme, RutaInforme, SQLValido) VALUES
+(1401, N'EtiquetaCubeta.rpt', N'Etiquetas de cubeta', 221, 2, N'\RECURSOS\RPT\', N'HistoriaClinica_EtiquetaCubeta_RPT'),
+(1402, N'ConsultaExternaMedico.rpt', N'Consulta externa (médico)', 221, 2, N'\RECURSOS\RPT\', N'HistoriaClinica_ConsultaExternaMedico_RPT'),
+(1403, N'EpisodiosEntreFechas.rpt', N'Episodios entre fechas', 221, 2, N'\RECURSOS\RPT\', N'HistoriaClinica_EpisodiosEntreFechas_RPT'),
+(1404, N'ConsultaExternaMedico.rpt', N'Consulta externa (médico)', 22103, 2, N'\RECURSOS\RPT\', N'HistoriaClinica_ConsultaExternaMedico_RPT'),
+(1405, N'GRAFICATENSION', N'Gráfica de tensión (Excel)', 22103, 2, N'\RECURSOS\RPT\', NULL)
+GO
+CREATE PROCEDURE HistoriaClinica_EtiquetaCubeta_RPT @id int AS
+SELECT idHistoriaClinica, NumHistoria, Nombre, Apellido1, Apellido2
+FROM HistoriaClinica WHERE @id = -1 OR idHistoriaClinica = @id
+ORDER BY Apellido1, Apellido2, Nombre
+GO
+CREATE PROCEDURE HistoriaClinica_ConsultaExternaMedico_RPT @id int, @idRel int = 0 AS
+SELECT HistoriaClinica.idHistoriaClinica, HistoriaClinica.NumHistoria, HistoriaClinica.Nombre, HistoriaClinica.Apellido1, HistoriaClinica.Apellido2,
+       HisEpisodioClinico.FecInicio, HisEpisodioClinico.FecFin, HisEpisodioClinico.Observaciones AS Episodio
+FROM HistoriaClinica LEFT JOIN HisEpisodioClinico ON HisEpisodioClinico.idHistoriaClinica = HistoriaClinica.idHistoriaClinica
+     AND (@idRel = 0 OR HisEpisodioClinico.idHisEpisodioClinico = @idRel)
+WHERE HistoriaClinica.idHistoriaClinica = @id
+GO
+CREATE PROCEDURE HistoriaClinica_ConsultaExternaMedico_SUBDiagnostico_RPT @id int AS
+SELECT CodigoCIE10, DesDiagCIE10, Observaciones, Fecha FROM HisDiagnosticoMedico WHERE idHistoriaClinica = @id ORDER BY Fecha
+GO
+CREATE PROCEDURE HistoriaClinica_DerivacionUrgenciasMedico_SUBTratamiento_RPT @id int AS
+SELECT NombreMedicamento, DescripcionMedicamento, TotalDia, FecInicio, FecFin FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = @id ORDER BY FecInicio
+GO
+CREATE PROCEDURE HistoriaClinica_EpisodiosEntreFechas_RPT @opcional datetime, @caso datetime AS
+SELECT HistoriaClinica.NumHistoria, HistoriaClinica.Nombre, HistoriaClinica.Apellido1, HistoriaClinica.Apellido2,
+       HisEpisodioClinico.FecInicio, HisEpisodioClinico.FecFin, HisEpisodioClinico.Observaciones
+FROM HisEpisodioClinico INNER JOIN HistoriaClinica ON HistoriaClinica.idHistoriaClinica = HisEpisodioClinico.idHistoriaClinica
+WHERE HisEpisodioClinico.FecInicio >= @opcional AND HisEpisodioClinico.FecInicio <= @caso
+ORDER BY HisEpisodioClinico.FecInicio
+GO
+-- Impresión de la historia en Word (plantilla de RECURSOS\DOT por tipo; Ruta, la carpeta donde se guarda el
+-- documento, con la barra final) y carpeta de los consentimientos.
+CREATE TABLE CfgDoc (
+    idCfgDoc int NOT NULL PRIMARY KEY,
+    Tipo nvarchar(10) NOT NULL,
+    Ruta nvarchar(255) NULL,
+    Plantilla nvarchar(150) NULL
+)
+GO
+INSERT INTO CfgDoc (idCfgDoc, Tipo, Ruta, Plantilla) VALUES
+(1, N'HC', N'RECURSOS\DOC\', N'HistoriaClinica.dot'), (2, N'HCG', N'RECURSOS\DOC\', N'HistoriaClinicaGinecologica.dot'),
+(3, N'HCO', N'RECURSOS\DOC\', N'HistoriaClinicaObstetricia.dot'), (4, N'HCORL', N'RECURSOS\DOC\', N'HistoriaClinicaORL.dot')
+GO
+CREATE TABLE CfgProtocolo (
+    idCfgProtocolo int NOT NULL PRIMARY KEY,
+    Ruta nvarchar(255) NULL
+)
+GO
+INSERT INTO CfgProtocolo (idCfgProtocolo, Ruta) VALUES (1, N'RECURSOS\DOC\')
+GO

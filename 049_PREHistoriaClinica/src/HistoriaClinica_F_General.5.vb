@@ -47,9 +47,6 @@ Partial Public Class HistoriaClinica_F_General
 
 
             oWord.Documents.Add(strPathDot, False, 0)
-            ' The file is written before any bookmark is filled, so the file on disk holds only
-            ' the template. The filled text stays in the open document.
-            oWord.ActiveDocument.SaveAs(strPath & NombrePac, Word.WdSaveFormat.wdFormatDocument, False, "", True, "", False, False, False, False, False)
 
             ' Word is made visible before filling, so the user watches the bookmarks being filled.
             oWord.Visible = True
@@ -70,6 +67,7 @@ Partial Public Class HistoriaClinica_F_General
                 InsertarAntecedentesGinecologicos(oWord)
             End If
             InsertarEpisodios(oWord, TipoDoc)
+            oWord.ActiveDocument.SaveAs(strPath & NombrePac, Word.WdSaveFormat.wdFormatDocument, False, "", True, "", False, False, False, False, False)
 
 
             ' Only the reference is dropped. Word stays open and visible with the document.

@@ -17,6 +17,7 @@ Public Class HistoriaClinica_T_General
     Dim nomRPT As String
     Dim rutaRPT As String
     Dim procedimiento As String
+    Dim sqlInforme As String = ""
     Dim DtReport As New DataTable
 
     Private Sub HistoriaClinica_T_General_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -38,7 +39,11 @@ Public Class HistoriaClinica_T_General
             ' This runs whatever statement the form-level procedimiento last held.
             ' AbrirInformeDerivacionUrgenciasAuxiliar and AbrirInformeMedicoResEsperanza declare
             ' their own local procedimiento, so they never change it.
-            DtReport = negocioFichas.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.Normal)
+            If sqlInforme <> "" Then
+                DtReport = negocioFichas.EjecutarProcedimientoAlmacenado(sqlInforme, txtFecInicio.Value.Date, txtFecFin.Value.Date)
+            Else
+                DtReport = negocioFichas.EjecutarSelect(procedimiento, NEGGeneral.General.tipoAcceso.Normal)
+            End If
             ' A path that starts with "\\" is treated as a UNC share and used as it is. Any other
             ' path is appended to the application folder. For example, "C:\App" & "\Informes\" &
             ' "X.rpt" gives "C:\App\Informes\X.rpt".
@@ -109,7 +114,22 @@ Public Class HistoriaClinica_T_General
                         Me.txtFecInicio.Value = Date.Now.ToShortDateString
                         Me.txtFecFin.Value = Date.Now.ToShortDateString
                         Select Case Me.nomRPT.ToUpper
+                            Case "ETIQUETACUBETA.RPT"
+                                GBCubeta.Visible = True
+                                GBCubeta.BringToFront()
+                            Case "CONSULTAEXTERNAMEDICO.RPT"
+                                AbrirInformeConsultaExternaMedico()
+                            Case "RELACIONRESIDENTESDIAGNOSTICOS.RPT"
+                                AbrirInformeRelacionResidentes()
+                            Case "DERIVACIONURGENCIASAUXILIAR.RPT"
+                                AbrirInformeDerivacionUrgenciasAuxiliar()
+                            Case "INFORMEMEDICOESPERANZA.RPT"
+                                AbrirInformeMedicoResEsperanza()
                             Case Else
+                                ' Informe entre dos fechas: su procedimiento (SQLValido) recibe las del panel.
+                                sqlInforme = tabla.Rows(0).Item("SQLValido").ToString
+                                GBGeneral.Visible = True
+                                GBGeneral.BringToFront()
                         End Select
                 End Select
             End If
