@@ -14,3 +14,5 @@ GO
 INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2, idTipEmpresa) VALUES
 (1400, N'LUCÍA', N'GARCÍA', N'LÓPEZ', 1), (1401, N'MARIO', N'PÉREZ', N'SANZ', 1)
 GO
+INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1500, N'ANA', N'GARCÍA', N'LÓPEZ'), (1501, N'LUIS', N'MARTÍN', N'PÉREZ')
+GO

@@ -11,3 +11,5 @@ CREATE TABLE RlEntPac (
     Activo bit NOT NULL DEFAULT 1
 )
 GO
+INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente, FecInicio, Activo) VALUES (1500, 1701, 1500, '01/01/2026', 1)
+GO

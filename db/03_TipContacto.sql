@@ -1,4 +1,4 @@
--- Tipos de contacto (teléfono, móvil, correo). Fila 0 en blanco.
+-- Formas de contacto (combos tipcontacto: id/des). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipContacto (

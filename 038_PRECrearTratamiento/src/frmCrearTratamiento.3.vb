@@ -52,7 +52,7 @@ Partial Public Class frmCrearTratamiento
         End If
         'HE DEJADO ABIERTO LO DEL FIN PARA PODER AMPLIAR EL TRATAMIENTO
         Dim fecalen As New frmCalendario(CInt(txtNumSesiones.Text), dtLunes.Checked, dtMartes.Checked, dtMiercoles.Checked, dtJueves.Checked, dtViernes.Checked, dtSabado.Checked, dtDomingo.Checked, True)
-        If dtFechas.Rows.Count > 0 Then fecalen.dtFechas = dtFechas
+        If dtFechas.Rows.Count > 0 Then fecalen.dtFechas = dtFechas.Copy
         fecalen.ShowDialog(Me)
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class frmCrearTratamiento
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                         " END, " & _
                         " HORAFIN=CASE WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='LUNES' THEN '" & dtLunes.Text & "' " & _
@@ -211,7 +211,7 @@ Partial Public Class frmCrearTratamiento
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='MIÉRCOLES'THEN '" & dtMiercoles.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='JUEVES' THEN '" & dtJueves.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='VIERNES' THEN '" & dtViernes.Text & "' " & _
-                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SABADO' THEN '" & dtSabado.Text & "' " & _
+                        " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='SÁBADO' THEN '" & dtSabado.Text & "' " & _
                         " WHEN UPPER(DATENAME(dw, AgeCita.Fecha))='DOMINGO'THEN '" & dtDomingo.Text & "' " & _
                         " END " & _
                         " FROM AgeCita INNER JOIN  PerAnexo ON AgeCita.idPersonal = PerAnexo.idPersonal " & _
