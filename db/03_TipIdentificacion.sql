@@ -1,4 +1,4 @@
--- Tipos de documento de identidad (combo tipidentificacion de pacientes; 1 DNI y 2 NIF llevan letra de control)
+-- Tipos de documento de identidad (combo tipidentificacion de pacientes; 1 DNI y 2 NIF llevan letra de control). Fila 0 en blanco.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipIdentificacion (
