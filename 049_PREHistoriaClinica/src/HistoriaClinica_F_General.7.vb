@@ -30,24 +30,24 @@ Partial Public Class HistoriaClinica_F_General
     End Sub
 
     ''' <summary>
-    ''' Comprueba las cantidades del tratamiento farmacológico: las casillas numéricas con un valor que no es un
-    ''' número se ponen a 0 y se listan en frmCamposVacios; entonces el tratamiento sigue en edición (False).
+    ''' Comprueba el tratamiento ya grabado: las unidades del envase y la cantidad de cada toma marcada deben ser
+    ''' números mayores que 0. Las casillas que no lo son se listan en frmCamposVacios y el tratamiento vuelve a
+    ''' edición (False).
     ''' </summary>
     Private Function ComprobarTratamientoFarmacologico() As Boolean
         Dim dtCampos As New DataTable
         dtCampos.Columns.Add("Casilla")
-        Dim casillas As New Dictionary(Of TextBox, String) From {
-            {txthistratamientofarmacologico_8, "Unidades"},
-            {txthistratamientofarmacologico_10, "Cantidad desayuno"},
-            {txthistratamientofarmacologico_12, "Cantidad comida"},
-            {txthistratamientofarmacologico_14, "Cantidad merienda"},
-            {txthistratamientofarmacologico_16, "Cantidad cena"},
-            {txthistratamientofarmacologico_18, "Cantidad noche"}}
+        Dim tomas As New List(Of Tuple(Of CheckBox, TextBox, String)) From {
+            Tuple.Create(CType(Nothing, CheckBox), CType(txthistratamientofarmacologico_8, TextBox), "Unidades"),
+            Tuple.Create(CType(chkhistratamientofarmacologico_9, CheckBox), CType(txthistratamientofarmacologico_10, TextBox), "Cantidad desayuno"),
+            Tuple.Create(CType(chkhistratamientofarmacologico_11, CheckBox), CType(txthistratamientofarmacologico_12, TextBox), "Cantidad comida"),
+            Tuple.Create(CType(chkhistratamientofarmacologico_13, CheckBox), CType(txthistratamientofarmacologico_14, TextBox), "Cantidad merienda"),
+            Tuple.Create(CType(chkhistratamientofarmacologico_15, CheckBox), CType(txthistratamientofarmacologico_16, TextBox), "Cantidad cena"),
+            Tuple.Create(CType(chkhistratamientofarmacologico_17, CheckBox), CType(txthistratamientofarmacologico_18, TextBox), "Cantidad al acostarse")}
         Try
-            For Each casilla In casillas
-                If casilla.Key.Text.Trim <> "" AndAlso Not IsNumeric(casilla.Key.Text) Then
-                    dtCampos.Rows.Add(casilla.Value & ": " & casilla.Key.Text)
-                    casilla.Key.Text = "0"
+            For Each toma In tomas
+                If (toma.Item1 Is Nothing OrElse toma.Item1.Checked) AndAlso Not (IsNumeric(toma.Item2.Text) AndAlso CDbl(toma.Item2.Text) > 0) Then
+                    dtCampos.Rows.Add(toma.Item3 & ": " & toma.Item2.Text)
                 End If
             Next
             If dtCampos.Rows.Count > 0 Then

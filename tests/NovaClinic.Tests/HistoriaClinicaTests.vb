@@ -80,4 +80,56 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
+    ' H4: un tratamiento con dosis de desayuno y cena calcula su total diario y el fin previsto, se graba y se copia (el
+    ' original queda terminado hoy); una toma marcada sin cantidad se lista en frmCamposVacios.
+    <Fact>
+    Public Sub TratamientoConDosisCopiaYCamposNoValidos()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = 1482")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1482)
+            PacienteTests.Pestaña(f, "histratamientofarmacologico")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txthistratamientofarmacologico_5").Text = "1400"
+            Campo(f, "txthistratamientofarmacologico_6").Text = "PARACETAMOL 1 G"
+            Campo(f, "txthistratamientofarmacologico_8").Text = "20"
+            CType(Campo(f, "chkhistratamientofarmacologico_9"), CheckBox).Checked = True
+            Campo(f, "txthistratamientofarmacologico_10").Text = "1"
+            CType(Campo(f, "chkhistratamientofarmacologico_15"), CheckBox).Checked = True
+            Campo(f, "txthistratamientofarmacologico_16").Text = "1"
+            CType(Campo(f, "cmbhistratamientofarmacologico_31"), ComboBox).SelectedValue = 1
+            CType(Campo(f, "txthistratamientofarmacologico_20"), DateTimePicker).Value = Date.Today
+            ' CALCULAR: 2 al día; 20 unidades de periodicidad diaria duran 10 días.
+            Pulsar(f, "btnCalcularFecha")
+            Assert.Equal("2", Campo(f, "txthistratamientofarmacologico_19").Text)
+            Assert.StartsWith(Date.Today.AddDays(10).ToShortDateString, Campo(f, "txthistratamientofarmacologico_32").Text)
+            Pulsar(f, "btnAceptar")
+            Dim fila = Leer("SELECT idHisTratamientoFarmacologico, NombreMedicamento, TotalDia, FechaPrevistaFin FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = 1482").Rows(0)
+            Assert.Equal("PARACETAMOL 1 G|2|" & Date.Today.AddDays(10).ToShortDateString, fila(1) & "|" & fila(2) & "|" & fila(3))
+            Dim id As Integer = CInt(fila(0))
+
+            ' Copiar: la copia queda en edición y el original termina hoy.
+            Pulsar(f, "btnCopiarTratamiento")
+            Dim filas = Leer("SELECT idHisTratamientoFarmacologico, FecFin, NombreMedicamento FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = 1482 ORDER BY idHisTratamientoFarmacologico")
+            Assert.Equal(2, filas.Rows.Count)
+            Assert.Equal(Date.Today, CDate(filas.Rows(0)("FecFin")))
+            Assert.Equal("PARACETAMOL 1 G", filas.Rows(1)("NombreMedicamento"))
+
+            ' La cena marcada sin cantidad: al aceptar, frmCamposVacios la lista y el tratamiento sigue en edición.
+            Dim listado As String = Nothing
+            Entorno.Cuando(Function(x) x.GetType.Name = "frmCamposVacios",
+                           Sub(x)
+                               listado = String.Join(";", CType(CType(Campo(x, "GC"), Object).DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+                               x.Close()
+                           End Sub)
+            Campo(f, "txthistratamientofarmacologico_16").Text = ""
+            Pulsar(f, "btnAceptar")
+            Esperar(500)
+            Assert.Equal("Cantidad cena: 0", listado)
+            Assert.True(Campo(f, "txthistratamientofarmacologico_16").Enabled)
+        End Using
+    End Sub
+
 End Class
