@@ -12,3 +12,5 @@ CREATE TABLE HisEpisodioClinico (
 GO
 INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, FecFin, Cronico, Observaciones) VALUES (1400, 1400, '01/02/2026', NULL, 0, N'Revisión anual')
 GO
+INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Observaciones) VALUES (1500, 1500, '10/01/2026', N'Lumbalgia')
+GO
