@@ -105,6 +105,11 @@ Public Class EmpresaTests
             Assert.Equal("Policlínicas NovaClinic, S.A.", Leer("SELECT RazonSocial FROM Empresa WHERE idEmpresa = 1").Rows(0)(0))
             Assert.Single(Entorno.Mensajes)
         End Using
+        File.Delete(logo)
+        For Each t In {"EmpBanco", "EmpDireccion", "EmpLogo", "EmpContabilidad"}
+            Datos.EjecutarSQL("DELETE FROM " & t & " WHERE idEmpresa = 1")
+        Next
+        Datos.EjecutarSQL("UPDATE Empresa SET RazonSocial = 'Policlínicas NovaClinic, S.L.' WHERE idEmpresa = 1")
     End Sub
 
 End Class

@@ -75,4 +75,28 @@ Public Class PersonalTests
         End Using
     End Sub
 
+    ' Cambiar de banco copia su código de entidad y vacía la sucursal y los dígitos de control de la cuenta, no el
+    ' documento de identidad de otra pestaña.
+    <Fact>
+    Public Sub CambiarDeBancoVaciaSucursalYDigitosDeControl()
+        Entorno.Responder(DialogResult.Yes)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Personal_T_General", 511, "NORMAL"))
+            Dim id As Integer = f.idTabla
+            Pestaña(f, "perbanco")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtperidentificacion_3").Text = "12345678"
+            Campo(f, "txtperbanco_9").Text = "0418"
+            Campo(f, "txtperbanco_10").Text = "45"
+            CType(Campo(f, "cmbperbanco_2"), ComboBox).SelectedValue = 1603
+            Assert.Equal("2100||", Campo(f, "txtperbanco_8").Text & "|" & Campo(f, "txtperbanco_9").Text & "|" & Campo(f, "txtperbanco_10").Text)
+            Assert.Equal("12345678", Campo(f, "txtperidentificacion_3").Text)
+            Pulsar(f, "btnCancelar")
+            f.Dispose()
+            Datos.EjecutarSQL("DELETE FROM PerBanco WHERE idPersonal = " & id)
+            Datos.EjecutarSQL("DELETE FROM Personal WHERE idPersonal = " & id)
+        End Using
+    End Sub
+
 End Class
