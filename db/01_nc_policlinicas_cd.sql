@@ -134,6 +134,7 @@ CREATE TABLE CfgContCampo (
 )
 GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2, idTipEstadoPersonal) VALUES (1, N'ADMINISTRADOR', N'', N'', 1)
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2, idTipEstadoPersonal) VALUES (1100, N'MARTA', N'GIL', N'RUIZ', 1)
 INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password, idPersonal) VALUES (1, N'ADMIN', N'ADMIN', 1)
 INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1, N'ADMINISTRADORES')
 INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1, 1, 1)

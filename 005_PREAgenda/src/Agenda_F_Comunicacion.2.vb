@@ -42,7 +42,7 @@ Partial Friend Class Agenda_F_Comunicacion
             ' Columns are read by position below, so the order idTablaRel, nomtablaRel,
             ' nomFormulario must stay. With no row for the entry, neither branch runs and the
             ' panel keeps its designer state.
-            oTDT2 = negFichas.EjecutarSelect(" Select idTablaRel, nomtablaRel,nomFormulario FROM AgeDiario  WHERE idAgediario=" & IdAgendaActual & " ", NEGGeneral.General.tipoAcceso.Web)
+            oTDT2 = negFichas.EjecutarSelect(" Select idTablaRel, nomtablaRel,nomFormulario FROM AgeDiario  WHERE idAgediario=" & IdAgendaActual & " ", Global.NEGGeneral.General.tipoAcceso.Web)
             If oTDT2.Rows.Count > 0 Then
                 ' A null idTablaRel means the entry has no linked record, so the lower panel is
                 ' hidden instead.
@@ -53,18 +53,18 @@ Partial Friend Class Agenda_F_Comunicacion
                     objGen.CargarEstilosGridNaranja(TDBGPrueba)
                     ' The table name doubles as the key column prefix: table X is keyed by column
                     ' "idX".
-                    oTDT3 = negFichas.EjecutarSelect(" SELECT TOP 1 *  FROM " & NomTabla & "  WHERE id" & NomTabla & "=" & idRelacion & "", NEGGeneral.General.tipoAcceso.Web)
+                    oTDT3 = negFichas.EjecutarSelect(" SELECT TOP 1 *  FROM " & NomTabla & "  WHERE id" & NomTabla & "=" & idRelacion & "", Global.NEGGeneral.General.tipoAcceso.Web)
                     If oTDT3.Rows.Count > 0 Then
                         ' Takes the second column of the linked row as the detail id, so it
                         ' depends on that table's column order under SELECT *.
                         iddetalle = CInt(oTDT3.Rows(0).Item(1))
-                        objGen.CargarGrid(TDBGPrueba, Nomform, NEGGeneral.General.tipoConsulta.Ficha, NEGGeneral.General.tipoAcceso.Web, iddetalle, NomTabla, idUsuAge, True)
+                        objGen.CargarGrid(TDBGPrueba, Nomform, Global.NEGGeneral.General.tipoConsulta.Ficha, Global.NEGGeneral.General.tipoAcceso.Web, iddetalle, NomTabla, idUsuAge, True)
                         ' Narrows the loaded grid to the one linked record.
                         TDBGPrueba.Columns("id" & NomTabla).FilterText = idRelacion.ToString
                         ' The caption is read from the local configuration, not the web source. A
                         ' missing CfgCampo row makes Rows(0) throw, and that lands in the catch
                         ' below.
-                        TDBGPrueba.Splits(0).Caption = negFichas.EjecutarSelect("SELECT     NombreExterno FROM         CfgCampo WHERE     (NombreInterno = '" & NomTabla.Replace("'", "''") & "')", NEGGeneral.General.tipoAcceso.Local).Rows(0).Item(0).ToString
+                        TDBGPrueba.Splits(0).Caption = negFichas.EjecutarSelect("SELECT     NombreExterno FROM         CfgCampo WHERE     (NombreInterno = '" & NomTabla.Replace("'", "''") & "')", Global.NEGGeneral.General.tipoAcceso.Local).Rows(0).Item(0).ToString
                     End If
                     ' Shown even when the linked row was not found, leaving the grid unloaded.
                     SplitContainer5.Panel2Collapsed = False

@@ -111,7 +111,7 @@ Partial Friend Class Agenda_F_Comunicacion
                                                                       "FROM UpdateEquipoRed INNER JOIN       RLAgePer ON UpdateEquipoRed.idPersonal = RLAgePer.idPersonal " & _
                                                                       " WHERE (idagediario=" & CLng(text_0.Text) & ")", General.tipoAcceso.Desarrollo)
 
-            For i As Integer = 1 To dt.Rows.Count - 1
+            For i As Integer = 0 To dt.Rows.Count - 1
                 negFichas.EjecutarSQL("EXEC ENVIOMENSAJE 'Ha recibido un nuevo mensaje de " & nomPersonal.Replace("'", "''") & " para el día " & CDate(text_2.Text).Date & " en la Agenda de ERPCoDe'" & _
                                       ", " & dt.Rows(i).Item(0).ToString, General.tipoAcceso.Desarrollo)
             Next

@@ -42,10 +42,10 @@ Partial Friend Class Agenda_F_Comunicacion
         Try
 
             ' The new id is shown in text_0 and reused for the link row and IdAgendaActual.
-            text_0.Text = negFichas.CalcularIdMaximo("agediario", NEGGeneral.General.tipoAcceso.Normal)
+            text_0.Text = negFichas.CalcularIdMaximo("agediario", Global.NEGGeneral.General.tipoAcceso.Normal)
             negFichas.insertarId("agediario", text_0.Text)
             'Insertar la cita en la relación entre agenda y personal. Con idAge y el idUsuAge del usuario del sistema.
-            negFichas.EjecutarSQL("INSERT INTO rlAgePer VALUES (" & negFichas.CalcularIdMaximo("rlAgePer", NEGGeneral.General.tipoAcceso.Normal) & ",  " & text_0.Text & " ,  " & idUsuAge & " ,  1 ,1,1,3,0) ", NEGGeneral.General.tipoAcceso.Normal)
+            negFichas.EjecutarSQL("INSERT INTO rlAgePer VALUES (" & negFichas.CalcularIdMaximo("rlAgePer", Global.NEGGeneral.General.tipoAcceso.Normal) & ",  " & text_0.Text & " ,  " & idUsuAge & " ,  1 ,1,1,3,0) ", Global.NEGGeneral.General.tipoAcceso.Normal)
 
             ' Set only after both inserts succeed. On failure the form keeps the previous
             ' appointment id.
@@ -66,7 +66,7 @@ Partial Friend Class Agenda_F_Comunicacion
             ' The group is looked up by name and emptied first, so reloading does not duplicate
             ' items.
             BntRelaciones.Groups(NombreRelacion).Items.Clear()
-            dtInvolucrados = negFichas.EjecutarSelect(Consulta, NEGGeneral.General.tipoAcceso.Normal)
+            dtInvolucrados = negFichas.EjecutarSelect(Consulta, Global.NEGGeneral.General.tipoAcceso.Normal)
 
             For fila = 0 To dtInvolucrados.Rows.Count - 1
                 itemRelaciones = New Janus.Windows.ButtonBar.ButtonBarItem
@@ -92,14 +92,14 @@ Partial Friend Class Agenda_F_Comunicacion
             ' The table name is "RLAge" plus the first three letters of TipoPersona, so "Personal"
             ' gives RLAgePer. TipoPersona must match a table suffix that way. The id is computed
             ' once for insertarId and again for the INSERT below.
-            negFichas.insertarId(("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3))), negFichas.CalcularIdMaximo(("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3))), NEGGeneral.General.tipoAcceso.Normal))
+            negFichas.insertarId(("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3))), negFichas.CalcularIdMaximo(("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3))), Global.NEGGeneral.General.tipoAcceso.Normal))
 
             Select Case TipoPersona
                 Case "Personal"
                     'Determinar si la persona está relacionada con un tipo de cita, para verificar su configuración de visualización.
                     Dim IdPerLeyenda As Integer = 3
                     Dim dtPerLeyenda As New DataTable
-                    dtPerLeyenda = negFichas.EjecutarSelect("SELECT idPerLeyenda FROM PerLeyenda WHERE idPersonal=" & idPersona & " and idTipCita=" & cmbTipoCita.SelectedValue & "", NEGGeneral.General.tipoAcceso.Normal)
+                    dtPerLeyenda = negFichas.EjecutarSelect("SELECT idPerLeyenda FROM PerLeyenda WHERE idPersonal=" & idPersona & " and idTipCita=" & cmbTipoCita.SelectedValue & "", Global.NEGGeneral.General.tipoAcceso.Normal)
                     If dtPerLeyenda.Rows.Count > 0 Then
                         IdPerLeyenda = dtPerLeyenda.Rows(0)(0)
                     Else
@@ -109,9 +109,9 @@ Partial Friend Class Agenda_F_Comunicacion
                     End If
                     ' Staff rows carry flags 0,0,0 and the person's own PerLeyenda id. The
                     ' creator's row in NuevaCita uses 1,1,1 and leyenda 3 in the same positions.
-                    negFichas.EjecutarSQL((" INSERT INTO RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)) & "  VALUES (" & negFichas.CalcularIdMaximo("RLAgePer", NEGGeneral.General.tipoAcceso.Normal) & " ,  " & IdAgendaActual & " ,  " & idPersona & " ,  0,0,0, " & IdPerLeyenda & ",0)"), NEGGeneral.General.tipoAcceso.Normal)
+                    negFichas.EjecutarSQL((" INSERT INTO RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)) & "  VALUES (" & negFichas.CalcularIdMaximo("RLAgePer", Global.NEGGeneral.General.tipoAcceso.Normal) & " ,  " & IdAgendaActual & " ,  " & idPersona & " ,  0,0,0, " & IdPerLeyenda & ",0)"), Global.NEGGeneral.General.tipoAcceso.Normal)
                 Case Else
-                    negFichas.EjecutarSQL(("INSERT INTO RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)) & " VALUES (" & negFichas.CalcularIdMaximo("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)), NEGGeneral.General.tipoAcceso.Normal) & " , " & IdAgendaActual & " , " & idPersona & ")   "), NEGGeneral.General.tipoAcceso.Normal)
+                    negFichas.EjecutarSQL(("INSERT INTO RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)) & " VALUES (" & negFichas.CalcularIdMaximo("RLAge" & Microsoft.VisualBasic.Left(TipoPersona, TipoPersona.Length - (TipoPersona.Length - 3)), Global.NEGGeneral.General.tipoAcceso.Normal) & " , " & IdAgendaActual & " , " & idPersona & ")   "), Global.NEGGeneral.General.tipoAcceso.Normal)
             End Select
 
         Catch ex As Exception
@@ -131,9 +131,9 @@ Partial Friend Class Agenda_F_Comunicacion
         'Obtener el siguiente idPerLeyenda
         cadenaSQL = "SELECT MAX(IDPERLEYENDA) FROM PERLEYENDA"
         ' If PERLEYENDA is empty, MAX returns NULL and the conversion to Integer throws.
-        idPerLeyendaOp = negFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Normal).Rows(0)(0)
+        idPerLeyendaOp = negFichas.EjecutarSelect(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.Normal).Rows(0)(0)
         cadenaSQL = "SELECT * FROM PERLEYENDA WHERE  idTipCita= " & pidTipoCita & " and idPersonal=" & idUsuAge & ""
-        dtPerLeyenda = negFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Normal)
+        dtPerLeyenda = negFichas.EjecutarSelect(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.Normal)
         ' The next id is the highest plus one, e.g. 41 gives 42.
         idPerLeyendaOp += 1
         ' Columns 2 to 4 are quoted as text with single quotes doubled. Column 5 goes in unquoted,
@@ -145,7 +145,7 @@ Partial Friend Class Agenda_F_Comunicacion
                     " '" & Replace(dtPerLeyenda.Rows(0)(4).ToString, "'", "''") & "', " & _
                     " " & dtPerLeyenda.Rows(0)(5) & " ) "
 
-        negFichas.EjecutarSQL(cadenaSQL, NEGGeneral.General.tipoAcceso.Normal)
+        negFichas.EjecutarSQL(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.Normal)
         Return idPerLeyendaOp
     End Function
 
@@ -157,20 +157,20 @@ Partial Friend Class Agenda_F_Comunicacion
 
         Try
             ' aplicacion comes from ocultarGrupos. Before that call it is Nothing and ToUpper
-            ' throws. Any other application name leaves the grid's previous data source in place.
+            ' throws. ERPCODE reads the staff state from PerAnexo; any other application from Personal.
             Select Case aplicacion.ToUpper()
                 Case "ERPCODE"
                     TDBGridPersonal.DataSource = negFichas.EjecutarSelect(" SELECT Personal.idPersonal, " & _
                         "        ISNULL( Nombre, '') + ' ' + ISNULL( Apellido1, '') + ' ' + " & _
                         "ISNULL(Apellido2, '') AS NOMBRE " & _
                         " FROM PerAnexo RIGHT OUTER JOIN       Personal ON PerAnexo.idPersonal = Personal.idPersonal " & _
-                        " WHERE (PerAnexo.idTipEstadoPersonal = 1) AND (Personal.idPersonal NOT IN (SELECT idPersonal FROM RLAgePer WHERE idAgeDiario=" & IdAgendaActual & " )) ", NEGGeneral.General.tipoAcceso.Normal)
-                Case "NOVAGOLD"
+                        " WHERE (PerAnexo.idTipEstadoPersonal = 1) AND (Personal.idPersonal NOT IN (SELECT idPersonal FROM RLAgePer WHERE idAgeDiario=" & IdAgendaActual & " )) ", Global.NEGGeneral.General.tipoAcceso.Normal)
+                Case Else
                     TDBGridPersonal.DataSource = negFichas.EjecutarSelect(" SELECT Personal.idPersonal, " & _
                         "        ISNULL( Nombre, '') + ' ' + ISNULL( Apellido1, '') + ' ' + " & _
                         "ISNULL(Apellido2, '') AS NOMBRE " & _
                         " FROM Personal " & _
-                        " WHERE (Personal.idTipEstadoPersonal = 1) AND (Personal.idPersonal NOT IN (SELECT idPersonal FROM RLAgePer WHERE idAgeDiario=" & IdAgendaActual & " )) ", NEGGeneral.General.tipoAcceso.Normal)
+                        " WHERE (Personal.idTipEstadoPersonal = 1) AND (Personal.idPersonal NOT IN (SELECT idPersonal FROM RLAgePer WHERE idAgeDiario=" & IdAgendaActual & " )) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             End Select
 
             ' Column 0 holds the id. It is hidden but stays available for linking.
@@ -189,7 +189,7 @@ Partial Friend Class Agenda_F_Comunicacion
 
             TDBGridClientes.DataSource = negFichas.EjecutarSelect(" SELECT Cliente.idCliente," & _
                                                                   "Cliente.Nombre AS NOMBRE  " & _
-                                                                  " FROM CliAnexo RIGHT OUTER JOIN        Cliente ON CliAnexo.idCliente = Cliente.idCliente  WHERE  (CliAnexo.idTipEstadoCliente = 1) AND (Cliente.idCliente NOT IN (SELECT idCliente FROM RLAgeCli  WHERE idAgeDiario=" & IdAgendaActual & " )) ", NEGGeneral.General.tipoAcceso.Normal)
+                                                                  " FROM CliAnexo RIGHT OUTER JOIN        Cliente ON CliAnexo.idCliente = Cliente.idCliente  WHERE  (CliAnexo.idTipEstadoCliente = 1) AND (Cliente.idCliente NOT IN (SELECT idCliente FROM RLAgeCli  WHERE idAgeDiario=" & IdAgendaActual & " )) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             TDBGridClientes.Splits(0).DisplayColumns(0).Visible = False
             TDBGInvolucradas.Splits(0).Caption = "Clientes"
 
@@ -204,7 +204,7 @@ Partial Friend Class Agenda_F_Comunicacion
             TDBGridProveedores.DataSource = negFichas.EjecutarSelect("SELECT idProveedor, " & _
                                                                      "       Proveedor.Nombre AS NOMBRE" & _
                                                                      " FROM Proveedor" & _
-                                                                     " WHERE  Proveedor.idProveedor NOT IN (SELECT idProveedor FROM RLAgePro WHERE idAgeDiario=" & IdAgendaActual & " ) ", NEGGeneral.General.tipoAcceso.Normal)
+                                                                     " WHERE  Proveedor.idProveedor NOT IN (SELECT idProveedor FROM RLAgePro WHERE idAgeDiario=" & IdAgendaActual & " ) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             TDBGridProveedores.Splits(0).DisplayColumns(0).Visible = False
             TDBGInvolucradas.Splits(0).Caption = "Proveedor"
 
@@ -219,7 +219,7 @@ Partial Friend Class Agenda_F_Comunicacion
             TDBGridProyectos.DataSource = negFichas.EjecutarSelect("SELECT idPryGestion , " & _
                                                                        "       PryGestion.Nombre AS NOMBRE" & _
                                                                        " FROM PryGestion" & _
-                                                                       " WHERE  PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM RLAgePry  WHERE idAgeDiario=" & IdAgendaActual & " ) ", NEGGeneral.General.tipoAcceso.Normal)
+                                                                       " WHERE  PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM RLAgePry  WHERE idAgeDiario=" & IdAgendaActual & " ) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             TDBGridProyectos.Splits(0).DisplayColumns(0).Visible = False
             TDBGInvolucradas.Splits(0).Caption = "Proyectos"
 
@@ -233,7 +233,7 @@ Partial Friend Class Agenda_F_Comunicacion
             TDBGridResidentes.DataSource = negFichas.EjecutarSelect("SELECT idResidente, " & _
                                                                            "ISNULL(Residente.Nombre, '') + ' ' + ISNULL(Residente.Apellido1, '') + ' ' + ISNULL(Residente.Apellido2, '') AS NOMBRE" & _
                                                                            " FROM RESIDENTE" & _
-                                                                           " WHERE  Residente.idResidente NOT IN(SELECT idResidente FROM RLAgeRes WHERE idAgeDiario=" & IdAgendaActual & " ) ", NEGGeneral.General.tipoAcceso.Normal)
+                                                                           " WHERE  Residente.idResidente NOT IN(SELECT idResidente FROM RLAgeRes WHERE idAgeDiario=" & IdAgendaActual & " ) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             TDBGridResidentes.Splits(0).DisplayColumns(0).Visible = False
             TDBGInvolucradas.Splits(0).Caption = "Residentes"
 

@@ -78,6 +78,7 @@ Partial Public Class Agenda_T_Comunicacion
             ' Shading runs after CargarCitasDiaActual, so it uses the rows just loaded.
             ColoreaCitas(GVCitas)
             ColoreaCitas(GVCitasAnt)
+            timer.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Agenda_T_Comunicacion_Load", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -115,10 +116,10 @@ Partial Public Class Agenda_T_Comunicacion
 
             mes = e.Month
             ano = e.Year
-            ' Keeps today's day number in the newly shown month. For example, day 7 with month 3
-            ' gives "7/3/" followed by the year, with no zero padding, unlike the format used on
-            ' load.
-            dia = Date.Now.Day
+            ' Keeps today's day number in the newly shown month, or that month's last day when it is
+            ' shorter. For example, day 7 with month 3 gives "7/3/" followed by the year, with no
+            ' zero padding, unlike the format used on load.
+            dia = Math.Min(Date.Now.Day, Date.DaysInMonth(e.Year, e.Month))
             DiaActual = dia & "/" & mes & "/" & ano
 
             ' Any InvalidCastException from these steps is ignored. The remaining steps are

@@ -41,7 +41,7 @@ Partial Public Class Agenda_T_Comunicacion
             ' The template is the current agenda user's legend for this appointment type. Its
             ' columns 2 to 5 are copied to pidPersonal, so Rows(0) must exist. Without it the
             ' catch returns 0 and nothing is inserted.
-            cadenaSQL = "SELECT * FROM PERLEYENDA WHERE  idTipCita= " & pidTipoCita & " and idPersonal=" & IdUsuarioAgenda & ""
+            cadenaSQL = "SELECT * FROM PERLEYENDA WHERE  idTipCita= " & pidTipoCita & " and idPersonal=" & IdPersonalAgenda & ""
             dtLeyendas = NEGFichas.EjecutarSelect(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.Consulta)
             vid += 1
             ' Text columns have their single quotes doubled so they stay inside the SQL literal.
@@ -66,7 +66,7 @@ Partial Public Class Agenda_T_Comunicacion
                     Case "AgendasVisibles"
                         ' Item keys are idPersonalSeguridad values, so returning to this group
                         ' re-selects the agenda currently shown.
-                        BntRelaciones.SelectedItem = BntRelaciones.Groups(e.Group.Key).Items(IdUsuarioAgenda.ToString)
+                        BntRelaciones.SelectedItem = BntRelaciones.Groups(e.Group.Key).Items(IdPersonalAgenda.ToString)
                         BntRelaciones.SelectedItemFormatStyle.BackColor = Color.Orange
                     Case "LeyendaPersonalizada"
                         BntRelaciones.SelectedItemFormatStyle.BackColor = col

@@ -92,7 +92,7 @@ Public Class PerLeyenda
     Private Sub TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         ' idLeyenda is the row last shown by RowColChange and stays 0 until a row has been
         ' selected.
-        negFichas.EjecutarSQL("DELETE FROM PERLEYENDA WHERE IDPERLEYENDA=" & idLeyenda, NEGGeneral.General.tipoAcceso.lectura)
+        negFichas.EjecutarSQL("DELETE FROM PERLEYENDA WHERE IDPERLEYENDA=" & idLeyenda, Global.NEGGeneral.General.tipoAcceso.lectura)
         CargarLeyendas()
 
     End Sub
@@ -106,18 +106,18 @@ Public Class PerLeyenda
                                " ColorFondo=" & txtColorFondo.BackColor.ToArgb() & ", " & _
                                " ColorLetra=" & txtColorLetra.ForeColor.ToArgb() & ", " & _
                                " idTipCita=" & CInt(cmbTipoCita.SelectedValue()) & _
-                               " WHERE IDPERLEYENDA = " & idLeyenda & "", NEGGeneral.General.tipoAcceso.lectura)
+                               " WHERE IDPERLEYENDA = " & idLeyenda & "", Global.NEGGeneral.General.tipoAcceso.lectura)
     End Sub
     Private Sub GrabarLeyenda()
         ' The VALUES list relies on the table's column order: id, idPersonal, name, background,
         ' text colour, appointment type.
-        negFichas.EjecutarSQL("INSERT INTO PerLeyenda VALUES (  " & negFichas.CalcularIdMaximo("PerLeyenda", NEGGeneral.General.tipoAcceso.lectura) & " ,  " & _
+        negFichas.EjecutarSQL("INSERT INTO PerLeyenda VALUES (  " & negFichas.CalcularIdMaximo("PerLeyenda", Global.NEGGeneral.General.tipoAcceso.lectura) & " ,  " & _
                               idPersonal & ",  " & _
                               "'" & txtNombreLeyenda.Text.Replace("'", "''") & "',  " & _
                               txtColorFondo.BackColor.ToArgb() & ",  " & _
                               txtColorLetra.ForeColor.ToArgb() & ",  " & _
                               CInt(cmbTipoCita.SelectedValue()) & _
-                              ")", NEGGeneral.General.tipoAcceso.lectura)
+                              ")", Global.NEGGeneral.General.tipoAcceso.lectura)
 
     End Sub
 
@@ -129,7 +129,7 @@ Public Class PerLeyenda
 
     Private Sub CargarLeyendas()
         negGeneral.CargarGrid(TDBGLeyendas, "SELECT * FROM PERLEYENDA " &
-                              "WHERE idpersonal=" & idPersonal & " ", NEGGeneral.General.tipoConsulta.sModeloHistorico, NEGGeneral.General.tipoAcceso.lectura, -1)
+                              "WHERE idpersonal=" & idPersonal & " ", Global.NEGGeneral.General.tipoConsulta.sModeloHistorico, Global.NEGGeneral.General.tipoAcceso.lectura, -1)
         dtLeyendas = TDBGLeyendas.DataSource
     End Sub
 
@@ -137,7 +137,7 @@ Public Class PerLeyenda
         Dim dt As New DataTable
         Try
             cadenaSQL = "SELECT * FROM TIPCITA "
-            cmbTipoCita.DataSource = negFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.lectura)
+            cmbTipoCita.DataSource = negFichas.EjecutarSelect(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.lectura)
             cmbTipoCita.ValueMember = "idTipCita"
             cmbTipoCita.DisplayMember = "DesTipCita"
         Catch ex As Exception

@@ -1,6 +1,8 @@
 ' Stand-in for Pabo.Calendar.MonthCalendar: a month view drawn on a control. It shows the active month
 ' (the arrows in the header move it and raise MonthChanged), the marked days of Dates in their colours and
 ' the selected day, and raises DayClick for the day clicked. A click with SelectButton also selects it.
+' Days outside MinDate..MaxDate are greyed and take no click or selection, and the month shown stays within
+' the months of MinDate..MaxDate (a month asked for past them shows the nearest one allowed).
 Imports System.Globalization
 
 Namespace Pabo.Calendar
@@ -44,10 +46,25 @@ Namespace Pabo.Calendar
         End Sub
 
         Public Sub SelectDate(ByVal fecha As Date)
+            If Not EnRango(fecha) Then Return
             SelectedDates.Clear()
             SelectedDates.Add(fecha.Date)
             Invalidate()
         End Sub
+
+        Friend Function EnRango(ByVal fecha As Date) As Boolean
+            Return fecha.Date >= MinDate.Date AndAlso fecha.Date <= MaxDate.Date
+        End Function
+
+        ' The first day of the month asked for, or of the nearest month within MinDate..MaxDate.
+        Friend Function MesPermitido(ByVal mes As Integer, ByVal anio As Integer) As Date
+            Dim primero As New Date(anio, mes, 1)
+            Dim ultimo As New Date(MaxDate.Year, MaxDate.Month, 1)
+            Dim menor As New Date(MinDate.Year, MinDate.Month, 1)
+            If primero > ultimo Then primero = ultimo
+            If primero < menor Then primero = menor
+            Return primero
+        End Function
 
         Private Function PrimerDia() As Date
             Dim primero As New Date(ActiveMonth.Year, ActiveMonth.Month, 1)
@@ -100,9 +117,9 @@ Namespace Pabo.Calendar
                     ElseIf dia.DayOfWeek = DayOfWeek.Saturday OrElse dia.DayOfWeek = DayOfWeek.Sunday Then
                         fondo = Month.Colors.Weekend.BackColor1
                     End If
-                    Dim texto As Color = If(delMes, ForeColor, Color.Gray)
+                    Dim texto As Color = If(delMes AndAlso EnRango(dia), ForeColor, Color.Gray)
                     Dim i As Integer = Dates.IndexOf(dia)
-                    If i >= 0 Then
+                    If i >= 0 AndAlso EnRango(dia) Then
                         fondo = O(Dates(i).BackColor1, fondo)
                         texto = O(Dates(i).DateColor, texto)
                     End If
@@ -138,6 +155,7 @@ Namespace Pabo.Calendar
                 For c As Integer = 0 To 6
                     If Not Celda(f, c).Contains(e.Location) Then Continue For
                     Dim dia As Date = PrimerDia().AddDays(f * 7 + c)
+                    If Not EnRango(dia) Then Return
                     If e.Button = SelectButton Then SelectDate(dia)
                     RaiseEvent DayClick(Me, New DayClickEventArgs(dia))
                     Return
