@@ -8,8 +8,9 @@ Public Class General
 
     ''' <summary>
     ''' Por cada aviso de la pestaña idCfgCampoRel para un grupo del usuario, una entrada de agenda de hoy
-    ''' con el mensaje, enlazada al registro grabado (idTablaRel, NomTablaRel, NomFormulario), para cada
-    ''' destinatario del aviso (RLAgePer sin leer).
+    ''' con el mensaje, del primer tipo de cita, enlazada al registro grabado (idTablaRel, NomTablaRel,
+    ''' NomFormulario): el usuario que graba es su propietario (enviado por) y cada destinatario del aviso
+    ''' la recibe sin leer (RLAgePer).
     ''' </summary>
     Public Sub EnviarMensajes(ByVal idCfgCampoRel As Integer, ByVal idUsuario As Integer, ByVal idTabla As Integer, _
                               ByVal idTablaRel As Integer, ByVal tablaRel As String, ByVal nombreForm As String)
@@ -30,13 +31,18 @@ Public Class General
                 Conexion.AgregarParametro("idTablaRel", idTablaRel)
                 Conexion.AgregarParametro("NomTablaRel", tablaRel)
                 Conexion.AgregarParametro("NomFormulario", nombreForm)
-                Conexion.EjecutarSQL("INSERT INTO AgeDiario (idAgeDiario, Descripcion, Fecha, HoraInicio, HoraFinal, Asunto, FecInicio, FecFin, DiasAntelacion, idTablaRel, NomTablaRel, NomFormulario) " & _
-                                     "VALUES (@idAgeDiario, @Mensaje, @Fecha, @Hora, @Hora, @Mensaje, @Fecha, @Fecha, 0, @idTablaRel, @NomTablaRel, @NomFormulario)", ConexionSQLSERVER.tipoAcceso.D)
+                Conexion.EjecutarSQL("INSERT INTO AgeDiario (idAgeDiario, Descripcion, Fecha, HoraInicio, HoraFinal, idClasificacionAgeDiario, Asunto, Ubicacion, FecInicio, FecFin, idTipCita, DiasAntelacion, idTablaRel, NomTablaRel, NomFormulario) " & _
+                                     "SELECT @idAgeDiario, @Mensaje, @Fecha, @Hora, @Hora, 0, @Mensaje, '', @Fecha, @Fecha, MIN(idTipCita), 0, @idTablaRel, @NomTablaRel, @NomFormulario FROM TipCita", ConexionSQLSERVER.tipoAcceso.D)
+                Conexion.AgregarParametro("idAgeDiario", idAgeDiario)
+                Conexion.AgregarParametro("idCfgUsuario", idUsuario)
+                Conexion.EjecutarSQL("INSERT INTO RLAgePer (idRLAgePer, idAgeDiario, idPersonal, Propietario, Leido, Confirmado, idPerLeyenda, Hecho) " & _
+                                     "SELECT (SELECT ISNULL(MAX(idRLAgePer),0) + 1 FROM RLAgePer), @idAgeDiario, idPersonal, 1, 1, 1, 0, 0 FROM CfgUsuario WHERE idCfgUsuario=@idCfgUsuario AND idPersonal IS NOT NULL", ConexionSQLSERVER.tipoAcceso.D)
                 For Each destinatario As DataRow In dtDestinatarios.Rows
                     Conexion.AgregarParametro("idAgeDiario", idAgeDiario)
                     Conexion.AgregarParametro("idPersonal", destinatario("idPersonal"))
                     Conexion.EjecutarSQL("INSERT INTO RLAgePer (idRLAgePer, idAgeDiario, idPersonal, Propietario, Leido, Confirmado, idPerLeyenda, Hecho) " & _
-                                         "SELECT ISNULL(MAX(idRLAgePer),0) + 1, @idAgeDiario, @idPersonal, 0, 0, 0, 0, 0 FROM RLAgePer", ConexionSQLSERVER.tipoAcceso.D)
+                                         "SELECT ISNULL(MAX(idRLAgePer),0) + 1, @idAgeDiario, @idPersonal, 0, 0, 0, 0, 0 FROM RLAgePer " & _
+                                         "WHERE NOT EXISTS (SELECT * FROM RLAgePer WHERE idAgeDiario=@idAgeDiario AND idPersonal=@idPersonal)", ConexionSQLSERVER.tipoAcceso.D)
                 Next
             End If
         Next
