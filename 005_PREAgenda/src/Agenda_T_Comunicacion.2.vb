@@ -87,6 +87,12 @@ Partial Public Class Agenda_T_Comunicacion
     End Sub
 
 
+    Private Sub Agenda_T_Comunicacion_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed, Me.Disposed
+        ' The new-appointment poll belongs to the open agenda.
+        timer.Stop()
+        NotifyIcon.Visible = False
+    End Sub
+
     Private Sub Calendario_DayClick(ByVal sender As Object, ByVal e As Pabo.Calendar.DayClickEventArgs) Handles Calendario.DayClick
 
         Try

@@ -43,6 +43,7 @@ Public Class FrmMessagePersonal
     End Sub
 
     Private Sub OK(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
+        ValorTextBox = TextBox.Text
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -25,6 +25,21 @@ Public Class DateTimePickerEx
         End Set
     End Property
 
+    ' As on .NET, a text is read as any date or time of the current culture (Mono's picker only takes its own
+    ' format, so "6:23" failed on an "HH:mm" picker); an empty text resets the value.
+    Public Overrides Property Text As String
+        Get
+            Return MyBase.Text
+        End Get
+        Set(ByVal value As String)
+            If String.IsNullOrEmpty(value) Then
+                MyBase.Text = value
+            Else
+                Me.Value = DateTime.Parse(value, Globalization.CultureInfo.CurrentCulture)
+            End If
+        End Set
+    End Property
+
     Public Property BackColorDisabled As Color
         Get
             Return _backColorDisabled

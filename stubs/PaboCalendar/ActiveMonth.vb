@@ -1,5 +1,5 @@
-' Stand-in for Pabo.Calendar ActiveMonth: the month shown, kept within the calendar's MinDate..MaxDate.
-' Changing it redraws the calendar and raises MonthChanged.
+' Stand-in for Pabo.Calendar ActiveMonth: the month shown. Changing it redraws the calendar and raises
+' MonthChanged.
 Namespace Pabo.Calendar
     Public Class ActiveMonth
         Private ReadOnly calendario As MonthCalendar
@@ -15,7 +15,9 @@ Namespace Pabo.Calendar
                 Return _month
             End Get
             Set(ByVal value As Integer)
-                Poner(value, _year)
+                If value = _month Then Return
+                _month = value
+                calendario.MesCambiado()
             End Set
         End Property
 
@@ -24,14 +26,13 @@ Namespace Pabo.Calendar
                 Return _year
             End Get
             Set(ByVal value As Integer)
-                Poner(_month, value)
+                If value = _year Then Return
+                _year = value
+                calendario.MesCambiado()
             End Set
         End Property
 
         Friend Sub Poner(ByVal mes As Integer, ByVal anio As Integer)
-            Dim permitido As Date = calendario.MesPermitido(mes, anio)
-            mes = permitido.Month
-            anio = permitido.Year
             If mes = _month AndAlso anio = _year Then Return
             _month = mes
             _year = anio

@@ -1,8 +1,8 @@
 ' Stand-in for Pabo.Calendar.MonthCalendar: a month view drawn on a control. It shows the active month
 ' (the arrows in the header move it and raise MonthChanged), the marked days of Dates in their colours and
 ' the selected day, and raises DayClick for the day clicked. A click with SelectButton also selects it.
-' Days outside MinDate..MaxDate are greyed and take no click or selection, and the month shown stays within
-' the months of MinDate..MaxDate (a month asked for past them shows the nearest one allowed).
+' Days outside MinDate..MaxDate are greyed and take no click or selection; any month may be shown. With
+' Header.YearSelectors the outer arrows of the header («, ») move a year.
 Imports System.Globalization
 
 Namespace Pabo.Calendar
@@ -56,16 +56,6 @@ Namespace Pabo.Calendar
             Return fecha.Date >= MinDate.Date AndAlso fecha.Date <= MaxDate.Date
         End Function
 
-        ' The first day of the month asked for, or of the nearest month within MinDate..MaxDate.
-        Friend Function MesPermitido(ByVal mes As Integer, ByVal anio As Integer) As Date
-            Dim primero As New Date(anio, mes, 1)
-            Dim ultimo As New Date(MaxDate.Year, MaxDate.Month, 1)
-            Dim menor As New Date(MinDate.Year, MinDate.Month, 1)
-            If primero > ultimo Then primero = ultimo
-            If primero < menor Then primero = menor
-            Return primero
-        End Function
-
         Private Function PrimerDia() As Date
             Dim primero As New Date(ActiveMonth.Year, ActiveMonth.Month, 1)
             Return primero.AddDays(-((primero.DayOfWeek - (FirstDayOfWeek - 1) + 7) Mod 7))
@@ -96,9 +86,9 @@ Namespace Pabo.Calendar
             End Using
             Dim fuente As Font = If(Header.Font, Font)
             Dim titulo As String = Culture.DateTimeFormat.GetMonthName(ActiveMonth.Month) & " " & ActiveMonth.Year
-            TextRenderer.DrawText(g, "<", fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(g, If(Header.YearSelectors, "«  <", "<"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
             TextRenderer.DrawText(g, titulo, fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-            TextRenderer.DrawText(g, ">", fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(g, If(Header.YearSelectors, ">  »", ">"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
             For c As Integer = 0 To 6
                 Dim r As Rectangle = Celda(0, c)
                 r.Y = AltoFila
@@ -145,6 +135,7 @@ Namespace Pabo.Calendar
                 Dim paso As Integer = 0
                 If e.X < ClientSize.Width \ 4 Then paso = -1
                 If e.X > ClientSize.Width * 3 \ 4 Then paso = 1
+                If Header.YearSelectors AndAlso (e.X < ClientSize.Width \ 8 OrElse e.X > ClientSize.Width * 7 \ 8) Then paso *= 12
                 If paso = 0 Then Return
                 Dim nuevo As Date = New Date(ActiveMonth.Year, ActiveMonth.Month, 1).AddMonths(paso)
                 ActiveMonth.Poner(nuevo.Month, nuevo.Year)
