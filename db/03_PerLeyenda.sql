@@ -1,5 +1,5 @@
--- Leyendas de colores de cada persona por tipo de cita (agenda 005, su mantenimiento PerLeyenda y la pestaña
--- de la ficha de personal 052). Los colores son enteros ARGB; los INSERT de la agenda van por posición.
+-- Leyendas de la agenda de cada persona (005 PerLeyenda: id, persona, nombre, colores de fondo y de letra como
+-- ARGB, tipo de cita; 037 las lista; 052 muestra la pestaña perleyenda como ventana interna).
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE PerLeyenda (
