@@ -1,4 +1,5 @@
--- Salas o consultas (combo tipsala de la cita, PerConsulta de 036, AvisoTV de 034). La fila 0 es sin sala.
+-- Salas de consulta (TipSala): la cita las elige (036/037, SELECT * con el id en la columna 0), la consulta
+-- del profesional las asigna y la pantalla de la sala de espera (034) muestra su nombre.
 USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE TipSala (
@@ -6,5 +7,5 @@ CREATE TABLE TipSala (
     DesTipSala nvarchar(100) NULL
 )
 GO
-INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (0, N''), (1, N'Consulta 1'), (2, N'Consulta 2'), (3, N'Sala de curas')
+INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (1100, N'Consulta 1'), (1101, N'Consulta 2')
 GO

@@ -120,6 +120,9 @@ INSERT INTO PerHorario (idPerHorario, idPersonal, idTipDia, HoraMaInicio, HoraMa
 GO
 INSERT INTO TipAgeCita (idTipAgeCita, DesTipAgeCita, FirmaDigital) VALUES (1200, N'Consentimiento firmado', 1)
 GO
+-- Los huecos libres y las citas limpiadas llevan sala 0 (NEGAgendaMedico crearCita y LimpiarCita).
+INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (0, N'')
+GO
 INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1200, 1, 11, 2), (1201, 1200, 11, 2)
 GO
 INSERT INTO PerLeyenda (idPerLeyenda, idPersonal, NomLeyenda, ColorFondo, ColorLetra, idTipCita) VALUES

@@ -212,13 +212,13 @@ Public Class AgendaMedicoTests
             f.GVPersonal.FocusedRowHandle = 0
             Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedico.frmConsulta,
                 Sub(c)
-                    CType(Entorno.Campo(c, "cmbTipSala"), ComboBox).SelectedValue = 2
+                    CType(Entorno.Campo(c, "cmbTipSala"), ComboBox).SelectedValue = 1101
                     Entorno.Pulsar(c, "TBtnAceptar")
                 End Sub)
             Lanzar(f, "GVPersonal_DoubleClick", f.GVPersonal, EventArgs.Empty)
             Entorno.Esperar()
-            Assert.Equal(2, CInt(Leer("SELECT idTipSala FROM PerConsulta WHERE idPersonal=1").Rows(0)(0)))
-            Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idPersonal=1 AND Fecha='22/03/2027' AND idTipSala<>2").Rows(0)(0)))
+            Assert.Equal(1101, CInt(Leer("SELECT idTipSala FROM PerConsulta WHERE idPersonal=1").Rows(0)(0)))
+            Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idPersonal=1 AND Fecha='22/03/2027' AND idTipSala<>1101").Rows(0)(0)))
             Assert.Equal("Consulta 2", Citas(f).Rows(0)("Lugar"))
         End Using
     End Sub
