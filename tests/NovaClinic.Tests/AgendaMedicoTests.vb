@@ -142,6 +142,40 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
+    Public Sub M3_CambiarFechaMueveYCopiaLaCitaConSusConceptos()
+        Using f = Agenda()
+            Dia(f, #3/23/2027#)
+            Dim id = Reservar(f, "23/03/2027", "16:00", 1201)
+            Entorno.Datos.EjecutarSQL("DELETE FROM AgeConcepto WHERE idAgeConcepto=1252")
+            Entorno.Datos.EjecutarSQL("INSERT INTO AgeConcepto VALUES (1252, " & id & ", 1200, NULL, NULL, 0, 0)")
+            Dim menu = CType(Entorno.Campo(f, "GCCitas"), Control).ContextMenuStrip
+            Dim elegir = Sub(boton As String) Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmCambiarFecha,
+                Sub(c)
+                    Entorno.Campo(c, "dtFecha").Text = "24/03/2027"
+                    Entorno.Campo(c, "dtHora").Text = "12:00"
+                    Entorno.Pulsar(c, boton)
+                End Sub)
+            ' Menú de la rejilla, Cambiar fecha, Copiar.
+            elegir("TBtnCopiar")
+            Lanzar(f, "CmTDBGrid_ItemClicked", menu, New ToolStripItemClickedEventArgs(menu.Items("CambiarFechaTStripMtem")))
+            Dim copia = Leer("SELECT idAgeCita, idPaciente, HoraInicio FROM AgeCita WHERE Fecha='24/03/2027' AND idPaciente=1201")
+            Assert.Equal(1, copia.Rows.Count)
+            Assert.Equal("12:00", copia.Rows(0)(2))
+            Assert.Equal(1, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=" & copia.Rows(0)(0)).Rows.Count)
+            Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE idAgeCita=" & copia.Rows(0)(0))
+
+            ' Mover: la misma cita pasa al otro día y hora.
+            f.GVCitas.FocusedRowHandle = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r("idAgeCita")) = id)
+            elegir("TBtnMover")
+            Lanzar(f, "CmTDBGrid_ItemClicked", menu, New ToolStripItemClickedEventArgs(menu.Items("CambiarFechaTStripMtem")))
+            Dim movida = Leer("SELECT Fecha, HoraInicio FROM AgeCita WHERE idAgeCita=" & id).Rows(0)
+            Assert.Equal(#3/24/2027#, CDate(movida(0)))
+            Assert.Equal("12:00", movida(1))
+            Assert.Equal(5, Citas(f).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub M3_LiberarUnaCitaOcupadaLaVaciaEnLaBaseDeDatos()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE idAgeCita=1251")
