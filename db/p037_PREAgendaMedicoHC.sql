@@ -104,8 +104,6 @@ INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, 
 (1203, N'HistoriaClinica.rpt', N'Historia clínica del episodio', -1, 1, N'\RECURSOS\RPT\', N'PImprimirHistoriaClinicaEpisodio')
 GO
 -- Ejemplo: el personal del usuario ADMIN y una segunda profesional, con horario todos los días.
-UPDATE Personal SET idTipEspMed = 1 WHERE idPersonal = 1
-GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2, idTipEstadoPersonal, idTipEspMed) VALUES (1200, N'LAURA', N'GÓMEZ', N'RUIZ', 1, 2)
 GO
 INSERT INTO PerHorario (idPerHorario, idPersonal, idTipDia, HoraMaInicio, HoraMaFin, MaIntervalo, HoraTaInicio, HoraTaFin, TaIntervalo) VALUES
@@ -124,10 +122,6 @@ GO
 INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (0, N'')
 GO
 INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1200, 1, 11, 2), (1201, 1200, 11, 2)
-GO
-INSERT INTO PerLeyenda (idPerLeyenda, idPersonal, NomLeyenda, ColorFondo, ColorLetra, idTipCita) VALUES
-(1200, 1, N'Libre', -7278960, -16777216, 0), (1201, 1, N'Consulta', -7876870, -16777216, 1),
-(1202, 1, N'Revisión', -23296, -16777216, 11), (1203, 1, N'Consentimiento', -2252579, -16777216, 1200)
 GO
 INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES
 (1200, N'ANA', N'MARTÍN', N'LÓPEZ'), (1201, N'JUAN', N'PÉREZ', N'SANZ'), (1202, N'MARÍA', N'GARCÍA', N'VIDAL')

@@ -43,6 +43,17 @@ Public Class AgendaMedicoTests
 
     <Fact>
     Public Sub M1_PersonalYHuecosDelDiaColoreadosDiaYProfesionalCambian()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE idPerLeyenda IN (1250, 1251)")
+        Entorno.Datos.EjecutarSQL("INSERT INTO PerLeyenda VALUES (1250, 1, 'Libre', -7278960, -16777216, 0), (1251, 1, 'Consulta', -7876870, -16777216, 1)")
+        Try
+            M1_Agenda()
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE idPerLeyenda IN (1250, 1251)")
+        End Try
+    End Sub
+
+    Private Sub M1_Agenda()
         Using f = Agenda()
             Dim personal = CType(f.GCPersonal.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idPersonal"))).ToList
             Assert.Contains(1, personal)
