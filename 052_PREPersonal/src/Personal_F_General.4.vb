@@ -36,17 +36,18 @@ Partial Public Class Personal_F_General
             Select Case tablaRel.ToUpper()
                 Case "PERBANCO"
                     ' The entry is only marked active when the box is checked. Unchecking it makes
-                    ' no call here.
+                    ' no call here. The grid is refreshed only after an update (a refresh while a
+                    ' refused new row is still being edited moves the boxes to another row).
                     If chkperbanco_7.Checked = True Then
                         NGPersonal.UpdateCasillaActiva(tablaRel.ToString, tabla.ToString)
+                        RefrescarGrid()
                     End If
                 Case "PERDOMICILIO"
                     If chkperdomicilio_6.Checked = True Then
                         NGPersonal.UpdateCasillaActiva(tablaRel.ToString, tabla.ToString)
+                        RefrescarGrid()
                     End If
             End Select
-            ' The grid is refreshed even when no update was made.
-            RefrescarGrid()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "btnAceptar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

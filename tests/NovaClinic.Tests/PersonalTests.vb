@@ -44,12 +44,18 @@ Public Class PersonalTests
             Assert.Equal("Z", Campo(f, "txtperidentificacion_4").Text)
             Pulsar(f, "btnAceptar")
 
-            ' Cuántos intervalos ocupa una sesión (el combo de tipos de cita se llena de TipAgeCita).
+            ' Cuántos intervalos ocupa cada tipo de cita (el combo se llena de TipAgeCita): otra configuración del
+            ' mismo tipo (consulta) se rechaza; cambiada a sesión, se graba en su fila.
+            Datos.EjecutarSQL("INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) SELECT ISNULL(MAX(idPerCfgAgeCita), 0) + 1, " & id & ", 1, 3 FROM PerCfgAgeCita")
             Pestaña(f, "percfgagecita")
             Pulsar(f, "TBtnNuevo")
-            CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedValue = 7
+            CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedValue = 1
             Campo(f, "txtpercfgagecita_3").Text = "2"
             Pulsar(f, "btnAceptar")
+            Assert.Equal({"Comprobar Datos: Para poder continuar debe completar los siguientes datos : " & vbCrLf & " - No puede haber dos configuraciones de citas con el mismo tipo."}, Entorno.Mensajes)
+            CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedValue = 7
+            Pulsar(f, "btnAceptar")
+            Entorno.Mensajes.Clear()
 
             Campo(f, "text_1").Text = "LAURA"
             Campo(f, "text_2").Text = "GÓMEZ"
@@ -59,7 +65,7 @@ Public Class PersonalTests
             Assert.True(f.IsDisposed)
             Assert.Equal("LAURA|GÓMEZ|RUIZ|1", String.Join("|", Leer("SELECT Nombre, Apellido1, Apellido2, idTipEstadoPersonal FROM Personal WHERE idPersonal = " & id).Rows(0).ItemArray))
             Assert.Equal("1|12345678|Z", String.Join("|", Leer("SELECT idTipDocumento, NumIdentificacion, Letra FROM PerIdentificacion WHERE idPersonal = " & id).Rows(0).ItemArray))
-            Assert.Equal("7|2", String.Join(",", Leer("SELECT idTipAgeCita, NumIntervalosOcupar FROM PerCfgAgeCita WHERE idPersonal = " & id).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
+            Assert.Equal("1|3,7|2", String.Join(",", Leer("SELECT idTipAgeCita, NumIntervalosOcupar FROM PerCfgAgeCita WHERE idPersonal = " & id & " ORDER BY idPerCfgAgeCita").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
             Assert.Contains(id, Filas(tabla))
 
             f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
