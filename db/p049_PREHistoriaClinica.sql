@@ -64,7 +64,7 @@ FROM HisDiagnosticoMedico LEFT JOIN HisEpisodioClinico ON HisEpisodioClinico.idH
 WHERE HisDiagnosticoMedico.idHistoriaClinica = @opcional ORDER BY HisDiagnosticoMedico.idHisDiagnosticoMedico
 GO
 CREATE PROCEDURE PBuscar_diagcie10 @opcional nvarchar(128) = NULL, @caso nvarchar(128) = NULL AS
-SELECT idDiagCIE10, DesDiagCIE10, CodigoCIE10 FROM DiagCIE10 ORDER BY CodigoCIE10
+SELECT idDiagCIE10, CodigoCIE10, DesDiagCIE10 FROM DiagCIE10 ORDER BY CodigoCIE10
 GO
 -- Informes del menú Imprimir de la tabla de historias (221; tipo 2: EtiquetaCubeta abre el panel de las etiquetas
 -- de cubeta, uno o todos; ConsultaExternaMedico sale de la historia elegida; los demás piden dos fechas, que

@@ -132,4 +132,178 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
+    ' Elige en la búsqueda (frmBuscar) la fila de la primera columna dada, con doble clic.
+    Friend Shared Sub ElegirEnBuscar(ByVal id As Integer)
+        Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
+                       Sub(x)
+                           Dim b = CType(x, PREHerramientaBuscarAG.frmBuscar)
+                           b.GV.FocusedRowHandle = CType(b.GC.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
+                           Dim rejilla = b.GC.Controls.OfType(Of DataGridView).Concat(b.GC.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of DataGridView))).First
+                           PacienteTests.Evento(rejilla, "OnDoubleClick")
+                       End Sub)
+    End Sub
+
+    ' H5: el diagnóstico toma el CIE-10 y el episodio de sus búsquedas; el tratamiento, el medicamento de la suya.
+    <Fact>
+    Public Sub BusquedasDeCIE10EpisodioYMedicamento()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM HisEpisodioClinico WHERE idHistoriaClinica = 1483")
+        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Cronico, Observaciones) VALUES (1483, 1483, '01/03/2026', 0, 'Catarro')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1483)
+            PacienteTests.Pestaña(f, "hisdiagnosticomedico")
+            Pulsar(f, "TBtnNuevo")
+            ElegirEnBuscar(2)
+            Pulsar(f, "BtnBuscarDiagCie10_medico")
+            Assert.Equal("2|J45.9|Asma, no especificada", Campo(f, "txthisdiagnosticomedico_2").Text & "|" & Campo(f, "txthisdiagnosticomedico_7").Text & "|" & Campo(f, "txthisdiagnosticomedico_6").Text)
+            ElegirEnBuscar(1483)
+            Pulsar(f, "BtnBuscarEpisodioClinico_medico")
+            Assert.Equal("1483|Catarro", Campo(f, "txthisdiagnosticomedico_5").Text & "|" & Campo(f, "txthisdiagnosticomedico_10").Text)
+            Pulsar(f, "btnAceptar")
+            Assert.Equal("2|J45.9|1483", String.Join("|", Leer("SELECT idDiagCIE10, CodigoCIE10, idHisEpisodioClinico FROM HisDiagnosticoMedico WHERE idHistoriaClinica = 1483").Rows(0).ItemArray))
+
+            PacienteTests.Pestaña(f, "histratamientofarmacologico")
+            Pulsar(f, "TBtnNuevo")
+            ElegirEnBuscar(1401)
+            Pulsar(f, "BtnBuscarMedicamento")
+            Assert.Equal("1401|IBUPROFENO 600 MG|40", Campo(f, "txthistratamientofarmacologico_5").Text & "|" & Campo(f, "txthistratamientofarmacologico_6").Text & "|" & Campo(f, "txthistratamientofarmacologico_8").Text)
+            Pulsar(f, "btnCancelar")
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
+    ' Elige la opción de un menú de la ficha (ContextMenuStrip del diseñador), como el clic del usuario.
+    Friend Shared Sub ElegirMenu(ByVal f As Object, ByVal menu As String, ByVal opcion As String)
+        Dim cm = CType(f.GetType.GetProperty(menu, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), ContextMenuStrip)
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cm, {New ToolStripItemClickedEventArgs(cm.Items(opcion))})
+        Esperar(300)
+    End Sub
+
+    Friend Shared Function TextoInforme(ByVal informe As Form) As String
+        Dim rejillas As New List(Of DataGridView)
+        Dim pendientes As New Stack(Of Control)({informe})
+        Do While pendientes.Count > 0
+            Dim c = pendientes.Pop
+            If TypeOf c Is DataGridView Then rejillas.Add(CType(c, DataGridView))
+            For Each h As Control In c.Controls
+                pendientes.Push(h)
+            Next
+        Loop
+        Return String.Join(" / ", rejillas.Select(Function(r) String.Join(";", CType(r.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(fila) String.Join(",", fila.ItemArray)))))
+    End Function
+
+    ' H7: el menú "Nuevo" de los botones de diagnóstico, episodio y medicamento abre su diálogo y crea el registro.
+    <Fact>
+    Public Sub NuevoDiagnosticoEpisodioYMedicamentoDesdeLosMenus()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM Medicamento WHERE Nombre = 'AMOXICILINA 500 MG'")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1484)
+            PacienteTests.Pestaña(f, "histratamientofarmacologico")
+            Entorno.Cuando(Function(x) x.GetType.FullName = "PreGestionHistoriaClinica.DiagnosticoMedico",
+                           Sub(x)
+                               Dim d As Object = x
+                               d.cmbDiagCIE10.SelectedValue = 3
+                               d.cmbTipDiagnostico.SelectedValue = 1
+                               d.txtObservaciones.Text = "Dolor lumbar"
+                               Pulsar(d, "btnAceptar")
+                           End Sub)
+            ElegirMenu(f, "CMTratDiagnosticoMed", "TSMNuevo")
+            Assert.Equal("3|M54.5|1|Dolor lumbar", String.Join("|", Leer("SELECT idDiagCIE10, CodigoCIE10, idTipDiagnostico, Observaciones FROM HisDiagnosticoMedico WHERE idHistoriaClinica = 1484").Rows(0).ItemArray))
+            Entorno.Cuando(Function(x) x.GetType.FullName = "PreGestionHistoriaClinica.EpisodioClinico",
+                           Sub(x)
+                               Dim d As Object = x
+                               d.chkCronico.Checked = True
+                               d.txtObservaciones.Text = "Lumbalgia"
+                               Pulsar(d, "btnAceptar")
+                           End Sub)
+            ElegirMenu(f, "CMTratEpisodioClin", "TSMNuevoEP")
+            Assert.Equal("True|Lumbalgia", String.Join("|", Leer("SELECT Cronico, Observaciones FROM HisEpisodioClinico WHERE idHistoriaClinica = 1484").Rows(0).ItemArray))
+            Entorno.Cuando(Function(x) x.GetType.FullName = "PreGestionHistoriaClinica.Medicamento",
+                           Sub(x)
+                               Dim d As Object = x
+                               d.txtNombre.Text = "AMOXICILINA 500 MG"
+                               d.txtUnidades.Text = "12"
+                               Pulsar(d, "btnAceptar")
+                           End Sub)
+            ElegirMenu(f, "CMMedicamento", "TSMMedicamento")
+            Assert.Equal("12", Leer("SELECT Unidades FROM Medicamento WHERE Nombre = 'AMOXICILINA 500 MG'").Rows(0)(0).ToString)
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
+    ' H6: la historia se imprime en Word (la plantilla de CfgDoc con los marcadores rellenos, guardada en su Ruta) y
+    ' el informe de consulta externa de la pestaña de episodios se muestra en el visor.
+    <Fact>
+    Public Sub HistoriaEnWordEInformeDeConsultaExterna()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Dim carpeta = Path.Combine(Path.GetTempPath, "hc_doc") & "/"
+        Directory.CreateDirectory(carpeta)
+        File.Delete(carpeta & "HC_1485_Pac.doc")
+        Datos.EjecutarSQL("UPDATE CfgDoc SET Ruta = '" & carpeta & "' WHERE Tipo = 'HC'")
+        Datos.EjecutarSQL("DELETE FROM HisAntecedentesPersonal WHERE idHistoriaClinica = 1485")
+        Datos.EjecutarSQL("INSERT INTO HisAntecedentesPersonal (idHisAntecedentesPersonal, idHistoriaClinica, Medicos, Quirurjicos) VALUES (1485, 1485, 'Asma infantil', 'Apendicectomía')")
+        Datos.EjecutarSQL("DELETE FROM HisEpisodioClinico WHERE idHistoriaClinica = 1485")
+        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Cronico, Observaciones) VALUES (1485, 1485, '02/03/2026', 0, 'Control')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1485)
+            ElegirMenu(f, "CmTBtnImprimirHistoria", "GeneralTStripMItem")
+            Dim documento = File.ReadAllText(carpeta & "HC_1485_Pac.doc")
+            Assert.Contains("JUAN PRUEBA HISTORIA", documento)
+            Assert.Contains("Asma infantil", documento)
+            Assert.Contains("Apendicectomía", documento)
+
+            PacienteTests.Pestaña(f, "hisepisodioclinico")
+            Dim menu = CType(f.GetType.GetProperty("CmTBtnImprimir", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ContextMenuStrip)
+            GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items("ConsultaExternaMedico.rpt"))})
+            Esperar()
+            Dim informe = mdi.MdiChildren.Single(Function(m) m.GetType.Name = "frmReport")
+            Assert.Contains("JUAN,PRUEBA,HISTORIA", TextoInforme(informe))
+            Assert.Contains("Control", TextoInforme(informe))
+        End Using
+        ' La tabla de episodios del documento usa ISNULL(fecha, ''), que el sustituto de SQL Server no traduce.
+        Assert.All(Entorno.Mensajes, Sub(m) Assert.StartsWith("InsertarEpisodios:", m))
+    End Sub
+
+    ' H2: la tabla de historias imprime sus informes: las etiquetas de cubeta de la historia elegida o de todas y el
+    ' informe de episodios entre las fechas del panel.
+    <Fact>
+    Public Sub InformesDeLaTablaYEtiquetasDeCubeta()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        NuevaHistoria(1486)
+        Datos.EjecutarSQL("DELETE FROM HisEpisodioClinico WHERE idHistoriaClinica = 1486")
+        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Cronico, Observaciones) VALUES (1486, 1486, '" & Date.Today.ToShortDateString & "', 0, 'Urgencia')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim tabla = AbrirHistorias(mdi)
+            tabla.GV.FocusedRowHandle = Filas(tabla).IndexOf(1486)
+            ElegirMenu(tabla, "CmBtnImprimir", "EtiquetaCubeta.rpt")
+            Assert.True(Campo(tabla, "GBCubeta").Visible)
+            Campo(tabla, "RBResidente_Uno").GetType.GetMethod("PerformClick").Invoke(Campo(tabla, "RBResidente_Uno"), Nothing)
+            Pulsar(tabla, "BtnAceptarEtiCub")
+            Dim uno = mdi.MdiChildren.Last(Function(m) m.GetType.Name = "frmReport")
+            Assert.StartsWith("1486,1486,JUAN", TextoInforme(uno))
+            Assert.DoesNotContain(";", TextoInforme(uno))
+            Campo(tabla, "RBResidente_Todos").GetType.GetMethod("PerformClick").Invoke(Campo(tabla, "RBResidente_Todos"), Nothing)
+            Pulsar(tabla, "BtnAceptarEtiCub")
+            Dim todas = mdi.MdiChildren.Last(Function(m) m.GetType.Name = "frmReport")
+            Assert.Contains("1486,1486,JUAN", TextoInforme(todas))
+            Assert.Contains(";", TextoInforme(todas))
+
+            ElegirMenu(tabla, "CmBtnImprimir", "EpisodiosEntreFechas.rpt")
+            Assert.True(Campo(tabla, "GBGeneral").Visible)
+            Pulsar(tabla, "BtnAceptar")
+            Dim episodios = mdi.MdiChildren.Last(Function(m) m.GetType.Name = "frmReport")
+            Assert.Contains("Urgencia", TextoInforme(episodios))
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
 End Class
