@@ -258,6 +258,9 @@ Public Class HistoriaClinicaTests
             Assert.Contains("JUAN PRUEBA HISTORIA", documento)
             Assert.Contains("Asma infantil", documento)
             Assert.Contains("Apendicectomía", documento)
+            For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text.EndsWith(" - Word")).ToList
+                w.Close()
+            Next
 
             PacienteTests.Pestaña(f, "hisepisodioclinico")
             Dim menu = CType(f.GetType.GetProperty("CmTBtnImprimir", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ContextMenuStrip)
