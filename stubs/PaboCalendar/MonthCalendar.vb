@@ -1,6 +1,8 @@
 ' Stand-in for Pabo.Calendar.MonthCalendar: a month view drawn on a control. It shows the active month
 ' (the arrows in the header move it and raise MonthChanged), the marked days of Dates in their colours and
 ' the selected day, and raises DayClick for the day clicked. A click with SelectButton also selects it.
+' Days outside MinDate..MaxDate are greyed and take no click or selection; any month may be shown. With
+' Header.YearSelectors the outer arrows of the header («, ») move a year.
 Imports System.Globalization
 
 Namespace Pabo.Calendar
@@ -44,10 +46,15 @@ Namespace Pabo.Calendar
         End Sub
 
         Public Sub SelectDate(ByVal fecha As Date)
+            If Not EnRango(fecha) Then Return
             SelectedDates.Clear()
             SelectedDates.Add(fecha.Date)
             Invalidate()
         End Sub
+
+        Friend Function EnRango(ByVal fecha As Date) As Boolean
+            Return fecha.Date >= MinDate.Date AndAlso fecha.Date <= MaxDate.Date
+        End Function
 
         Private Function PrimerDia() As Date
             Dim primero As New Date(ActiveMonth.Year, ActiveMonth.Month, 1)
@@ -79,9 +86,9 @@ Namespace Pabo.Calendar
             End Using
             Dim fuente As Font = If(Header.Font, Font)
             Dim titulo As String = Culture.DateTimeFormat.GetMonthName(ActiveMonth.Month) & " " & ActiveMonth.Year
-            TextRenderer.DrawText(g, "<", fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(g, If(Header.YearSelectors, "«  <", "<"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
             TextRenderer.DrawText(g, titulo, fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-            TextRenderer.DrawText(g, ">", fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(g, If(Header.YearSelectors, ">  »", ">"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
             For c As Integer = 0 To 6
                 Dim r As Rectangle = Celda(0, c)
                 r.Y = AltoFila
@@ -100,9 +107,9 @@ Namespace Pabo.Calendar
                     ElseIf dia.DayOfWeek = DayOfWeek.Saturday OrElse dia.DayOfWeek = DayOfWeek.Sunday Then
                         fondo = Month.Colors.Weekend.BackColor1
                     End If
-                    Dim texto As Color = If(delMes, ForeColor, Color.Gray)
+                    Dim texto As Color = If(delMes AndAlso EnRango(dia), ForeColor, Color.Gray)
                     Dim i As Integer = Dates.IndexOf(dia)
-                    If i >= 0 Then
+                    If i >= 0 AndAlso EnRango(dia) Then
                         fondo = O(Dates(i).BackColor1, fondo)
                         texto = O(Dates(i).DateColor, texto)
                     End If
@@ -128,6 +135,7 @@ Namespace Pabo.Calendar
                 Dim paso As Integer = 0
                 If e.X < ClientSize.Width \ 4 Then paso = -1
                 If e.X > ClientSize.Width * 3 \ 4 Then paso = 1
+                If Header.YearSelectors AndAlso (e.X < ClientSize.Width \ 8 OrElse e.X > ClientSize.Width * 7 \ 8) Then paso *= 12
                 If paso = 0 Then Return
                 Dim nuevo As Date = New Date(ActiveMonth.Year, ActiveMonth.Month, 1).AddMonths(paso)
                 ActiveMonth.Poner(nuevo.Month, nuevo.Year)
@@ -138,6 +146,7 @@ Namespace Pabo.Calendar
                 For c As Integer = 0 To 6
                     If Not Celda(f, c).Contains(e.Location) Then Continue For
                     Dim dia As Date = PrimerDia().AddDays(f * 7 + c)
+                    If Not EnRango(dia) Then Return
                     If e.Button = SelectButton Then SelectDate(dia)
                     RaiseEvent DayClick(Me, New DayClickEventArgs(dia))
                     Return
