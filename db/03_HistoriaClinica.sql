@@ -3,10 +3,10 @@ USE NC_POLICLINICAS_CD
 GO
 CREATE TABLE HistoriaClinica (
     idHistoriaClinica int NOT NULL PRIMARY KEY,
+    idPaciente int NULL,
     Nombre nvarchar(50) NULL,
     Apellido1 nvarchar(50) NULL,
     Apellido2 nvarchar(50) NULL,
-    idPaciente int NULL,
     NumHistoria int NULL,
     NumSegSocial nvarchar(20) NULL,
     DNI nvarchar(12) NULL,

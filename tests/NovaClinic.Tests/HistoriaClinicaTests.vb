@@ -52,7 +52,7 @@ Public Class HistoriaClinicaTests
             Assert.Contains(1481, Filas(tabla))
             Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, 1481)
             Assert.Equal("PREHistoriaClinica.HistoriaClinica_F_General", f.GetType.FullName)
-            Assert.Equal("JUAN|PRUEBA", Campo(f, "Text_1").Text & "|" & Campo(f, "Text_2").Text)
+            Assert.Equal("1481|JUAN|PRUEBA|HISTORIA", Campo(f, "Text_0").Text & "|" & Campo(f, "Text_2").Text & "|" & Campo(f, "Text_3").Text & "|" & Campo(f, "Text_4").Text)
 
             For Each p In {({"hisdiagnosticomedico", "txthisdiagnosticomedico_4", "HisDiagnosticoMedico", "Observaciones"}),
                            ({"hisepisodioclinico", "txthisepisodioclinico_5", "HisEpisodioClinico", "Observaciones"}),
