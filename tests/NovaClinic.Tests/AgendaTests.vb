@@ -307,31 +307,40 @@ Public Class AgendaTests
     <Fact>
     Public Sub AG7_ElMensajeDeUnaFichaGrabadaSaleEnLaAgendaDelDestinatario()
         Limpiar()
+        Dim seguridad = FormFichaTests.Preparar()
+        ' Avisos de agenda (046): la pestaña Líneas (99002) de la ficha de prueba avisa a Marta (usuario 1190).
         Leer("DELETE FROM CfgUsuario WHERE idCfgUsuario = 1190")
         Leer("INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password, idPersonal) VALUES (1190, 'MARTA', 'MARTA', 1100)")
         Leer("DELETE FROM CfgAgenda WHERE idCfgAgenda = 1190")
         Leer("DELETE FROM CfgAgeEnvio WHERE idCfgAgeEnvio = 1190")
-        Leer("INSERT INTO CfgAgenda (idCfgAgenda, idCfgCampo, idCfgGrupo, Mensaje) VALUES (1190, 99190, 1, 'Nuevo contacto del paciente')")
+        Leer("INSERT INTO CfgAgenda (idCfgAgenda, idCfgCampo, idCfgGrupo, Mensaje) VALUES (1190, 99002, 1, 'Nueva línea de ficha')")
         Leer("INSERT INTO CfgAgeEnvio (idCfgAgeEnvio, idCfgAgenda, idCfgUsuario) VALUES (1190, 1190, 1190)")
         Entorno.Mensajes.Clear()
-        Entorno.Responder()
-        ' Lo que hace FormFicha al grabar una relación de la pestaña 99190 (InsertarCitasAgenda).
-        Call New NEGAgenda.General().EnviarMensajes(99190, 1, 5, 77, "PacContacto", "Paciente_F_General")
+        Entorno.Responder(DialogResult.Yes)
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
             mdi.Show()
+            Dim ficha = FormFichaTests.Abrir(mdi, seguridad, 0)
+            FormFichaTests.Pulsar(ficha, "TBtnNuevo")
+            ficha.txtprufichalin_2.Text = "Primera"
+            FormFichaTests.Pulsar(ficha, "btnAceptar")
+            Dim linea = CInt(Leer("SELECT idPruFichaLin FROM PruFichaLin WHERE idPruFicha = " & ficha.idTabla).Rows(0)(0))
+
             Dim f = AbrirAgenda(mdi, 1190)
-            Assert.Equal({"Nuevo contacto del paciente"}, Asuntos(f))
+            Assert.Equal({"Nueva línea de ficha"}, Asuntos(f))
             Dim fila = CType(CType(Campo(f, "GCCitas"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows(0)
             Assert.False(CBool(fila("Propietario")))
             Assert.False(CBool(fila("Leido")))
-            Assert.Equal(77, CInt(fila("idTablaRel")))
-            Assert.Empty(Entorno.Mensajes)
+            Assert.Equal(linea, CInt(fila("idTablaRel")))
+            Assert.Equal("prufichalin", fila("NomTablaRel").ToString.ToLower)
             f.Close()
+
+            ' Al borrar la línea el mensaje se va.
+            FormFichaTests.Pulsar(ficha, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM AgeDiario").Rows.Count)
+            Assert.Equal(0, Leer("SELECT * FROM RLAgePer").Rows.Count)
+            Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Eliminar relación")))
+            ficha.Close()
         End Using
-        ' Al borrar la relación (EliminarCitaAgenda) el mensaje se va.
-        Call New NEGAgenda.General().EliminarMensajes(77, "PacContacto")
-        Assert.Equal(0, Leer("SELECT * FROM AgeDiario").Rows.Count)
-        Assert.Equal(0, Leer("SELECT * FROM RLAgePer").Rows.Count)
     End Sub
 
     <Fact>
