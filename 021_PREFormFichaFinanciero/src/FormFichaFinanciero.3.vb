@@ -597,9 +597,8 @@ Partial Public Class FormFichaFinanciero
 
             If TDBGrid1.RowCount > 0 Then
                 ' print the number on seleted row
-                ' The grid's own table: RowColChange also runs this while RefrescarGrid binds the grid, before dt is set.
-                idTablaRel = CType(TDBGrid1.DataSource, DataTable).Rows(Me.TDBGrid1.Row)(0)
-                negFichas.TabVisible(JTab, CType(TDBGrid1.DataSource, DataTable), TDBGrid1, tablaRel, True, False)
+                idTablaRel = dt.Rows(Me.TDBGrid1.Row)(0)
+                negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
 
             End If
 

@@ -17,7 +17,7 @@ Public Class GeneralResto
         tipFormulario = NormalModal
     End Enum
 
-    Public Sub AbrirVentana(ByVal formAbrir As System.Windows.Forms.Form, ByVal formDueño As System.Windows.Forms.Form, Optional ByVal tipo As tipoFormulario = tipoFormulario.Normal)
+    Public Sub AbrirVentana(ByVal formAbrir As System.Windows.Forms.Form, ByVal formDueño As System.Windows.Forms.Form, Optional ByVal tipo As tipoFormulario = tipoFormulario.Busqueda)
         Select Case tipo
             Case tipoFormulario.Busqueda
                 formAbrir.Owner = formDueño

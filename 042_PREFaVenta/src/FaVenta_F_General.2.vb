@@ -333,7 +333,7 @@ Partial Public Class FaVenta_F_General
         ' The button's direct parent decides whether the search window works on SplitContainer4 or
         ' on JTab. Only these two parents are handled.
         If TypeOf boton.Parent Is System.Windows.Forms.SplitterPanel Then
-            formulariobuscar = New FRMBuscar(nombretabla, Me.SplitContainer4, Me.tablaRel, Me.dtSeguridadUsuarioFicha, Me.idUsuario)
+            formulariobuscar = New FRMBuscar(nombretabla, Me.SplitContainer4, Me.tablaRel, Me.dtSeguridadUsuarioFicha, Me.idUsuario, False)
         ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
             formulariobuscar = New FRMBuscar(nombretabla, Me.JTab, Me.tablaRel, Me.dtSeguridadUsuarioFicha, Me.idUsuario)
         End If

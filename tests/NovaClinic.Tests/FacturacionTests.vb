@@ -156,7 +156,7 @@ Public Class FacturacionTests
         Ejecutar("DELETE FROM FaVentaLin WHERE idFaVenta = 1792", "DELETE FROM FaVentaAnexo WHERE idFaVenta = 1792", "DELETE FROM FaVenta WHERE idFaVenta = 1792",
                  "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idEntFacturable, idDomicilio, Direccion, Poblacion, CP, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, " &
                  "SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idTipDiaPago, idBanco, DescProPagoPor, " &
-                 "DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, idPaciente, PacientePrivado) VALUES (1792, 'FVP001792', '30/11/2026', 1790, 1790, 'Calle Prueba 1', " &
+                 "DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, idPaciente, PacientePrivado) VALUES (1792, 'FV001792', '30/11/2026', 1790, 1790, 'Calle Prueba 1', " &
                  "'Santander', '39001', 1, 1, 2, 2, 60, 0, 0, 60, 4, 12.6, 0, 0, 0, 0, 72.6, 1, 1790, 0, 0, 0, 0, 72.6, 0, 1790, 0)",
                  "INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IVAEuros, Total, idTipEstadoFaVentaLin) VALUES " &
                  "(1792, 1792, 1, 1700, 'Consulta médica', 1, 40, 40, 0, 0, 0, 0, 40, 1), (1793, 1792, 2, 1701, 'Sesión de fisioterapia', 1, 20, 20, 0, 0, 0, 0, 20, 1)",
@@ -197,23 +197,59 @@ Public Class FacturacionTests
             Dim informe = CallByName(visor, "reportDocument1", CallType.Get)
             Assert.EndsWith("FacturaVenta.rpt", informe.FileName.ToString.Replace("\", "/"))
             Dim datos = CType(informe.GetType.GetProperty("Datos", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(informe), DataTable)
-            Assert.Equal({"FVP001792|Consulta médica", "FVP001792|Sesión de fisioterapia"}, datos.Rows.Cast(Of DataRow).Select(Function(r) r("NumOficial").ToString & "|" & r("Concepto").ToString))
+            Assert.Equal({"FV001792|Consulta médica", "FV001792|Sesión de fisioterapia"}, datos.Rows.Cast(Of DataRow).Select(Function(r) r("NumOficial").ToString & "|" & r("Concepto").ToString))
             Assert.Empty(Entorno.Mensajes)
         End Using
     End Sub
 
-    ' B3: la factura abierta desde la lista; una factura nueva sin entidad no se acepta.
+    ' B3: la factura abierta desde la lista: su entidad elegida otra vez (carga su domicilio y banco), un paciente de la
+    ' entidad, la condición de pago (pronto pago), una línea nueva con el precio pactado del concepto, los totales
+    ' recalculados, aceptar y cerrar; una factura nueva sin entidad no se acepta.
     <Fact>
     Public Sub FichaDeLaFactura()
         Factura()
+        Ejecutar("UPDATE EntCnfFactura SET Paciente = 1 WHERE idEntCnfFactura = 1790", "DELETE FROM RlEntPac WHERE idRlEntPac = 1790",
+                 "INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente, FecInicio, Tarjeta, Activo) VALUES (1790, 1790, 1791, '01/01/2026', 'T-1791', 1)")
         Entorno.Mensajes.Clear()
-        Entorno.Responder()
+        Entorno.Responder(DialogResult.Yes)
         Using mdi = NuevoMdi()
             Dim tabla = AbrirFacturas(mdi)
             Dim f = AbrirFicha(Of PREFormFichaFinanciero.FormFichaFinanciero)(tabla, 1792)
             Assert.Equal("PREFaVenta.FaVenta_F_General", f.GetType.FullName)
-            Assert.Equal({"FVP001792", "1790", "Calle Prueba 1", "72,6"}, {Campo(f, "text_1").Text, Campo(f, "text_3").Text, Campo(f, "text_5").Text, Campo(f, "text_23").Text})
+            Assert.Equal({"FV001792", "1790", "Calle Prueba 1", "72,6"}, {Campo(f, "text_1").Text, Campo(f, "text_3").Text, Campo(f, "text_5").Text, Campo(f, "text_23").Text})
             Assert.Empty(Entorno.Mensajes)
+
+            ElegirEnFRMBuscar(1790)
+            Pulsar(f, "BtnEntidadFacturable")
+            Assert.Equal({"ENTIDAD ORIGEN PRUEBA", "Calle Prueba 1", "1790"}, {Campo(f, "text_35").Text, Campo(f, "text_5").Text, Campo(f, "text_26").Text})
+            ElegirEnFRMBuscar(1791)
+            Pulsar(f, "BtnPaciente")
+            Assert.Equal("1791", Campo(f, "text_33").Text)
+            ElegirEnFRMBuscar(3)
+            Pulsar(f, "BtnCnPago")
+            Assert.Equal({"3", "Pronto pago 2%", "2"}, {Campo(f, "text_12").Text, Campo(f, "text_37").Text, Campo(f, "text_27").Text})
+
+            Pulsar(f, "TBtnNuevo")
+            ElegirEnFRMBuscar(1700)
+            Pulsar(f, "BtnCntFacturable")
+            Assert.Equal({"1700", "Consulta médica", "1", "40"}, {Campo(f, "txtfaventalin_3").Text, Campo(f, "txtfaventalin_4").Text, Campo(f, "txtfaventalin_5").Text, Campo(f, "txtfaventalin_6").Text})
+            Pulsar(f, "btnAceptar")
+            Assert.Equal(3, Leer("SELECT * FROM FaVentaLin WHERE idFaVenta = 1792").Rows.Count)
+            Assert.Equal("100,00", Campo(f, "text_13").Text)
+
+            Entorno.Mensajes.Clear()
+            Pulsar(f, "TBtnAceptar")
+            Assert.Empty(Entorno.Mensajes)
+            Dim fila = Leer("SELECT idCnPago, idPaciente, SubTotal, DescProPagoPor FROM FaVenta WHERE idFaVenta = 1792").Rows(0)
+            Assert.Equal("3|1791|100|2", String.Join("|", fila.ItemArray.Select(Function(v) CDbl(v).ToString)))
+            Assert.True(f.IsDisposed)
+
+            Entorno.Mensajes.Clear()
+            Entorno.Responder(DialogResult.OK)
+            Dim nueva = AbrirFicha(Of PREFormFichaFinanciero.FormFichaFinanciero)(tabla)
+            Pulsar(nueva, "TBtnAceptar")
+            Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Datos Incompletos: ") AndAlso m.Contains("- Entidad Facturable"))
+            Assert.False(nueva.IsDisposed)
         End Using
     End Sub
 
@@ -326,12 +362,14 @@ Public Class EntFacturableTests
                        End Sub)
     End Sub
 
-    ' B4: una entidad facturable nueva desde su tabla del menú, con un concepto (búsqueda de conceptos) y un documento
-    ' (el fichero elegido en el diálogo).
+    ' B4: una entidad facturable nueva desde su tabla del menú, con un paciente y un concepto (sus búsquedas) y un
+    ' documento (el fichero elegido en el diálogo).
     <Fact>
     Public Sub EntidadNuevaConConceptoYDocumento()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM Paciente WHERE idPaciente = 1793")
+        Datos.EjecutarSQL("INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1793, 'EVA', 'PRUEBA', 'TRES')")
         Dim documento = IO.Path.Combine(IO.Path.GetTempPath, "contrato_prueba.pdf")
         IO.File.WriteAllText(documento, "contrato")
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1100, .Height = 850}
@@ -341,6 +379,14 @@ Public Class EntFacturableTests
             Dim id As Integer = f.idTabla
             Assert.Equal("PREEntFacturable.EntFacturable_F_General", f.GetType.FullName)
             Campo(f, "text_1").Text = "ENTIDAD NUEVA PRUEBA"
+
+            Pestaña(f, "rlentpac")
+            Pulsar(f, "TBtnNuevo")
+            ElegirEnBuscar(1793)
+            Pulsar(f, "BtnPaciente")
+            Assert.Equal("1793", Campo(f, "txtrlentpac_2").Text)
+            Pulsar(f, "btnAceptar")
+            Assert.Equal(1793, CInt(Leer("SELECT idPaciente FROM RlEntPac WHERE idEntFacturable = " & id).Rows(0)(0)))
 
             Pestaña(f, "rlentcnt")
             Pulsar(f, "TBtnNuevo")
