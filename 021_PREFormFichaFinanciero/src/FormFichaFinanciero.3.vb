@@ -505,7 +505,10 @@ Partial Public Class FormFichaFinanciero
             ' CInt throws if either id is outside Integer range. The error is caught below and the
             ' row is not inserted.
             negFichas.insertarId(tablaRel, negGeneral.DameNombres(Me.Name.ToString, Global.NEGGeneral.General.tipNombre.sinPre), CInt(idTabla), CInt(idTablaRel))
+            Dim idNuevo As Integer = CInt(idTablaRel)
             RefrescarGrid()
+            ' Binding the grid runs RowColChange, whose preview takes the first row's id: the new row stays the one edited.
+            idTablaRel = idNuevo
             'la tabla donde se estan metiendo los datos vuelve a ser visible
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, True)
 
@@ -597,8 +600,9 @@ Partial Public Class FormFichaFinanciero
 
             If TDBGrid1.RowCount > 0 Then
                 ' print the number on seleted row
-                idTablaRel = dt.Rows(Me.TDBGrid1.Row)(0)
-                negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
+                ' The grid's own table: RowColChange also runs this while RefrescarGrid binds the grid, before dt is set.
+                idTablaRel = CType(TDBGrid1.DataSource, DataTable).Rows(Me.TDBGrid1.Row)(0)
+                negFichas.TabVisible(JTab, CType(TDBGrid1.DataSource, DataTable), TDBGrid1, tablaRel, True, False)
 
             End If
 

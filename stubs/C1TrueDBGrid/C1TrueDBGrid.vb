@@ -109,8 +109,6 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         ' holdFields keeps the columns as they are (with any added by code) and only binds them again.
-        Private enlazando As Boolean
-
         Public Sub Rebind(ByVal holdFields As Boolean)
             Vista.DataSource = Nothing
             miembro = ""
@@ -126,13 +124,10 @@ Namespace C1.Win.C1TrueDBGrid
                     Next
                 End If
             End If
-            ' Binding moves no current cell as far as the grid's users see: RowColChange comes only from later moves.
-            enlazando = True
+            ultimaFila = -1
+            ultimaCol = -1
             Vista.DataMember = miembro
             Vista.DataSource = _dataSource
-            enlazando = False
-            ultimaFila = If(Vista.CurrentCell Is Nothing, -1, Vista.CurrentCell.RowIndex)
-            ultimaCol = If(Vista.CurrentCell Is Nothing, -1, Col)
             ColocarFiltros()
         End Sub
 
@@ -458,7 +453,7 @@ Namespace C1.Win.C1TrueDBGrid
 
 #Region "Events"
         Private Sub Vista_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Vista.CurrentCellChanged
-            If Vista.CurrentCell Is Nothing OrElse enlazando Then Return
+            If Vista.CurrentCell Is Nothing Then Return
             Dim fila As Integer = Vista.CurrentCell.RowIndex
             Dim columna As Integer = Col
             If fila = ultimaFila AndAlso columna = ultimaCol Then Return
