@@ -505,7 +505,10 @@ Partial Public Class FormFichaFinanciero
             ' CInt throws if either id is outside Integer range. The error is caught below and the
             ' row is not inserted.
             negFichas.insertarId(tablaRel, negGeneral.DameNombres(Me.Name.ToString, Global.NEGGeneral.General.tipNombre.sinPre), CInt(idTabla), CInt(idTablaRel))
+            Dim idNuevo As Integer = CInt(idTablaRel)
             RefrescarGrid()
+            ' Binding the grid runs RowColChange, whose preview takes the first row's id: the new row stays the one edited.
+            idTablaRel = idNuevo
             'la tabla donde se estan metiendo los datos vuelve a ser visible
             negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, True)
 
