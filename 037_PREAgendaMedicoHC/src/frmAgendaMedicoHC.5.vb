@@ -130,8 +130,9 @@ Partial Public Class frmAgendaMedicoHC
     Private Sub Calendario_MonthChanged(ByVal sender As Object, ByVal e As Pabo.Calendar.MonthChangedEventArgs) Handles Calendario.MonthChanged
         Try
             If Not Me.Created Then Exit Sub
-            ' El día 1 del mes mostrado: cualquier otro número puede no existir en ese mes.
-            DiaActual = "01/" & e.Month & "/" & e.Year
+            ' El mismo día en el mes mostrado (el último si el mes es más corto): así la carga, que pone el mes y el
+            ' año de hoy, se queda en hoy.
+            DiaActual = Math.Min(CDate(DiaActual).Day, Date.DaysInMonth(e.Year, e.Month)) & "/" & e.Month & "/" & e.Year
             Calendario.SelectDate(DiaActual)
             CargarCitasDiaActual()
             ColoreaCitas(GVCitas)

@@ -58,6 +58,7 @@ Public Class AgendaMedicoTests
             Dim personal = CType(f.GCPersonal.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idPersonal"))).ToList
             Assert.Contains(1, personal)
             Assert.Contains(1200, personal)
+            Assert.Contains(Format(Today, "dd/M/yyyy"), Entorno.Campo(f, "btnTituloCitas").Text)
 
             Dia(f, #3/10/2027#)
             Assert.Equal(6, Citas(f).Rows.Count)
