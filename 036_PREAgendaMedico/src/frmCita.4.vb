@@ -99,6 +99,8 @@ Partial Public Class frmCita
 
 
         End If
+        ' El menú se cierra tras el alta: abierto durante el diálogo modal, se quedaba en pantalla.
+        CMNuevoReg.Close()
 
     End Sub
 #End Region

@@ -41,6 +41,35 @@ Public Class AgendaMedicoTests
         Return CInt(Citas(f).Rows(fila)("idAgeCita"))
     End Function
 
+    ' Como Modificar (EditarCita): la cita de esa fila en su ventana, abierta sin esperar a que se cierre.
+    Private Shared Function Editar(ByVal f As PREAgendaMedicoHC.frmAgendaMedicoHC, ByVal id As Integer) As PREAgendaMedicoHC.frmCita
+        Dim dv = Citas(f).DefaultView
+        dv.RowFilter = "idAgeCita=" & id
+        Dim c As New PREAgendaMedicoHC.frmCita(dv, dv(0)("HoraInicio").ToString, dv(0)("HoraFin").ToString, 1)
+        c.Show()
+        Entorno.Esperar()
+        Return c
+    End Function
+
+    ' En la búsqueda que se abra (frmBuscar), doble clic en la fila del id dado (primera columna).
+    Private Shared Sub ElegirEnBuscar(ByVal id As Integer)
+        Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
+            Sub(x)
+                Dim b = CType(x, PREHerramientaBuscarAG.frmBuscar)
+                b.GV.FocusedRowHandle = CType(b.GC.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Todos(b.GC).OfType(Of DataGridView).First, {EventArgs.Empty})
+            End Sub)
+    End Sub
+
+    ' Clic derecho en el botón buscar (WM_CONTEXTMENU abre su menú) y "Nuevo" del menú.
+    Private Shared Sub MenuNuevo(ByVal c As Form, ByVal boton As String)
+        Dim b = Entorno.Campo(c, boton)
+        Dim menu = b.ContextMenuStrip
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {Message.Create(b.Handle, &H7B, b.Handle, New IntPtr(-1))})
+        menu.GetType.GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(0))})
+        Entorno.Esperar()
+    End Sub
+
     <Fact>
     Public Sub M1_PersonalYHuecosDelDiaColoreadosDiaYProfesionalCambian()
         Entorno.Preparar()
@@ -117,6 +146,80 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
+    Public Sub M2_NuevaEntidadYNuevoPacienteDesdeElMenuDeLosBotonesBuscar()
+        Using f = Agenda()
+            Dia(f, #3/26/2027#)
+            Using c = Editar(f, CInt(Citas(f).Rows(0)("idAgeCita")))
+                ' Sin entidad elegida, el paciente nuevo no se crea y lo dice.
+                MenuNuevo(c, "BtnBuscarPaciente")
+                Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Crear paciente"))
+
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmNuevoReg,
+                    Sub(n)
+                        Entorno.Campo(n, "txtNombre").Text = "CLÍNICA PRUEBA M2"
+                        Entorno.Pulsar(n, "TBtnAceptar")
+                    End Sub)
+                MenuNuevo(c, "BtnBuscarEntFacturable")
+                Assert.False(Entorno.Campo(c, "BtnBuscarEntFacturable").ContextMenuStrip.Visible)
+                Dim entidad = CInt(Leer("SELECT idEntFacturable FROM EntFacturable WHERE RazonSocial='CLÍNICA PRUEBA M2'").Rows(0)(0))
+                ElegirEnBuscar(entidad)
+                Entorno.Pulsar(c, "BtnBuscarEntFacturable")
+
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmNuevoReg,
+                    Sub(n)
+                        Entorno.Campo(n, "txtNombre").Text = "PABLO"
+                        Entorno.Campo(n, "txtApellido1").Text = "NUEVO"
+                        Entorno.Campo(n, "txtApellido2").Text = "M2"
+                        Entorno.Pulsar(n, "TBtnAceptar")
+                    End Sub)
+                MenuNuevo(c, "BtnBuscarPaciente")
+                Assert.Equal("PABLO NUEVO M2", Entorno.Campo(c, "txtPaciente").Text)
+                Dim paciente = CInt(Entorno.Campo(c, "txtidPaciente").Text)
+                Assert.Equal(1, Leer("SELECT * FROM RlEntPac WHERE Activo=1 AND idPaciente=" & paciente & " AND idEntFacturable=" & entidad).Rows.Count)
+                CType(Entorno.Campo(c, "cmbTipoCita"), ComboBox).SelectedValue = 1
+                Entorno.Pulsar(c, "TBtnAceptar")
+                Dim cita = Leer("SELECT idPaciente, idEntFacturable FROM AgeCita WHERE idPersonal=1 AND Fecha='26/03/2027' AND HoraInicio='09:00'").Rows(0)
+                Assert.Equal(paciente, CInt(cita(0)))
+                Assert.Equal(entidad, CInt(cita(1)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub M2_ConceptosDeLaCitaAnadidosListadosYUnoQuitado()
+        Using f = Agenda()
+            Dia(f, #3/30/2027#)
+            Using c = Editar(f, Reservar(f, "30/03/2027", "10:00", 1200))
+                For Each concepto In {1200, 1201}
+                    ElegirEnBuscar(concepto)
+                    Entorno.Pulsar(c, "btnBuscarRlEntCnt")
+                    Entorno.Pulsar(c, "btnAñadirConcepto")
+                Next
+                Assert.True(Entorno.Campo(c, "btnVerConcepto").Enabled)
+                Dim listados As New List(Of String)
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmConceptos,
+                    Sub(v)
+                        Dim gv = CType(v, PREAgendaMedicoHC.frmConceptos).GVConceptos
+                        listados.AddRange(Enumerable.Range(0, gv.RowCount).Select(Function(i) gv.GetRowCellValue(i, "Concepto").ToString))
+                        gv.FocusedRowHandle = 1
+                        ' Tras este aviso, para que la pregunta de Eliminar se conteste.
+                        v.BeginInvoke(Sub()
+                                          Entorno.Pulsar(v, "TBtnEliminar")
+                                          listados.Add(gv.RowCount.ToString)
+                                          Entorno.Pulsar(v, "TBtnAceptar")
+                                      End Sub)
+                    End Sub)
+                Entorno.Pulsar(c, "btnVerConcepto")
+                Assert.Equal({"Primera consulta", "Revisión", "1"}, listados)
+                Dim id = CInt(f.GVCitas.GetFocusedRowCellValue("idAgeCita"))
+                Dim quedan = Leer("SELECT idRlEntCnt FROM AgeConcepto WHERE idAgeCita=" & id)
+                Assert.Equal(1, quedan.Rows.Count)
+                Assert.Equal(1200, CInt(quedan.Rows(0)(0)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub M3_CopiarCortarPegarLimpiarYEliminar()
         Using f = Agenda()
             Dia(f, #3/12/2027#)
@@ -187,19 +290,36 @@ Public Class AgendaMedicoTests
         End Using
     End Sub
 
+    ' Una revisión (dos intervalos) a las 09:00 choca con la cita de las 09:30: en frmCitasOcupadas se marca y se libera
+    ' (LimpiarCita, con sus conceptos); al aceptar, la revisión ocupa el hueco liberado hasta las 10:00.
     <Fact>
-    Public Sub M3_LiberarUnaCitaOcupadaLaVaciaEnLaBaseDeDatos()
-        Entorno.Preparar()
-        Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE idAgeCita=1251")
-        Entorno.Datos.EjecutarSQL("INSERT INTO AgeCita (idAgeCita, idTipAgecita, Fecha, HoraInicio, HoraFin, idEntFacturable, idPaciente, idPersonal, idTipSala, idTipRegistro, Recepcionada, Confirmar) VALUES (1251, 1, '19/03/2027', '09:00', '09:30', 1200, 1201, 1, 1, 1, 1, 1)")
-        Entorno.Datos.EjecutarSQL("INSERT INTO AgeConcepto VALUES (1251, 1251, 1200, NULL, NULL, 0, 0)")
-        ' Lo que hacen los botones Liberar de frmCitasOcupadas.
-        Call New PREAgendaMedicoHC.NEGAgendaMedico().LimpiarCita(1251)
-        Dim cita = Leer("SELECT idPaciente, idEntFacturable, idTipAgecita, Confirmar FROM AgeCita WHERE idAgeCita=1251").Rows(0)
-        Assert.True(cita(0) Is DBNull.Value AndAlso cita(1) Is DBNull.Value)
-        Assert.Equal(0, CInt(cita(2)))
-        Assert.Equal(0, CInt(cita(3)))
-        Assert.Equal(0, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=1251").Rows.Count)
+    Public Sub M3_ExtenderUnaCitaSobreOtraLiberaLaOcupada()
+        Using f = Agenda()
+            Dia(f, #3/29/2027#)
+            Dim ocupada = Reservar(f, "29/03/2027", "09:30", 1201)
+            Entorno.Datos.EjecutarSQL("DELETE FROM AgeConcepto WHERE idAgeConcepto=1251")
+            Entorno.Datos.EjecutarSQL("INSERT INTO AgeConcepto VALUES (1251, " & ocupada & ", 1200, NULL, NULL, 0, 0)")
+            Dim id = Reservar(f, "29/03/2027", "09:00", 1200)
+            Using c = Editar(f, id)
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmCitasOcupadas,
+                    Sub(o)
+                        ' Clic en la casilla Seleccion de la cita que choca.
+                        Dim rejilla = Todos(Entorno.Campo(o, "GCCitas")).OfType(Of DataGridView).First
+                        Dim casilla = rejilla.Rows(0).Cells(rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.HeaderText = "Seleccion").Index)
+                        rejilla.CurrentCell = casilla
+                        rejilla.GetType.GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, {New DataGridViewCellEventArgs(casilla.ColumnIndex, 0)})
+                        Entorno.Pulsar(o, "btnLiberarOcupada")
+                        Entorno.Pulsar(o, "TBtnAceptar")
+                    End Sub)
+                CType(Entorno.Campo(c, "cmbTipoCita"), ComboBox).SelectedValue = 11
+                Entorno.Pulsar(c, "TBtnAceptar")
+            End Using
+            Assert.Equal(0, Leer("SELECT * FROM AgeCita WHERE idAgeCita=" & ocupada).Rows.Count)
+            Assert.Equal(0, Leer("SELECT * FROM AgeConcepto WHERE idAgeCita=" & ocupada).Rows.Count)
+            Dim cita = Leer("SELECT idTipAgecita, HoraFin FROM AgeCita WHERE idAgeCita=" & id).Rows(0)
+            Assert.Equal(11, CInt(cita(0)))
+            Assert.Equal("10:00", cita(1))
+        End Using
     End Sub
 
     <Fact>
