@@ -5,6 +5,12 @@ Public Class DateTimePickerEx
     Private _fondo, _letra As Color    ' set on the control; Empty is the default colour
     Private _backColorDisabled, _foreColorDisabled As Color
 
+    ' As on .NET, the Custom format without a CustomFormat shows (and gives as Text) the short date; Mono's picker
+    ' shows nothing and gives "" as Text, so such a date was neither seen nor saved.
+    Public Sub New()
+        CustomFormat = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
+    End Sub
+
     Public Overrides Property BackColor As Color
         Get
             Return MyBase.BackColor

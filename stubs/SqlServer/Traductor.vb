@@ -287,7 +287,10 @@ Public Class Traductor
         Dim args = Argumentos(k + 1, j)
         Dim n = nom.Texto.ToLowerInvariant
         Select Case n
-            Case "isnull" : sb.Add("coalesce(" & Nivel(k + 1, j, False) & ")")
+            Case "isnull"
+                ' ISNULL(x, '') takes the type of x (tsql.isnull): PostgreSQL's coalesce would read '' as x's type
+                Dim blanco = args.Count = 2 AndAlso args(1)(1) = args(1)(0) + 1 AndAlso toks(args(1)(0)).Tipo = "C"c AndAlso toks(args(1)(0)).Texto.Trim = ""
+                sb.Add(If(blanco, "tsql.isnull(", "coalesce(") & Nivel(k + 1, j, False) & ")")
             Case "count" : sb.Add("CAST(count(" & Nivel(k + 1, j, False) & ") AS integer)")
             Case "char", "nchar" : sb.Add("chr(" & Nivel(k + 1, j, False) & ")")
             Case "datalength" : sb.Add("octet_length(" & Nivel(k + 1, j, False) & ")")

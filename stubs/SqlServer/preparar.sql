@@ -34,6 +34,20 @@ DO $$ BEGIN
     CREATE CAST (tsql.blanco AS timestamp) WITH FUNCTION tsql.blanco_ts(tsql.blanco) AS IMPLICIT;
 EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 
+-- ISNULL(x, '') takes the type of x, as SQL Server does: the blank is 0 for a number, 1900-01-01 for a date
+CREATE OR REPLACE FUNCTION tsql.isnull(anyelement, text) RETURNS anyelement LANGUAGE plpgsql IMMUTABLE AS $$
+BEGIN
+    IF $1 IS NOT NULL OR $2 IS NULL THEN RETURN $1; END IF;
+    CASE WHEN trim($2) <> '' THEN $0 := $2;
+        WHEN (SELECT typcategory FROM pg_type WHERE oid = pg_typeof($1)) = 'N' THEN $0 := 0;
+        WHEN (SELECT typcategory FROM pg_type WHERE oid = pg_typeof($1)) = 'D' THEN $0 := '1900-01-01'::timestamp;
+        ELSE $0 := $2;
+    END CASE;
+    RETURN $0;
+END $$;
+CREATE OR REPLACE FUNCTION tsql.isnull(citext, text) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2)';
+CREATE OR REPLACE FUNCTION tsql.isnull(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT coalesce($1, $2)';
+
 -- a number compared with a text column (SQL Server converts): integer to citext without a cast
 DO $$ BEGIN
     CREATE CAST (integer AS citext) WITH INOUT AS IMPLICIT;

@@ -258,6 +258,9 @@ Public Class HistoriaClinicaTests
             Assert.Contains("JUAN PRUEBA HISTORIA", documento)
             Assert.Contains("Asma infantil", documento)
             Assert.Contains("Apendicectomía", documento)
+            ' La tabla de episodios: el episodio sin fecha de fin (ISNULL(FecFin, '') es 1900-01-01) muestra su inicio.
+            Assert.Matches("\[e1\]\s*02/3/2026 ", documento)
+            Assert.Contains("[e2] Control ", documento)
             For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text.EndsWith(" - Word")).ToList
                 w.Close()
             Next
@@ -270,8 +273,7 @@ Public Class HistoriaClinicaTests
             Assert.Contains("JUAN,PRUEBA,HISTORIA", TextoInforme(informe))
             Assert.Contains("Control", TextoInforme(informe))
         End Using
-        ' La tabla de episodios del documento usa ISNULL(fecha, ''), que el sustituto de SQL Server no traduce.
-        Assert.All(Entorno.Mensajes, Sub(m) Assert.StartsWith("InsertarEpisodios:", m))
+        Assert.Empty(Entorno.Mensajes)
     End Sub
 
     ' H2: la tabla de historias imprime sus informes: las etiquetas de cubeta de la historia elegida o de todas y el

@@ -93,6 +93,13 @@ Public Class PacienteTests
             Pulsar(f, "TBtnAceptar")
             Assert.Equal("ANA|RUIZ|MORA", String.Join("|", Leer("SELECT Nombre, Apellido1, Apellido2 FROM Paciente WHERE idPaciente = " & id).Rows(0).ItemArray))
             Assert.Equal("Letra del D.N.I.", String.Join(" || ", Entorno.Mensajes.Select(Function(m) m.Split(":"c)(0))))
+
+            ' Abierto de nuevo, el anexo muestra la fecha de nacimiento grabada.
+            f.Close()
+            tabla.RefrescarGrid()
+            f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
+            Pestaña(f, "pacanexo")
+            Assert.Equal(Date.Today.AddYears(-40).AddDays(1), CType(Campo(f, "txtpacanexo_2"), DateTimePicker).Value.Date)
         End Using
     End Sub
 
