@@ -281,6 +281,8 @@ Partial Public Class frmAgendaMedicoHC
                     Me.actualizarCitas()
                 End If
         End Select
+        ' El menú se cierra tras el diálogo: abierto durante el diálogo modal, se quedaba en pantalla.
+        CmTDBGrid.Close()
     End Sub
 
 

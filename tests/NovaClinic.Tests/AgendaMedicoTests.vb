@@ -61,12 +61,11 @@ Public Class AgendaMedicoTests
             End Sub)
     End Sub
 
-    ' Clic derecho en el botón buscar (WM_CONTEXTMENU abre su menú) y "Nuevo" del menú.
-    Private Shared Sub MenuNuevo(ByVal c As Form, ByVal boton As String)
-        Dim b = Entorno.Campo(c, boton)
-        Dim menu = b.ContextMenuStrip
-        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {Message.Create(b.Handle, &H7B, b.Handle, New IntPtr(-1))})
-        menu.GetType.GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(0))})
+    ' Clic derecho en el control (WM_CONTEXTMENU abre su menú) y clic en la opción dada del menú.
+    Private Shared Sub ElegirDelMenu(ByVal control As Control, ByVal opcion As String)
+        Dim menu = control.ContextMenuStrip
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {Message.Create(control.Handle, &H7B, control.Handle, New IntPtr(-1))})
+        menu.GetType.GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(opcion))})
         Entorno.Esperar()
     End Sub
 
@@ -151,7 +150,7 @@ Public Class AgendaMedicoTests
             Dia(f, #3/26/2027#)
             Using c = Editar(f, CInt(Citas(f).Rows(0)("idAgeCita")))
                 ' Sin entidad elegida, el paciente nuevo no se crea y lo dice.
-                MenuNuevo(c, "BtnBuscarPaciente")
+                ElegirDelMenu(Entorno.Campo(c, "BtnBuscarPaciente"), "MItemNuevoReg")
                 Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Crear paciente"))
 
                 Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmNuevoReg,
@@ -159,7 +158,7 @@ Public Class AgendaMedicoTests
                         Entorno.Campo(n, "txtNombre").Text = "CLÍNICA PRUEBA M2"
                         Entorno.Pulsar(n, "TBtnAceptar")
                     End Sub)
-                MenuNuevo(c, "BtnBuscarEntFacturable")
+                ElegirDelMenu(Entorno.Campo(c, "BtnBuscarEntFacturable"), "MItemNuevoReg")
                 Assert.False(Entorno.Campo(c, "BtnBuscarEntFacturable").ContextMenuStrip.Visible)
                 Dim entidad = CInt(Leer("SELECT idEntFacturable FROM EntFacturable WHERE RazonSocial='CLÍNICA PRUEBA M2'").Rows(0)(0))
                 ElegirEnBuscar(entidad)
@@ -172,7 +171,7 @@ Public Class AgendaMedicoTests
                         Entorno.Campo(n, "txtApellido2").Text = "M2"
                         Entorno.Pulsar(n, "TBtnAceptar")
                     End Sub)
-                MenuNuevo(c, "BtnBuscarPaciente")
+                ElegirDelMenu(Entorno.Campo(c, "BtnBuscarPaciente"), "MItemNuevoReg")
                 Assert.Equal("PABLO NUEVO M2", Entorno.Campo(c, "txtPaciente").Text)
                 Dim paciente = CInt(Entorno.Campo(c, "txtidPaciente").Text)
                 Assert.Equal(1, Leer("SELECT * FROM RlEntPac WHERE Activo=1 AND idPaciente=" & paciente & " AND idEntFacturable=" & entidad).Rows.Count)
@@ -272,7 +271,8 @@ Public Class AgendaMedicoTests
                 End Sub)
             ' Menú de la rejilla, Cambiar fecha, Copiar.
             elegir("TBtnCopiar")
-            Lanzar(f, "CmTDBGrid_ItemClicked", menu, New ToolStripItemClickedEventArgs(menu.Items("CambiarFechaTStripMtem")))
+            ElegirDelMenu(Entorno.Campo(f, "GCCitas"), "CambiarFechaTStripMtem")
+            Assert.False(menu.Visible)
             Dim copia = Leer("SELECT idAgeCita, idPaciente, HoraInicio FROM AgeCita WHERE Fecha='24/03/2027' AND idPaciente=1201")
             Assert.Equal(1, copia.Rows.Count)
             Assert.Equal("12:00", copia.Rows(0)(2))
