@@ -380,6 +380,7 @@ Partial Public Class frmCita
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+        CMCombo.Close()
     End Sub
 
 #Region "Concepto Facturacion"
