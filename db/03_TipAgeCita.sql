@@ -11,3 +11,5 @@ GO
 INSERT INTO TipAgeCita (idTipAgeCita, DesTipAgeCita, FirmaDigital) VALUES
 (0, N'', 0), (1, N'Consulta', 0), (2, N'Inicio', 0), (4, N'Fin', 0), (7, N'Sesión', 0), (11, N'Revisión', 0)
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de cita', N'SCHEMA', N'dbo', N'TABLE', N'TipAgeCita'
+GO

@@ -9,3 +9,5 @@ CREATE TABLE TipAplicacionIVA (
 GO
 INSERT INTO TipAplicacionIVA (idTipAplicacionIVA, DesTipAplicacionIVA) VALUES (0, N'En la cabecera'), (1, N'En cada línea')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Aplicación del IVA', N'SCHEMA', N'dbo', N'TABLE', N'TipAplicacionIVA'
+GO

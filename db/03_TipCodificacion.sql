@@ -8,3 +8,5 @@ CREATE TABLE TipCodificacion (
 GO
 INSERT INTO TipCodificacion (idTipCodificacion, DesTipCodificacion) VALUES (0, N''), (1, N'Propia'), (2, N'Prot10'), (3, N'CIE-10')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Codificaciones', N'SCHEMA', N'dbo', N'TABLE', N'TipCodificacion'
+GO

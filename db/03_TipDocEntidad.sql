@@ -8,3 +8,5 @@ CREATE TABLE TipDocEntidad (
 GO
 INSERT INTO TipDocEntidad (idTipDocEntidad, DesTipDocEntidad) VALUES (0, N''), (1, N'Contrato'), (2, N'Tarifa'), (3, N'Otro')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de documento de entidad', N'SCHEMA', N'dbo', N'TABLE', N'TipDocEntidad'
+GO

@@ -8,3 +8,5 @@ CREATE TABLE TipEntidad (
 GO
 INSERT INTO TipEntidad (idTipEntidad, DesTipEntidad) VALUES (0, N''), (1, N'Aseguradora'), (2, N'Mutua'), (3, N'Empresa'), (4, N'Organismo público'), (5, N'Privado')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Tipos de entidad', N'SCHEMA', N'dbo', N'TABLE', N'TipEntidad'
+GO

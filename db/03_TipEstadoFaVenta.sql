@@ -8,3 +8,5 @@ CREATE TABLE TipEstadoFaVenta (
 GO
 INSERT INTO TipEstadoFaVenta (idTipEstadoFaVenta, DesTipEstadoFaVenta) VALUES (0, N''), (1, N'Pendiente'), (2, N'Cobrada'), (3, N'Anulada')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Estados de factura', N'SCHEMA', N'dbo', N'TABLE', N'TipEstadoFaVenta'
+GO

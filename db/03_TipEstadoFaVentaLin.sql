@@ -8,3 +8,5 @@ CREATE TABLE TipEstadoFaVentaLin (
 GO
 INSERT INTO TipEstadoFaVentaLin (idTipEstadoFaVentaLin, DesTipEstadoFaVentaLin) VALUES (0, N''), (1, N'Pendiente'), (2, N'Facturada')
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Estados de línea de factura', N'SCHEMA', N'dbo', N'TABLE', N'TipEstadoFaVentaLin'
+GO

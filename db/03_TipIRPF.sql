@@ -9,3 +9,5 @@ CREATE TABLE TipIRPF (
 GO
 INSERT INTO TipIRPF (idTipIRPF, DesTipIRPF, ValorReal) VALUES (0, N'', 0), (1, N'Sin retención', 0), (2, N'Profesional 15%', 15), (3, N'Profesional 7%', 7)
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Retenciones de IRPF', N'SCHEMA', N'dbo', N'TABLE', N'TipIRPF'
+GO

@@ -13,3 +13,5 @@ INSERT INTO TipSistemaFacturacion (idTipSistemaFacturacion, DesTipSistemaFactura
 (0, N'', 0), (1, N'Por paciente', 1), (2, N'Por paciente y diagnóstico', 2), (3, N'Por empresa final', 3), (4, N'Por entidad facturable', 4),
 (5, N'Por tratamiento', 5), (6, N'Por tratamiento cerrado', 6), (7, N'Por paciente y diagnóstico con asistencias', 2), (8, N'Por expediente', 2)
 GO
+EXEC sp_addextendedproperty N'MS_Description', N'Sistemas de facturación', N'SCHEMA', N'dbo', N'TABLE', N'TipSistemaFacturacion'
+GO
