@@ -244,7 +244,6 @@ Partial Public Class frmCita
                                 " WHERE     (RefParametro = N'ACUDEPACIENTEAGENDA') AND (Valor = N'1')"
                 Datos = ngFicha.EjecutarSelect(cadenaSQL)
                 If Datos.Rows.Count > 0 Then Confirmada = chkRecepcionada.Checked Else Confirmada = chkConfirmada.Checked
-                If ImprimirTicket = True Then AvisoTV(Confirmada)
 
                 comprobarCreacionHistoriaClinica(txtidPaciente.Text, Confirmada)
                 extenderIntervalo()
@@ -255,6 +254,8 @@ Partial Public Class frmCita
                     Else
                         editarRelacion()
                     End If
+                    ' El aviso y el ticket, con la cita ya guardada (una cita nueva tiene su id desde nuevaRelacion).
+                    If ImprimirTicket = True Then AvisoTV(Confirmada)
                     If INTERVALOSEXTENDER <> -1 Then
                         actualizarHoraFinalCita(INTERVALOSEXTENDER, idAgecita)
                     End If

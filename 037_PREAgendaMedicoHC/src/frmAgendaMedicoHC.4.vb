@@ -172,7 +172,7 @@ Partial Public Class frmAgendaMedicoHC
                     ' 15_HisAnterior_<year>_<month>_<day>.pdf.
                     Dim NumPaciente As String = "_" & Date.Now.Year.ToString & "_" & Date.Now.Month.ToString & "_" & Date.Now.Day.ToString
                     If Not IO.Directory.Exists(RutaResultados & DestPaciente) Then
-                        IO.Directory.CreateDirectory(RutaResultados & DestPaciente)
+                        IO.Directory.CreateDirectory(IO.Path.GetFullPath(RutaResultados & DestPaciente))
                     End If
 
                     'Nombre del fichero 

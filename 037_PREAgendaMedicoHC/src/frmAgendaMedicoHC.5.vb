@@ -187,14 +187,15 @@ Partial Public Class frmAgendaMedicoHC
             If GVCitas.RowCount = 0 Then Exit Sub
             Dim dtHC As New DataTable
             If GVCitas.GetFocusedRowCellValue("idPaciente").ToString <> "" AndAlso CBool(GVCitas.GetFocusedRowCellValue("Confirmar")) Then
-                dtHC = NEGFichas.EjecutarSelect("SELECT idHC FROM HC WHERE IdPaciente=" & CInt(GVCitas.GetFocusedRowCellValue("idPaciente")), 0)
+                dtHC = NEGFichas.EjecutarSelect("SELECT HC.idHC, PacAnexo.Fecha FROM HC LEFT OUTER JOIN PacAnexo ON HC.IdPaciente = PacAnexo.idPaciente WHERE HC.IdPaciente=" & CInt(GVCitas.GetFocusedRowCellValue("idPaciente")), 0)
             End If
             If dtHC.Rows.Count = 0 Then
                 EditarCita(False)
                 Exit Sub
             End If
-            ' La ficha del paciente no guarda su fecha de nacimiento: la edad va en blanco (0).
+            ' La edad, de la fecha de nacimiento de la ficha del paciente (PacAnexo.Fecha); 0 si no la tiene.
             Dim edad As Integer = 0
+            If dtHC.Rows(0)(1) IsNot DBNull.Value Then edad = New NEGPersonal.General(0, 0).CalcularEdad(CDate(dtHC.Rows(0)(1)))
             Dim frm As New frmEpiClinico(0, CInt(dtHC.Rows(0)(0)), CInt(GVPersonal.GetFocusedRowCellValue("idTipEspMed")), idPersonal, _
                                          GVPersonal.GetFocusedRowCellValue("Profesional").ToString, GVCitas.GetFocusedRowCellValue("Paciente").ToString, _
                                          edad, GVCitas.GetFocusedRowCellValue("Entidad").ToString)

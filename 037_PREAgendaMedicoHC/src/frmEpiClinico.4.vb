@@ -18,6 +18,8 @@ Partial Public Class frmEpiClinico
                 Me.txtTraPauta.Text = ""
                 Me.txtTraUnidades.Text = ""
                 Me.dtTraFecDispensacion.Value = Date.Now
+                ' Campos vacíos: la siguiente receta es nueva.
+                TratamientoCreado = False
 
         End Select
     End Sub
@@ -28,6 +30,7 @@ Partial Public Class frmEpiClinico
             ' be converted, the empty Catch stops loading silently. Fields set before that point
             ' keep the new values, and the rest keep the old ones.
             Me.idHCEpiTratamiento = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(0)).ToString
+            TratamientoCreado = True
             Me.txtTraMedicamento.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(3)).ToString
             Me.dtTraFecDispensacion.Value = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(4)).ToString
             Me.txtTraNumEnvases.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(5)).ToString
@@ -45,11 +48,11 @@ Partial Public Class frmEpiClinico
         End Try
     End Sub
     ''' <summary>
-    ''' Order: print, then save the current table, then reload the history grid.
+    ''' Guarda la receta (así tiene su id) y la imprime; luego recarga el histórico.
     ''' </summary>
     Private Sub btnImprimirReceta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimirReceta.Click
-        ImprimirRecetaRPT()
         GuardarCambios(Me.TablaActual)
+        ImprimirRecetaRPT()
         CargarHistorico()
 
     End Sub

@@ -251,6 +251,193 @@ Public Class AgendaMedicoTests
         End Using
     End Sub
 
+    ' El formulario de un diálogo común de Mono (impresora, abrir fichero) y el diálogo que lo abrió.
+    Private Shared Function Dueño(ByVal f As Form) As Object
+        If f.GetType.Name <> "DialogForm" Then Return Nothing
+        Return f.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+    End Function
+
+    <Fact>
+    Public Sub M2_CitaNuevaConfirmadaImprimeSuTicketYLaTeleLaLlama()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("UPDATE CfgParametro SET Valor='1' WHERE RefParametro='IMPRIMIRTICKETAGENDA'")
+        Try
+            Dim ticket As String = ""
+            Using f = Agenda()
+                Dia(f, #4/5/2027#)
+                ' Como Nuevo (TBtnNuevo) sobre el primer hueco del día.
+                Using c As New PREAgendaMedicoHC.frmCita("5/4/2027", 1, "09:00", "09:30", 1)
+                    c.Show()
+                    Entorno.Esperar()
+                    Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmBuscarPacienteWeb,
+                        Sub(b)
+                            Entorno.Campo(b, "txtBuscar").Text = "martín"
+                            Entorno.Pulsar(b, "btnBuscar")
+                            Entorno.Pulsar(b, "btnAceptar")
+                        End Sub)
+                    Entorno.Pulsar(c, "BtnBuscarPaciente")
+                    CType(Entorno.Campo(c, "cmbTipoCita"), ComboBox).SelectedValue = 1
+                    CType(Entorno.Campo(c, "cmbTipRegistro"), ComboBox).SelectedIndex = 1
+                    Dim confirmada As Object = Entorno.Campo(c, "chkConfirmada")
+                    confirmada.Checked = True
+                    Entorno.Cuando(Function(x) TypeOf Dueño(x) Is PrintDialog,
+                        Sub(p)
+                            ticket = CType(Dueño(p), PrintDialog).Document.DocumentName
+                            p.DialogResult = DialogResult.Cancel
+                        End Sub)
+                    Entorno.Pulsar(c, "TBtnAceptar")
+                    Entorno.Esperar()
+                End Using
+            End Using
+            Dim cita = Leer("SELECT idAgeCita, idTipSala FROM AgeCita WHERE Fecha='05/04/2027' AND idPaciente=1200")
+            Assert.Equal(1, cita.Rows.Count)
+            Assert.Equal("TicketCita", ticket)
+            ' El aviso lleva la cita guardada; cuando la llaman, la tele de la sala de espera la lista con su consulta.
+            Dim aviso = Leer("SELECT idAvisoTV, Llamado FROM AvisoTV WHERE idAgeCita=" & cita.Rows(0)(0))
+            Assert.Equal(1, aviso.Rows.Count)
+            Assert.False(CBool(aviso.Rows(0)(1)))
+            Entorno.Datos.EjecutarSQL("UPDATE AvisoTV SET Llamado=1 WHERE idAvisoTV=" & aviso.Rows(0)(0))
+            Using tv As New AvisosTV.frmAvisosTV
+                tv.Show()
+                Entorno.Esperar(500)
+                Dim llamadas = CType(CType(Entorno.Campo(tv, "GCCitas"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                Assert.Equal(CInt(cita.Rows(0)(0)), CInt(llamadas.Rows(0)("Ticket")))
+                Assert.Equal(Leer("SELECT DesTipSala FROM TipSala WHERE idTipSala=" & cita.Rows(0)(1)).Rows(0)(0), llamadas.Rows(0)("Consulta"))
+            End Using
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM AvisoTV WHERE idAgeCita IN (SELECT idAgeCita FROM AgeCita WHERE Fecha='05/04/2027')")
+            Entorno.Datos.EjecutarSQL("UPDATE CfgParametro SET Valor='0' WHERE RefParametro='IMPRIMIRTICKETAGENDA'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub M5_EpisodioConLaEdadRecetasImpresasAntecedentesYAlergias()
+        Entorno.Preparar()
+        Dim limpiar = Sub()
+                          For Each t In {"HCAlergia", "HCAntecedentes", "HCEpisodio", "HC"}
+                              Entorno.Datos.EjecutarSQL("DELETE FROM " & t & " WHERE idHC=1290")
+                          Next
+                          Entorno.Datos.EjecutarSQL("DELETE FROM PacAnexo WHERE idPacAnexo=1290")
+                      End Sub
+        limpiar()
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1290, 1201, 'JUAN', 'PÉREZ', 'SANZ')")
+        Entorno.Datos.EjecutarSQL("INSERT INTO PacAnexo (idPacAnexo, idPaciente, Fecha) VALUES (1290, 1201, '" & Format(Today.AddYears(-40), "dd/MM/yyyy") & "')")
+        Try
+            Dim edad As String = "", receta As DataTable = Nothing, fallo As Exception = Nothing
+            Using f = Agenda()
+                Dia(f, #4/6/2027#)
+                Reservar(f, "06/04/2027", "10:00", 1201, 1)
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmAntecedentes,
+                    Sub(a)
+                        Entorno.Campo(a, "txtAntPersonales").Text = "Apendicectomía"
+                        Entorno.Campo(a, "txtAntFamiliares").Text = "Padre diabético"
+                        Entorno.Pulsar(a, "TBtnAceptar")
+                    End Sub)
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmAlergias,
+                    Sub(a)
+                        Entorno.Pulsar(a, "TBtnNuevo")
+                        CType(Entorno.Campo(a, "cmbTipAlergia"), ComboBox).SelectedValue = 1
+                        Entorno.Campo(a, "txtAleDescripcion").Text = "Penicilina"
+                        Entorno.Pulsar(a, "cmdGuardar")
+                        Entorno.Pulsar(a, "TBtnCerrar")
+                    End Sub)
+                ' El episodio se maneja desde su propio bucle (sus botones abren diálogos modales).
+                Dim e As Form = Nothing
+                Dim trabajo As MethodInvoker = Sub()
+                        Try
+                            edad = Entorno.Campo(e, "lblEdad").Text
+                            Dim pestañas = CType(Entorno.Campo(e, "JTab"), Janus.Windows.UI.Tab.UITab)
+                            pestañas.SelectedTab = pestañas.TabPages.Cast(Of Janus.Windows.UI.Tab.UITabPage).First(Function(p) p.Key = "HCEpiTratamiento" AndAlso p.TabVisible)
+                            Dim alGuardar As Object = Entorno.Campo(e, "chkImprimirAlGuardar")
+                            alGuardar.Checked = False
+                            Entorno.Campo(e, "txtTraMedicamento").Text = "Ibuprofeno 600"
+                            Entorno.Pulsar(e, "btnGuardarySeguir")
+                            ' Guardar - Imprimir: la receta nueva se guarda aparte y sale en la vista previa.
+                            Entorno.Campo(e, "txtTraMedicamento").Text = "Omeprazol 20"
+                            Dim previa As Object = Entorno.Campo(e, "chkVistaPrevia")
+                            previa.Checked = True
+                            Entorno.Pulsar(e, "btnImprimirReceta")
+                            Using informe = Application.OpenForms.OfType(Of PREAgendaMedicoHC.frmReport).Last
+                                receta = CType(Todos(informe).OfType(Of DataGridView).First.DataSource, DataTable)
+                            End Using
+                            Entorno.Pulsar(e, "btnAntecedentes")
+                            Entorno.Pulsar(e, "btnAlergias")
+                        Catch ex As Exception
+                            fallo = ex
+                        Finally
+                            Entorno.Pulsar(e, "TBtnAceptar")
+                        End Try
+                    End Sub
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmEpiClinico,
+                    Sub(x)
+                        e = x
+                        x.BeginInvoke(trabajo)
+                    End Sub)
+                Lanzar(f, "GVCitas_DoubleClick", f.GVCitas, EventArgs.Empty)
+            End Using
+            If fallo IsNot Nothing Then Throw fallo
+            Assert.Equal(CStr(40), edad)
+            Dim recetas = Leer("SELECT T.Medicamento FROM HCEpiTratamiento T INNER JOIN HCEpisodio E ON T.idHCEpisodio=E.idHCEpisodio WHERE E.idHC=1290 ORDER BY T.idHCEpiTratamiento")
+            Assert.Equal({"Ibuprofeno 600", "Omeprazol 20"}, recetas.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray)
+            Assert.Equal(1, receta.Rows.Count)
+            Assert.Equal("Omeprazol 20", receta.Rows(0)("Medicamento"))
+            Dim antecedentes = Leer("SELECT AntPersonales, AntFamiliares FROM HCAntecedentes WHERE idHC=1290").Rows(0)
+            Assert.Equal("Apendicectomía", antecedentes(0))
+            Assert.Equal("Padre diabético", antecedentes(1))
+            Dim alergia = Leer("SELECT idTipAlergia, DescripcionAlergia FROM HCAlergia WHERE idHC=1290").Rows(0)
+            Assert.Equal(1, CInt(alergia(0)))
+            Assert.Equal("Penicilina", alergia(1))
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCEpiTratamiento WHERE idHCEpisodio IN (SELECT idHCEpisodio FROM HCEpisodio WHERE idHC=1290)")
+            limpiar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub M4_DigitalizarLaHistoriaAnteriorLaCopiaYElEpisodioLaOfrece()
+        Entorno.Preparar()
+        ' La ruta de CfgRutaHisAnterior (RECURSOS\HISANTERIOR\) es relativa a la carpeta del programa, donde arranca.
+        Dim carpeta = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "HISANTERIOR", "1291"), actual = IO.Directory.GetCurrentDirectory
+        Dim origen = IO.Path.Combine(IO.Path.GetTempPath, "historia_papel.pdf")
+        IO.File.WriteAllText(origen, "historia anterior")
+        Entorno.Datos.EjecutarSQL("DELETE FROM HCHisAnterior WHERE idHC=1291")
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1291 OR IdPaciente=1202")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1291, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
+        IO.Directory.SetCurrentDirectory(Entorno.Carpeta)
+        Try
+            Dim boton As String = ""
+            Using f = Agenda()
+                Dia(f, #4/7/2027#)
+                Dim id = Reservar(f, "07/04/2027", "09:30", 1202, 1)
+                Entorno.Cuando(Function(x) TypeOf Dueño(x) Is OpenFileDialog,
+                    Sub(d)
+                        Dim tipo = GetType(FileDialog), campo = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                        CType(tipo.GetField("fileNameComboBox", campo).GetValue(Dueño(d)), ComboBox).Text = origen
+                        CType(tipo.GetField("openSaveButton", campo).GetValue(Dueño(d)), Button).PerformClick()
+                    End Sub)
+                Entorno.Pulsar(f, "btnDigitalizar")
+                Entorno.Esperar()
+                Assert.Contains("Digitalizar Historia Anterior: Fichero digitalizado correctamente", Entorno.Mensajes)
+                f.GVCitas.FocusedRowHandle = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r("idAgeCita")) = id)
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmEpiClinico,
+                    Sub(e)
+                        boton = Entorno.Campo(e, "btnHistoriaDigital").Text
+                        Entorno.Pulsar(e, "TBtnCerrar")
+                    End Sub)
+                Lanzar(f, "GVCitas_DoubleClick", f.GVCitas, EventArgs.Empty)
+            End Using
+            Dim fichero = "1291_HisAnterior_" & Today.Year & "_" & Today.Month & "_" & Today.Day & ".pdf"
+            Assert.Equal(fichero, Leer("SELECT Fichero FROM HCHisAnterior WHERE idHC=1291").Rows(0)(0))
+            Assert.Equal("historia anterior", IO.File.ReadAllText(IO.Path.Combine(carpeta, fichero)))
+            Assert.Equal("Ver Hist. Digital Ant.", boton)
+        Finally
+            IO.Directory.SetCurrentDirectory(actual)
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCHisAnterior WHERE idHC=1291")
+            Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1291")
+            If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub M8_AsignarConsultaAlProfesionalDesdeLaAgenda()
         Using f = Agenda()
