@@ -559,6 +559,41 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
+    Public Sub M4_DiseñoDeLaRejillaGuardadoYAplicadoDesdeSuMenu()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM ConDiseño WHERE NombreFormulario='frmAgendaMedicoHC'")
+        IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
+        Dim fichero As String = ""
+        Try
+            Using f = Agenda()
+                Dia(f, #4/8/2027#)
+                Dim menu = CType(Entorno.Campo(f, "GCCitas"), Control).ContextMenuStrip
+                f.GVCitas.Columns("Observaciones").Visible = False
+                Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaDiseñoAdvGrid.frmHerramientaDiseños,
+                    Sub(d)
+                        Entorno.Pulsar(d, "TBtnNuevo")
+                        Entorno.Campo(d, "txtNombreDiseño").Text = "Sin observaciones"
+                        Entorno.Pulsar(d, "btnAceptar")
+                        Entorno.Pulsar(d, "TBtnCerrar")
+                    End Sub)
+                Lanzar(f, "CmTDBGrid_ItemClicked", menu, New ToolStripItemClickedEventArgs(menu.Items("ConfigurarStripMItem")))
+                ' Con la columna otra vez a la vista, el diseño del menú Diseños la oculta.
+                f.GVCitas.Columns("Observaciones").Visible = True
+                Dim diseños = CType(menu.Items("DiseñosTStripMItem"), ToolStripMenuItem)
+                Dim item = diseños.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Sin observaciones")
+                fichero = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP", "TMPDiseño_" & item.Tag.ToString & ".xml")
+                If IO.File.Exists(fichero) Then IO.File.Delete(fichero)
+                Lanzar(f, "DiseñosTStripMItem_DropDownItemClicked", diseños, New ToolStripItemClickedEventArgs(item))
+                Assert.False(f.GVCitas.Columns("Observaciones").Visible)
+                Assert.True(f.GVCitas.Columns("HoraInicio").Visible)
+            End Using
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM ConDiseño WHERE NombreFormulario='frmAgendaMedicoHC'")
+            If fichero <> "" AndAlso IO.File.Exists(fichero) Then IO.File.Delete(fichero)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub M8_AsignarConsultaAlProfesionalDesdeLaAgenda()
         Using f = Agenda()
             Dia(f, #3/22/2027#)
