@@ -21,11 +21,6 @@ Public Class AdministracionTests
 
     ' Pone la celda actual de la rejilla en la fila cuyo campo clave vale id y en la columna dada, como un clic.
     Private Shared Sub Celda(ByVal grid As C1TrueDBGrid, ByVal clave As String, ByVal id As Integer, ByVal columna As String)
-        ' Tras guardar, la rejilla se recarga: se espera a que vuelva a tener sus datos.
-        Dim limite = DateTime.Now.AddSeconds(10)
-        Do While grid.DataSource Is Nothing AndAlso DateTime.Now < limite
-            Esperar(50)
-        Loop
         Dim fila = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(clave)) = id)
         Dim vista = grid.Controls.OfType(Of DataGridView).First
         vista.CurrentCell = vista.Rows(fila).Cells(vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = columna).Index)

@@ -41,10 +41,12 @@ Public Class InicioTests
         Entorno.Esperar()
     End Sub
 
+    ' El login rehace gest_bd.cfg con la base de seguridad NC_ACCESO: se deja como lo esperan las demás pruebas.
     Private Shared Sub Salir()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             f.Dispose()
         Next
+        Entorno.Preparar()
     End Sub
 
     <Fact>
