@@ -175,6 +175,7 @@ Public Class AdministracionTests
     ' cambiada en Word y subida; dada a un grupo; no se borra mientras un documento la usa, después sí.
     <Fact>
     Public Sub PlantillaDeWordLigadaAUnaConsulta()
+        Entorno.Preparar()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
         Using f As New PREGestionDocumental.FRMPlantillas(1)
