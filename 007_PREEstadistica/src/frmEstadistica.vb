@@ -521,7 +521,7 @@ Public Class frmEstadistica
             If campo.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea Then
                 Me.cmbCamposSumatorio.Items.Add(campo.FieldName)
                 Me.cmbCamposSumatorio.SelectedItem = campo.FieldName
-                Me.cmbTipoSumatorio.SelectedIndex = 0
+                Me.cmbTipoSumatorio.SelectedValue = CInt(campo.SummaryType)
                 CampoSuma = True
             End If
         Next

@@ -49,4 +49,32 @@ Public Class DiseñosEstadisticaTests
         End Using
     End Sub
 
+    ' Un diseño guardado contando se carga contando, y el combo del resumen dice Cuenta.
+    <Fact>
+    Public Sub UnDiseñoGuardadoConCuentaSeCargaContando()
+        Entorno.Preparar()
+        IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
+        Call New NEGGeneralAdvGrid.SQL().EjecutarSQL("DELETE FROM CfgEstDiseño WHERE idConsulta = 9203", 0)
+        Using f As New PREEstadistica.frmEstadistica(9203, 1, "frmPrueba", EstadisticaTests.Vista())
+            f.Show()
+            Entorno.Esperar()
+            Dim PV = CType(f.Controls.Find("PV", True)(0), PivotGridControl)
+            Dim resumen = CType(f.Controls.Find("cmbTipoSumatorio", True)(0), ComboBox)
+            PV.Fields("Paciente").Area = PivotArea.RowArea
+            PV.Fields("Importe").Area = PivotArea.DataArea
+            resumen.SelectedValue = CInt(PivotSummaryType.Count)
+            Entorno.Cuando(Function(d) TypeOf d Is PREHerramientaDiseñoEstadistica.frmDiseñosEstadistica,
+                Sub(d)
+                    EstadisticaTests.Pulsar(d, "TBtnNuevo")
+                    Guardar(d, "Citas por paciente")
+                    EstadisticaTests.Pulsar(d, "TBtnAceptar")
+                End Sub)
+            EstadisticaTests.Pulsar(f, "TBtnGuardarDiseño")
+            EstadisticaTests.Elegir(f.CMTBtnCargarDiseño, f.CMTBtnCargarDiseño.Items(0).Name)
+            Entorno.Esperar()
+            Assert.Equal({"Total general", "4,00"}, EstadisticaTests.Fila(PV, 2))
+            Assert.Equal(CInt(PivotSummaryType.Count), resumen.SelectedValue)
+        End Using
+    End Sub
+
 End Class

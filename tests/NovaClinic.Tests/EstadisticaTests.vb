@@ -44,7 +44,7 @@ Public Class EstadisticaTests
     End Sub
 
     ' Como el clic del usuario en una opción del menú (en Mono, PerformClick no lanza ItemClicked).
-    Private Shared Sub Elegir(ByVal menu As ToolStrip, ByVal opcion As String)
+    Friend Shared Sub Elegir(ByVal menu As ToolStrip, ByVal opcion As String)
         GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(opcion))})
     End Sub
 
