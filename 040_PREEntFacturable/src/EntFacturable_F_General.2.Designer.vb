@@ -759,7 +759,6 @@ Partial Class EntFacturable_F_General
     Me.SplitContainer4.ResumeLayout(False)
     CType(Me.TDBGrid1, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.JTab, System.ComponentModel.ISupportInitialize).EndInit()
-    Me.JTab.ResumeLayout(False)
     CType(Me.btnCancelar, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.btnNuevaRela, System.ComponentModel.ISupportInitialize).EndInit()

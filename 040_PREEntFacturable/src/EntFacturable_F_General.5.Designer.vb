@@ -213,7 +213,7 @@ Partial Class EntFacturable_F_General
         Me.paciente_3.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.paciente_3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.paciente_3.CbBuscarEntidad = "paciente"
-        Me.paciente_3.CbBuscarPosicion = 1
+        Me.paciente_3.CbBuscarPosicion = 3
         Me.paciente_3.CbDecimals = CType(2, Byte)
         Me.paciente_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.paciente_3.CbEsRequerido = False
@@ -236,7 +236,7 @@ Partial Class EntFacturable_F_General
         Me.paciente_2.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.paciente_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.paciente_2.CbBuscarEntidad = "paciente"
-        Me.paciente_2.CbBuscarPosicion = 1
+        Me.paciente_2.CbBuscarPosicion = 2
         Me.paciente_2.CbDecimals = CType(2, Byte)
         Me.paciente_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.paciente_2.CbEsRequerido = False
@@ -281,7 +281,7 @@ Partial Class EntFacturable_F_General
         Me.txtrlentpac_5.BackColor = System.Drawing.Color.White
         Me.txtrlentpac_5.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.txtrlentpac_5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtrlentpac_5.CbBuscarEntidad = "paciente"
+        Me.txtrlentpac_5.CbBuscarEntidad = ""
         Me.txtrlentpac_5.CbBuscarPosicion = 2
         Me.txtrlentpac_5.CbDecimals = CType(2, Byte)
         Me.txtrlentpac_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
@@ -505,12 +505,12 @@ Partial Class EntFacturable_F_General
         Me.txtrlentcnt_4.BackColor = System.Drawing.Color.White
         Me.txtrlentcnt_4.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.txtrlentcnt_4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtrlentcnt_4.CbBuscarEntidad = "cntfacturable"
+        Me.txtrlentcnt_4.CbBuscarEntidad = ""
         Me.txtrlentcnt_4.CbBuscarPosicion = 2
         Me.txtrlentcnt_4.CbDecimals = CType(2, Byte)
         Me.txtrlentcnt_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlentcnt_4.CbEsRequerido = False
-        Me.txtrlentcnt_4.CbFormat = CLPTextBox.tbFormats.Euros
+        Me.txtrlentcnt_4.CbFormat = CLPTextBox.tbFormats.Entero
         Me.txtrlentcnt_4.CbTipoTexto = CLPTextBox.TipTexto.Alfabetico
         Me.txtrlentcnt_4.CbUserValues = Nothing
         Me.txtrlentcnt_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)

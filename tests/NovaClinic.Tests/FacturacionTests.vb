@@ -362,8 +362,28 @@ Public Class EntFacturableTests
                        End Sub)
     End Sub
 
-    ' B4: una entidad facturable nueva desde su tabla del menú, con un paciente y un concepto (sus búsquedas) y un
-    ' documento (el fichero elegido en el diálogo).
+    ' El botón como lo pulsa el usuario: visible y entero dentro de lo que se ve de cada contenedor suyo (la
+    ' pestaña, los paneles, la ficha y la ventana principal).
+    Private Shared Sub PulsarVisible(ByVal f As Form, ByVal boton As String)
+        Dim b = Campo(f, boton)
+        Dim zona = b.RectangleToScreen(b.ClientRectangle)
+        Dim c As Control = b
+        Do While c.Parent IsNot Nothing
+            Assert.True(c.Visible AndAlso c.Parent.RectangleToScreen(c.Parent.ClientRectangle).Contains(zona), boton & " no se ve en " & c.Parent.Name)
+            c = c.Parent
+        Loop
+        Pulsar(f, boton)
+    End Sub
+
+    ' Lo escrito en la caja y la salida de ella (que le da su formato).
+    Private Shared Sub Escribir(ByVal f As Form, ByVal caja As String, ByVal texto As String)
+        Campo(f, caja).Text = texto
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Campo(f, caja), {EventArgs.Empty})
+    End Sub
+
+    ' B4: una entidad facturable nueva desde su tabla del menú, con un paciente (su búsqueda llena nombre y apellidos),
+    ' un concepto (su búsqueda, con su precio y sesiones) y un documento (el fichero elegido en el diálogo), con los
+    ' botones de la fila que se ven; grabada, listada y abierta otra vez con sus tres filas.
     <Fact>
     Public Sub EntidadNuevaConConceptoYDocumento()
         Entorno.Responder(DialogResult.Yes)
@@ -381,25 +401,25 @@ Public Class EntFacturableTests
             Campo(f, "text_1").Text = "ENTIDAD NUEVA PRUEBA"
 
             Pestaña(f, "rlentpac")
-            Pulsar(f, "TBtnNuevo")
+            PulsarVisible(f, "TBtnNuevo")
             ElegirEnBuscar(1793)
-            Pulsar(f, "BtnPaciente")
-            Assert.Equal("1793", Campo(f, "txtrlentpac_2").Text)
-            Pulsar(f, "btnAceptar")
+            PulsarVisible(f, "BtnPaciente")
+            Assert.Equal({"1793", "EVA", "PRUEBA", "TRES"}, {"txtrlentpac_2", "paciente_1", "paciente_2", "paciente_3"}.Select(Function(c) Campo(f, c).Text))
+            PulsarVisible(f, "btnAceptar")
             Assert.Equal(1793, CInt(Leer("SELECT idPaciente FROM RlEntPac WHERE idEntFacturable = " & id).Rows(0)(0)))
 
             Pestaña(f, "rlentcnt")
-            Pulsar(f, "TBtnNuevo")
+            PulsarVisible(f, "TBtnNuevo")
             ElegirEnBuscar(1701)
-            Pulsar(f, "BtnCntFacturable")
-            Assert.Equal({"1701", "Sesión de fisioterapia"}, {Campo(f, "txtrlentcnt_2").Text, Campo(f, "txtrlentcnt_5").Text})
-            Campo(f, "txtrlentcnt_3").Text = "27"
-            Campo(f, "txtrlentcnt_4").Text = "10"
-            Pulsar(f, "btnAceptar")
+            PulsarVisible(f, "BtnCntFacturable")
+            Assert.Equal({"1701", "Sesión de fisioterapia", "30", ""}, {"txtrlentcnt_2", "txtrlentcnt_5", "txtrlentcnt_3", "txtrlentcnt_4"}.Select(Function(c) Campo(f, c).Text))
+            Escribir(f, "txtrlentcnt_3", "27")
+            Escribir(f, "txtrlentcnt_4", "10")
+            PulsarVisible(f, "btnAceptar")
             Assert.Equal("1701|27|10|Sesión de fisioterapia", String.Join("|", Leer("SELECT idCntFacturable, Precio, NumSesiones, Concepto FROM RlEntCnt WHERE idEntFacturable = " & id).Rows(0).ItemArray))
 
             Pestaña(f, "entdocumento")
-            Pulsar(f, "TBtnNuevo")
+            PulsarVisible(f, "TBtnNuevo")
             Campo(f, "txtentdocumento_3").Text = "Contrato"
             ' El diálogo de Mono (DialogForm): el nombre del fichero escrito en su caja y Abrir.
             Dim dialogo = CType(f.GetType.GetProperty("OFFichero", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FileDialog)
@@ -408,14 +428,21 @@ Public Class EntFacturableTests
                                CType(GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogo), ComboBox).Text = documento
                                CType(x.AcceptButton, Button).PerformClick()
                            End Sub)
-            Pulsar(f, "btnBuscarFichero")
+            PulsarVisible(f, "btnBuscarFichero")
             Assert.Equal(documento, Campo(f, "txtentdocumento_4").Text)
-            Pulsar(f, "btnAceptar")
+            PulsarVisible(f, "btnAceptar")
             Assert.Equal("Contrato|" & documento, String.Join("|", Leer("SELECT Descripcion, Ruta FROM EntDocumento WHERE idEntFacturable = " & id).Rows(0).ItemArray))
 
-            Pulsar(f, "TBtnAceptar")
+            PulsarVisible(f, "TBtnAceptar")
             Assert.Equal("ENTIDAD NUEVA PRUEBA", Leer("SELECT RazonSocial FROM EntFacturable WHERE idEntFacturable = " & id).Rows(0)(0))
             Assert.Contains(id, Filas(tabla))
+            f.Close() ' el Cerrar de la ventana principal (ActiveMdiChild.Close)
+            f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
+            For Each relacion In {"rlentpac", "rlentcnt", "entdocumento"}
+                Pestaña(f, relacion)
+                Assert.Equal(1, CType(CType(Campo(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource, DataTable).Rows.Count)
+            Next
+            Assert.Empty(Entorno.Mensajes)
         End Using
     End Sub
 
