@@ -213,7 +213,7 @@ Partial Class EntFacturable_F_General
         Me.paciente_3.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.paciente_3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.paciente_3.CbBuscarEntidad = "paciente"
-        Me.paciente_3.CbBuscarPosicion = 3
+        Me.paciente_3.CbBuscarPosicion = 4
         Me.paciente_3.CbDecimals = CType(2, Byte)
         Me.paciente_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.paciente_3.CbEsRequerido = False
@@ -236,7 +236,7 @@ Partial Class EntFacturable_F_General
         Me.paciente_2.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.paciente_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.paciente_2.CbBuscarEntidad = "paciente"
-        Me.paciente_2.CbBuscarPosicion = 2
+        Me.paciente_2.CbBuscarPosicion = 3
         Me.paciente_2.CbDecimals = CType(2, Byte)
         Me.paciente_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.paciente_2.CbEsRequerido = False
@@ -281,7 +281,7 @@ Partial Class EntFacturable_F_General
         Me.txtrlentpac_5.BackColor = System.Drawing.Color.White
         Me.txtrlentpac_5.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.txtrlentpac_5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtrlentpac_5.CbBuscarEntidad = ""
+        Me.txtrlentpac_5.CbBuscarEntidad = "paciente"
         Me.txtrlentpac_5.CbBuscarPosicion = 2
         Me.txtrlentpac_5.CbDecimals = CType(2, Byte)
         Me.txtrlentpac_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)

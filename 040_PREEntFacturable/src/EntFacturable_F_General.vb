@@ -21,10 +21,11 @@ Partial Public Class EntFacturable_F_General
             If TypeOf boton.Parent Is SplitterPanel Then
                 fbuscar = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.SplitContainer2, tablaRel, dtSeguridadUsuarioFicha, CInt(idUsuario), True, 0, Nothing)
             Else
-                ' Los pacientes con el nombre y los apellidos por separado (1, 2 y 3), que copian las cajas Nombre,
-                ' Apellido 1 y Apellido 2 de la pestaña.
+                ' Los pacientes con el nombre (1), el documento (2, la tarjeta) y los apellidos (3 y 4) por separado,
+                ' que copian las cajas Nombre, Tarjeta, Apellido 1 y Apellido 2 de la pestaña.
                 Dim consulta As DataTable = Nothing
-                If nombretabla = "paciente" Then consulta = NGSQL.EjecutarSelect("SELECT idPaciente, Nombre, Apellido1, Apellido2 FROM Paciente ORDER BY Apellido1, Apellido2, Nombre")
+                If nombretabla = "paciente" Then consulta = NGSQL.EjecutarSelect("SELECT Paciente.idPaciente, Nombre, ISNULL(PacAnexo.NumIdentificador, '') + ISNULL(PacAnexo.Letra, '') AS Documento, Apellido1, Apellido2 " &
+                    "FROM Paciente LEFT JOIN PacAnexo ON PacAnexo.idPaciente = Paciente.idPaciente ORDER BY Apellido1, Apellido2, Nombre")
                 fbuscar = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.JTab, tablaRel, dtSeguridadUsuarioFicha, CInt(idUsuario), 0, consulta)
             End If
             NGGeneral.AbrirVentana(fbuscar, Me, Global.NEGGeneral.General.tipoFormulario.Hijo)
