@@ -178,12 +178,19 @@ Partial Public Class Agenda_T_Comunicacion
     ''' <summary>
     ''' Counts rows before the reload so new arrivals can be measured. Both counts subtract 1, so
     ''' the offsets cancel: 5 rows before and 7 after gives "Tiene 2 citas nuevas". The notice fires
-    ''' whenever the count differs, not only when it grows.
+    ''' only when the count grows. The reload focuses the first rows, so the entry the user had
+    ''' chosen, in either list, is focused again and stays the current one.
     ''' </summary>
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer.Tick
         Dim cantidadFilas As Integer = GVCitas.RowCount - 1
+        Dim idCitaElegida As Integer = IdCitaActual
         CargarCitasDiaActual()
-        If Not cantidadFilas = GVCitas.RowCount - 1 Then
+        For Each vista As GridView In {GVCitas, GVCitasAnt}
+            For fila As Integer = 0 To vista.RowCount - 1
+                If CInt(vista.GetRowCellValue(fila, "idAgeDiario")) = idCitaElegida Then vista.FocusedRowHandle = fila : IdCitaActual = idCitaElegida
+            Next
+        Next
+        If GVCitas.RowCount - 1 > cantidadFilas Then
             ' The tray icon is shown only while a notice is up; the BalloonTipClosed handler hides
             ' it again.
             NotifyIcon.Visible = True

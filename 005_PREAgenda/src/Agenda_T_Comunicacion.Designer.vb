@@ -89,7 +89,6 @@ Partial Class Agenda_T_Comunicacion
         Me.Calendario.Header.YearSelectors = True
         Me.Calendario.ImageList = Nothing
         Me.Calendario.Location = New System.Drawing.Point(0, 0)
-        Me.Calendario.MaxDate = New Date(2017, 7, 11, 19, 41, 26, 218)
         Me.Calendario.MinDate = New Date(1997, 7, 11, 19, 41, 26, 218)
         Me.Calendario.Month.BackgroundImage = Nothing
         Me.Calendario.Month.BorderStyles.Focus = System.Windows.Forms.ButtonBorderStyle.None

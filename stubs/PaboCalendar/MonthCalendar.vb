@@ -67,6 +67,17 @@ Namespace Pabo.Calendar
             End Get
         End Property
 
+        ' The width of an arrow's cell in the header.
+        Private ReadOnly Property AnchoFlecha As Integer
+            Get
+                Return TextRenderer.MeasureText("«", If(Header.Font, Font)).Width
+            End Get
+        End Property
+
+        Private Sub Flecha(ByVal g As Graphics, ByVal texto As String, ByVal x As Integer)
+            TextRenderer.DrawText(g, texto, If(Header.Font, Font), New Rectangle(x, 0, AnchoFlecha, AltoFila), O(Header.TextColor, Color.White), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
         Private Function Celda(ByVal fila As Integer, ByVal col As Integer) As Rectangle
             Dim ancho As Double = ClientSize.Width / 7
             Dim alto As Double = (ClientSize.Height - 2 * AltoFila) / 6
@@ -86,9 +97,12 @@ Namespace Pabo.Calendar
             End Using
             Dim fuente As Font = If(Header.Font, Font)
             Dim titulo As String = Culture.DateTimeFormat.GetMonthName(ActiveMonth.Month) & " " & ActiveMonth.Year
-            TextRenderer.DrawText(g, If(Header.YearSelectors, "«  <", "<"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
             TextRenderer.DrawText(g, titulo, fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-            TextRenderer.DrawText(g, If(Header.YearSelectors, ">  »", ">"), fuente, cabecera, O(Header.TextColor, Color.White), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            ' Each arrow in its own cell at the edges, where OnMouseClick gives it its step.
+            Dim mes As Integer = If(Header.YearSelectors, AnchoFlecha, 0)
+            Flecha(g, "<", mes)
+            Flecha(g, ">", ClientSize.Width - mes - AnchoFlecha)
+            If Header.YearSelectors Then Flecha(g, "«", 0) : Flecha(g, "»", ClientSize.Width - AnchoFlecha)
             For c As Integer = 0 To 6
                 Dim r As Rectangle = Celda(0, c)
                 r.Y = AltoFila
@@ -135,7 +149,7 @@ Namespace Pabo.Calendar
                 Dim paso As Integer = 0
                 If e.X < ClientSize.Width \ 4 Then paso = -1
                 If e.X > ClientSize.Width * 3 \ 4 Then paso = 1
-                If Header.YearSelectors AndAlso (e.X < ClientSize.Width \ 8 OrElse e.X > ClientSize.Width * 7 \ 8) Then paso *= 12
+                If Header.YearSelectors AndAlso (e.X < AnchoFlecha OrElse e.X >= ClientSize.Width - AnchoFlecha) Then paso *= 12
                 If paso = 0 Then Return
                 Dim nuevo As Date = New Date(ActiveMonth.Year, ActiveMonth.Month, 1).AddMonths(paso)
                 ActiveMonth.Poner(nuevo.Month, nuevo.Year)

@@ -44,6 +44,29 @@ Public Class AgendaTests
         Entorno.Esperar(100)
     End Sub
 
+    ' El clic del ratón en el calendario, en el punto dado.
+    Private Shared Sub Clic(ByVal cal As Pabo.Calendar.MonthCalendar, ByVal x As Integer, ByVal y As Integer)
+        GetType(Control).GetMethod("OnMouseClick", Privado).Invoke(cal, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Entorno.Esperar(100)
+    End Sub
+
+    ' El clic en la casilla del día (del mes que muestra): bajo la cabecera y los días de la semana, 7 columnas
+    ' desde el lunes y 6 filas.
+    Private Shared Sub ClicEnDia(ByVal cal As Pabo.Calendar.MonthCalendar, ByVal dia As Date)
+        Dim alto = cal.Font.Height + 6
+        Dim i = dia.Day - 1 + (New Date(dia.Year, dia.Month, 1).DayOfWeek + 6) Mod 7
+        Clic(cal, CInt((i Mod 7 + 0.5) * cal.ClientSize.Width / 7), CInt(2 * alto + (i \ 7 + 0.5) * (cal.ClientSize.Height - 2 * alto) / 6))
+    End Sub
+
+    ' El clic en la flecha ">" que se ve en la cabecera: la segunda marca oscura desde la derecha (la primera es »).
+    Private Shared Sub ClicEnMesSiguiente(ByVal cal As Pabo.Calendar.MonthCalendar)
+        Dim imagen As New Bitmap(cal.Width, cal.Height)
+        cal.DrawToBitmap(imagen, New Rectangle(0, 0, cal.Width, cal.Height))
+        Dim oscuras = Enumerable.Range(0, cal.ClientSize.Width).Reverse.Where(Function(x) Enumerable.Range(0, cal.Font.Height + 6).Any(Function(y) imagen.GetPixel(x, y).GetBrightness < 0.3)).ToList
+        Dim siguiente = Enumerable.Range(1, oscuras.Count - 1).First(Function(i) oscuras(i - 1) - oscuras(i) > 2)
+        Clic(cal, oscuras(siguiente) - 1, (cal.Font.Height + 6) \ 2)
+    End Sub
+
     Private Shared Function Asuntos(ByVal f As Form) As List(Of String)
         Return CType(CType(Campo(f, "GCCitas"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Asunto").ToString).ToList
     End Function
@@ -87,12 +110,11 @@ Public Class AgendaTests
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
             mdi.Show()
             Dim f = AbrirAgenda(mdi, 1)
-            ' El día de hoy sale de Now; el calendario muestra este mes pero, pasado su MaxDate del diseñador
-            ' (11/07/2017), no selecciona hoy.
+            ' El calendario abre en hoy.
             Assert.Equal({"Hoy"}, Asuntos(f))
             Dim cal = CType(Campo(f, "Calendario"), Pabo.Calendar.MonthCalendar)
             Assert.Equal(New Date(Date.Today.Year, Date.Today.Month, 1), New Date(cal.ActiveMonth.Year, cal.ActiveMonth.Month, 1))
-            Assert.DoesNotContain(Date.Today, cal.SelectedDates)
+            Assert.Equal({Date.Today}, cal.SelectedDates)
             Dim bar = CType(Campo(f, "BntRelaciones"), Janus.Windows.ButtonBar.ButtonBar)
             Assert.Equal({"1", "1100"}, bar.Groups("AgendasVisibles").Items.Select(Function(i) i.Key))
             Assert.Equal({"Mensaje", "Cita", "Reunión", "Tarea"}, bar.Groups("LeyendaPersonalizada").Items.Select(Function(i) i.Text))
@@ -106,6 +128,61 @@ Public Class AgendaTests
 
             Llamar(f, "BntRelaciones_SelectingItem", bar, New Janus.Windows.ButtonBar.ItemCancelEventArgs(bar.Groups("AgendasVisibles").Items("1100")))
             Assert.Equal({"Cinco de julio", "De Marta"}, Asuntos(f).OrderBy(Function(a) a))
+            Assert.Empty(Entorno.Mensajes)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AG1_UnDiaDeEsteMesYOtroDelSiguienteSeEligenConElRaton()
+        Limpiar()
+        Dim esteMes As New Date(Date.Today.Year, Date.Today.Month, If(Date.Today.Day = 20, 21, 20))
+        Dim delSiguiente = New Date(Date.Today.Year, Date.Today.Month, 12).AddMonths(1)
+        Cita(1160, esteMes, "Este mes", False, 1)
+        Cita(1161, delSiguiente, "El mes siguiente", False, 1)
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            Dim cal = CType(Campo(f, "Calendario"), Pabo.Calendar.MonthCalendar)
+            ClicEnDia(cal, esteMes)
+            Assert.Equal({"Este mes"}, Asuntos(f))
+            ClicEnMesSiguiente(cal)
+            Assert.Equal(New Date(delSiguiente.Year, delSiguiente.Month, 1), New Date(cal.ActiveMonth.Year, cal.ActiveMonth.Month, 1))
+            ClicEnDia(cal, delSiguiente)
+            Assert.Equal({"El mes siguiente"}, Asuntos(f))
+            Assert.Empty(Entorno.Mensajes)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AG2_AG6_NuevoFechaLaEntradaHoyOElDiaElegido()
+        Limpiar()
+        Dim elegido As New Date(Date.Today.Year, Date.Today.Month, If(Date.Today.Day = 20, 21, 20))
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            Entorno.Cuando(AddressOf Agenda_F, Sub(x) Entorno.Pulsar(x, "TBtnAceptar"))
+            Entorno.Pulsar(f, "TBtnNuevo")
+            Entorno.Esperar()
+            Assert.Equal(Date.Today, CDate(Leer("SELECT FecInicio FROM AgeDiario").Rows(0)(0)))
+
+            ClicEnDia(CType(Campo(f, "Calendario"), Pabo.Calendar.MonthCalendar), elegido)
+            Entorno.Cuando(AddressOf Agenda_F,
+                           Sub(x)
+                               Campo(x, "KrNavAgenda").SelectedPage = Campo(x, "KrPageInvolucrados")
+                               DobleClic(Campo(x, "TDBGridPersonal"), 0, 1100)
+                               Entorno.Pulsar(x, "TBtnAceptar")
+                           End Sub)
+            Entorno.Pulsar(f, "TBtnNuevo")
+            Entorno.Esperar()
+            Assert.Equal(elegido, CDate(Leer("SELECT MAX(FecInicio) FROM AgeDiario").Rows(0)(0)))
+            Dim mensaje = Leer("SELECT Mensaje FROM MensajeRed WHERE Equipo = 'PUESTO1100'").Rows(0)(0).ToString
+            Assert.Contains("para el día " & Format(elegido, "dd/MM/yyyy"), mensaje)
             Assert.Empty(Entorno.Mensajes)
             f.Close()
         End Using
@@ -269,6 +346,51 @@ Public Class AgendaTests
             Assert.Equal({"Hoy", "Nueva"}, Asuntos(f).OrderBy(Function(a) a))
             f.Close()
             Assert.False(reloj.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AG5_ElAvisoDejaElegidaLaEntradaDelUsuario()
+        Limpiar()
+        Cita(1162, Date.Today, "Primera", False, 1)
+        Cita(1163, Date.Today, "Segunda", False, 1)
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            CType(Campo(f, "GVCitas"), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 1
+            Dim elegida = Asuntos(f)(1)
+            Llamar(f, "Timer_Tick", Campo(f, "timer"), EventArgs.Empty)
+            Dim abierta As String = ""
+            Entorno.Cuando(AddressOf Agenda_F,
+                           Sub(x)
+                               abierta = Entorno.Campo(x, "txtAsunto").Text
+                               Entorno.Pulsar(x, "TBtnCerrar")
+                           End Sub)
+            Entorno.Pulsar(f, "TBtnEditar")
+            Entorno.Esperar()
+            Assert.Equal(elegida, abierta)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AG5_SinAvisoCuandoSeVaUnaEntrada()
+        Limpiar()
+        Cita(1164, Date.Today, "Primera", False, 1)
+        Cita(1165, Date.Today, "Segunda", False, 1)
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            Leer("DELETE FROM RLAgePer WHERE idAgeDiario = 1165")
+            Leer("DELETE FROM AgeDiario WHERE idAgeDiario = 1165")
+            Llamar(f, "Timer_Tick", Campo(f, "timer"), EventArgs.Empty)
+            Assert.Equal({"Primera"}, Asuntos(f))
+            Assert.Equal("", CType(Campo(f, "NotifyIcon"), NotifyIcon).BalloonTipText)
+            f.Close()
         End Using
     End Sub
 
