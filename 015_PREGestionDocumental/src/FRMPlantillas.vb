@@ -225,6 +225,10 @@ Public Class FRMPlantillas
 
     Private Sub EliminarTablaPlantilla()
         NegFichas.EjecutarSQL("DELETE FROM PLANTILLA WHERE IDPLANTILLA=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos)
+        ' Its groups go too: the next template takes its id.
+        Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+        Conexion.AgregarParametro("idPlantilla", idPlantilla)
+        Conexion.EjecutarSQL("DELETE FROM PlanGrupo WHERE idPlantilla=@idPlantilla", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
     End Sub
 
 

@@ -579,8 +579,15 @@ Public Class FRMAccesos
         ' In VB, converting the DialogResult to String gives its number, so Yes becomes "6", which
         ' equals vbYes.
         If CDbl(Resp) = vbYes Then
-            ' Only the CfgGrupo row is deleted here.
             NegFichas.EjecutarSQL("DELETE FROM CfgGrupo WHERE idCfgGrupo=" & IDGrupoActualGestion, Global.NEGGeneral.General.tipoAcceso.VGDatos)
+            ' Its members, rights, templates and notices (with their recipients) go too: the next group takes its id.
+            Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+            Conexion.AgregarParametro("idCfgGrupo", IDGrupoActualGestion)
+            Conexion.EjecutarSQL("DELETE FROM CfgAgeEnvio WHERE idCfgAgenda IN (SELECT idCfgAgenda FROM CfgAgenda WHERE idCfgGrupo=@idCfgGrupo)", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+            For Each Tabla As String In {"CfgAgenda", "CfgRUsuGru", "CfgRGruCam", "PlanGrupo"}
+                Conexion.AgregarParametro("idCfgGrupo", IDGrupoActualGestion)
+                Conexion.EjecutarSQL("DELETE FROM " & Tabla & " WHERE idCfgGrupo=@idCfgGrupo", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+            Next
             CargarGrupos(cmbGruposAccesos)
             CargarGrupos(cmbGruposGestion)
         End If

@@ -324,6 +324,10 @@ Public Class FRMGestionAvisosAgenda
         Sql = ("DELETE FROM CfgAgenda  ")
         Sql += ("WHERE idCfgAgenda =" & Filtro)
         NegFichas.EjecutarSQL(Sql, Global.NEGGeneral.General.tipoAcceso.AppAgenda)
+        ' Its recipients go too: the next notice takes its id.
+        Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+        Conexion.AgregarParametro("idCfgAgenda", CInt(Filtro))
+        Conexion.EjecutarSQL("DELETE FROM CfgAgeEnvio WHERE idCfgAgenda=@idCfgAgenda", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
 
     End Sub
     Private Sub InsertarSeguridad(ByVal Columna As String, ByVal Permiso As Integer, ByVal IDCampo As Integer)
