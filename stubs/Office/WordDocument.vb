@@ -3,7 +3,8 @@
 ' starts with the file's text. It keeps the text typed at each bookmark, in the order the bookmarks were first
 ' visited (text typed before any bookmark goes first), and the rows of the query that the template's
 ' ConsultaSel macro ran, and writes all of it as plain text: the body, one "[bookmark] text" block per
-' bookmark, then "=== Consulta: <procedure>" with the column names and one line per row (tab-separated).
+' bookmark, then "=== Consulta: <procedure>" with the column names, one line per row (tab-separated) and the
+' line "=== Fin de la consulta", then the template's text that followed its query block.
 ' Text edited in the Word window replaces the whole text. Tables are not modelled.
 Imports System.Data.SqlClient
 Imports System.Text
@@ -11,9 +12,11 @@ Imports System.Text
 Namespace Microsoft.Office.Interop.Word
     Public Class Document
         Friend Const MarcaConsulta As String = "=== Consulta: "
+        Friend Const FinConsulta As String = "=== Fin de la consulta"
         Private ReadOnly app As Application
         Private ReadOnly plantilla As String
         Private ReadOnly cuerpo As String = ""
+        Private ReadOnly resto As String = ""
         Private ReadOnly marcadores As New List(Of String)
         Private ReadOnly textos As New List(Of StringBuilder)
         Private actual As Integer
@@ -24,7 +27,8 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Saved As Boolean
 
         ' abrir: the file itself is opened (Documents.Open); otherwise a new document is made from the template,
-        ' without the query rows a saved template still carries (ConsultaSel fetches them again).
+        ' without the query block a saved template still carries (ConsultaSel fetches the rows again); the text
+        ' after the block's end line stays (a block without one runs to the end).
         Friend Sub New(ByVal app As Application, ByVal plantilla As String, Optional ByVal abrir As Boolean = False)
             Me.app = app
             Me.plantilla = plantilla
@@ -32,6 +36,8 @@ Namespace Microsoft.Office.Interop.Word
             If abrir Then
                 ruta = plantilla
             ElseIf cuerpo.Contains(MarcaConsulta) Then
+                Dim fin As Integer = cuerpo.IndexOf(FinConsulta, cuerpo.IndexOf(MarcaConsulta))
+                If fin >= 0 Then resto = RegularExpressions.Regex.Replace(cuerpo.Substring(fin + FinConsulta.Length), "^\r?\n", "")
                 cuerpo = cuerpo.Substring(0, cuerpo.IndexOf(MarcaConsulta))
             End If
             marcadores.Add("")
@@ -81,8 +87,9 @@ Namespace Microsoft.Office.Interop.Word
                 For Each fila As DataRow In datos.Rows
                     sb.Append(String.Join(vbTab, fila.ItemArray.Select(Function(v) Convert.ToString(v))) & vbCrLf)
                 Next
+                sb.Append(FinConsulta & vbCrLf)
             End If
-            Return sb.ToString
+            Return sb.ToString & resto
         End Function
 
         Friend Sub Guardar()
