@@ -327,4 +327,111 @@ Public Class AdministracionTests
         End Using
         Assert.Empty(Ids("SELECT idCfgAgenda FROM CfgAgenda WHERE idCfgGrupo = 1096"))
     End Sub
+
+    ' A2: un grupo eliminado se lleva sus miembros, permisos, plantillas y avisos (con sus destinatarios): el grupo
+    ' siguiente toma su id.
+    <Fact>
+    Public Sub GrupoEliminadoConLoQueCuelgaDeEl()
+        Entorno.Responder(DialogResult.Yes)
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1097, 'PRUEBA A2 ELIMINAR')")
+        Datos.EjecutarSQL("INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1097, 1097, 1)")
+        Datos.EjecutarSQL("INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Ver) VALUES (1097, 6, 1)")
+        Datos.EjecutarSQL("INSERT INTO PlanGrupo (idPlanGrupo, idPlantilla, idCfgGrupo) VALUES (1097, 1, 1097)")
+        Datos.EjecutarSQL("INSERT INTO CfgAgenda (idCfgAgenda, idCfgCampo, idCfgGrupo) VALUES (1097, 21102, 1097)")
+        Datos.EjecutarSQL("INSERT INTO CfgAgeEnvio (idCfgAgeEnvio, idCfgAgenda, idCfgUsuario) VALUES (1097, 1097, 1)")
+        Using f As New PREAccesosUsuarios.FRMAccesos
+            f.Show()
+            Esperar()
+            Gestion(f)
+            CType(Campo(f, "cmbGruposGestion"), ComboBox).SelectedValue = 1097
+            Pulsar(f, "KrEliiminarGrupo")
+        End Using
+        For Each tabla In {"CfgGrupo", "CfgRUsuGru", "CfgRGruCam", "PlanGrupo", "CfgAgenda"}
+            Assert.Empty(Ids("SELECT idCfgGrupo FROM " & tabla & " WHERE idCfgGrupo = 1097"))
+        Next
+        Assert.Empty(Ids("SELECT idCfgAgeEnvio FROM CfgAgeEnvio WHERE idCfgAgenda = 1097"))
+    End Sub
+
+    ' A4: una plantilla eliminada se lleva sus grupos: la plantilla siguiente toma su id.
+    <Fact>
+    Public Sub PlantillaEliminadaConSusGrupos()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Datos.EjecutarSQL("INSERT INTO Plantilla (idPlantilla, idUsuario, Referencia, Nombre, idConsulta) VALUES (1098, 1, 'A4E', 'Plantilla A4 eliminar', 222)")
+        Datos.EjecutarSQL("INSERT INTO PlanGrupo (idPlanGrupo, idPlantilla, idCfgGrupo) VALUES (1098, 1098, 1)")
+        Using f As New PREGestionDocumental.FRMPlantillas(1)
+            f.Show()
+            Esperar()
+            Celda(Rejilla(f, "TDBGPlantillas"), "idPlantilla", 1098, "Nombre")
+            Pulsar(f, "TBtnEliminar")
+        End Using
+        Assert.Empty(Ids("SELECT idPlantilla FROM Plantilla WHERE idPlantilla = 1098"))
+        Assert.Empty(Ids("SELECT idPlanGrupo FROM PlanGrupo WHERE idPlantilla = 1098"))
+    End Sub
+
+    ' A6: un aviso quitado se lleva sus destinatarios: el aviso siguiente toma su id.
+    <Fact>
+    Public Sub AvisoQuitadoConSusDestinatarios()
+        Entorno.Responder()
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1099, 'PRUEBA A6 QUITAR')")
+        Datos.EjecutarSQL("INSERT INTO CfgAgenda (idCfgAgenda, idCfgCampo, idCfgGrupo) VALUES (1099, 21102, 1099)")
+        Datos.EjecutarSQL("INSERT INTO CfgAgeEnvio (idCfgAgeEnvio, idCfgAgenda, idCfgUsuario) VALUES (1099, 1099, 1)")
+        Using f As New PREGestionAvisosAgenda.FRMGestionAvisosAgenda
+            f.Show()
+            Esperar()
+            CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1099
+            Nodo(f, 0, 2, 21, 211)
+            Celda(Rejilla(f, "TDBGPermisos"), "idCfgCampo", 21102, "Agenda")
+            DobleClic(Rejilla(f, "TDBGPermisos"))
+        End Using
+        Assert.Empty(Ids("SELECT idCfgAgenda FROM CfgAgenda WHERE idCfgAgenda = 1099"))
+        Assert.Empty(Ids("SELECT idCfgAgeEnvio FROM CfgAgeEnvio WHERE idCfgAgenda = 1099"))
+    End Sub
+
+    ' A1: en la rejilla de permisos un permiso dado y uno quitado se ven distintos.
+    <Fact>
+    Public Sub PermisoDadoYQuitadoSeVenDistintos()
+        Entorno.Preparar()
+        Entorno.Responder()
+        Using f As New PREAccesosUsuarios.FRMAccesos
+            f.Show()
+            Esperar()
+            Dim iconos = Rejilla(f, "TDBGPermisos").Columns("Ver").ValueItems.Values
+            Dim centro = Function(valor As String) CType(iconos.First(Function(i) i.Value = valor).DisplayValue, Bitmap).GetPixel(8, 8).A
+            Assert.NotEqual(centro("0"), centro("1"))
+        End Using
+    End Sub
+
+    ' A4/A5: el texto escrito en Word tras los datos de la consulta de la plantilla sigue en el documento hecho con ella.
+    <Fact>
+    Public Sub DocumentoConElTextoTrasLosDatosDeLaPlantilla()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Datos.EjecutarSQL("INSERT INTO Plantilla (idPlantilla, idUsuario, Referencia, Nombre, idConsulta) VALUES (1099, 1, 'A5B', 'Plantilla A5 cierre', 222)")
+        Datos.EjecutarProcedimientoAlmacenadoWord("UploadPlantilla", Encoding.UTF8.GetBytes("Carta" & vbCrLf).Concat({CByte(0)}).ToArray, 1099)
+        ' Un usuario y un grupo propios: "Mis documentos" lista los documentos del usuario.
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1098, 'PRUEBA A5 CIERRE')")
+        Datos.EjecutarSQL("INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password) VALUES (1098, 'PRUEBAA5', 'X')")
+        Datos.EjecutarSQL("INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1098, 1098, 1098)")
+        Datos.EjecutarSQL("INSERT INTO PlanGrupo (idPlanGrupo, idPlantilla, idCfgGrupo) VALUES (1099, 1099, 1098)")
+        Using f As New PREGestionDocumental.FRMPlantillas(1)
+            f.Show()
+            Esperar()
+            Celda(Rejilla(f, "TDBGPlantillas"), "idPlantilla", 1099, "Nombre")
+            Pulsar(f, "TBtnEditar")
+            Pulsar(f, "btnAceptar")
+            Word().Controls.OfType(Of TextBox).Single.AppendText("Atentamente, la dirección.")
+            Word().Close()
+            Pulsar(f, "TbtnGuardarServidor")
+        End Using
+        Using f = CType(Activator.CreateInstance(GetType(PREGestionDocumental.FRMDocumento), 1098), Form)
+            f.Show()
+            Esperar()
+            CType(Campo(f, "cmbPlantilla"), ComboBox).SelectedValue = 1099
+            Pulsar(f, "TBtnCrearDocumento")
+        End Using
+        Dim texto = Encoding.UTF8.GetString(CType(Leer("SELECT Documento FROM DOCUMENTO WHERE idPlantilla = 1099").Rows(0)(0), Byte()))
+        Assert.Contains("Monitorización fetal", texto)
+        Assert.Contains("Atentamente, la dirección.", texto)
+    End Sub
 End Class
