@@ -7,6 +7,7 @@ Public Class PerLeyenda
     Dim negFichas As New NEGFichas.General
     Dim NuevaLeyenda As Boolean
     Dim cadenaSQL As String
+    Dim tablaTipo As String
 
     Private Sub PerLeyenda_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CargarLeyendas()
@@ -30,12 +31,14 @@ Public Class PerLeyenda
     End Sub
 
     ''' <summary>
-    ''' Every query filters by or inserts this staff id.
+    ''' Every query filters by or inserts this staff id. pTablaTipo is the table of the types the caller's
+    ''' appointments take (TipCita here, TipAgeCita in the medical agenda), which the type combo lists.
     ''' </summary>
-    Public Sub New(ByVal pidPersonal As Int32)
+    Public Sub New(ByVal pidPersonal As Int32, Optional ByVal pTablaTipo As String = "TipCita")
         MyBase.New()
         InitializeComponent()
         idPersonal = pidPersonal
+        tablaTipo = pTablaTipo
     End Sub
 
     Private Sub TDBGLeyendas_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGLeyendas.RowColChange
@@ -136,10 +139,10 @@ Public Class PerLeyenda
     Private Sub CargarCombo()
         Dim dt As New DataTable
         Try
-            cadenaSQL = "SELECT * FROM TIPCITA "
+            cadenaSQL = "SELECT * FROM " & tablaTipo & " "
             cmbTipoCita.DataSource = negFichas.EjecutarSelect(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.lectura)
-            cmbTipoCita.ValueMember = "idTipCita"
-            cmbTipoCita.DisplayMember = "DesTipCita"
+            cmbTipoCita.ValueMember = "id" & tablaTipo
+            cmbTipoCita.DisplayMember = "Des" & tablaTipo
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

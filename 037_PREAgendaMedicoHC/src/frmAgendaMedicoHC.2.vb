@@ -163,7 +163,10 @@ Partial Public Class frmAgendaMedicoHC
     Private Sub CargarLeyendasUsuario()
         Try
 
-            DtLeyendas = NEGFichas.EjecutarSelect("SELECT  * FROM  PerLeyenda", 0)
+            ' The user's legends of the types an appointment takes (TipAgeCita), as Config. Leyendas makes them.
+            Dim conexion As New DATConSQLServer.ConexionSQLSERVER
+            conexion.AgregarParametro("idPersonal", IdPersonalAgenda)
+            DtLeyendas = conexion.CargarDataTable("SELECT PerLeyenda.* FROM PerLeyenda INNER JOIN TipAgeCita ON PerLeyenda.idTipCita = TipAgeCita.idTipAgeCita WHERE PerLeyenda.idPersonal = @idPersonal", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
             BntRelaciones.Groups("LeyendaPersonalizada").Items.Clear()
 
             For i As Integer = 0 To DtLeyendas.Rows.Count - 1

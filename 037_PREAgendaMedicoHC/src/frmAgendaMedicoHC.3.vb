@@ -187,8 +187,11 @@ Partial Public Class frmAgendaMedicoHC
 #Region "Botton Leyenda"
     Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Try
-            Dim objPerLeyenda As New PerLeyenda(IdPersonalAgenda)
+            ' Legends of the appointment types (TipAgeCita); the bar and the colours show them on closing.
+            Dim objPerLeyenda As New PerLeyenda(IdPersonalAgenda, "TipAgeCita")
             objPerLeyenda.ShowDialog()
+            CargarLeyendasUsuario()
+            ColoreaCitas(GVCitas)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "KryptonButton1_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)

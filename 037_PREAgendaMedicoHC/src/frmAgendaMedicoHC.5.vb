@@ -89,13 +89,13 @@ Partial Public Class frmAgendaMedicoHC
         Next
     End Function
 
-    'Colorea las citas con la leyenda (PerLeyenda) de su tipo
+    'Colorea las citas con la leyenda (PerLeyenda) de su tipo; con varias del mismo tipo, la última creada
     Private Sub ColoreaCitas(ByVal pGv As DevExpress.XtraGrid.Views.Grid.GridView)
         Try
             Dim dtFila As New DataTable
             pGv.FormatConditions.Clear()
             For a As Integer = 0 To pGv.RowCount - 1
-                dtFila = NEGFichas.EjecutarSelect("SELECT ColorFondo, ColorLetra, 8 as TamañoFuente FROM PerLeyenda WHERE (idTipCita =" & CInt(pGv.GetRowCellValue(a, "idTipAgecita")) & " and idPersonal=" & IdPersonalAgenda & ")", 0)
+                dtFila = NEGFichas.EjecutarSelect("SELECT ColorFondo, ColorLetra, 8 as TamañoFuente FROM PerLeyenda WHERE (idTipCita =" & CInt(pGv.GetRowCellValue(a, "idTipAgecita")) & " and idPersonal=" & IdPersonalAgenda & ") ORDER BY idPerLeyenda DESC", 0)
                 If dtFila.Rows.Count > 0 Then
                     Dim styleFormatCondition As New DevExpress.XtraGrid.StyleFormatCondition()
                     pGv.FormatConditions.Add(styleFormatCondition)
@@ -130,8 +130,7 @@ Partial Public Class frmAgendaMedicoHC
     Private Sub Calendario_MonthChanged(ByVal sender As Object, ByVal e As Pabo.Calendar.MonthChangedEventArgs) Handles Calendario.MonthChanged
         Try
             If Not Me.Created Then Exit Sub
-            ' El mismo día en el mes mostrado (el último si el mes es más corto): así la carga, que pone el mes y el
-            ' año de hoy, se queda en hoy.
+            ' El mismo día en el mes mostrado (el último si el mes es más corto).
             DiaActual = Math.Min(CDate(DiaActual).Day, Date.DaysInMonth(e.Year, e.Month)) & "/" & e.Month & "/" & e.Year
             Calendario.SelectDate(DiaActual)
             CargarCitasDiaActual()

@@ -123,9 +123,12 @@ Partial Public Class frmAgendaMedicoHC
             DiaActual = Format(Date.Now, "dd/M/yyyy")
             CargarPersonal()
             ' Month and year are set before SelectDate so the calendar shows the current month
-            ' when today is selected.
+            ' when today is selected. The month-change handler is left out meanwhile: it would load, and
+            ' fill with slots, the day of each month passed on the way (this month of the designer's 2007).
+            RemoveHandler Calendario.MonthChanged, AddressOf Calendario_MonthChanged
             Calendario.ActiveMonth.Month = DateAndTime.Month(Date.Now)
             Calendario.ActiveMonth.Year = DateAndTime.Year(Date.Now)
+            AddHandler Calendario.MonthChanged, AddressOf Calendario_MonthChanged
             Calendario.SelectDate(DiaActual)
             CargarCitasDiaActual()
             ' Runs after CargarCitasDiaActual because it colours the rows already in GVCitas.

@@ -611,4 +611,55 @@ Public Class AgendaMedicoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub M1_LeyendaHechaEnConfigLeyendasRecategorizaYColoreaConUnTipoDeLaCita()
+        Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE NomLeyenda='Leyenda M1'")
+        Try
+            Using f = Agenda()
+                Dia(f, #4/12/2027#)
+                Dim tipo As String = ""
+                Entorno.Cuando(Function(x) x.GetType.Name = "PerLeyenda",
+                    Sub(x)
+                        Entorno.Pulsar(x, "TBtnNuevo")
+                        Entorno.Campo(x, "txtNombreLeyenda").Text = "Leyenda M1"
+                        Entorno.Campo(x, "txtColorFondo").BackColor = Color.Orange
+                        Dim combo = CType(Entorno.Campo(x, "cmbTipoCita"), ComboBox)
+                        combo.SelectedIndex = 2
+                        tipo = combo.Text
+                        Entorno.Pulsar(x, "btnAceptar")
+                        Entorno.Pulsar(x, "TBtnCerrar")
+                    End Sub)
+                Entorno.Pulsar(f, "KryptonButton1")
+                Entorno.Esperar()
+                ' La barra lista las leyendas del usuario, sin las de los demás.
+                Dim bar = CType(Entorno.Campo(f, "BntRelaciones"), Janus.Windows.ButtonBar.ButtonBar)
+                Dim items = bar.Groups("LeyendaPersonalizada").Items.Cast(Of Janus.Windows.ButtonBar.ButtonBarItem).ToList
+                Assert.Equal(items.Count, items.Select(Function(i) i.Text).Distinct.Count)
+                bar.SelectedGroup = bar.Groups("LeyendaPersonalizada")
+                bar.SelectedItem = items.Single(Function(i) i.Text = "Leyenda M1")
+                Dim id = CInt(Citas(f).Rows(0)("idAgeCita"))
+                Entorno.Mensajes.Clear()
+                Lanzar(f, "BntRelaciones_DoubleClick", bar, EventArgs.Empty)
+                Dim fila = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r("idAgeCita")) = id)
+                Assert.Equal(Color.Orange.ToArgb, f.GVCitas.FormatConditions.Cast(Of DevExpress.XtraGrid.StyleFormatCondition).First(Function(c) c.Value1.Equals(f.GVCitas.GetRowCellValue(fila, "idTipAgecita"))).Appearance.BackColor.ToArgb)
+                Using c = Editar(f, id)
+                    Assert.Equal(tipo, Entorno.Campo(c, "cmbTipoCita").Text)
+                End Using
+                Assert.Empty(Entorno.Mensajes)
+            End Using
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE NomLeyenda='Leyenda M1'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub M1_AbrirLaAgendaSoloLlenaElDiaQueMuestra()
+        Dim otrosDias = "SELECT COUNT(*) FROM AgeCita WHERE Fecha<>'" & Format(Today, "dd/MM/yyyy") & "'"
+        Dim antes = CInt(Leer(otrosDias).Rows(0)(0))
+        Using f = Agenda()
+            Assert.True(Citas(f).Rows.Count > 0)
+        End Using
+        Assert.Equal(antes, CInt(Leer(otrosDias).Rows(0)(0)))
+    End Sub
+
 End Class
