@@ -300,7 +300,7 @@ Partial Public Class Agenda_T_Comunicacion
     Private Sub CargarLeyendasUsuario()
         Try
             Conexion.AgregarParametro("idPersonal", IdPersonalAgenda)
-            DtLeyendas = Conexion.CargarDataTable("SELECT * FROM PerLeyenda WHERE idPersonal = @idPersonal", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+            DtLeyendas = Conexion.CargarDataTable("SELECT * FROM PerLeyenda WHERE idPersonal = @idPersonal AND idTipCita IN (SELECT idTipCita FROM TipCita)", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
             BntRelaciones.Groups("LeyendaPersonalizada").Items.Clear()
 
             For i As Integer = 0 To DtLeyendas.Rows.Count - 1

@@ -163,10 +163,14 @@ Partial Public Class frmAgendaMedicoHC
     Private Sub CargarLeyendasUsuario()
         Try
 
-            ' The user's legends of the types an appointment takes (TipAgeCita), as Config. Leyendas makes them.
-            Dim conexion As New DATConSQLServer.ConexionSQLSERVER
-            conexion.AgregarParametro("idPersonal", IdPersonalAgenda)
-            DtLeyendas = conexion.CargarDataTable("SELECT PerLeyenda.* FROM PerLeyenda INNER JOIN TipAgeCita ON PerLeyenda.idTipCita = TipAgeCita.idTipAgeCita WHERE PerLeyenda.idPersonal = @idPersonal", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+            DtLeyendas = NEGFichas.EjecutarSelect("SELECT  * FROM  PerLeyenda", 0)
+            ' Only the user's legends of the types an appointment takes (TipAgeCita), as Config. Leyendas makes them.
+            Dim tipos As New List(Of String)
+            For Each tipo As DataRow In NEGFichas.EjecutarSelect("SELECT idTipAgeCita FROM TipAgeCita", 0).Rows
+                tipos.Add(tipo(0).ToString)
+            Next
+            DtLeyendas.DefaultView.RowFilter = "idPersonal = " & IdPersonalAgenda & " AND idTipCita IN (" & String.Join(",", tipos) & ")"
+            DtLeyendas = DtLeyendas.DefaultView.ToTable
             BntRelaciones.Groups("LeyendaPersonalizada").Items.Clear()
 
             For i As Integer = 0 To DtLeyendas.Rows.Count - 1
