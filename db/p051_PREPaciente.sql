@@ -46,6 +46,17 @@ SELECT RlEntPac.idRlEntPac, RlEntPac.idPaciente, RlEntPac.idEntFacturable, RlEnt
 FROM RlEntPac LEFT JOIN EntFacturable ON EntFacturable.idEntFacturable = RlEntPac.idEntFacturable
 WHERE RlEntPac.idPaciente = @opcional ORDER BY RlEntPac.idRlEntPac
 GO
+-- Consultas (pestaña sin casillas): las citas del paciente en la agenda.
+CREATE PROCEDURE Paciente_paccitas @opcional int, @caso nvarchar(50) AS
+SELECT AgeCita.idAgeCita, AgeCita.idPaciente, AgeCita.Fecha, AgeCita.HoraInicio, AgeCita.HoraFin, TipAgeCita.DesTipAgeCita,
+       ISNULL(Personal.Nombre, '') + ' ' + ISNULL(Personal.Apellido1, '') + ' ' + ISNULL(Personal.Apellido2, '') AS Profesional,
+       TipSala.DesTipSala, EntFacturable.RazonSocial, AgeCita.Recepcionada, AgeCita.Observaciones
+FROM AgeCita LEFT JOIN TipAgeCita ON TipAgeCita.idTipAgeCita = AgeCita.idTipAgecita
+     LEFT JOIN Personal ON Personal.idPersonal = AgeCita.idPersonal
+     LEFT JOIN TipSala ON TipSala.idTipSala = AgeCita.idTipSala
+     LEFT JOIN EntFacturable ON EntFacturable.idEntFacturable = AgeCita.idEntFacturable
+WHERE AgeCita.idPaciente = @opcional ORDER BY AgeCita.Fecha, AgeCita.HoraInicio
+GO
 -- Doctores para las etiquetas: el personal activo.
 CREATE PROCEDURE PBuscar_DoctorActivo AS
 SELECT idPersonal, ISNULL(Nombre, '') + ' ' + ISNULL(Apellido1, '') + ' ' + ISNULL(Apellido2, '') AS doctor

@@ -33,7 +33,7 @@ Partial Public Class HistoriaClinica_F_General
             "SELECT " & _
             "     	HistoriaClinica.idHistoriaClinica, " & _
             " 	ISNULL(Paciente.Nombre, '') + ' ' + ISNULL(Paciente.Apellido1, '') + ' ' + ISNULL(Paciente.Apellido2, '') AS Nombre FROM    Paciente INNER JOIN " & _
-            "        HistoriaClinica ON Paciente.idPaciente = HistoriaClinica.idResidente  " & _
+            "        HistoriaClinica ON Paciente.idPaciente = HistoriaClinica.idPaciente  " & _
             " WHERE Paciente.IDPACIENTE=" & Val(Me.Text_0.Text) & " "
             tablaDatosPac = NegFicha.EjecutarSelect(consulta)
             'pongo el nombre del archivo a grabar no debo mover la linea

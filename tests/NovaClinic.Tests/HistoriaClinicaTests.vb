@@ -30,7 +30,7 @@ Public Class HistoriaClinicaTests
     Friend Shared Sub NuevaHistoria(ByVal id As Integer)
         For Each orden In {"DELETE FROM HistoriaClinica WHERE idHistoriaClinica = " & id, "DELETE FROM Paciente WHERE idPaciente = " & id,
                            "INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (" & id & ", 'JUAN', 'PRUEBA', 'HISTORIA')",
-                           "INSERT INTO HistoriaClinica (idHistoriaClinica, Nombre, Apellido1, Apellido2, idPaciente, NumHistoria, idResidente) VALUES (" & id & ", 'JUAN', 'PRUEBA', 'HISTORIA', " & id & ", " & id & ", " & id & ")"}
+                           "INSERT INTO HistoriaClinica (idHistoriaClinica, Nombre, Apellido1, Apellido2, idPaciente, NumHistoria) VALUES (" & id & ", 'JUAN', 'PRUEBA', 'HISTORIA', " & id & ", " & id & ")"}
             Datos.EjecutarSQL(orden)
         Next
     End Sub
@@ -236,25 +236,35 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' H6: la historia se imprime en Word (la plantilla de CfgDoc con los marcadores rellenos, guardada en su Ruta) y
-    ' el informe de consulta externa de la pestaña de episodios se muestra en el visor.
+    ' H6: el paciente y su historia con un episodio se dan de alta en "Nuevo tratamiento" (038), como los da el
+    ' programa; la historia se imprime en Word (la plantilla de CfgDoc con los marcadores rellenos, guardada en su
+    ' Ruta) y el informe de consulta externa de la pestaña de episodios se muestra en el visor.
     <Fact>
     Public Sub HistoriaEnWordEInformeDeConsultaExterna()
         Entorno.Responder(DialogResult.OK)
         Entorno.Mensajes.Clear()
+        Entorno.Preparar()
         Dim carpeta = Path.Combine(Path.GetTempPath, "hc_doc") & "/"
         Directory.CreateDirectory(carpeta)
-        File.Delete(carpeta & "HC_1485_Pac.doc")
         Datos.EjecutarSQL("UPDATE CfgDoc SET Ruta = '" & carpeta & "' WHERE Tipo = 'HC'")
-        Datos.EjecutarSQL("DELETE FROM HisAntecedentesPersonal WHERE idHistoriaClinica = 1485")
-        Datos.EjecutarSQL("INSERT INTO HisAntecedentesPersonal (idHisAntecedentesPersonal, idHistoriaClinica, Medicos, Quirurjicos) VALUES (1485, 1485, 'Asma infantil', 'Apendicectomía')")
-        Datos.EjecutarSQL("DELETE FROM HisEpisodioClinico WHERE idHistoriaClinica = 1485")
-        Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Cronico, Observaciones) VALUES (1485, 1485, '02/03/2026', 0, 'Control')")
+        Dim alta = CType(Activator.CreateInstance(Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "DLLEXTERNAS", "PRECrearTratamiento.dll")).GetType("PRECrearTratamiento.frmCrearTratamientoNuevo")), Form)
+        alta.Show()
+        Pulsar(alta, "btnNuevoPaciente")
+        Campo(alta, "txtNomPaciente").Text = "JUAN" : Campo(alta, "txtApe1Paciente").Text = "PRUEBA" : Campo(alta, "txtApe2Paciente").Text = "HISTORIA"
+        Pulsar(alta, "btnAceptar")
+        Pulsar(alta, "btnNuevoEpisodio")
+        Campo(alta, "txtDesEpisodio").Text = "Control"
+        CType(Campo(alta, "dtFecIniEpisodio"), DateTimePicker).Value = New Date(2026, 3, 2)
+        Pulsar(alta, "btnAceptar")
+        Dim id = CInt(Campo(alta, "txtNumHC").Text)
+        alta.Close()
+        File.Delete(carpeta & "HC_" & id & "_Pac.doc")
+        Datos.EjecutarSQL("INSERT INTO HisAntecedentesPersonal (idHisAntecedentesPersonal, idHistoriaClinica, Medicos, Quirurjicos) VALUES (" & Datos.CalcularIdMaximo("HisAntecedentesPersonal") & ", " & id & ", 'Asma infantil', 'Apendicectomía')")
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
             mdi.Show()
-            Dim f = Ficha(mdi, 1485)
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirHistorias(mdi), id)
             ElegirMenu(f, "CmTBtnImprimirHistoria", "GeneralTStripMItem")
-            Dim documento = File.ReadAllText(carpeta & "HC_1485_Pac.doc")
+            Dim documento = File.ReadAllText(carpeta & "HC_" & id & "_Pac.doc")
             Assert.Contains("JUAN PRUEBA HISTORIA", documento)
             Assert.Contains("Asma infantil", documento)
             Assert.Contains("Apendicectomía", documento)

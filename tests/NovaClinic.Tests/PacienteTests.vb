@@ -103,6 +103,28 @@ Public Class PacienteTests
         End Using
     End Sub
 
+    ' H9: la pestaña Consultas de la ficha lista las citas del paciente en la agenda.
+    <Fact>
+    Public Sub ConsultasListaLasCitasDelPaciente()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM AgeCita WHERE idPaciente = 1491")
+        Datos.EjecutarSQL("DELETE FROM Paciente WHERE idPaciente = 1491")
+        Datos.EjecutarSQL("INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1491, 'LUIS', 'CITA', 'DOS')")
+        Dim cita As Integer = Datos.CalcularIdMaximo("AgeCita")
+        Datos.EjecutarSQL("INSERT INTO AgeCita (idAgeCita, idTipAgecita, Fecha, HoraInicio, HoraFin, idPaciente, Observaciones) VALUES (" &
+                          cita & ", 1, '03/05/2027', '10:00', '10:30', 1491, 'Primera'), (" & cita + 1 & ", 11, '10/05/2027', '11:00', '11:30', 1491, 'Revisión')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL"), 1491)
+            Pestaña(f, "paccitas")
+            Dim citas = CType(CType(Campo(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource, DataTable)
+            Assert.Equal({"03/05/2027 10:00 Consulta Primera", "10/05/2027 11:00 Revisión Revisión"},
+                         citas.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("Fecha")).ToString("dd/MM/yyyy") & " " & r("HoraInicio").ToString & " " & r("DesTipAgeCita").ToString & " " & r("Observaciones").ToString).ToArray)
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' H10: "Imprimir Etiquetas" de la pestaña Contacto abre las etiquetas del paciente; las casillas 3:2 (inicio) y
     ' 8:3 (fin) fijan las posiciones 8 y 24 y las etiquetas se imprimen sin error.
     <Fact>
