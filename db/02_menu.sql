@@ -97,3 +97,6 @@ GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo NOT IN (SELECT idCfgCampo FROM CfgRGruCam WHERE idCfgGrupo = 1)
 GO
+-- La pestaña Consultas del paciente (21106) lista las citas que se dan en la agenda: sin tabla propia, solo se ve.
+UPDATE CfgRGruCam SET Crear = 0, Modificar = 0, Eliminar = 0 WHERE idCfgCampo = 21106
+GO
