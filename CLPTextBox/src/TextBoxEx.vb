@@ -10,7 +10,7 @@ Public Class TextBoxEx
     Private _fondo, _letra As Color    ' set on the control; Empty is the default colour
     Private _backColorDisabled, _foreColorDisabled As Color
     Private _buscarEntidad As String = ""
-    Private _soloLecturaPrevio As Boolean
+    Private _tipoCierre As TipTexto?    ' the kind that closes again a read-only box the code opened
 
     Public Property CbFormat As tbFormats
     Public Property CbDecimals As Byte = 2
@@ -29,8 +29,9 @@ Public Class TextBoxEx
     End Property
 
     ' sololectura makes the box read-only; leaving sololectura for another kind makes it editable again.
-    ' OBLIGATORIO (a value the user must type) makes a read-only box editable until another kind is set
-    ' (015 and 016 switch their read-only name boxes to it for Nuevo / Modificar and back afterwards).
+    ' The code opens a read-only box for typing by giving it another kind for Nuevo / Editar (001 noVacio,
+    ' 048 Alfanumericos, 043 TipTexto, 015/016 OBLIGATORIO) and closes it by giving back the kind it had. The
+    ' designers set the kind before ReadOnly, so a box they alone make read-only stays read-only.
     Public Property CbTipoTexto As TipTexto
         Get
             Return _tipo
@@ -38,12 +39,15 @@ Public Class TextBoxEx
         Set(ByVal value As TipTexto)
             If value = TipTexto.sololectura Then
                 [ReadOnly] = True
-            ElseIf value = TipTexto.OBLIGATORIO AndAlso _tipo <> TipTexto.OBLIGATORIO Then
-                _soloLecturaPrevio = [ReadOnly]
-                [ReadOnly] = False
-            ElseIf _tipo = TipTexto.OBLIGATORIO Then
-                [ReadOnly] = _soloLecturaPrevio
             ElseIf _tipo = TipTexto.sololectura Then
+                [ReadOnly] = False
+            ElseIf _tipoCierre.HasValue Then
+                If value = _tipoCierre Then
+                    [ReadOnly] = True
+                    _tipoCierre = Nothing
+                End If
+            ElseIf [ReadOnly] AndAlso value <> _tipo Then
+                _tipoCierre = _tipo
                 [ReadOnly] = False
             End If
             _tipo = value
@@ -126,8 +130,6 @@ Public Class TextBoxEx
                     Else
                         e.Handled = Not Char.IsDigit(c)
                     End If
-                Case TipTexto.Alfabetico
-                    e.Handled = Not (Char.IsLetter(c) OrElse c = " "c)
                 Case TipTexto.AlfaNumerico, TipTexto.Alfanumericos
                     e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
             End Select

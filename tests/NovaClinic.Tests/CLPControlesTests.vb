@@ -31,8 +31,18 @@ Public Class CLPControlesTests
         Assert.Equal("HOLA1", Tecleado(CLPTextBox.TipTexto.Maiscula, "hola1"))
         Assert.Equal("342", Tecleado(CLPTextBox.TipTexto.Entero, "3x-4,2"))
         Assert.Equal("-12,5", Tecleado(CLPTextBox.TipTexto.Numeros, "-12.5a,-"))
-        Assert.Equal("Ana Gil", Tecleado(CLPTextBox.TipTexto.Alfabetico, "Ana1 Gil"))
+        Assert.Equal("TJ9988", Tecleado(CLPTextBox.TipTexto.Alfabetico, "TJ9988"))
         Assert.Equal("12345678Z", Tecleado(CLPTextBox.TipTexto.Letras, "12345678Z"))
+    End Sub
+
+    <Fact>
+    Public Sub OtroTipoAbreLaCajaDeSoloLecturaYElQueTeniaLaCierra()
+        ' Como la deja el diseñador: primero el tipo, después ReadOnly.
+        Dim c As New Caja With {.CbTipoTexto = CLPTextBox.TipTexto.Ninguno, .ReadOnly = True}
+        c.CbTipoTexto = CLPTextBox.TipTexto.Alfanumericos
+        Assert.False(c.ReadOnly)
+        c.CbTipoTexto = CLPTextBox.TipTexto.Ninguno
+        Assert.True(c.ReadOnly)
     End Sub
 
     <Fact>

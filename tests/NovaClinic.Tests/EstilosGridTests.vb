@@ -21,9 +21,9 @@ Public Class EstilosGridTests
             HerramientaDiseñosTests.Pulsar(f, "TBtnNuevo")
             CType(f.Controls.Find("cmbColumnas", True)(0), ComboBox).SelectedIndex = 1
             CType(f.Controls.Find("cmbCondiciones", True)(0), ComboBox).SelectedValue = 3
-            f.Controls.Find("txtVal1", True)(0).Text = "Paciente 1"
-            f.Controls.Find("txtVal2", True)(0).Text = "Paciente 2"
-            f.Controls.Find("txtTamañoFuente", True)(0).Text = "9"
+            HerramientaDiseñosTests.Teclear(f, "txtVal1", "Paciente 1")
+            HerramientaDiseñosTests.Teclear(f, "txtVal2", "Paciente 2")
+            HerramientaDiseñosTests.Teclear(f, "txtTamañoFuente", "9")
             f.Controls.Find("txtColorFondo1", True)(0).BackColor = Color.Orange
             HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
             HerramientaDiseñosTests.Pulsar(f, "TBtnAceptar")
@@ -33,6 +33,7 @@ Public Class EstilosGridTests
         Assert.Equal(FormatConditionEnum.Between, condicion.Condition)
         Assert.Equal({"Paciente 1", "Paciente 2"}, {condicion.Value1, condicion.Value2})
         Assert.Equal(Color.Orange.ToArgb, condicion.Appearance.BackColor.ToArgb)
+        Assert.Equal(9.0F, condicion.Appearance.Font.Size)
         Assert.True(condicion.ApplyToRow)
     End Sub
 End Class

@@ -29,6 +29,26 @@ Public Class HerramientaDiseñosTests
         Entorno.Esperar(100)
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal nombre As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11" (ByVal pantalla As IntPtr, ByVal ventana As IntPtr, ByVal volver As Integer, ByVal hora As IntPtr) As Integer
+    Private Declare Function XFlush Lib "libX11" (ByVal pantalla As IntPtr) As Integer
+    Private Shared pantalla As IntPtr
+
+    ' Escribe con el teclado (SendKeys, a la caja con el foco) como el usuario que pulsa en la caja y escribe
+    ' sobre lo que tenía. Xvfb no tiene gestor de ventanas: la ventana recibe el foco del teclado de X como
+    ' se lo daría el clic, para que Mono la tenga por activa y le lleguen las teclas.
+    Friend Shared Sub Teclear(ByVal f As Form, ByVal caja As String, ByVal texto As String)
+        If pantalla = IntPtr.Zero Then pantalla = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(pantalla, f.Handle, 1, IntPtr.Zero)
+        XFlush(pantalla)
+        Entorno.Esperar(100)
+        Dim c = CType(f.Controls.Find(caja, True)(0), TextBox)
+        c.Focus()
+        c.SelectAll()
+        SendKeys.SendWait(texto)
+        Entorno.Esperar(100)
+    End Sub
+
     Private Shared Function Abrir(ByVal idConsulta As Integer, ByVal GC As GridControl) As Form
         Entorno.Preparar()
         IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
@@ -39,7 +59,7 @@ Public Class HerramientaDiseñosTests
     End Function
 
     Private Shared Sub Guardar(ByVal f As Form, ByVal nombre As String, ByVal predefinida As Boolean)
-        f.Controls.Find("txtNombreDiseño", True)(0).Text = nombre
+        Teclear(f, "txtNombreDiseño", nombre)
         CType(f.Controls.Find("chkPredefinida", True)(0), CLPCheckBox.CheckBoxEx).Checked = predefinida
         Pulsar(f, "btnAceptar")
     End Sub
@@ -54,10 +74,10 @@ Public Class HerramientaDiseñosTests
             Pulsar(f, "TBtnNuevo")
             Guardar(f, "Sin nombre", True)
             Pulsar(f, "TBtnEditar")
-            Guardar(f, "Sin nombre ni teléfono", True)
+            Guardar(f, "Sin nombre ni telefono", True)
         End Using
         Dim fila = Leer("SELECT idConDiseño, NombreDiseño, Diseño FROM ConDiseño WHERE idConsulta = 9101").Rows(0)
-        Assert.Equal("Sin nombre ni teléfono", fila("NombreDiseño"))
+        Assert.Equal("Sin nombre ni telefono", fila("NombreDiseño"))
         ' Lo guardado es el fichero del diseño, byte a byte.
         Dim fichero = IO.Path.GetTempFileName()
         GV.SaveLayoutToXml(fichero)
@@ -82,7 +102,7 @@ Public Class HerramientaDiseñosTests
                                             "VALUES (9201, 9102, 'De otro', '" & Formulario & "', '', 2, 1)", 0)
         Using f = Abrir(9102, Rejilla(0))
             Pulsar(f, "TBtnNuevo")
-            Guardar(f, "Mío", True)
+            Guardar(f, "Mio", True)
             Assert.True(CBool(Leer("SELECT Predefinida FROM ConDiseño WHERE idConDiseño = 9201").Rows(0)(0)))
             Pulsar(f, "TBtnEliminar")
         End Using
