@@ -156,6 +156,30 @@ Public Class frmEjecutarAccionAdvGrid
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         Me.CmBtnImprimir.Show(Cursor.Position)
     End Sub
+
+    ''' <summary>
+    ''' Como en la tabla (045): el informe de la opción (Name, su fichero; Tag, su carpeta) en el visor, con lo que da su
+    ''' SQLValido para las filas marcadas (pantalla de acción) o listadas (listado), por su primera columna id.
+    ''' </summary>
+    Public Overridable Sub CmBtnImprimir_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmBtnImprimir.ItemClicked
+        Dim fReport As New frmReport("cob")
+        Dim filas As DataTable = Me.GC.DataSource
+        Try
+            If tipoPantalla = enumTipoPantalla.EjecutarAccion Then
+                RecorrerRegistrosSeleccionados()
+                filas = Me.dtFilasSeleccionadas
+            End If
+            Dim clave As DataColumn = filas.Columns.Cast(Of DataColumn).First(Function(c) c.ColumnName.StartsWith("id", StringComparison.OrdinalIgnoreCase))
+            fReport.reportDocument1.SetDataSource(New NEGInforme.General().CargarDatos(Me.idCfgCampo, e.ClickedItem.Name, String.Join(" ,", filas.Rows.Cast(Of DataRow).Select(Function(r) r(clave).ToString)) & " "))
+            fReport.reportDocument1.FileName = If(Strings.Left(e.ClickedItem.Tag, 2) = "\\", "", My.Application.Info.DirectoryPath) & e.ClickedItem.Tag & e.ClickedItem.Name
+            fReport.CrystalReportViewer1.ReportSource = fReport.reportDocument1
+            fReport.MdiParent = Me.MdiParent
+            fReport.Dock = DockStyle.Fill
+            fReport.Show()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
 #End Region
 
 #Region "Funciones de Grid"

@@ -26,4 +26,16 @@ Public Class General
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Los datos de un informe de la entrada: lo que da su procedimiento (SQLValido) con los ids de las filas
+    ''' como texto, '5 ,8 ', como los recibe el de la tabla (045).
+    ''' </summary>
+    Public Function CargarDatos(ByVal idCfgCampo As Integer, ByVal NombreInterno As String, ByVal ids As String) As DataTable
+        Conexion.AgregarParametro("idCfgCampo", idCfgCampo)
+        Conexion.AgregarParametro("NombreInterno", NombreInterno)
+        Dim procedimiento As String = Conexion.CargarDataTable("SELECT SQLValido FROM CFGINFORME WHERE idCfgCampo=@idCfgCampo AND NombreInterno=@NombreInterno", ConexionSQLSERVER.tipoConsulta.SQL, ConexionSQLSERVER.tipoAcceso.D).Rows(0)(0).ToString
+        Conexion.AgregarParametro("ids", ids)
+        Return Conexion.CargarDataTable("EXEC " & procedimiento & " @ids", ConexionSQLSERVER.tipoConsulta.SQL, ConexionSQLSERVER.tipoAcceso.D)
+    End Function
+
 End Class

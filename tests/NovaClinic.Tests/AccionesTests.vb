@@ -177,6 +177,32 @@ Public Class AccionesTests
         Assert.Single(Entorno.Mensajes)
     End Sub
 
+    ' M7/T13: cada opción del menú Imprimir (los informes de la entrada, CfgInforme) abre su informe con las citas listadas.
+    <Fact>
+    Public Sub ImprimeLosInformesDelMenuConLasCitasListadas()
+        Preparar()
+        Using mdi = NuevoMdi()
+            Dim f = Abrir(Of PREEAHistoricoCitas.EA_HistoricoCitas_T_General)(mdi, 113)
+            CType(Entorno.Campo(f, "DTPFechaDesde"), DateTimePicker).Value = Dia
+            CType(Entorno.Campo(f, "DTPFechaHasta"), DateTimePicker).Value = Dia.AddDays(2)
+            ElegirEnBusqueda(1301)
+            Entorno.Pulsar(f, "BtnBuscarPaciente")
+            Entorno.Pulsar(f, "BtnFiltrar")
+            Assert.Equal({"1301", "1304"}, Filas(f, "idAgeCita"))
+            Entorno.Pulsar(f, "btnImprimir")
+            For Each opcion As ToolStripItem In f.CmBtnImprimir.Items
+                GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnImprimir, {New ToolStripItemClickedEventArgs(opcion)})
+            Next
+            Dim informes = mdi.MdiChildren.OfType(Of frmReport).ToList
+            Assert.Equal({"\RECURSOS\RPT\Facturacion_FREMAP.rpt", "\RECURSOS\RPT\Citas_Dia.rpt"}, informes.Select(Function(i) i.reportDocument1.FileName.Substring(i.reportDocument1.FileName.IndexOf("\RECURSOS"))))
+            ' Las dos citas listadas de Ana Ruiz, con su concepto de FREMAP; las de Luis Pardo (1302, 1303) no están listadas.
+            Assert.Equal({"10/11/2026|Sesión de rehabilitación", "12/11/2026|Sesión de rehabilitación"},
+                         CType(Rejilla(informes(0)).DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CDate(r("Fecha")).ToString("dd/MM/yyyy") & "|" & r("Concepto").ToString))
+            Assert.Equal({"Ana Ruiz Gil", "Ana Ruiz Gil"}, CType(Rejilla(informes(1)).DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Paciente").ToString))
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' B6: las citas de una entidad elegida, solo las recepcionadas, y el listado a PDF.
     <Fact>
     Public Sub ListaLasCitasDeLaEntidadRecepcionadas()
