@@ -178,18 +178,18 @@ Public Class FRMBuscar
             Case "Nuevo"
                 Dim nombreFicha As String = negocioGeneral.DameNombres(Me.Name.ToString, NEGGeneral.General.tipNombre.tipForm)
                 Try
-                    ' The Char keeps only the first letter of the uppercased text, so "clientes"
-                    ' becomes 'C' and then "Clientes".
-                    Dim ch As Char = Microsoft.VisualBasic.Left(_tabla, tabla.Length - 1).ToUpper()
-                    tabla = ch + Microsoft.VisualBasic.Right(tabla, tabla.Length - 1)
-
-                    ' The record form lives in the entity's own library in DLLEXTERNAS, named in the security table as for its table window.
-                    Dim ensamblado As String = dtSeguridadUsuario.Select("NombreInterno='op" & _tabla & "_T_General'")(0)("NombreEnsamblado").ToString
-                    frmFicha = CType(Activator.CreateInstanceFrom(My.Application.Info.DirectoryPath & "\DLLEXTERNAS\" & ensamblado & ".dll", ensamblado + "." + _tabla + "_F_General").Unwrap(), PREFormFicha.FormFicha)
+                    ' The record form lives in the entity's own library in DLLEXTERNAS, named in the security table as for its table window;
+                    ' its class takes the case of that row (op<Tabla>_T_General gives <Tabla>_F_General), tabla stays as the caller's boxes name it.
+                    Dim fila As DataRow = dtSeguridadUsuario.Select("NombreInterno='op" & _tabla & "_T_General'")(0)
+                    Dim ensamblado As String = fila("NombreEnsamblado").ToString
+                    frmFicha = CType(Activator.CreateInstanceFrom(My.Application.Info.DirectoryPath & "\DLLEXTERNAS\" & ensamblado & ".dll", ensamblado + "." + negocioGeneral.DameNombres(Mid(fila("NombreInterno").ToString, 3), NEGGeneral.General.tipNombre.NOMF)).Unwrap(), PREFormFicha.FormFicha)
                     frmFicha.abiertoDesdeBusqueda = True
                     frmFicha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
                     frmFicha.NomFormularioLlamador = Me.Owner.Name.ToString 'necesario para saber si se esta llamando a un formulario normal o una tab
                     frmFicha.CargaFormulario(dtSeguridadUsuario, IdUsuarioActual)
+                    ' No table window takes its Aceptar (once saved) and Cerrar here, and the modal record has no border to close it by.
+                    AddHandler frmFicha.Event_TBtnAceptar_Click, AddressOf frmFicha.Close
+                    AddHandler frmFicha.Event_TBtnCerrar_Click, AddressOf frmFicha.Close
                     negocioGeneral.AbrirVentana(frmFicha, Me, NEGGeneral.General.tipoFormulario.tipFormulario)
                     ' The search closes only after the new form has opened. On an exception it
                     ' stays open.

@@ -48,6 +48,79 @@ Public Class BuscarTests
         End Using
     End Sub
 
+    ' El usuario elige una opción del menú de la búsqueda (en Mono, PerformClick no lanza ItemClicked).
+    Private Shared Sub Menu(ByVal buscar As Form, ByVal opcion As String)
+        Dim m = CType(buscar.Controls.Find("TDBGBuscar", True)(0), Control).ContextMenuStrip
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m, {New ToolStripItemClickedEventArgs(m.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = opcion))})
+    End Sub
+
+    ' Doble clic en la fila de la búsqueda cuya columna dada tiene el valor dado.
+    Private Shared Sub Elegir(ByVal buscar As Form, ByVal columna As Integer, ByVal valor As String)
+        Dim grid = CType(buscar.Controls.Find("TDBGBuscar", True)(0), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        grid.Row = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) r(columna).ToString = valor)
+        DobleClic(grid)
+    End Sub
+
+    ' T14: "Nuevo" en la búsqueda de entidades de la ficha del paciente abre la ficha de la entidad facturable (040) nueva;
+    ' grabada con Aceptar se cierra, y la búsqueda la encuentra.
+    <Fact>
+    Public Sub NuevoDesdeLaBusquedaAbreLaFichaDeLaEntidad()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL"), 1400)
+            PacienteTests.Pestaña(f, "rlentpac")
+            Pulsar(f, "TBtnNuevo")
+            Dim ficha As Form = Nothing
+            ' Fuera del temporizador de Entorno, que así sigue atendiendo la ficha que se abre; si no se abre, la búsqueda se cierra.
+            Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscar.FRMBuscar,
+                           Sub(x) x.BeginInvoke(New Action(Sub()
+                                                               Menu(x, "Nuevo")
+                                                               x.Close()
+                                                           End Sub)))
+            Entorno.Cuando(Function(x) x.GetType.Name = "EntFacturable_F_General",
+                           Sub(x)
+                               ficha = x
+                               Campo(x, "text_1").Text = "MUTUA NUEVA DESDE BUSQUEDA"
+                               x.BeginInvoke(New Action(Sub() Pulsar(x, "TBtnAceptar")))
+                           End Sub)
+            Pulsar(f, "BtnEntidad")
+            Assert.NotNull(ficha)
+            Dim id As Integer = CType(ficha, PREFormFicha.FormFicha).idTabla
+            Assert.Equal("MUTUA NUEVA DESDE BUSQUEDA", Leer("SELECT RazonSocial FROM EntFacturable WHERE idEntFacturable = " & id).Rows(0)(0))
+
+            Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscar.FRMBuscar, Sub(x) Elegir(x, 1, "MUTUA NUEVA DESDE BUSQUEDA"))
+            Pulsar(f, "BtnEntidad")
+            Assert.Equal({id.ToString, "MUTUA NUEVA DESDE BUSQUEDA"}, {Campo(f, "txtrlentpac_2").Text, Campo(f, "entfacturable_1").Text})
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
+    ' T14: tras un "Nuevo" sin ficha (CnPago no la tiene: el aviso del código), la condición de pago elegida en la búsqueda
+    ' de la ficha del paciente se muestra y se graba.
+    <Fact>
+    Public Sub CondicionDePagoElegidaTrasNuevoSinFicha()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL"), 1400)
+            PacienteTests.Pestaña(f, "pacanexo")
+            Pulsar(f, "TBtnEditar")
+            Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscar.FRMBuscar,
+                           Sub(x) x.BeginInvoke(New Action(Sub()
+                                                               Menu(x, "Nuevo")
+                                                               Elegir(x, 1, "Contado")
+                                                           End Sub)))
+            Pulsar(f, "BtnCnPago")
+            Assert.Equal({"btnNuevoReg_Click: Index was outside the bounds of the array."}, Entorno.Mensajes)
+            Assert.Equal({"1", "Contado"}, {Campo(f, "txtpacanexo_15").Text, Campo(f, "cnpago_1").Text})
+            Pulsar(f, "btnAceptar")
+            Assert.Equal(1, CInt(Leer("SELECT idCnPago FROM PacAnexo WHERE idPaciente = 1400").Rows(0)(0)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ElegirDevuelveLaFilaDelProcedimiento()
         Entorno.Preparar()
