@@ -176,14 +176,13 @@ Partial Public Class frmCrearTratamiento
                 If MessageBox.Show(msg & vbCrLf & vbCrLf & "¿Desea volver a crear las citas?", "Crear citas agenda", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then
                     continuar = False
                 Else
+                    ' Los conceptos de las citas se borran con ellas; el tratamiento conserva su id y sus líneas RHB.
+                    EjecutarConParametros("DELETE FROM AgeConcepto WHERE idAgeCita IN (SELECT idAgeCita FROM AgeCita WHERE idTratamiento = @p0" & If(pSoloSesiones, " AND idTipAgeCita NOT IN (1,11)", "") & ")", idTratamiento)
                     If pSoloSesiones Then
                         SQL = "DELETE FROM AGECITA WHERE idTratamiento= " & idTratamiento & " AND idTipAgeCita NOT IN (1,11)"
                         NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
                     Else
                         SQL = "DELETE FROM AGECITA WHERE idTratamiento= " & idTratamiento & ""
-                        NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
-
-                        SQL = "DELETE FROM TRATAMIENTO WHERE idTratamiento= " & idTratamiento & ""
                         NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
                     End If
                 End If

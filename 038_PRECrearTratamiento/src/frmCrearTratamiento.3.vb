@@ -29,6 +29,7 @@ Partial Public Class frmCrearTratamiento
         dtViernes.Text = dtHoras.Text
         dtSabado.Text = dtHoras.Text
         dtDomingo.Text = dtHoras.Text
+        valorHoras()
 
         AddHandler dtLunes.ValueChanged, AddressOf controlHoras_ValueChanged
         AddHandler dtMartes.ValueChanged, AddressOf controlHoras_ValueChanged
@@ -117,6 +118,7 @@ Partial Public Class frmCrearTratamiento
                 dtFecIni.Text = dr.Item("FecInicio").ToString
                 If Not dr.Item("FecFin") Is DBNull.Value Then
                     dtFecFin.Text = dr.Item("FecFin")
+                    dtFecFin.Checked = True
                 Else
                     dtFecFin.Checked = False
                 End If

@@ -139,7 +139,7 @@ Partial Public Class frmCrearTratamiento
         valorHoras()
         If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
         If Not comprobarCitasTratamientoCreadas(soloSesiones) Then Exit Sub
-        ' Un tratamiento nuevo, o uno cuyas citas se han vuelto a crear todas (comprobarCitasTratamientoCreadas lo borra), se inserta.
+        ' Un tratamiento nuevo (o cuya fila ya no está) se inserta; si no, se actualiza con su mismo id.
         conexion.AgregarParametro("id", idTratamiento)
         If NuevoTratamiento OrElse CInt(conexion.CargarDataTable("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento = @id", ConexionSQLSERVER.tipoConsulta.SQL, ConexionSQLSERVER.tipoAcceso.D).Rows(0)(0)) = 0 Then
             guardarTratamiento()
@@ -154,10 +154,8 @@ Partial Public Class frmCrearTratamiento
     ''' <summary>Guarda la cabecera del tratamiento sin tocar sus citas.</summary>
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         valorHoras()
-        If idPaciente = -1 Then
-            MessageBox.Show("No ha seleccionado ningún paciente", "Guardar tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
+        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir.
+        If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
         If NuevoTratamiento Then
             guardarTratamiento()
         Else

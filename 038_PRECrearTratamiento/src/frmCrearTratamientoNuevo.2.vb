@@ -300,7 +300,7 @@ Partial Public Class frmCrearTratamientoNuevo
         RemoveHandler dtViernes.ValueChanged, AddressOf controlHoras_ValueChanged
         RemoveHandler dtSabado.ValueChanged, AddressOf controlHoras_ValueChanged
         RemoveHandler dtDomingo.ValueChanged, AddressOf controlHoras_ValueChanged
-        ' hL to hD are not refreshed by this copy. valorHoras rebuilds them from the pickers.
+        ' valorHoras then rebuilds hL to hD from the pickers.
         dtLunes.Text = dtHoras.Text
         dtMartes.Text = dtHoras.Text
         dtMiercoles.Text = dtHoras.Text
@@ -308,6 +308,7 @@ Partial Public Class frmCrearTratamientoNuevo
         dtViernes.Text = dtHoras.Text
         dtSabado.Text = dtHoras.Text
         dtDomingo.Text = dtHoras.Text
+        valorHoras()
         AddHandler dtLunes.ValueChanged, AddressOf controlHoras_ValueChanged
         AddHandler dtMartes.ValueChanged, AddressOf controlHoras_ValueChanged
         AddHandler dtMiercoles.ValueChanged, AddressOf controlHoras_ValueChanged
@@ -411,6 +412,7 @@ Partial Public Class frmCrearTratamientoNuevo
                 dtFecIni.Text = rowPac("FecInicio").ToString
                 If rowPac("FecFin") IsNot (DBNull.Value) Then
                     dtFecFin.Text = CStr(rowPac("FecFin"))
+                    dtFecFin.Checked = True
                 Else
                     dtFecFin.Checked = False
                 End If

@@ -121,7 +121,7 @@ Partial Public Class frmCrearTratamientoNuevo
         valorHoras()
         If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
         If Not comprobarCitasTratamientoCreadas(soloSesiones) Then Exit Sub
-        ' Un tratamiento nuevo, o uno cuyas citas se han vuelto a crear todas (comprobarCitasTratamientoCreadas lo borra), se inserta.
+        ' Un tratamiento nuevo (o cuya fila ya no está) se inserta; si no, se actualiza con su mismo id.
         conexion.AgregarParametro("id", idTratamiento)
         If NuevoTratamiento OrElse CInt(conexion.CargarDataTable("SELECT COUNT(*) FROM Tratamiento WHERE idTratamiento = @id", ConexionSQLSERVER.tipoConsulta.SQL, ConexionSQLSERVER.tipoAcceso.D).Rows(0)(0)) = 0 Then
             guardarTratamiento()
@@ -136,10 +136,8 @@ Partial Public Class frmCrearTratamientoNuevo
     ''' <summary>Guarda la cabecera del tratamiento sin tocar sus citas.</summary>
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         valorHoras()
-        If idPaciente = -1 Then
-            MessageBox.Show("No ha seleccionado ningún paciente", "Guardar tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
+        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir.
+        If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
         If NuevoTratamiento Then
             guardarTratamiento()
         Else
@@ -497,14 +495,13 @@ Partial Public Class frmCrearTratamientoNuevo
                 If MessageBox.Show(msg & vbCrLf & vbCrLf & "¿Desea volver a crear las citas?", "Crear citas agenda", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then
                     continuar = False
                 Else
+                    ' Los conceptos de las citas se borran con ellas; el tratamiento conserva su id y sus líneas RHB.
+                    EjecutarConParametros("DELETE FROM AgeConcepto WHERE idAgeCita IN (SELECT idAgeCita FROM AgeCita WHERE idTratamiento = @p0" & If(pSoloSesiones, " AND idTipAgeCita NOT IN (1,11)", "") & ")", idTratamiento)
                     If pSoloSesiones Then
                         SQL = "DELETE FROM AGECITA WHERE idTratamiento= " & idTratamiento & " AND idTipAgeCita NOT IN (1,11)"
                         NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
                     Else
                         SQL = "DELETE FROM AGECITA WHERE idTratamiento= " & idTratamiento & ""
-                        NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
-
-                        SQL = "DELETE FROM TRATAMIENTO WHERE idTratamiento= " & idTratamiento & ""
                         NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
                     End If
                 End If

@@ -320,6 +320,65 @@ Public Class TratamientoTests
         f.Close()
     End Sub
 
+    ' TR7: un tratamiento abierto de la lista y aceptado sin cambios conserva su fecha de fin.
+    <Fact>
+    Public Sub AceptarSinCambiosConservaLaFechaFin()
+        Dim id = TratamientoCreado(Crear())
+        Dim f As New frmCrearTratamiento(id, False, False)
+        f.Show()
+        Esperar()
+        Pulsar(f, "TBtnAceptar")
+        Assert.Equal(New Date(2027, 3, 8), CDate(Leer("SELECT FecFin FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
+    End Sub
+
+    ' TR5: volver a crear las citas (todas, luego solo sesiones) deja un concepto por cita y el tratamiento con su id y sus líneas RHB.
+    <Fact>
+    Public Sub CitasCreadasDosVecesUnConceptoYMismoTratamiento()
+        Dim id = TratamientoCreado(Crear())
+        Datos.EjecutarSQL("INSERT INTO Tratamiento (idTratamiento) VALUES (" & NuevoId("Tratamiento") & ")") ' uno posterior: un id nuevo sería otro
+        Datos.EjecutarSQL("INSERT INTO TraLinea (idTraLinea, idTratamiento, idTipTratamientoRHB) VALUES (" & NuevoId("TraLinea") & ", " & id & ", 1500)")
+        For Each boton In {"btnCrearTratamiento", "btnSoloSesiones"}
+            Dim f As New frmCrearTratamiento(id, False, False)
+            f.Show()
+            Esperar()
+            Pulsar(f, boton)
+        Next
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM TraLinea INNER JOIN Tratamiento ON TraLinea.idTratamiento = Tratamiento.idTratamiento WHERE Tratamiento.idTratamiento = " & id).Rows(0)(0)))
+        Assert.Equal({1, 1, 1}, Leer("SELECT (SELECT COUNT(*) FROM AgeConcepto WHERE AgeConcepto.idAgeCita = AgeCita.idAgeCita) FROM AgeCita WHERE idTratamiento = " & id).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+    End Sub
+
+    ' TR6: horas copiadas y luego "Cambiar Fisio": el tratamiento y sus citas quedan con las mismas horas.
+    <Fact>
+    Public Sub CopiarHorasYCambiarFisioMismasHoras()
+        Dim id = TratamientoCreado(Crear())
+        Dim f As New frmCrearTratamiento(id, False, False)
+        f.Show()
+        Esperar()
+        Dia(f, "dtHoras").Value = Date.Today.AddHours(12)
+        Pulsar(f, "btnCopiarHoras")
+        Pulsar(f, "btnActualizaCitasFisio")
+        Assert.Equal("12:00", Leer("SELECT Lunes FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0).ToString)
+        Assert.Equal({"12:00"}, Leer("SELECT DISTINCT HoraInicio FROM AgeCita WHERE idTratamiento = " & id).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray)
+        f.Close()
+    End Sub
+
+    ' TR7: "Nuevo tratamiento" con solo la cabecera (paciente y descripción): Aceptar lo niega con el mensaje de validarDatos.
+    <Fact>
+    Public Sub NuevoTratamientoSoloCabeceraSeNiega()
+        Dim e = Crear()
+        Responder()
+        Dim f As New frmCrearTratamientoNuevo
+        f.Show()
+        Esperar()
+        Elegir(f, "BtnBuscarPaciente", e.Paciente)
+        Campo(f, "txtDescripcionTrata").Text = "Solo cabecera"
+        Mensajes.Clear()
+        Pulsar(f, "TBtnAceptar")
+        Assert.Contains(Mensajes, Function(m) m.Contains("- Entidad facturable."))
+        Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM Tratamiento WHERE DesTratamiento = 'Solo cabecera'").Rows(0)(0)))
+        f.Close()
+    End Sub
+
     ' Como el usuario al pulsar la fila: el foco pasa por otra fila, así la lista lee sus marcas de nuevo.
     Private Shared Sub Enfocar(ByVal l As frmCrearTratamientoTabla, ByVal fila As Integer)
         l.GV.FocusedRowHandle = If(fila = 0, 1, 0)
