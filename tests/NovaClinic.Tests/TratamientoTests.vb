@@ -320,13 +320,19 @@ Public Class TratamientoTests
         f.Close()
     End Sub
 
+    ' La ficha del tratamiento como la abre la lista (Modificar), ya a la vista.
+    Private Shared Function Abierta(ByVal id As Integer) As frmCrearTratamiento
+        Dim f As New frmCrearTratamiento(id, False, False)
+        f.Show()
+        Esperar()
+        Return f
+    End Function
+
     ' TR7: un tratamiento abierto de la lista y aceptado sin cambios conserva su fecha de fin.
     <Fact>
     Public Sub AceptarSinCambiosConservaLaFechaFin()
         Dim id = TratamientoCreado(Crear())
-        Dim f As New frmCrearTratamiento(id, False, False)
-        f.Show()
-        Esperar()
+        Dim f = Abierta(id)
         Pulsar(f, "TBtnAceptar")
         Assert.Equal(New Date(2027, 3, 8), CDate(Leer("SELECT FecFin FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
     End Sub
@@ -338,10 +344,7 @@ Public Class TratamientoTests
         Datos.EjecutarSQL("INSERT INTO Tratamiento (idTratamiento) VALUES (" & NuevoId("Tratamiento") & ")") ' uno posterior: un id nuevo sería otro
         Datos.EjecutarSQL("INSERT INTO TraLinea (idTraLinea, idTratamiento, idTipTratamientoRHB) VALUES (" & NuevoId("TraLinea") & ", " & id & ", 1500)")
         For Each boton In {"btnCrearTratamiento", "btnSoloSesiones"}
-            Dim f As New frmCrearTratamiento(id, False, False)
-            f.Show()
-            Esperar()
-            Pulsar(f, boton)
+            Pulsar(Abierta(id), boton)
         Next
         Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM TraLinea INNER JOIN Tratamiento ON TraLinea.idTratamiento = Tratamiento.idTratamiento WHERE Tratamiento.idTratamiento = " & id).Rows(0)(0)))
         Assert.Equal({1, 1, 1}, Leer("SELECT (SELECT COUNT(*) FROM AgeConcepto WHERE AgeConcepto.idAgeCita = AgeCita.idAgeCita) FROM AgeCita WHERE idTratamiento = " & id).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
@@ -351,9 +354,7 @@ Public Class TratamientoTests
     <Fact>
     Public Sub CopiarHorasYCambiarFisioMismasHoras()
         Dim id = TratamientoCreado(Crear())
-        Dim f As New frmCrearTratamiento(id, False, False)
-        f.Show()
-        Esperar()
+        Dim f = Abierta(id)
         Dia(f, "dtHoras").Value = Date.Today.AddHours(12)
         Pulsar(f, "btnCopiarHoras")
         Pulsar(f, "btnActualizaCitasFisio")
