@@ -121,7 +121,7 @@ Public Class TextBoxEx
                     If Char.ToLower(c) <> "ñ"c Then e.KeyChar = c.ToString.Normalize(System.Text.NormalizationForm.FormD)(0)
                 Case TipTexto.Entero, TipTexto.Integer, TipTexto.NumerosEnteros, TipTexto.SoloNumeros
                     e.Handled = Not Char.IsDigit(c)
-                Case TipTexto.Numeric, TipTexto.Numerico, TipTexto.Numérico, TipTexto.Numero, TipTexto.Numeros, TipTexto.Decimal, TipTexto.NumerosDecimales
+                Case TipTexto.Numeric, TipTexto.Numerico, TipTexto.Numérico, TipTexto.Numero, TipTexto.Decimal, TipTexto.NumerosDecimales
                     If c = "."c OrElse c = ","c Then
                         e.KeyChar = Separador()
                         e.Handled = Text.Contains(Separador())
