@@ -365,7 +365,6 @@ Partial Class frmCalendario
         '
         'DateNavigator1
         '
-        Me.DateNavigator1.DateTime = New Date(2015, 7, 28, 0, 0, 0, 0)
         Me.DateNavigator1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DateNavigator1.Location = New System.Drawing.Point(0, 0)
         Me.DateNavigator1.LookAndFeel.SkinName = "Blue"
