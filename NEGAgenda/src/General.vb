@@ -42,7 +42,7 @@ Public Class General
                     Conexion.AgregarParametro("idPersonal", destinatario("idPersonal"))
                     Conexion.EjecutarSQL("INSERT INTO RLAgePer (idRLAgePer, idAgeDiario, idPersonal, Propietario, Leido, Confirmado, idPerLeyenda, Hecho) " & _
                                          "SELECT ISNULL(MAX(idRLAgePer),0) + 1, @idAgeDiario, @idPersonal, 0, 0, 0, 0, 0 FROM RLAgePer " & _
-                                         "WHERE NOT EXISTS (SELECT * FROM RLAgePer WHERE idAgeDiario=@idAgeDiario AND idPersonal=@idPersonal)", ConexionSQLSERVER.tipoAcceso.D)
+                                         "HAVING NOT EXISTS (SELECT * FROM RLAgePer WHERE idAgeDiario=@idAgeDiario AND idPersonal=@idPersonal)", ConexionSQLSERVER.tipoAcceso.D)
                 Next
             End If
         Next

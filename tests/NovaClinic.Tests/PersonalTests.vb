@@ -105,4 +105,27 @@ Public Class PersonalTests
         End Using
     End Sub
 
+    ' AG7: el aviso de Formación al grupo de ADMIN con ADMIN de destinatario: al grabar ADMIN una fila, la entrada le
+    ' llega una vez, como propietario, sin caja de error.
+    <Fact>
+    Public Sub AvisoDeFormacionAlQueGrabaSinError()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("INSERT INTO CfgAgenda (idCfgAgenda, idCfgCampo, idCfgGrupo, Mensaje) VALUES (1, 51105, 1, 'FORMACIÓN')")
+        Datos.EjecutarSQL("INSERT INTO CfgAgeEnvio (idCfgAgeEnvio, idCfgAgenda, idCfgUsuario) VALUES (1, 1, 1)")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Personal_T_General", 511, "NORMAL"), 1100)
+            Pestaña(f, "performacion")
+            Pulsar(f, "TBtnNuevo")
+            Pulsar(f, "btnAceptar")
+            f.Dispose()
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+        Assert.Equal({"1:True"}, Leer("SELECT idPersonal, Propietario FROM RLAgePer WHERE idAgeDiario IN (SELECT idAgeDiario FROM AgeDiario WHERE NomTablaRel = 'performacion')").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CBool(r(1))))
+        For Each orden In {"DELETE FROM RLAgePer WHERE idAgeDiario IN (SELECT idAgeDiario FROM AgeDiario WHERE NomTablaRel = 'performacion')", "DELETE FROM AgeDiario WHERE NomTablaRel = 'performacion'", "DELETE FROM CfgAgeEnvio", "DELETE FROM CfgAgenda", "DELETE FROM PerFormacion"}
+            Datos.EjecutarSQL(orden)
+        Next
+    End Sub
+
 End Class
