@@ -268,10 +268,10 @@ Public Class FRMAccesos
 
                 TDBGPermisos.Splits(0).Caption = "Permisos para el Grupo : " & cmbGruposAccesos.Text
 
-                ' Only the target tables change here. The grid keeps its old rows until the next
-                ' tree selection or combo change.
+                ' The grid is reloaded from the group's table, so a double-click writes the group's rows.
                 TablaGrupoUsuario = "CfgRGruCam"
                 TablaPrin = "CfgGrupo"
+                If Not IsNothing(TRProgramas.SelectedNode) Then CargarDatosPermisos(TRProgramas.SelectedNode.Tag)
 
             End If
 
@@ -334,6 +334,7 @@ Public Class FRMAccesos
                 ' and in group mode it is idCfgGrupo.
                 TablaGrupoUsuario = "CfgRUsuCam"
                 TablaPrin = "CfgUsuario"
+                If Not IsNothing(TRProgramas.SelectedNode) Then CargarDatosPermisos(TRProgramas.SelectedNode.Tag)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "rbUsuario_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -342,7 +343,8 @@ Public Class FRMAccesos
 
     ''' <summary>
     ''' Loads the top-level entries (null parent) in Orden order. Each node's Tag holds idCfgCampo,
-    ''' which the handlers pass on as idPadre.
+    ''' which the handlers pass on as idPadre, and its Name the entry's NombreInterno, by which the load
+    ''' selects the root (menuhorizontal).
     ''' </summary>
     Private Sub CargarTree()
         Dim Query As String
@@ -354,7 +356,7 @@ Public Class FRMAccesos
         Try
             DT = New DataTable
 
-            Query = "SELECT    idCfgCampo,            NombreExterno  " & _
+            Query = "SELECT    idCfgCampo,            NombreExterno, NombreInterno  " & _
                     "FROM      CfgCampo  " & _
                     "WHERE     (idCfgCampoPadre IS NULL) " & _
                     "ORDER BY Orden "
@@ -366,6 +368,7 @@ Public Class FRMAccesos
                 Nodo = New TreeNode
                 Nodo.Text = DT.Rows(x).Item(1)
                 Nodo.Tag = DT.Rows(x).Item(0)
+                Nodo.Name = DT.Rows(x).Item(2)
                 Nodo.SelectedImageIndex = 0
                 Nodo.ImageIndex = 1
                 TRProgramas.Nodes.Add(Nodo)

@@ -402,6 +402,44 @@ Public Class AdministracionTests
         End Using
     End Sub
 
+    ' A1: recién abierta, el grupo elegido en la lista enseña sus permisos; el doble clic cambia los suyos, no los del
+    ' grupo ADMINISTRADORES.
+    <Fact>
+    Public Sub GrupoElegidoAlAbrirConSusPropiosPermisos()
+        Entorno.Responder()
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1091, 'PRUEBA A1 DOS')")
+        Using f As New PREAccesosUsuarios.FRMAccesos
+            f.Show()
+            Esperar()
+            CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1091
+            Celda(Rejilla(f, "TDBGPermisos"), "idCfgCampo", 1, "Ver")
+            DobleClic(Rejilla(f, "TDBGPermisos"))
+        End Using
+        Assert.Equal({1, 1091}, Ids("SELECT idCfgGrupo FROM CfgRGruCam WHERE idCfgCampo = 1 AND Ver = 1 AND idCfgGrupo IN (1, 1091) ORDER BY idCfgGrupo"))
+    End Sub
+
+    ' A1: al pasar al usuario y volver al grupo, la rejilla enseña los permisos del elegido y el doble clic cambia sus filas.
+    <Fact>
+    Public Sub PermisosDelUsuarioYVueltaAlGrupo()
+        Entorno.Responder()
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1092, 'PRUEBA A1 TRES')")
+        Datos.EjecutarSQL("INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password) VALUES (1092, 'PRUEBAA1B', 'X')")
+        Datos.EjecutarSQL("INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1092, 1092, 1092)")
+        Datos.EjecutarSQL("INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Ver) VALUES (1092, 1, 1)")
+        Using f As New PREAccesosUsuarios.FRMAccesos
+            f.Show()
+            Esperar()
+            CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1092
+            For Each modo In {"rbUsuario", "rbTodoElGrupo"}
+                CType(Campo(f, modo), RadioButton).Checked = True
+                Celda(Rejilla(f, "TDBGPermisos"), "idCfgCampo", 1, "Ver")
+                DobleClic(Rejilla(f, "TDBGPermisos"))
+            Next
+        End Using
+        Assert.Equal({1092}, Ids("SELECT idCfgUsuario FROM CfgRUsuCam WHERE idCfgCampo = 1 AND Ver = 1 AND idCfgUsuario = 1092"))
+        Assert.Empty(Ids("SELECT idCfgGrupo FROM CfgRGruCam WHERE idCfgCampo = 1 AND Ver = 1 AND idCfgGrupo = 1092"))
+    End Sub
+
     ' A4/A5: el texto escrito en Word tras los datos de la consulta de la plantilla sigue en el documento hecho con ella.
     <Fact>
     Public Sub DocumentoConElTextoTrasLosDatosDeLaPlantilla()
