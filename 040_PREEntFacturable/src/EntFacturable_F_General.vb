@@ -10,6 +10,16 @@ Partial Public Class EntFacturable_F_General
         InitializeComponent()
     End Sub
 
+    Private Sub TBtnAceptar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
+        If Me.validarDatosCabecera Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub TBtnCerrar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' La búsqueda de la tabla nombretabla se abre sobre el panel de la cabecera o sobre las pestañas, según dónde
     ''' esté el botón, y rellena sus cajas al elegir una fila.

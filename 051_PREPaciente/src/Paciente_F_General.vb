@@ -136,6 +136,27 @@ Partial Public Class Paciente_F_General
         End Try
     End Sub
 
+    Private Sub TBtnAceptar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
+        If Me.validarDatosCabecera Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub TBtnCerrar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' El banco elegido da su código de entidad (columna 2 de TipBanco) a la cuenta.
+    ''' </summary>
+    Private Sub cmbpacbanco_2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbpacbanco_2.SelectedIndexChanged
+        Try
+            txtpacbanco_3.Text = cmbpacbanco_2.SelectedItem(2).ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "cmbpacbanco_2_SelectedIndexChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Etiquetas del paciente; el informe se busca por la pestaña elegida en la ficha.
     ''' </summary>

@@ -383,7 +383,7 @@ Public Class EntFacturableTests
 
     ' B4: una entidad facturable nueva desde su tabla del menú, con un paciente (su búsqueda llena nombre y apellidos),
     ' un concepto (su búsqueda, con su precio y sesiones) y un documento (el fichero elegido en el diálogo), con los
-    ' botones de la fila que se ven; grabada, listada y abierta otra vez con sus tres filas.
+    ' botones de la fila que se ven; grabada (Aceptar la cierra), listada y abierta otra vez con sus tres filas; Cerrar la cierra.
     <Fact>
     Public Sub EntidadNuevaConConceptoYDocumento()
         Entorno.Responder(DialogResult.Yes)
@@ -436,12 +436,14 @@ Public Class EntFacturableTests
             PulsarVisible(f, "TBtnAceptar")
             Assert.Equal("ENTIDAD NUEVA PRUEBA", Leer("SELECT RazonSocial FROM EntFacturable WHERE idEntFacturable = " & id).Rows(0)(0))
             Assert.Contains(id, Filas(tabla))
-            f.Close() ' el Cerrar de la ventana principal (ActiveMdiChild.Close)
+            Assert.True(f.IsDisposed)
             f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
             For Each relacion In {"rlentpac", "rlentcnt", "entdocumento"}
                 Pestaña(f, relacion)
                 Assert.Equal(1, CType(CType(Campo(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource, DataTable).Rows.Count)
             Next
+            PulsarVisible(f, "TBtnCerrar")
+            Assert.True(f.IsDisposed)
             Assert.Empty(Entorno.Mensajes)
         End Using
     End Sub

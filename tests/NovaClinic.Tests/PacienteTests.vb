@@ -21,7 +21,8 @@ Public Class PacienteTests
     End Sub
 
     ' H9: paciente nuevo; el DNI 12345678 recibe su letra al salir de la casilla y una letra equivocada se avisa;
-    ' la edad sigue a la fecha de nacimiento; anexo, domicilio, contacto, banco y entidad se graban.
+    ' la edad sigue a la fecha de nacimiento; anexo, domicilio, contacto, banco (con el código de entidad del banco
+    ' elegido) y entidad se graban; Aceptar y Cerrar cierran la ficha.
     <Fact>
     Public Sub PacienteNuevoConLetraDelDNIEdadYPestañas()
         Entorno.Responder(DialogResult.Yes)
@@ -68,10 +69,10 @@ Public Class PacienteTests
             Assert.Equal("600000001", Leer("SELECT Opcion FROM PacContacto WHERE idPaciente = " & id).Rows(0)(0))
             Pestaña(f, "pacbanco")
             Pulsar(f, "TBtnNuevo")
-            Campo(f, "txtpacbanco_3").Text = "2100"
+            CType(Campo(f, "cmbpacbanco_2"), ComboBox).SelectedValue = 1601
             Campo(f, "txtpacbanco_6").Text = "0123456789"
             Pulsar(f, "btnAceptar")
-            Assert.Equal("2100|0123456789", String.Join("|", Leer("SELECT Entidad, Cuenta FROM PacBanco WHERE idPaciente = " & id).Rows(0).ItemArray))
+            Assert.Equal("0049|0123456789", String.Join("|", Leer("SELECT Entidad, Cuenta FROM PacBanco WHERE idPaciente = " & id).Rows(0).ItemArray))
 
             ' Entidad: la búsqueda (FRMBuscar de entfacturable) rellena la entidad elegida.
             Dim idEntidad As Integer = CInt(Leer("SELECT MIN(idEntFacturable) FROM EntFacturable WHERE idEntFacturable > 0").Rows(0)(0))
@@ -95,11 +96,13 @@ Public Class PacienteTests
             Assert.Equal("Letra del D.N.I.", String.Join(" || ", Entorno.Mensajes.Select(Function(m) m.Split(":"c)(0))))
 
             ' Abierto de nuevo, el anexo muestra la fecha de nacimiento grabada.
-            f.Close()
+            Assert.True(f.IsDisposed)
             tabla.RefrescarGrid()
             f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, id)
             Pestaña(f, "pacanexo")
             Assert.Equal(Date.Today.AddYears(-40).AddDays(1), CType(Campo(f, "txtpacanexo_2"), DateTimePicker).Value.Date)
+            Pulsar(f, "TBtnCerrar")
+            Assert.True(f.IsDisposed)
         End Using
     End Sub
 
