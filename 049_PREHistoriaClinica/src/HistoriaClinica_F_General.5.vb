@@ -191,9 +191,9 @@ Partial Public Class HistoriaClinica_F_General
                 ' below the tables.
                 .Selection.GoTo(What:=-1, Name:="e1")
                 For t = 0 To tablaTempEpi.Rows.Count - 1
-                    ' Only the text "1" counts as chronic; any other value falls through to the
-                    ' date checks.
-                    If tablaTempEpi.Rows(t).Item("Cronico").ToString = "1" Then
+                    ' Cronico is a bit column (it reads as True/False); a chronic episode prints
+                    ' "Cronico desde", the others fall through to the date checks.
+                    If CBool(tablaTempEpi.Rows(t).Item("Cronico")) Then
                         strCronico = "Cronico desde " & Format(tablaTempEpi.Rows(t).Item("FecInicio"), "dd/M/yyyy")
                     ElseIf Format(tablaTempEpi.Rows(t).Item("FecFin"), "dd/M/yyyy") = "01/1/1900" Then
                         strCronico = "" & Format(tablaTempEpi.Rows(t).Item("FecInicio"), "dd/M/yyyy")

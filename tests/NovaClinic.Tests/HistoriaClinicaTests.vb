@@ -255,6 +255,7 @@ Public Class HistoriaClinicaTests
         Pulsar(alta, "btnNuevoEpisodio")
         Campo(alta, "txtDesEpisodio").Text = "Control"
         CType(Campo(alta, "dtFecIniEpisodio"), DateTimePicker).Value = New Date(2026, 3, 2)
+        CType(Campo(alta, "chkCronico"), CheckBox).Checked = True
         Pulsar(alta, "btnAceptar")
         Dim id = CInt(Campo(alta, "txtNumHC").Text)
         alta.Close()
@@ -268,8 +269,8 @@ Public Class HistoriaClinicaTests
             Assert.Contains("JUAN PRUEBA HISTORIA", documento)
             Assert.Contains("Asma infantil", documento)
             Assert.Contains("Apendicectomía", documento)
-            ' La tabla de episodios: el episodio sin fecha de fin (ISNULL(FecFin, '') es 1900-01-01) muestra su inicio.
-            Assert.Matches("\[e1\]\s*02/3/2026 ", documento)
+            ' La tabla de episodios: el episodio marcado crónico (Cronico es bit, se lee True) muestra "Cronico desde" su inicio.
+            Assert.Matches("\[e1\]\s*Cronico desde 02/3/2026 ", documento)
             Assert.Contains("[e2] Control ", documento)
             For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text.EndsWith(" - Word")).ToList
                 w.Close()
