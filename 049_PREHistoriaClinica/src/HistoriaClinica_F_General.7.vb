@@ -26,7 +26,7 @@ Partial Public Class HistoriaClinica_F_General
     ''' Recarga el combo con todas las filas de la lista de valores (id&lt;tabla&gt;, des&lt;tabla&gt;).
     ''' </summary>
     Private Sub CargarCombo(ByVal tabla As String, ByVal idCampo As String, ByVal desCampo As String, Optional ByVal id As Integer = 0, Optional ByVal combo As CLPComboBox.ComboBoxEx = Nothing, Optional ByVal tipConsulta As Integer = 0, Optional ByVal tipAcceso As Integer = 0)
-        NegFicha.CargarCombo("SELECT * FROM " & tabla, idCampo, desCampo, id, combo, tipConsulta, tipAcceso)
+        NegFicha.CargarCombo(tabla, idCampo, desCampo, id, combo, tipConsulta, tipAcceso)
     End Sub
 
     ''' <summary>

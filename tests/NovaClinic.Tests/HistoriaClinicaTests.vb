@@ -236,6 +236,25 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' T12: "Configurar Lista" del menú de un combo abre su lista de valores; al cerrarla el combo se recarga sin avisos.
+    <Fact>
+    Public Sub ConfigurarListaDeUnComboSeCierraSinAvisos()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1487)
+            PacienteTests.Pestaña(f, "hisdiagnosticomedico")
+            Dim combo = Campo(f, "cmbhisdiagnosticomedico_3")
+            ' Como el clic derecho en el combo (Mono da el control de origen con SetSourceControl).
+            GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo.ContextMenuStrip, {combo})
+            Entorno.Cuando(Function(x) TypeOf x Is PREFormTablaTipo.FormTablaTipo, Sub(x) Pulsar(x, "TBtnCerrar"))
+            ElegirMenu(f, "CMCombo", "NuevoMenuItem")
+            Assert.False(Application.OpenForms.OfType(Of PREFormTablaTipo.FormTablaTipo).Any)
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' H6: el paciente y su historia con un episodio se dan de alta en "Nuevo tratamiento" (038), como los da el
     ' programa; la historia se imprime en Word (la plantilla de CfgDoc con los marcadores rellenos, guardada en su
     ' Ruta) y el informe de consulta externa de la pestaña de episodios se muestra en el visor.
