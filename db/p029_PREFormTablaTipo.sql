@@ -7,7 +7,7 @@ CREATE TABLE TipSexo (
     DesTipSexo nvarchar(50) NULL
 )
 GO
-INSERT INTO TipSexo (idTipSexo, DesTipSexo) VALUES (1, N'Hombre'), (2, N'Mujer'), (3, N'Ambos')
+INSERT INTO TipSexo (idTipSexo, DesTipSexo) VALUES (0, N''), (1, N'Hombre'), (2, N'Mujer'), (3, N'Ambos')
 GO
 EXEC sp_addextendedproperty N'MS_Description', N'Tipos de contador', N'SCHEMA', N'dbo', N'TABLE', N'TipContador'
 GO

@@ -94,7 +94,7 @@ Partial Public Class Paciente_F_General
                     tablaAbrir.ShowInTaskbar = False
                     tablaAbrir.Owner = Me
                     tablaAbrir.ShowDialog()
-                    NegFicha.CargarCombo("SELECT * FROM " & tabla, "id" & tabla, "des" & tabla, 0, combo, 0, 0)
+                    NegFicha.CargarCombo(tabla, "id" & tabla, "des" & tabla, 0, combo, 0, 0)
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -47,19 +47,20 @@ Public Class FormTablaTipoTests
             Dim dgv = Rejilla(f.Controls.Find("GCDatosTablaSel", True)(0))
 
             ' Alta: flecha abajo en la última fila da una fila nueva con el siguiente id.
-            Clic(dgv, 2, 1)
+            Clic(dgv, 3, 1)
             Lanzar(dgv, "OnKeyDown", New KeyEventArgs(Keys.Down))
-            Assert.Equal("4", dgv.Rows(3).Cells(0).FormattedValue)
-            Escribir(dgv, 3, 1, "Indeterminado")
+            Assert.Equal("4", dgv.Rows(4).Cells(0).FormattedValue)
+            Assert.Equal(1, dgv.CurrentCell.ColumnIndex)
+            Escribir(dgv, 4, 1, "Indeterminado")
             Assert.Equal("Indeterminado", Leer("SELECT DesTipSexo FROM TipSexo WHERE idTipSexo = 4").Rows(0)(0))
 
-            Escribir(dgv, 3, 1, "Otro")
+            Escribir(dgv, 4, 1, "Otro")
             Assert.Equal("Otro", Leer("SELECT DesTipSexo FROM TipSexo WHERE idTipSexo = 4").Rows(0)(0))
 
-            Clic(dgv, 3, 1)
+            Clic(dgv, 4, 1)
             CType(f.Controls.Find("TBtnEliminar", True)(0), Button).PerformClick()
             Assert.Equal(0, Leer("SELECT * FROM TipSexo WHERE idTipSexo = 4").Rows.Count)
-            Assert.Equal(3, dgv.RowCount)
+            Assert.Equal(4, dgv.RowCount)
             Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Eliminar")))
         End Using
     End Sub
@@ -73,7 +74,7 @@ Public Class FormTablaTipoTests
             f.Show()
             Entorno.Esperar()
             Dim dgv = Rejilla(f.Controls.Find("GCDatosTablaSel", True)(0))
-            Clic(dgv, 2, 1)
+            Clic(dgv, 3, 1)
             Lanzar(dgv, "OnKeyDown", New KeyEventArgs(Keys.Down))
             Clic(dgv, 0, 1)
             Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("ERROR: No puede haber valores nulos") AndAlso m.Contains("DesTipSexo"))

@@ -221,7 +221,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 Dim foco As Integer = FocusedRowHandle
                 If foco >= 0 AndAlso foco < dgv.Rows.Count AndAlso Not dgv.Rows(foco).IsNewRow Then
-                    If dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> foco Then dgv.CurrentCell = dgv.Rows(foco).Cells(0)
+                    If dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> foco Then dgv.CurrentCell = dgv.Rows(foco).Cells(If(dgv.CurrentCell Is Nothing, 0, dgv.CurrentCell.ColumnIndex))
                 End If
                 If OptionsSelection.MultiSelect Then
                     dgv.ClearSelection()
