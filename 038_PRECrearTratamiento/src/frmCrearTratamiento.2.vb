@@ -105,7 +105,7 @@ Partial Public Class frmCrearTratamiento
 
 #Region "validar Datos en cabecera"
 
-    Private Function validarDatos(NumSesiones As String) As Boolean
+    Private Function validarDatos(NumSesiones As String, Optional pConFechas As Boolean = True) As Boolean
         Dim msg As String = "Para poder continuar debe completar la siguiente información: " & vbCrLf & vbCrLf
 
         Dim valida As Boolean = True
@@ -135,16 +135,16 @@ Partial Public Class frmCrearTratamiento
                 msg &= "     - Médico." & vbCrLf
                 valida = False
             End If
-            If NumSesiones = "" Then
+            If pConFechas AndAlso NumSesiones = "" Then
                 msg &= "     - Número de sesiones." & vbCrLf
                 valida = False
             Else
-                If dtFechas.Select("IDTIPAGECITA<>1 AND IDTIPAGECITA<>11").Length <> CInt(NumSesiones) Then
+                If pConFechas AndAlso dtFechas.Select("IDTIPAGECITA<>1 AND IDTIPAGECITA<>11").Length <> CInt(NumSesiones) Then
                     msg &= "     - El total de fechas establecidas no coincide con el nº de sesiones definidas." & vbCrLf
                     valida = False
                 End If
             End If
-            If dtFechas.Rows.Count = 0 Then
+            If pConFechas AndAlso dtFechas.Rows.Count = 0 Then
                 msg &= "     - Las fechas para las citas del tratamiento." & vbCrLf
                 valida = False
             End If

@@ -154,8 +154,9 @@ Partial Public Class frmCrearTratamiento
     ''' <summary>Guarda la cabecera del tratamiento sin tocar sus citas.</summary>
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         valorHoras()
-        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir.
-        If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
+        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir;
+        ' las fechas no se piden: Aceptar no guarda citas, y uno aceptado sin ellas se reabre sin fechas.
+        If Not validarDatos(txtNumSesiones.Text, False) Then Exit Sub
         If NuevoTratamiento Then
             guardarTratamiento()
         Else
@@ -257,6 +258,9 @@ Partial Public Class frmCrearTratamiento
     Private Sub btnVerAutorizaciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVerAutorizaciones.Click
         Dim autorizaciones As New frmVerAutorizaciones(idTratamiento)
         autorizaciones.ShowDialog(Me)
+        ' Borrar una autorización cambia las sesiones, la fecha de fin y las citas: la ficha las vuelve a leer.
+        recuperarCitas()
+        rellenarDatos()
     End Sub
 
     ''' <summary>Guarda el alta de la pestaña elegida y la deja en la cabecera.</summary>

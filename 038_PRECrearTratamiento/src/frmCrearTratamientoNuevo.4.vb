@@ -136,8 +136,9 @@ Partial Public Class frmCrearTratamientoNuevo
     ''' <summary>Guarda la cabecera del tratamiento sin tocar sus citas.</summary>
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         valorHoras()
-        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir.
-        If Not validarDatos(txtNumSesiones.Text) Then Exit Sub
+        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir;
+        ' las fechas no se piden: Aceptar no guarda citas, y uno aceptado sin ellas se reabre sin fechas.
+        If Not validarDatos(txtNumSesiones.Text, False) Then Exit Sub
         If NuevoTratamiento Then
             guardarTratamiento()
         Else
@@ -423,7 +424,7 @@ Partial Public Class frmCrearTratamientoNuevo
         End Try
     End Sub
 
-    Private Function validarDatos(NumSesiones As String) As Boolean
+    Private Function validarDatos(NumSesiones As String, Optional pConFechas As Boolean = True) As Boolean
         Dim msg As String = "Para poder continuar debe completar la siguiente información: " & vbCrLf & vbCrLf
 
         Dim valida As Boolean = True
@@ -453,16 +454,16 @@ Partial Public Class frmCrearTratamientoNuevo
                 msg &= "     - Médico." & vbCrLf
                 valida = False
             End If
-            If NumSesiones = "" Then
+            If pConFechas AndAlso NumSesiones = "" Then
                 msg &= "     - Número de sesiones." & vbCrLf
                 valida = False
             Else
-                If dtFechas.Select("IDTIPAGECITA<>1 AND IDTIPAGECITA<>11").Length <> CInt(NumSesiones) Then
+                If pConFechas AndAlso dtFechas.Select("IDTIPAGECITA<>1 AND IDTIPAGECITA<>11").Length <> CInt(NumSesiones) Then
                     msg &= "     - El total de fechas establecidas no coincide con el nº de sesiones definidas." & vbCrLf
                     valida = False
                 End If
             End If
-            If dtFechas.Rows.Count = 0 Then
+            If pConFechas AndAlso dtFechas.Rows.Count = 0 Then
                 msg &= "     - Las fechas para las citas del tratamiento." & vbCrLf
                 valida = False
             End If

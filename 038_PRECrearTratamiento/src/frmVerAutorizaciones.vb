@@ -84,7 +84,8 @@ Public Class frmVerAutorizaciones
 
     ''' <summary>
     ''' Borra la autorización, sus pNumSesiones últimas citas de sesión sin confirmar (y sus conceptos) y las
-    ''' descuenta del tratamiento.
+    ''' descuenta del tratamiento; como al añadirla, la cita FIN pasa a la última sesión que queda y la fecha de
+    ''' fin del tratamiento a su última cita.
     ''' </summary>
     Private Sub eliminarAutorizacion(ByVal pidTraAutorizacion As Integer, ByVal pNumSesiones As Integer)
         Dim conexion As New DATConSQLServer.ConexionSQLSERVER
@@ -97,7 +98,10 @@ Public Class frmVerAutorizaciones
         conexion.AgregarParametro("id", idTratamiento)
         conexion.AgregarParametro("num", pNumSesiones)
         conexion.AgregarParametro("aut", pidTraAutorizacion)
-        conexion.EjecutarSQL("UPDATE Tratamiento SET NumSesiones = NumSesiones - @num WHERE idTratamiento = @id; DELETE FROM TraAutorizacion WHERE idTraAutorizacion = @aut", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+        conexion.EjecutarSQL("UPDATE Tratamiento SET NumSesiones = NumSesiones - @num WHERE idTratamiento = @id; DELETE FROM TraAutorizacion WHERE idTraAutorizacion = @aut; " &
+            "UPDATE AgeCita SET idTipAgecita = 7 WHERE idTratamiento = @id AND idTipAgecita = 4; UPDATE AgeCita SET idTipAgecita = 4 WHERE idTratamiento = @id AND idTipAgecita = 7 " &
+            "AND Fecha IN (SELECT MAX(Fecha) FROM AgeCita WHERE idTratamiento = @id AND idTipAgecita = 7); " &
+            "UPDATE Tratamiento SET FecFin = (SELECT MAX(Fecha) FROM AgeCita WHERE idTratamiento = @id) WHERE idTratamiento = @id", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
         frmVerAutorizaciones_Load(Me, EventArgs.Empty)
     End Sub
 End Class

@@ -242,21 +242,7 @@ Public Class TratamientoTests
     Public Sub SesionesAutorizadasYSoloSesiones()
         Dim e = Crear()
         Dim id = TratamientoCreado(e)
-        Dim f As New frmCrearTratamiento(id, False, False)
-        f.Show()
-        Esperar()
-        Campo(f, "txtAñadirSesiones").Text = "2"
-        Entorno.Cuando(Function(x) TypeOf x Is frmCalendario,
-                       Sub(x)
-                           Dim nav = CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator)
-                           For Each d In {New Date(2027, 3, 15), New Date(2027, 3, 17)}
-                               ClicEnDia(nav, d)
-                           Next
-                           Pulsar(x, "TBtnAceptar")
-                       End Sub)
-        Pulsar(f, "btnAñadirSesiones")
-        Esperar()
-        Pulsar(f, "TbtnVerCitas")
+        AñadirAutorizacion(id)
         Assert.Equal(5, CInt(Leer("SELECT NumSesiones FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
         Dim tipos = Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray
         Assert.Equal({2, 7, 7, 7, 4}, tipos)
@@ -281,7 +267,43 @@ Public Class TratamientoTests
         g.Show()
         Esperar()
         Pulsar(g, "btnSoloSesiones")
-        Assert.Equal({2, 1, 7, 7}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+        Assert.Equal({2, 1, 7, 4}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+    End Sub
+
+    ' Desde la ficha abierta, una autorización de 2 sesiones (15 y 17/3/2027) marcadas en el calendario.
+    Private Shared Sub AñadirAutorizacion(ByVal id As Integer)
+        Dim f = Abierta(id)
+        Campo(f, "txtAñadirSesiones").Text = "2"
+        Entorno.Cuando(Function(x) TypeOf x Is frmCalendario,
+                       Sub(x)
+                           Dim nav = CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator)
+                           For Each d In {New Date(2027, 3, 15), New Date(2027, 3, 17)}
+                               ClicEnDia(nav, d)
+                           Next
+                           Pulsar(x, "TBtnAceptar")
+                       End Sub)
+        Pulsar(f, "btnAñadirSesiones")
+        Esperar()
+        Pulsar(f, "TbtnVerCitas")
+    End Sub
+
+    ' TR5: borrada desde la ficha, la autorización añadida deja sesiones, fecha de fin y cita FIN como antes, y Aceptar igual.
+    <Fact>
+    Public Sub BorrarAutorizacionDejaElTratamientoComoAntes()
+        Dim id = TratamientoCreado(Crear())
+        AñadirAutorizacion(id)
+        Dim f = Abierta(id)
+        Entorno.Cuando(Function(x) TypeOf x Is frmVerAutorizaciones,
+                       Sub(x) x.BeginInvoke(New Action(Sub()
+                                                           Pulsar(x, "btnEliminarAutorizacion")
+                                                           Pulsar(x, "TBtnCerrar")
+                                                       End Sub)))
+        Pulsar(f, "btnVerAutorizaciones")
+        Pulsar(f, "TBtnAceptar")
+        Dim t = Leer("SELECT NumSesiones, FecFin FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)
+        Assert.Equal(3, CInt(t(0)))
+        Assert.Equal(New Date(2027, 3, 8), CDate(t(1)))
+        Assert.Equal({2, 7, 4}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
     ' TR6: cambiar el fisioterapeuta de todas las sesiones (un sábado incluido) y líneas RHB guardadas y borradas.
@@ -335,6 +357,19 @@ Public Class TratamientoTests
         Dim f = Abierta(id)
         Pulsar(f, "TBtnAceptar")
         Assert.Equal(New Date(2027, 3, 8), CDate(Leer("SELECT FecFin FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
+    End Sub
+
+    ' TR7: guardado con Aceptar (sin citas), vuelto a abrir y aceptado con otras notas, guarda las notas.
+    <Fact>
+    Public Sub AceptadoSinCitasSeVuelveAAceptar()
+        Dim e = Crear()
+        Responder()
+        Pulsar(Ficha(e, 3, New Date(2027, 3, 1)), "TBtnAceptar")
+        Dim id = CInt(UltimoTratamiento()("idTratamiento"))
+        Dim f = Abierta(id)
+        Campo(f, "txtObservaciones").Text = "Notas nuevas"
+        Pulsar(f, "TBtnAceptar")
+        Assert.Equal("Notas nuevas", Leer("SELECT Notas FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0).ToString)
     End Sub
 
     ' TR5: volver a crear las citas (todas, luego solo sesiones) deja un concepto por cita y el tratamiento con su id y sus líneas RHB.
