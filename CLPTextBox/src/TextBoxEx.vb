@@ -119,9 +119,9 @@ Public Class TextBoxEx
                     e.KeyChar = Char.ToLower(c)
                 Case TipTexto.SinTilde
                     If Char.ToLower(c) <> "ñ"c Then e.KeyChar = c.ToString.Normalize(System.Text.NormalizationForm.FormD)(0)
-                Case TipTexto.Entero, TipTexto.Integer, TipTexto.NumerosEnteros, TipTexto.SoloNumeros
+                Case TipTexto.Entero, TipTexto.Integer, TipTexto.SoloNumeros
                     e.Handled = Not Char.IsDigit(c)
-                Case TipTexto.Numeric, TipTexto.Numerico, TipTexto.Numérico, TipTexto.Numero, TipTexto.Decimal, TipTexto.NumerosDecimales
+                Case TipTexto.Numeric, TipTexto.Numero, TipTexto.NumerosDecimales
                     If c = "."c OrElse c = ","c Then
                         e.KeyChar = Separador()
                         e.Handled = Text.Contains(Separador())
@@ -130,8 +130,6 @@ Public Class TextBoxEx
                     Else
                         e.Handled = Not Char.IsDigit(c)
                     End If
-                Case TipTexto.AlfaNumerico, TipTexto.Alfanumericos
-                    e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
             End Select
         End If
         MyBase.OnKeyPress(e)

@@ -30,8 +30,9 @@ Public Class CLPControlesTests
     Public Sub CbTipoTextoFiltraYCambiaLoTecleado()
         Assert.Equal("HOLA1", Tecleado(CLPTextBox.TipTexto.Maiscula, "hola1"))
         Assert.Equal("342", Tecleado(CLPTextBox.TipTexto.Entero, "3x-4,2"))
-        Assert.Equal("-12,5", Tecleado(CLPTextBox.TipTexto.Numerico, "-12.5a,-"))
-        ' Alfabetico y Numeros, como los dan los diseñadores a precios, tarjetas, domicilios o descripciones, no filtran.
+        Assert.Equal("-12,5", Tecleado(CLPTextBox.TipTexto.Numero, "-12.5a,-"))
+        ' Alfabetico y Numeros, como los dan los diseñadores a precios, tarjetas, domicilios o descripciones, no filtran;
+        ' tampoco Numerico, NumerosEnteros, AlfaNumerico y los suyos, que dan a notas y a valores de estilo.
         Assert.Equal("TJ9988", Tecleado(CLPTextBox.TipTexto.Alfabetico, "TJ9988"))
         Assert.Equal("Calle Mayor 3", Tecleado(CLPTextBox.TipTexto.Numeros, "Calle Mayor 3"))
         Assert.Equal("12345678Z", Tecleado(CLPTextBox.TipTexto.Letras, "12345678Z"))

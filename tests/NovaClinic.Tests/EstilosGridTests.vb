@@ -36,4 +36,26 @@ Public Class EstilosGridTests
         Assert.Equal(9.0F, condicion.Appearance.Font.Size)
         Assert.True(condicion.ApplyToRow)
     End Sub
+
+    <Fact>
+    Public Sub ElValorYElTamañoTomanComasBarrasYSignos()
+        Entorno.Preparar()
+        Call New NEGFichas.General().EjecutarSQL("INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta) VALUES (9302, 1, 'frmPruebaEstilos', 'Todos')", 0)
+        Dim GV = CType(HerramientaDiseñosTests.Rejilla(3).MainView, GridView)
+        Using f As New PREHerramientaEstilosGrid.frmEstilosGrid(9302, GV, "frmPruebaEstilos", 1)
+            f.Show()
+            Entorno.Esperar()
+            HerramientaDiseñosTests.Pulsar(f, "TBtnNuevo")
+            CType(f.Controls.Find("cmbColumnas", True)(0), ComboBox).SelectedIndex = 2
+            CType(f.Controls.Find("cmbCondiciones", True)(0), ComboBox).SelectedValue = 3
+            HerramientaDiseñosTests.Teclear(f, "txtVal1", "12/03/1980")
+            HerramientaDiseñosTests.Teclear(f, "txtVal2", "-45,50")
+            HerramientaDiseñosTests.Teclear(f, "txtTamañoFuente", "10,5")
+            HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
+            HerramientaDiseñosTests.Pulsar(f, "TBtnAceptar")
+        End Using
+        Dim condicion = GV.FormatConditions.Single
+        Assert.Equal({"12/03/1980", "-45,50"}, {condicion.Value1, condicion.Value2})
+        Assert.Equal(10.5F, condicion.Appearance.Font.Size)
+    End Sub
 End Class
