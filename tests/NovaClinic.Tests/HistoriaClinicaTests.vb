@@ -245,14 +245,19 @@ Public Class HistoriaClinicaTests
             mdi.Show()
             Dim f = Ficha(mdi, 1487)
             PacienteTests.Pestaña(f, "hisdiagnosticomedico")
-            Dim combo = Campo(f, "cmbhisdiagnosticomedico_3")
-            ' Como el clic derecho en el combo (Mono da el control de origen con SetSourceControl).
-            GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo.ContextMenuStrip, {combo})
-            Entorno.Cuando(Function(x) TypeOf x Is PREFormTablaTipo.FormTablaTipo, Sub(x) Pulsar(x, "TBtnCerrar"))
-            ElegirMenu(f, "CMCombo", "NuevoMenuItem")
-            Assert.False(Application.OpenForms.OfType(Of PREFormTablaTipo.FormTablaTipo).Any)
+            ConfigurarListaYCerrar(f, "cmbhisdiagnosticomedico_3")
         End Using
         Assert.Empty(Entorno.Mensajes)
+    End Sub
+
+    ' Como el clic derecho en el combo (Mono da el control de origen con SetSourceControl), "Configurar Lista" y un
+    ' Cerrar en la lista, que queda cerrada.
+    Friend Shared Sub ConfigurarListaYCerrar(ByVal f As Form, ByVal nombreCombo As String)
+        Dim combo = Campo(f, nombreCombo)
+        GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo.ContextMenuStrip, {combo})
+        Entorno.Cuando(Function(x) TypeOf x Is PREFormTablaTipo.FormTablaTipo, Sub(x) Pulsar(x, "TBtnCerrar"))
+        ElegirMenu(f, "CMCombo", "NuevoMenuItem")
+        Assert.False(Application.OpenForms.OfType(Of PREFormTablaTipo.FormTablaTipo).Any)
     End Sub
 
     ' H6: el paciente y su historia con un episodio se dan de alta en "Nuevo tratamiento" (038), como los da el

@@ -106,7 +106,6 @@ Public Class PacienteTests
         End Using
     End Sub
 
-    ' H9: la pestaña Consultas de la ficha lista las citas del paciente en la agenda.
     ' T12: Configurar Lista del combo Sexo (clic derecho) se cierra con un Cerrar y el combo se recarga sin avisos.
     <Fact>
     Public Sub ConfigurarListaDelSexoSeCierraSinAvisos()
@@ -116,15 +115,12 @@ Public Class PacienteTests
             mdi.Show()
             Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL"), 1202)
             Pestaña(f, "pacanexo")
-            Dim combo = Campo(f, "cmbpacanexo_8")
-            GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo.ContextMenuStrip, {combo})
-            Entorno.Cuando(Function(x) TypeOf x Is PREFormTablaTipo.FormTablaTipo, Sub(x) Pulsar(x, "TBtnCerrar"))
-            HistoriaClinicaTests.ElegirMenu(f, "CMCombo", "NuevoMenuItem")
-            Assert.False(Application.OpenForms.OfType(Of PREFormTablaTipo.FormTablaTipo).Any)
+            HistoriaClinicaTests.ConfigurarListaYCerrar(f, "cmbpacanexo_8")
         End Using
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' H9: la pestaña Consultas de la ficha lista las citas del paciente en la agenda.
     <Fact>
     Public Sub ConsultasListaLasCitasDelPaciente()
         Entorno.Responder(DialogResult.OK)
