@@ -64,6 +64,14 @@ Public Class MenuMDI
         End If
     End Sub
 
+    ''' <summary>
+    ''' Closing validates only the active control, as .NET does, and not every box of the open records (Mono's
+    ''' close validates them all, and an empty number bound in a record would keep the program open).
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate(True)
+    End Function
+
     Private Sub MnuMdi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
             'Elimina la tabla temporal

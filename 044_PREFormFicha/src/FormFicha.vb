@@ -16,6 +16,15 @@ Partial Public Class FormFicha
         MyBase.Dispose(disposing)
     End Sub
 
+    ''' <summary>
+    ''' Closing validates only the active control, as .NET does for a form that is not modal, and not every
+    ''' box the relation tab binds to the grid's row (Mono's close validates them all, and an empty number
+    ''' there would keep the form open).
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate(True)
+    End Function
+
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 

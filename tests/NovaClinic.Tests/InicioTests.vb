@@ -148,4 +148,21 @@ Public Class InicioTests
         Assert.Equal(7, Menu.krHorizontal.Pages.Count)
         Salir()
     End Sub
+
+    ' S6: la ventana principal se cierra con una ficha abierta, aunque se esté editando su Anexo de números vacíos.
+    <Fact>
+    Public Sub S6_SalirConUnaFichaAbierta()
+        Entrar("ADMIN", "ADMIN")
+        Menu.NavBar.Groups("grpPersonalEmpresa").ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink).First(Function(l) l.ItemName = "opPersonal_T_General").PerformClick()
+        Dim tabla As Object = Menu.MdiChildren.Single
+        tabla.GV.FocusedRowHandle = Entorno.Filas(tabla).IndexOf(1500)
+        Pulsar("PModificar")
+        Dim ficha = Menu.MdiChildren.First(Function(f) f.Name = "Personal_F_General")
+        Ctl(ficha, "TBtnEditar").PerformClick()
+        Dim principal = Menu()
+        principal.Close()
+        Entorno.Esperar()
+        Assert.True(principal.IsDisposed)
+        Salir()
+    End Sub
 End Class

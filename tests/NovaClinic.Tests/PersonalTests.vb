@@ -128,4 +128,16 @@ Public Class PersonalTests
         Next
     End Sub
 
+    ' P1: la ficha de LAURA FISIO, con su fila de Anexo de números vacíos (Edad, Nº Taquilla…) en la pestaña de solo
+    ' lectura, se cierra con Cerrar.
+    <Fact>
+    Public Sub FichaConAnexoDeNumerosVaciosSeCierra()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Personal_T_General", 511, "NORMAL"), 1500)
+            Pulsar(f, "TBtnCerrar")
+            Assert.True(f.IsDisposed)
+        End Using
+    End Sub
+
 End Class
