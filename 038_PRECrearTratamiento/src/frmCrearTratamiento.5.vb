@@ -258,9 +258,11 @@ Partial Public Class frmCrearTratamiento
     Private Sub btnVerAutorizaciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVerAutorizaciones.Click
         Dim autorizaciones As New frmVerAutorizaciones(idTratamiento)
         autorizaciones.ShowDialog(Me)
-        ' Borrar una autorización cambia las sesiones, la fecha de fin y las citas: la ficha las vuelve a leer.
-        recuperarCitas()
-        rellenarDatos()
+        ' Borrar una autorización cambia las sesiones, la fecha de fin y las citas: solo entonces la ficha las vuelve a leer.
+        If autorizaciones.Borrada Then
+            recuperarCitas()
+            rellenarDatos()
+        End If
     End Sub
 
     ''' <summary>Guarda el alta de la pestaña elegida y la deja en la cabecera.</summary>

@@ -9,6 +9,7 @@ Public Class frmVerAutorizaciones
 
     Dim idTratamiento As Integer
     Dim NGFicha As New NEGFichas.General
+    Friend Borrada As Boolean ' una autorización borrada: quien la abrió vuelve a leer el tratamiento
 
     Public Sub New(ByVal pIdTratamiento As Integer)
         InitializeComponent()
@@ -102,6 +103,7 @@ Public Class frmVerAutorizaciones
             "UPDATE AgeCita SET idTipAgecita = 7 WHERE idTratamiento = @id AND idTipAgecita = 4; UPDATE AgeCita SET idTipAgecita = 4 WHERE idTratamiento = @id AND idTipAgecita = 7 " &
             "AND Fecha IN (SELECT MAX(Fecha) FROM AgeCita WHERE idTratamiento = @id AND idTipAgecita = 7); " &
             "UPDATE Tratamiento SET FecFin = (SELECT MAX(Fecha) FROM AgeCita WHERE idTratamiento = @id) WHERE idTratamiento = @id", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
+        Borrada = True
         frmVerAutorizaciones_Load(Me, EventArgs.Empty)
     End Sub
 End Class

@@ -306,6 +306,17 @@ Public Class TratamientoTests
         Assert.Equal({2, 7, 4}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
+    ' TR4: ver las autorizaciones y cerrar sin borrar deja en la ficha lo escrito.
+    <Fact>
+    Public Sub VerAutorizacionesSinBorrarConservaLoEscrito()
+        Dim f = Abierta(TratamientoCreado(Crear()))
+        Campo(f, "txtObservaciones").Text = "Revisar rodilla"
+        Entorno.Cuando(Function(x) TypeOf x Is frmVerAutorizaciones, Sub(x) x.BeginInvoke(New Action(Sub() Pulsar(x, "TBtnCerrar"))))
+        Pulsar(f, "btnVerAutorizaciones")
+        Assert.Equal("Revisar rodilla", Campo(f, "txtObservaciones").Text)
+        f.Close()
+    End Sub
+
     ' TR6: cambiar el fisioterapeuta de todas las sesiones (un sábado incluido) y líneas RHB guardadas y borradas.
     <Fact>
     Public Sub CambiarFisioYLineasRHB()
