@@ -81,4 +81,14 @@ Partial Public Class HistoriaClinica_F_General
         TBtnAvisos.ContextMenuStrip = CMAviso
     End Sub
 
+    Private Sub TBtnAceptar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
+        If Me.validarDatosCabecera Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub TBtnCerrar_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+        Me.Close()
+    End Sub
+
 End Class

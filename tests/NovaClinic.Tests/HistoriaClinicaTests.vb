@@ -346,4 +346,20 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' La historia de ANA (1500), con su episodio sin fecha de fin en la pestaña de solo lectura, se cierra con Cerrar y
+    ' con Aceptar.
+    <Fact>
+    Public Sub FichaConEpisodioSinFechaDeFinSeCierra()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim tabla = AbrirHistorias(mdi)
+            For Each boton In {"TBtnCerrar", "TBtnAceptar"}
+                Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla, 1500)
+                PacienteTests.Pestaña(f, "hisepisodioclinico")
+                Pulsar(f, boton)
+                Assert.True(f.IsDisposed, boton)
+            Next
+        End Using
+    End Sub
+
 End Class
