@@ -65,8 +65,9 @@ Public Class MenuMDI
     End Sub
 
     ''' <summary>
-    ''' Closing validates only the active control, as .NET does, and not every box of the open records (Mono's
-    ''' close validates them all, and an empty number bound in a record would keep the program open).
+    ''' Closing validates as .NET does, through Validate (the active control; Mono's checks none), and not every
+    ''' box of the open records (Mono's close validates them all, and an empty number bound in a record would
+    ''' keep the program open).
     ''' </summary>
     Public Overrides Function ValidateChildren() As Boolean
         Return Validate(True)

@@ -249,8 +249,9 @@ Partial Class FormFicha
             ' With an empty grid nothing is loaded, and any error is ignored so the form still
             ' opens.
             If TDBGrid1.RowCount > 0 Then
-                idTablaRel = dt.Rows(TDBGrid1.Row).Item(0)
-                negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
+                ' The grid's own table: RowColChange also runs this while RefrescarGrid binds the grid, before dt is set.
+                idTablaRel = CType(TDBGrid1.DataSource, DataTable).Rows(TDBGrid1.Row).Item(0)
+                negFichas.TabVisible(JTab, CType(TDBGrid1.DataSource, DataTable), TDBGrid1, tablaRel, True, False)
             End If
         Catch ex As Exception
 

@@ -17,9 +17,9 @@ Partial Public Class FormFicha
     End Sub
 
     ''' <summary>
-    ''' Closing validates only the active control, as .NET does for a form that is not modal, and not every
-    ''' box the relation tab binds to the grid's row (Mono's close validates them all, and an empty number
-    ''' there would keep the form open).
+    ''' Closing validates as .NET does for a form that is not modal, through Validate (the active control; Mono's
+    ''' checks none), and not every box the relation tab binds to the grid's row (Mono's close validates them
+    ''' all, and an empty number there would keep the form open).
     ''' </summary>
     Public Overrides Function ValidateChildren() As Boolean
         Return Validate(True)

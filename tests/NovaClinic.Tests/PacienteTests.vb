@@ -120,6 +120,23 @@ Public Class PacienteTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' H9: de Anexo a Entidad sin errores: la casilla Activo se enlaza a la tabla de Entidad, no a la Letra del Anexo.
+    <Fact>
+    Public Sub EntidadDespuesDelAnexoSinErrores()
+        Dim errores As New List(Of String)
+        Dim anotar As Threading.ThreadExceptionEventHandler = Sub(o, ev) errores.Add(ev.Exception.Message)
+        AddHandler Application.ThreadException, anotar
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirTabla(mdi, "Paciente_T_General", 211, "NORMAL"), 1500)
+            Pestaña(f, "rlentpac")
+            Esperar()
+            f.Dispose()
+        End Using
+        RemoveHandler Application.ThreadException, anotar
+        Assert.Empty(errores)
+    End Sub
+
     ' H9: la pestaña Consultas de la ficha lista las citas del paciente en la agenda.
     <Fact>
     Public Sub ConsultasListaLasCitasDelPaciente()
