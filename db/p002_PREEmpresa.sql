@@ -148,3 +148,12 @@ FROM EmpContabilidad
 WHERE EmpContabilidad.idEmpresa = @opcional
 ORDER BY EmpContabilidad.idEmpContabilidad
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de Empresa: al borrar el registro se borran sus filas.
+ALTER TABLE EmpAnexo ADD CONSTRAINT FK_EmpAnexo_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpBanco ADD CONSTRAINT FK_EmpBanco_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpDireccion ADD CONSTRAINT FK_EmpDireccion_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpContacto ADD CONSTRAINT FK_EmpContacto_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpSede ADD CONSTRAINT FK_EmpSede_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpLogo ADD CONSTRAINT FK_EmpLogo_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+ALTER TABLE EmpContabilidad ADD CONSTRAINT FK_EmpContabilidad_Empresa FOREIGN KEY (idEmpresa) REFERENCES Empresa (idEmpresa) ON DELETE CASCADE
+GO

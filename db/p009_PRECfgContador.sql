@@ -32,3 +32,6 @@ FROM CfgContCampo
 WHERE idCfgContador = @opcional
 ORDER BY idCfgContCampo
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de CfgContador: al borrar el registro se borran sus filas.
+ALTER TABLE CfgContCampo ADD CONSTRAINT FK_CfgContCampo_CfgContador FOREIGN KEY (idCfgContador) REFERENCES CfgContador (idCfgContador) ON DELETE CASCADE
+GO

@@ -103,3 +103,13 @@ SELECT idCntFacturable, Descripcion AS Concepto, Precio
 FROM CntFacturable
 ORDER BY Descripcion
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de EntFacturable: al borrar el registro se borran sus filas.
+ALTER TABLE EntAnexo ADD CONSTRAINT FK_EntAnexo_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE EntDomicilio ADD CONSTRAINT FK_EntDomicilio_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE EntContacto ADD CONSTRAINT FK_EntContacto_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE EntBanco ADD CONSTRAINT FK_EntBanco_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE EntCnfFactura ADD CONSTRAINT FK_EntCnfFactura_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE RlEntPac ADD CONSTRAINT FK_RlEntPac_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE RlEntCnt ADD CONSTRAINT FK_RlEntCnt_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+ALTER TABLE EntDocumento ADD CONSTRAINT FK_EntDocumento_EntFacturable FOREIGN KEY (idEntFacturable) REFERENCES EntFacturable (idEntFacturable) ON DELETE CASCADE
+GO

@@ -101,3 +101,8 @@ GO
 INSERT INTO RlSisFactInf (idRlSisFactInf, idTipSistemaFacturacion, idcfginforme)
 SELECT 100 + idTipSistemaFacturacion, idTipSistemaFacturacion, 1704 FROM TipSistemaFacturacion WHERE idTipSistemaFacturacion > 0
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de FaVenta: al borrar el registro se borran sus filas.
+ALTER TABLE FaVentaLin ADD CONSTRAINT FK_FaVentaLin_FaVenta FOREIGN KEY (idFaVenta) REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE
+ALTER TABLE FaVentaAnexo ADD CONSTRAINT FK_FaVentaAnexo_FaVenta FOREIGN KEY (idFaVenta) REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE
+ALTER TABLE FaVentaManual ADD CONSTRAINT FK_FaVentaManual_FaVenta FOREIGN KEY (idFaVenta) REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE
+GO

@@ -121,3 +121,15 @@ CREATE TABLE CfgProtocolo (
 GO
 INSERT INTO CfgProtocolo (idCfgProtocolo, Ruta) VALUES (1, N'RECURSOS\DOC\')
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de HistoriaClinica: al borrar el registro se borran sus filas.
+ALTER TABLE HisDiagnosticoMedico ADD CONSTRAINT FK_HisDiagnosticoMedico_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisTratamientoFarmacologico ADD CONSTRAINT FK_HisTratamientoFarmacologico_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisEpisodioClinico ADD CONSTRAINT FK_HisEpisodioClinico_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisAntecedentesPersonal ADD CONSTRAINT FK_HisAntecedentesPersonal_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisAnotacionesInternas ADD CONSTRAINT FK_HisAnotacionesInternas_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisAntecedentesGinecologicos ADD CONSTRAINT FK_HisAntecedentesGinecologicos_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisPruebasSolicitadas ADD CONSTRAINT FK_HisPruebasSolicitadas_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisExploracionClinicaOrl ADD CONSTRAINT FK_HisExploracionClinicaOrl_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisExploracionGinecologica ADD CONSTRAINT FK_HisExploracionGinecologica_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+ALTER TABLE HisExploracionObstetrica ADD CONSTRAINT FK_HisExploracionObstetrica_HistoriaClinica FOREIGN KEY (idHistoriaClinica) REFERENCES HistoriaClinica (idHistoriaClinica) ON DELETE CASCADE
+GO

@@ -91,3 +91,10 @@ GO
 INSERT INTO CfgInforme (idCfgInforme, NombreInterno, NombreExterno, idCfgCampo, idCfgTipInforme, RutaInforme, SQLValido)
 VALUES (1400, N'EtiquetasHisCliDep.rpt', N'Etiquetas del paciente', 21103, 2, N'\RECURSOS\RPT\', N'PETIQUETAS_RPT')
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de Paciente: al borrar el registro se borran sus filas.
+ALTER TABLE PacAnexo ADD CONSTRAINT FK_PacAnexo_Paciente FOREIGN KEY (idPaciente) REFERENCES Paciente (idPaciente) ON DELETE CASCADE
+ALTER TABLE PacDomicilio ADD CONSTRAINT FK_PacDomicilio_Paciente FOREIGN KEY (idPaciente) REFERENCES Paciente (idPaciente) ON DELETE CASCADE
+ALTER TABLE PacContacto ADD CONSTRAINT FK_PacContacto_Paciente FOREIGN KEY (idPaciente) REFERENCES Paciente (idPaciente) ON DELETE CASCADE
+ALTER TABLE PacBanco ADD CONSTRAINT FK_PacBanco_Paciente FOREIGN KEY (idPaciente) REFERENCES Paciente (idPaciente) ON DELETE CASCADE
+ALTER TABLE RlEntPac ADD CONSTRAINT FK_RlEntPac_Paciente FOREIGN KEY (idPaciente) REFERENCES Paciente (idPaciente) ON DELETE CASCADE
+GO

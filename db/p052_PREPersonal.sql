@@ -260,3 +260,16 @@ FROM PerLeyenda
 WHERE PerLeyenda.idPersonal = @opcional
 ORDER BY PerLeyenda.idPerLeyenda
 GO
+-- Las tablas de relación de las pestañas de la ficha cuelgan de Personal: al borrar el registro se borran sus filas.
+ALTER TABLE PerAnexo ADD CONSTRAINT FK_PerAnexo_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerContrato ADD CONSTRAINT FK_PerContrato_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerBanco ADD CONSTRAINT FK_PerBanco_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerDomicilio ADD CONSTRAINT FK_PerDomicilio_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerFormacion ADD CONSTRAINT FK_PerFormacion_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerIncidencia ADD CONSTRAINT FK_PerIncidencia_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerUniforme ADD CONSTRAINT FK_PerUniforme_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerTelefono ADD CONSTRAINT FK_PerTelefono_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerIdentificacion ADD CONSTRAINT FK_PerIdentificacion_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerHorario ADD CONSTRAINT FK_PerHorario_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+ALTER TABLE PerCfgAgeCita ADD CONSTRAINT FK_PerCfgAgeCita_Personal FOREIGN KEY (idPersonal) REFERENCES Personal (idPersonal) ON DELETE CASCADE
+GO

@@ -187,7 +187,7 @@ Public Class Analizador
                         Case "SELECT" : sigue = ant.Es("UNION", "ALL", "EXCEPT", "INTERSECT") OrElse ((primero = "INSERT" OrElse primero = "WITH") AndAlso Not vistoSelect)
                         Case "SET" : sigue = (primero = "UPDATE" AndAlso Not vistoSet) OrElse ant.Es("DELETE", "UPDATE")
                         Case "DELETE", "UPDATE" : sigue = ant.Es("ON")
-                        Case "DROP", "ALTER" : sigue = primero = "ALTER"
+                        Case "DROP", "ALTER" : sigue = primero = "ALTER" AndAlso Not Tk(1).Es("TABLE", "PROC", "PROCEDURE", "FUNCTION", "VIEW", "TRIGGER", "INDEX")
                         Case "EXEC", "EXECUTE" : sigue = (primero = "INSERT" AndAlso Not vistoSelect) OrElse primero = "GRANT" OrElse primero = "DENY" OrElse primero = "REVOKE"
                     End Select
                     If Not sigue Then Exit While

@@ -448,4 +448,24 @@ Public Class EntFacturableTests
         End Using
     End Sub
 
+    ' Una entidad nueva con un domicilio grabado en su pestaña, cerrada sin Aceptar: se borra con sus filas de relación.
+    <Fact>
+    Public Sub EntidadNuevaCerradaSinGrabarNoDejaFilas()
+        Entorno.Responder(DialogResult.Yes)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1100, .Height = 850}
+            mdi.Show()
+            Dim tabla = AbrirTabla(mdi, "EntFacturable_T_General", 421, "NORMAL")
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(tabla)
+            Dim id As Integer = f.idTabla
+            Pestaña(f, "entdomicilio")
+            PulsarVisible(f, "TBtnNuevo")
+            Campo(f, "txtentdomicilio_3").Text = "Calle Sola 1"
+            PulsarVisible(f, "btnAceptar")
+            Assert.Equal(1, Leer("SELECT * FROM EntDomicilio WHERE idEntFacturable = " & id).Rows.Count)
+            PulsarVisible(f, "TBtnCerrar")
+            Assert.Equal(0, Leer("SELECT * FROM EntFacturable WHERE idEntFacturable = " & id).Rows.Count)
+            Assert.Equal(0, Leer("SELECT * FROM EntDomicilio WHERE idEntFacturable = " & id).Rows.Count)
+        End Using
+    End Sub
+
 End Class
