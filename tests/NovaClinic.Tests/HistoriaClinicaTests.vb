@@ -148,11 +148,11 @@ Public Class HistoriaClinicaTests
     Public Sub BusquedasDeCIE10EpisodioYMedicamento()
         Entorno.Responder(DialogResult.Yes)
         Entorno.Mensajes.Clear()
-        Datos.EjecutarSQL("DELETE FROM HisEpisodioClinico WHERE idHistoriaClinica = 1483")
+        NuevaHistoria(1483)
         Datos.EjecutarSQL("INSERT INTO HisEpisodioClinico (idHisEpisodioClinico, idHistoriaClinica, FecInicio, Cronico, Observaciones) VALUES (1483, 1483, '01/03/2026', 0, 'Catarro')")
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
             mdi.Show()
-            Dim f = Ficha(mdi, 1483)
+            Dim f = AbrirFicha(Of PREFormFicha.FormFicha)(AbrirHistorias(mdi), 1483)
             PacienteTests.Pestaña(f, "hisdiagnosticomedico")
             Pulsar(f, "TBtnNuevo")
             ElegirEnBuscar(2)
