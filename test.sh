@@ -5,10 +5,12 @@ set -e
 cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
 bash stubs/SqlServer/servidor.sh reset
-export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/bin/fonts.conf"
+# MONO_DEBUG=no-gdb-backtrace: a native crash ends Mono at once (its crash report hangs otherwise), and timeout
+# ends a run that hangs: either way the run ends, and counts as failed.
+export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/bin/fonts.conf" MONO_DEBUG=no-gdb-backtrace
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
-xvfb-run -a mono "$runner" bin/NovaClinic.Tests.dll -noshadow -parallel none | tee /tmp/novaclinic-tests.log
+timeout -k 60 2700 xvfb-run -a mono "$runner" bin/NovaClinic.Tests.dll -noshadow -parallel none | tee /tmp/novaclinic-tests.log
 set -e
 linea=$(grep -E "Total: [0-9]+" /tmp/novaclinic-tests.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$linea")
