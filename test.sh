@@ -6,11 +6,17 @@ cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
 bash stubs/SqlServer/servidor.sh reset
 # MONO_DEBUG=no-gdb-backtrace: a native crash ends Mono at once (its crash report hangs otherwise), and timeout
-# ends a run that hangs: either way the run ends, and counts as failed.
+# ends a run that hangs. A run that Mono ends before xunit's summary is not a test result: libgdiplus, under
+# Mono's finalizer thread, now and then frees a font twice ("double free or corruption" in GdipDeleteFont) or
+# finds its heap broken. Such a run is said and made once more; failed tests are never run again.
 export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/bin/fonts.conf" MONO_DEBUG=no-gdb-backtrace
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
-timeout -k 60 2700 xvfb-run -a mono "$runner" bin/NovaClinic.Tests.dll -noshadow -parallel none | tee /tmp/novaclinic-tests.log
+for vez in 1 2; do
+    timeout -k 60 1800 xvfb-run -a mono "$runner" bin/NovaClinic.Tests.dll -noshadow -parallel none | tee /tmp/novaclinic-tests.log
+    grep -qE "Total: [0-9]+" /tmp/novaclinic-tests.log && break
+    [ $vez = 2 ] || { echo "Mono ended before the tests' summary (native crash or hang): the tests run once more"; bash stubs/SqlServer/servidor.sh reset; }
+done
 set -e
 linea=$(grep -E "Total: [0-9]+" /tmp/novaclinic-tests.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$linea")
