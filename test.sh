@@ -5,10 +5,8 @@ set -e
 cd "$(dirname "$0")"
 dotnet build NovaClinic.sln -nologo -v q
 bash stubs/SqlServer/servidor.sh reset
-# MONO_DEBUG=no-gdb-backtrace: a native crash ends Mono at once (its crash report hangs otherwise), and timeout
-# ends a run that hangs. A run that Mono ends before xunit's summary is not a test result: libgdiplus, under
-# Mono's finalizer thread, now and then frees a font twice ("double free or corruption" in GdipDeleteFont) or
-# finds its heap broken. Such a run is said and made once more; failed tests are never run again.
+# MONO_DEBUG=no-gdb-backtrace: a native crash ends Mono at once (its crash report hangs otherwise); timeout ends
+# a run that hangs. A run without xunit's summary (libgdiplus crash, see README) is made once more.
 export LANG=es_ES.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/bin/fonts.conf" MONO_DEBUG=no-gdb-backtrace
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
