@@ -119,7 +119,7 @@ Partial Class Empresa_F_General
         Me.txtempanexo_2.CbDecimals = CType(2, Byte)
         Me.txtempanexo_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtempanexo_2.CbEsRequerido = False
-        Me.txtempanexo_2.CbFormat = CLPTextBox.tbFormats.SoloNumeros
+        Me.txtempanexo_2.CbFormat = CLPTextBox.tbFormats.Normal
         Me.txtempanexo_2.CbTipoTexto = CLPTextBox.TipTexto.Mayuscula
         Me.txtempanexo_2.CbUserValues = Nothing
         Me.txtempanexo_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
