@@ -336,7 +336,9 @@ Partial Public Class Empresa_F_General
             txtemplogo_2.Text = OpenFileDialog1.FileName
 
             ' Image.FromFile keeps the file open while the image is alive.
+            Dim anterior As Image = PictureBoxLogo.BackgroundImage
             PictureBoxLogo.BackgroundImage = Image.FromFile(txtemplogo_2.Text)
+            If anterior IsNot Nothing Then anterior.Dispose()
             PictureBoxLogo.BackgroundImageLayout = ImageLayout.Stretch
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnLogo_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -420,7 +422,9 @@ Partial Public Class Empresa_F_General
         Try
             Select Case tablaRel.ToUpper
                 Case "EMPLOGO"
+                    Dim anterior As Image = PictureBoxLogo.BackgroundImage
                     PictureBoxLogo.BackgroundImage = Image.FromFile(txtemplogo_2.Text)
+                    If anterior IsNot Nothing Then anterior.Dispose()
                     PictureBoxLogo.BackgroundImageLayout = ImageLayout.Stretch
 
             End Select
