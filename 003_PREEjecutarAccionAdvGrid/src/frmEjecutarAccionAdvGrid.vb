@@ -426,12 +426,14 @@ Public Class frmEjecutarAccionAdvGrid
                 Dim DLGConfigurar As PREHerramientaDiseñoAdvGrid.frmHerramientaDiseños
                 DLGConfigurar = New PREHerramientaDiseñoAdvGrid.frmHerramientaDiseños(Me.GC, Me.NombreForm, Me.idUsuario)
                 DLGConfigurar.ShowDialog(Me)
+                DLGConfigurar.Dispose()
 
             Case "VEROCULTARCOLUMNASTSTRIPMITEM"
                 Dim DLGVerColumnas As PREHerramientaVerColumnasAdvGrid.frmVerColumnas
                 DLGVerColumnas = New PREHerramientaVerColumnasAdvGrid.frmVerColumnas(Me.GC)
                 DLGVerColumnas.StartPosition = FormStartPosition.CenterScreen
                 DLGVerColumnas.ShowDialog(Me)
+                DLGVerColumnas.Dispose()
 
             Case "ESTADISTICATSTRIPMITEM"
 
@@ -626,7 +628,7 @@ Public Class frmEjecutarAccionAdvGrid
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ButtonEdit_ButtonClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
