@@ -71,7 +71,7 @@ Partial Friend Class Agenda_F_Comunicacion
                 Else
                     SplitContainer5.Panel2Collapsed = True
                     ' Leaves a 20-pixel margin, e.g. a 300-pixel panel gives a 280-pixel memo.
-                    text_1.Height = SplitContainer5.Panel2.Height - 20
+                    text_1.Height = SplitContainer5.Panel1.Height - 20
                 End If
             End If
 
