@@ -204,16 +204,18 @@ Partial Public Class Agenda_T_Comunicacion
     Private Sub ColoreaCitas(ByVal pGv As DevExpress.XtraGrid.Views.Grid.GridView)
         Try
             Dim dtFila As New DataTable
+            pGv.FormatConditions.Clear()
             For a As Integer = 0 To pGv.RowCount - 1
                 ' One query runs per grid row, so a grid of n rows makes n round trips.
                 dtFila = NEGFichas.EjecutarSelect("SELECT ColorFondo, ColorLetra, 8 as TamañoFuente FROM   PerLeyenda WHERE  (idTipCita =" & pGv.GetRowCellValue(a, "idTipCita") & " and idPersonal=" & IdPersonalAgenda & ")", Global.NEGGeneral.General.tipoAcceso.Consulta)
                 Dim styleFormatCondition As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
-                ' Each condition matches on the idTipCita value and is applied to the whole row,
-                ' so one condition colours every row of that type. Conditions are only added here.
+                ' Each condition matches on the idTipCita and Hecho values and is applied to the whole row,
+                ' so one condition colours every row of that type and state. Conditions are only added here.
                 pGv.FormatConditions.Add(styleFormatCondition)
                 styleFormatCondition.Column = pGv.Columns("idTipCita")
-                styleFormatCondition.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+                styleFormatCondition.Condition = DevExpress.XtraGrid.FormatConditionEnum.Expression
                 styleFormatCondition.Value1 = pGv.GetRowCellValue(a, "idTipCita")
+                styleFormatCondition.Expression = "[idTipCita] = " & pGv.GetRowCellValue(a, "idTipCita").ToString & " AND [Hecho] = " & CBool(pGv.GetRowCellValue(a, "Hecho")).ToString
                 styleFormatCondition.Appearance.Font = New Font("Tahoma", CType(dtFila.Rows(0)("TamañoFuente").ToString, Single), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 ' ColorLetra is converted without an empty check, so it must always hold a number;
                 ' only ColorFondo may be empty.

@@ -10,5 +10,6 @@ Namespace DevExpress.XtraGrid
         Greater = 6
         GreaterOrEqual = 7
         LessOrEqual = 8
+        Expression = 9
     End Enum
 End Namespace

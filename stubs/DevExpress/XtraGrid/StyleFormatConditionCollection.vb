@@ -21,5 +21,10 @@ Namespace DevExpress.XtraGrid
             MyBase.InsertItem(index, item)
             mVista.Repintar()
         End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            mVista.Repintar()
+        End Sub
     End Class
 End Namespace
