@@ -58,6 +58,7 @@ Partial Public Class Agenda_T_Comunicacion
         Try
             ' Only the id is kept; pasting works from it later.
             idCitaCopiar = IdCitaActual
+            cortar = False
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message, "TBtnCopiar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
