@@ -19,13 +19,13 @@ Public Class PerLeyenda
     ''' either.
     ''' </summary>
     Private Sub btnColorFondo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorFondo.Click
-        cuadroColor.ShowDialog()
+        If cuadroColor.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtColorFondo.BackColor = cuadroColor.Color
         txtMuestra.BackColor = cuadroColor.Color
     End Sub
 
     Private Sub btnColorLetra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorLetra.Click
-        cuadroColor.ShowDialog()
+        If cuadroColor.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtColorLetra.ForeColor = cuadroColor.Color
         txtMuestra.ForeColor = cuadroColor.Color
     End Sub
