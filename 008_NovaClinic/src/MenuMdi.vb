@@ -78,7 +78,7 @@ Public Class MenuMdi
 
             Dim myForm As New Form
             Select Case NombreForm.ToLower
-                Case "calidadpersonal_t_general", "tipos_t_general", "agenda_t_comunicacion", "alventa_f_tpv"
+                Case "calidadpersonal_t_general", "tipos_t_general", "frmplantilla", "frmdocumento", "agenda_t_comunicacion", "alventa_f_tpv"
                     myForm = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NombreForm).Unwrap()
 
 
