@@ -28,6 +28,7 @@ Public Class frmDiseñosEstadistica
     Dim Predefinida As Boolean
     Dim idCfgTipoDiagrama As Integer
     Dim VerEtiquetas As Boolean
+    Dim nuevoReservado As Boolean
 
     ''' <summary>
     ''' pGrid is the pivot grid whose layout is saved and into which a chosen layout is restored.
@@ -95,6 +96,7 @@ Public Class frmDiseñosEstadistica
 
         LimpiarDirectorioTMP()
 
+        nuevoReservado = False
         BotonesVisibles(False)
         CargarGrid()
     End Sub
@@ -102,6 +104,13 @@ Public Class frmDiseñosEstadistica
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         BotonesVisibles(False)
         txtNombreDiseño.CbTipoTexto = CLPTextBox.TipTexto.TODO
+        If nuevoReservado Then
+            NegocioFichas.EjecutarSQL(" DELETE FROM CfgEstDiseño  WHERE idCfgEstDiseño=" & Me.idCfgEstDiseño & " ", NEGGeneral.General.tipoAcceso.SQLServer)
+            nuevoReservado = False
+        End If
+        If Me.GridView1.RowCount > 0 Then
+            Me.idCfgEstDiseño = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "idCfgEstDiseño")
+        End If
     End Sub
 
     Private Sub TBtnNuevo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TBtnNuevo.Click
@@ -113,6 +122,7 @@ Public Class frmDiseñosEstadistica
         ' row by the same id.
         Me.idCfgEstDiseño = NegocioFichas.CalcularIdMaximo("CfgEstDiseño", NEGGeneral.General.tipoAcceso.SQLServer)
         NegocioFichas.insertarId("CfgEstDiseño", Me.idCfgEstDiseño)
+        nuevoReservado = True
     End Sub
 
     Private Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
@@ -139,6 +149,9 @@ Public Class frmDiseñosEstadistica
                 NegocioFichas.EjecutarSQL(" DELETE FROM CfgEstDiseño  WHERE idCfgEstDiseño=" & Me.idCfgEstDiseño & " ", NEGGeneral.General.tipoAcceso.SQLServer)
             End If
             CargarGrid()
+            If Me.GridView1.RowCount > 0 Then
+                Me.idCfgEstDiseño = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "idCfgEstDiseño")
+            End If
         End If
     End Sub
 
