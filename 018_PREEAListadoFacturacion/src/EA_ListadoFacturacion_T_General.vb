@@ -60,10 +60,9 @@ Public Class EA_ListadoFacturacion_T_General
 
     Private Sub BtnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscar.Click
         Try
-            ' Both ids go as -1 when nothing is picked, and the dates go as the pickers'
-            ' short-format display text, so the procedure gets them in the current culture's date
-            ' format.
-            NombreProc = "EXEC PEA_EA_ListadoFacturacion_T_General '  ', " & idEntidad & ", " & idProfesional & ", '" & dtFechaDesde.Text & "','" & dtFechaHasta.Text & "','" & estadoCitas & "' "
+            ' Both ids go as -1 when nothing is picked, and the dates go as yyyyMMdd text, so the
+            ' procedure gets them in the same form whatever the client culture is.
+            NombreProc = "EXEC PEA_EA_ListadoFacturacion_T_General '  ', " & idEntidad & ", " & idProfesional & ", '" & dtFechaDesde.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & dtFechaHasta.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & estadoCitas & "' "
             RefrescarGrid()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnFiltrar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
