@@ -89,8 +89,9 @@ Public Class frmBuscar
 
     Private Sub GC_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GC.DoubleClick
         Try
-            ' A double-click anywhere on the grid returns the focused row, not necessarily the row
-            ' under the pointer. The cast needs the data source to give DataRowView rows.
+            ' Only a double-click on a row cell returns the focused row; elsewhere on the grid it is
+            ' ignored. The cast needs the data source to give DataRowView rows.
+            If Not GV.CalcHitInfo(GC.PointToClient(Control.MousePosition)).InRowCell Then Exit Sub
             FilaADevolver = DirectCast(GV.GetRow(GV.FocusedRowHandle), DataRowView)
             Me.Close()
         Catch ex As Exception

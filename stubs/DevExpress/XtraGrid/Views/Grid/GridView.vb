@@ -267,6 +267,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
         End Sub
 
+        ' pt is in the client coordinates of the GridControl, as Control.PointToClient gives them.
+        Public Function CalcHitInfo(ByVal pt As Point) As ViewInfo.GridHitInfo
+            If GridControl Is Nothing Then Return New ViewInfo.GridHitInfo(False)
+            Dim p As Point = dgv.PointToClient(GridControl.PointToScreen(pt))
+            Dim hit As DataGridView.HitTestInfo = dgv.HitTest(p.X, p.Y)
+            Return New ViewInfo.GridHitInfo(hit.Type = DataGridViewHitTestType.Cell AndAlso EsFilaValida(hit.RowIndex))
+        End Function
+
         Public Function IsFilterRow(ByVal rowHandle As Integer) As Boolean
             Return rowHandle = GridControl.AutoFilterRowHandle
         End Function
