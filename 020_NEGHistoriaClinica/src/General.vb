@@ -510,7 +510,7 @@ Public Class General
         Try
 
             If pOrigen = 0 Then
-                resultado = pPesoAnterior - PesoFirme
+                resultado = pPesoAnterior - pPeso
             End If
             If pOrigen = 1 Then
                 ' Previous minus new, so a positive result means weight lost: 72 - 70 gives "2".
