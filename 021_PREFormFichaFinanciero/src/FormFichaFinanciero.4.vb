@@ -5,6 +5,10 @@ Imports NEGAgenda
 Partial Public Class FormFichaFinanciero
     Inherits System.Windows.Forms.Form
 
+    Private fuenteRelacionActiva As New Font("Tahoma", 9, FontStyle.Bold)
+    Private imagenCarpetaLectura As Bitmap = My.Resources.CarpetaLectura.ToBitmap()
+    Private imagenCarpetaEscritura As Bitmap = My.Resources.CarpetaEscritura.ToBitmap()
+
     Public Sub CargaFormulario(ByVal dtSeguridadUsuario As DataTable, ByVal idUsuarioActual As Integer)
         Try
 
@@ -209,9 +213,11 @@ Partial Public Class FormFichaFinanciero
             objStream = New System.IO.FileStream(strFileName, _
                         System.IO.FileMode.Create, IO.FileAccess.Write)
 
-            objStream.Write(Binario, 0, CInt(bytLong) + 1)
-
-            objStream.Close()
+            Try
+                objStream.Write(Binario, 0, CInt(bytLong) + 1)
+            Finally
+                objStream.Close()
+            End Try
             objStream = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.Message, "LeerFicheroBBDD", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -384,7 +390,8 @@ Partial Public Class FormFichaFinanciero
         Metodo_TDBGridBTN_Click()
         ' Runs after Metodo_TDBGridBTN_Click so that, for a relation whose page Tag is "-1", these
         ' three buttons stay disabled whatever that method set.
-        If CType(JTab.TabPages.Item(CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString), Janus.Windows.UI.Tab.UITabPage).Tag.ToString = "-1" Then
+        If CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString <> "" AndAlso _
+           Convert.ToString(CType(JTab.TabPages.Item(CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString), Janus.Windows.UI.Tab.UITabPage).Tag) = "-1" Then
             TBtnEditar.Enabled = False
             TBtnEliminar.Enabled = False
             TBtnNuevo.Enabled = False
@@ -401,14 +408,14 @@ Partial Public Class FormFichaFinanciero
                 e.CellStyle.BackColor2 = Color.White
                 e.CellStyle.GradientMode = C1.Win.C1TrueDBGrid.GradientModeEnum.BackwardDiagonal
                 e.CellStyle.ForeColor = Color.Black
-                e.CellStyle.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                e.CellStyle.Font = fuenteRelacionActiva
             End If
             ' Exactly "11" in column 3 gets the CarpetaLectura icon; any other value, including
             ' empty, gets CarpetaEscritura.
             If Me.TDBGridBTN.Columns(3).CellText(e.Row).ToString() = "11" Then
-                e.CellStyle.ForegroundImage = My.Resources.CarpetaLectura.ToBitmap()
+                e.CellStyle.ForegroundImage = imagenCarpetaLectura
             Else
-                e.CellStyle.ForegroundImage = My.Resources.CarpetaEscritura.ToBitmap()
+                e.CellStyle.ForegroundImage = imagenCarpetaEscritura
             End If
 
         Catch ex As Exception
