@@ -115,8 +115,6 @@ Public Class EA_HistoricoCitas_T_General
 
         Try
 
-            ReportForm.ReportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & pRutaRPT & pNombreRPT
-
             pProc = "EXEC " & pProc & " "
 
             Ds = NGSql.EjecutarSelect(pProc)
@@ -140,6 +138,8 @@ Public Class EA_HistoricoCitas_T_General
             ReportForm.Show()
 
         Catch ex As Exception
+            ReportForm.ReportDocument1.Dispose()
+            ReportForm.Dispose()
             MessageBox.Show(ex.Message, "AbrirInforme", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub

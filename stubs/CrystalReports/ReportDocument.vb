@@ -5,6 +5,7 @@ Imports System.Drawing.Printing
 
 Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportDocument
+        Implements IDisposable
         Public Property FileName As String = ""
         Public ReadOnly Property Subreports As New Subreports
         Friend Property Datos As Object
@@ -69,6 +70,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             documento.PrinterSettings.Copies = CShort(nCopies)
             documento.PrinterSettings.Collate = collated
             documento.Print()
+        End Sub
+
+        ' Releases the report: the data handed to it is let go.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Datos = Nothing
         End Sub
     End Class
 End Namespace
