@@ -139,7 +139,7 @@ Public Class Cobros
                 idCobro = negFichaGeneral.CalcularIdMaximo("GstCobro", NEGGeneral.General.tipoAcceso.ModoConectado)
                 ' INSERT ... SELECT takes idCliente, Nombre, RazonSocial, NumOficial and Total
                 ' from the invoice row itself, so only the values computed here are embedded.
-                ' Dates go in as text in the current culture's format.
+                ' Dates go in as text in the culture-independent yyyyMMdd HH:mm:ss format.
                 cadenaSQL = "INSERT INTO GSTCOBRO ( " & _
                             " idGSTCOBRO, " & _
                             " idFaventa, " & _
@@ -154,8 +154,8 @@ Public Class Cobros
                             " )  " & _
                             "  SELECT  " & idCobro & ", " & _
                              " " & pdtPeriodosCobros.Rows(i)("idFaventa") & " ," & _
-                             " '" & pdtPeriodosCobros.Rows(i)("Fecha") & "'," & _
-                             " '" & fechaVencimiento & "', " & _
+                             " '" & CDate(pdtPeriodosCobros.Rows(i)("Fecha")).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'," & _
+                             " '" & fechaVencimiento.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                              " idCliente, Nombre, RazonSocial," & _
                              " " & idCfgCampo & ", " & _
                              " '" & Replace(nombreBancoCliente, "'", "''") & "', " & _
@@ -190,7 +190,7 @@ Public Class Cobros
                 Cadena = Cadena & fechaVencimiento & " , "
             Next
             'Quitamos la coma y el espacio del final de la cadena
-            Cadena = Left(Cadena, Cadena.Length - 2)
+            If Cadena <> "" Then Cadena = Left(Cadena, Cadena.Length - 2)
             Return Cadena
         Catch ex As Exception
             MessageBox.Show(ex.Message, "FechasVencimientoCobros", MessageBoxButtons.OK, MessageBoxIcon.Information)
