@@ -92,7 +92,7 @@ Public Class CobrosResidente
         ' rows when the invoice has no payment terms.
         cadenaSQL = " SELECT *  FROM CnPago" & _
                     " INNER JOIN  FaVenta ON CnPago.idCnPago = FaVenta.idCnPago" & _
-                    " LEFT OUTER JOIN  CnPPeriodo ON CnPago.idCnPago = CnPPeriodo.idCnPago" & _
+                    " INNER JOIN  CnPPeriodo ON CnPago.idCnPago = CnPPeriodo.idCnPago" & _
                     " " & _
                     " WHERE (FaVenta.idFaVenta =" & pidCabOri & ")"
 
@@ -225,7 +225,9 @@ Public Class CobrosResidente
                 fechasCobros += dfecha & " , "
             Next
             ' Removes the last separator, so "d1 , d2 , " becomes "d1 , d2 ".
-            fechasCobros = Left(fechasCobros, fechasCobros.Length - 2)
+            If fechasCobros <> "" Then
+                fechasCobros = Left(fechasCobros, fechasCobros.Length - 2)
+            End If
             Return fechasCobros
         Catch ex As Exception
             MessageBox.Show(ex.Message, "FechasVencimientoCobros", MessageBoxButtons.OK, MessageBoxIcon.Information)
