@@ -108,6 +108,7 @@ Public Class Pagos
             ' Only SqlException is handled here. Any other exception reaches the handler in
             ' RecorrerLineas, which ends the processing of the remaining invoices.
             MessageBox.Show(ex.Message, "PeriodosPago", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtPeriodos
         End Try
 
     End Function
@@ -159,8 +160,8 @@ Public Class Pagos
                             " )   " & _
                                " SELECT  " & idPago & ", " & _
                                 " " & pdtPeriodosPagos.Rows(i)("idFaCompra") & " ," & _
-                                " '" & pdtPeriodosPagos.Rows(i)("Fecha") & "'," & _
-                                " '" & fechaVencimiento & "', " & _
+                                " '" & CDate(pdtPeriodosPagos.Rows(i)("Fecha")).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'," & _
+                                " '" & fechaVencimiento.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                  " idProveedor," & _
                                  " Nombre," & _
                                  " RazonSocial," & _
@@ -199,6 +200,7 @@ Public Class Pagos
 
         Catch ex As SqlException
             MessageBox.Show(ex.Message, "BancoProveedor", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtTemp
         End Try
 
     End Function
