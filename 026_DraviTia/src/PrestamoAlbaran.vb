@@ -112,7 +112,7 @@ Public Class PrestamoAlbaran
             For indice = 0 To dtRegistrosPorAgrupacion.Rows.Count - 1
                 If tipoAgrupacion <> -1 Then
                     nTipoAgrupacionCliente = tipoAgrupacion
-                Else
+                ElseIf dtRegistrosPorAgrupacion.Rows(indice)("id" & tablaTipAgrupacionCli).ToString <> "" Then
                     nTipoAgrupacionCliente = CInt(dtRegistrosPorAgrupacion.Rows(indice)("id" & tablaTipAgrupacionCli))
                 End If
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
@@ -231,8 +231,7 @@ Public Class PrestamoAlbaran
 
 
     ''' <summary>
-    ''' When Contador returns "ERROR" nothing is inserted and InsertarCabeceraOk keeps its previous
-    ''' value.
+    ''' When Contador returns "ERROR" nothing is inserted and InsertarCabeceraOk is left False.
     ''' </summary>
     Private Sub InsertarCabeceras(ByVal pidCabOri As Integer, ByVal ptablaCabOri As String, ByVal ptablaCabDest As String)
         Dim dtCliente As New DataTable
@@ -240,6 +239,7 @@ Public Class PrestamoAlbaran
         Dim NumOficial As String = Contador(ptablaCabDest)
 
         Try
+            InsertarCabeceraOk = False
             If NumOficial <> "ERROR" Then
                 cadenaSQL = "SELECT IDCLIENTE FROM " & ptablaCabOri & " WHERE id" & ptablaCabOri & "= " & pidCabOri & ""
                 dtCliente = NegFichas.EjecutarSelect(cadenaSQL)
@@ -533,12 +533,12 @@ Public Class PrestamoAlbaran
                             " (id" & pTablaLinOri & " = " & pidLinOri & ") "
             dtCantOriginal = NegFichas.EjecutarSelect(cadenaSQL) ' Cogemos la cantidad original de la linea
             cantidadOriginal = CDbl(dtCantOriginal.Rows(0)(0))
-            ' If one of these columns is empty, the conversion stops there, a message is shown,
-            ' and the remaining values stay at 0.
+            ' An empty column is taken as 0 and the others are still read, so the served quantity
+            ' already on the source line is kept.
             Try ' si hay cantidades validas , sinó las ha validad
-                cantValida = CDbl(FilaSeleccionada(0)("CantidadValida"))
-                cantServidaOri = CDbl(FilaSeleccionada(0)("CantServida"))
-                cantPtServir = CDbl(FilaSeleccionada(0)("CantPteServir"))
+                If FilaSeleccionada(0)("CantidadValida").ToString <> "" Then cantValida = CDbl(FilaSeleccionada(0)("CantidadValida"))
+                If FilaSeleccionada(0)("CantServida").ToString <> "" Then cantServidaOri = CDbl(FilaSeleccionada(0)("CantServida"))
+                If FilaSeleccionada(0)("CantPteServir").ToString <> "" Then cantPtServir = CDbl(FilaSeleccionada(0)("CantPteServir"))
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Cantidades vacias", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
