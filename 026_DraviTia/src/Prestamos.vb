@@ -139,10 +139,11 @@ Public Class Prestamos
                 If tipoAgrupacion <> -1 Then
                     idtipoAgrupacion = tipoAgrupacion
                 Else
-                    ' With -1 the customer's own grouping value decides. A NULL value here
-                    ' cannot convert to Integer and throws, and the catch below then stops the
-                    ' loop for all remaining customers.
-                    idtipoAgrupacion = dtRegistrosPorAgrupacion.Rows(ind)("id" + tablaTipAgrupacionCli)
+                    ' With -1 the customer's own grouping value decides. A NULL value is not
+                    ' converted here, and the check below skips that customer.
+                    If dtRegistrosPorAgrupacion.Rows(ind)("id" + tablaTipAgrupacionCli).ToString <> "" Then
+                        idtipoAgrupacion = dtRegistrosPorAgrupacion.Rows(ind)("id" + tablaTipAgrupacionCli)
+                    End If
                 End If
 
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
@@ -260,15 +261,16 @@ Public Class Prestamos
         Dim dtCliente As New DataTable
         Dim sinsert As String
         ' Contador signals failure with the text "ERROR". In that case no header is written
-        ' and InsertarCabeceraOk is not changed.
+        ' and InsertarCabeceraOk is set False.
         Dim numOfi As String = Contador(ptablaCabDest)
         Try
+            InsertarCabeceraOk = False
             If numOfi <> "ERROR" Then
 
                 cadenaSQL = "SELECT IDCLIENTE, Nombre, RazonSocial FROM Cliente WHERE idCliente= " & idCliente & ""
                 dtCliente = NegFichas.EjecutarSelect(cadenaSQL, tipoAcceso.SqlServer)
-                ' With no Cliente row for idCliente, nothing is written and the flag is not
-                ' changed either.
+                ' With no Cliente row for idCliente, nothing is written and the flag stays
+                ' False.
                 If dtCliente.Rows.Count > 0 Then
                     ' idCabeceraNuevo keeps this id for the following InsertarLineas,
                     ' ActualizarDomicilio and RecalcularTotal calls.
@@ -443,8 +445,8 @@ Public Class Prestamos
         ' Only SqlException is caught here; any other exception goes up to the caller's
         ' handler.
         Try
-            ' InsertarCabeceras sets this flag True after a header insert and False only when
-            ' an exception is caught there.
+            ' InsertarCabeceras sets this flag True after a header insert and False when no
+            ' header is written or an exception is caught there.
             If InsertarCabeceraOk = True Then
                 ' The new id is taken before the insert and kept in idLineaNuevo for
                 ' EAPedidoAlbaran and InsertarSeguimiento. The quantities copied here are
@@ -550,14 +552,13 @@ Public Class Prestamos
                         " WHERE  (id" + pTablaLinOri + " = " & pidLinOri & ") "
             dtTabla = NegFichas.EjecutarSelect(cadenaSQL, tipoAcceso.SqlServer)
             CantidadOri = dtTabla.Rows(0)(0)
-            ' A null in one of these grid columns makes its conversion throw. The message is
-            ' shown and work goes on with the values read so far and zero for the rest. For
-            ' example, a null CantServida leaves it and CantPteServir at 0 while
-            ' CantidadValida keeps its value.
+            ' An empty value in one of these grid columns is taken as zero and the others are
+            ' still read. Any other conversion error shows the message and work goes on with
+            ' the values read so far and zero for the rest.
             Try
-                CantidadValida = filas(0)("CantidadValida")
-                CantServida = filas(0)("CantServida")
-                CantPteServir = filas(0)("CantPteServir")
+                If filas(0)("CantidadValida").ToString <> "" Then CantidadValida = filas(0)("CantidadValida")
+                If filas(0)("CantServida").ToString <> "" Then CantServida = filas(0)("CantServida")
+                If filas(0)("CantPteServir").ToString <> "" Then CantPteServir = filas(0)("CantPteServir")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Cantidades vacias", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
