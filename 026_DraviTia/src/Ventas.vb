@@ -89,13 +89,13 @@ Public Class Ventas
                 Else
                     ' With tipoAgrupacion at -1, the grouping comes from the customer's CliAnexo
                     ' column named after tablaTipAgrupacionCli.
-                    tipoAgrupacionLocal = CInt(Me.dtRegistrosPorAgrupacion.Rows(iLinea)("id" & tablaTipAgrupacionCli))
+                    If Not IsDBNull(Me.dtRegistrosPorAgrupacion.Rows(iLinea)("id" & tablaTipAgrupacionCli)) Then tipoAgrupacionLocal = CInt(Me.dtRegistrosPorAgrupacion.Rows(iLinea)("id" & tablaTipAgrupacionCli))
                 End If
                 ' For ALVENTA the lines are ordered by date, so when grouping by customer the
                 ' single new header is copied from the earliest ALVENTA header among the picked
                 ' lines.
                 If Me.tablaPrincipalOri.ToUpper = "ALVENTA" Then
-                    cadenaLikeOrder = " ORDER BY " + Me.tablaPrincipalOri + ".Fecha"
+                    cadenaLikeOrder = " ORDER BY " + Me.tablaPrincipalOri + ".Fecha, " + Me.tablaPrincipalOri + ".id" + Me.tablaPrincipalOri
                 Else
                     ' En pedidos/Presupuesto/ Alfavenas
                     cadenaLikeOrder = " ORDER BY " + Me.tablaPrincipalOri + ".id" & Me.tablaPrincipalOri & ""
@@ -149,12 +149,12 @@ Public Class Ventas
             'tratar un nuevo pedido 'Acuatlizar los totales del pedido 
             If pnFila > 0 AndAlso pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri) <> Me.idCabOri Then
                 RecalcularTotal(Me.idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1)
-                EstadoCabecera(tablaPrincipalOri, tablaLinOri, Me.idCabOri, tablaLinDest)
+                EstadoCabecera(tablaPrincipalOri, tablaLinOri, CInt(pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri)), tablaLinDest)
             End If
             If pnFila = 0 Then 'Insertar Primera cabecera 
                 'Insertar cabecera
                 InsertarCabeceras(idCabOri, Me.tablaPrincipalOri, Me.tablaPrincipalDest)
-                InsertarLineas(idCabeceraNuevo, idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
+                If InsertarCabeceraOk Then InsertarLineas(idCabeceraNuevo, idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
                 If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
                     RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
                     EstadoCabecera(tablaPrincipalOri, tablaLinOri, Me.idCabOri, tablaLinDest)
@@ -162,10 +162,10 @@ Public Class Ventas
             ElseIf pnFila > 0 And pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri) <> Me.idCabOri Then
                 'Insertar Cabecera
                 InsertarCabeceras(Me.idCabOri, tablaPrincipalOri, Me.tablaPrincipalDest)
-                InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
+                If InsertarCabeceraOk Then InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
             Else
                 'Insertar Linea 
-                InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
+                If InsertarCabeceraOk Then InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
             End If
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
                 RecalcularTotal(Me.idCabeceraNuevo, pdtFilasSeleccionadas, pnFila)
@@ -178,7 +178,8 @@ Public Class Ventas
     End Sub
     ''' <summary>
     ''' Every picked line of the customer goes under one new header, copied from the source header
-    ''' of the first row. Totals and status are set once, at the last row. Exceptions are not caught
+    ''' of the first row. Totals are set once, at the last row, and each source header's status at
+    ''' its last row. Exceptions are not caught
     ''' here, so they reach the caller's handler and end the loop over the remaining customers.
     ''' </summary>
     Private Sub InsertarPorCliente(ByVal pnFila As Integer, ByVal pdtFilasSeleccionadas As DataTable)
@@ -187,20 +188,23 @@ Public Class Ventas
         If pnFila = 0 Then 'Insertar Primera cabecera 
             'Insertar cabecera
             InsertarCabeceras(idCabOri, Me.tablaPrincipalOri, Me.tablaPrincipalDest)
-            InsertarLineas(idCabeceraNuevo, idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
+            If InsertarCabeceraOk Then InsertarLineas(idCabeceraNuevo, idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
         Else
             'Insertar Linea 
-            InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
+            If InsertarCabeceraOk Then InsertarLineas(Me.idCabeceraNuevo, Me.idLinOri, Me.tablaLinOri, Me.tablaPrincipalDest, Me.tablaLinDest)
         End If
         If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
             RecalcularTotal(Me.idCabeceraNuevo, pdtFilasSeleccionadas, 0)
+            EstadoCabecera(tablaPrincipalOri, tablaLinOri, Me.idCabOri, tablaLinDest)
+        ElseIf CInt(pdtFilasSeleccionadas.Rows(pnFila + 1)("id" & tablaPrincipalOri)) <> Me.idCabOri Then
             EstadoCabecera(tablaPrincipalOri, tablaLinOri, Me.idCabOri, tablaLinDest)
         End If
     End Sub
     Private Sub InsertarCabeceras(ByVal pidCabOri As Integer, ByVal ptablaCabOri As String, ByVal ptablaCabDest As String)
         Dim dtDatosConsulta As New DataTable, cadenaSQLircup As String, NumOficial As String
-        ' When Contador returns "ERROR", nothing is inserted, and InsertarCabeceraOk and
-        ' idCabeceraNuevo keep their previous values.
+        ' When Contador returns "ERROR", nothing is inserted, InsertarCabeceraOk stays False and
+        ' idCabeceraNuevo keeps its previous value.
+        InsertarCabeceraOk = False
         NumOficial = Contador(ptablaCabDest)
         Try
             If NumOficial <> "ERROR" Then
@@ -214,14 +218,14 @@ Public Class Ventas
                     Me.idCabeceraNuevo = NegFichas.CalcularIdMaximo(ptablaCabDest, NEGGeneral.General.tipoAcceso.SqlServer)
                     ' Totals and discounts are copied from the source header and stand until
                     ' RecalcularTotal runs for the new header. The state column always starts at
-                    ' 0. The date is sent as a short-date string in the current culture, so SQL
-                    ' Server must read it in the same day/month order.
+                    ' 0. The date is sent as yyyyMMdd, which SQL Server reads the same under any
+                    ' day/month order.
                     cadenaSQLircup = "INSERT INTO " & ptablaCabDest & " (  id" & ptablaCabDest & ", NumOficial, Fecha,   idCliente, Nombre, RazonSocial, " & _
                                                                                                         " idCnPago,idTipFormaPago,idTipEstado" & ptablaCabDest & ",  SubTotal, DescPor, DescEur, " & _
                                                                                                         " BaseImponible, idTipIva, IvaEuros,  RecargEquivPor," & _
                                                                                                         "RecargEquivEur, RecargFinanPor,  RecargFinanEur, Total, idCfgContador, " & _
                                                                                                         " DescProPagoPor, DescProPagoEur  )    " & _
-                        "SELECT  " & idCabeceraNuevo & ", '" + NumOficial + "', '" & Date.Now.ToShortDateString() & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  " + _
+                        "SELECT  " & idCabeceraNuevo & ", '" + NumOficial + "', '" & Date.Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  " + _
                         "0,  SubTotal, DescPor, DescEur, " + _
                         " BaseImponible, idTipIva, IvaEuros,  " + _
                         " RecargEquivPor, RecargEquivEur, RecargFinanPor, " + _
