@@ -13,6 +13,9 @@ Public Class frmHerramientaDiseños
 
     Private idConsulta As Integer = -1
     Private idConDiseño As Integer
+    Private idConsultaDiseño As Integer = -1
+    Private nombreCasoDiseño As String = ""
+    Private nuevoDiseño As Boolean
     Private negocioGeneral As New NEGGeneral.General
     Private negocioFichas As New NEGFichas.General
 
@@ -73,11 +76,12 @@ Public Class frmHerramientaDiseños
     Private Sub TDBGXml_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGXml.RowColChange
         If TDBGXml.RowCount > 0 Then
             ' Column positions follow the SELECT order in the CargarDiseños methods: 0
-            ' idConDiseño, 1 idConsulta, 2 NombreDiseño, 5 Predefinida. Selecting a row also
-            ' overwrites idConsulta, and CargarGrid and ComprobarDiseñosPredefinidos branch on
-            ' that value.
+            ' idConDiseño, 1 idConsulta, 2 NombreDiseño, 4 NombreCaso, 5 Predefinida. Selecting a
+            ' row keeps its idConsulta and case for saving, while idConsulta stays the value that
+            ' CargarGrid and ComprobarDiseñosPredefinidos branch on.
             idConDiseño = CInt(TDBGXml.Columns(0).CellText(TDBGXml.Row))
-            idConsulta = CInt(TDBGXml.Columns(1).CellText(TDBGXml.Row))
+            idConsultaDiseño = CInt(TDBGXml.Columns(1).CellText(TDBGXml.Row))
+            nombreCasoDiseño = TDBGXml.Columns(4).CellText(TDBGXml.Row)
             txtNombreDiseño.Text = TDBGXml.Columns(2).CellText(TDBGXml.Row)
             chkPredefinida.Checked = CBool(TDBGXml.Columns(5).CellText(TDBGXml.Row))
             Predefinida = CBool(TDBGXml.Columns(5).CellText(TDBGXml.Row))
@@ -91,14 +95,15 @@ Public Class frmHerramientaDiseños
         ' Quotes are doubled so the names stay inside their SQL string literals. The row for
         ' idConDiseño must already exist, either from TBtnNuevo or from the selected row.
         negocioFichas.EjecutarSQL(" UPDATE ConDiseño " & _
-                              " SET idConsulta=" & idConsulta & " , NombreDiseño='" & Replace(txtNombreDiseño.Text, "'", "''") & "', " & _
-                              "NombreFormulario='" & Replace(nombreFormulario, "'", "''") & "' , NombreCaso ='" & Replace(nombreCaso, "'", "''") & "',  " & _
+                              " SET idConsulta=" & idConsultaDiseño & " , NombreDiseño='" & Replace(txtNombreDiseño.Text, "'", "''") & "', " & _
+                              "NombreFormulario='" & Replace(nombreFormulario, "'", "''") & "' , NombreCaso ='" & Replace(nombreCasoDiseño, "'", "''") & "',  " & _
                               " idCfgUsuario=" & idUsuario & ",Predefinida=" & CInt(Predefinida) & "  WHERE idConDiseño=" & idConDiseño & " ", NEGGeneral.General.tipoAcceso.SQL)
         ' The layout goes to a temp file and is uploaded from there, so the TMP cleanup must come
         ' after this call.
         GuardarFicheroBDD()
         txtNombreDiseño.CbTipoTexto = TipTexto.sololectura
         LimpiarDirectorioTMP()
+        nuevoDiseño = False
         BotonesVisibles(False)
         CargarGrid()
     End Sub
@@ -106,6 +111,11 @@ Public Class frmHerramientaDiseños
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         BotonesVisibles(False)
         txtNombreDiseño.CbTipoTexto = TipTexto.sololectura
+        If nuevoDiseño Then
+            negocioFichas.EjecutarSQL(" DELETE FROM ConDiseño  WHERE idConDiseño=" & idConDiseño & " ", NEGGeneral.General.tipoAcceso.SQL)
+            nuevoDiseño = False
+            TDBGXml_RowColChange(TDBGXml, Nothing)
+        End If
 
     End Sub
 
@@ -118,6 +128,9 @@ Public Class frmHerramientaDiseños
         ' never inserts.
         idConDiseño = negocioFichas.CalcularIdMaximo("ConDiseño", NEGGeneral.General.tipoAcceso.SQL)
         negocioFichas.insertarId("ConDiseño", idConDiseño)
+        idConsultaDiseño = idConsulta
+        nombreCasoDiseño = nombreCaso
+        nuevoDiseño = True
     End Sub
 
     Private Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
@@ -289,6 +302,7 @@ Public Class frmHerramientaDiseños
         Else
             sql = " SELECT COUNT(*)   FROM  ConDiseño  WHERE  (Predefinida = 1) AND         (idCfgUsuario = " & idUsuario & ") AND         (idConsulta = " & idConsulta & ") "
         End If
+        sql = sql & " AND (idConDiseño <> " & idConDiseño & ") "
 
         Numero = CInt(negocioFichas.EjecutarSelect(sql, NEGGeneral.General.tipoAcceso.SQL).Rows(0).Item(0))
 
