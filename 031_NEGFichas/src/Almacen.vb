@@ -219,7 +219,7 @@ Public Class Almacen
                 'Error si no tiene Almacen material
                 MessageBox.Show("No se puede actualizar stock para el material: " & _
                                         pDescMaterial & "  y almacén: " & _
-                                        pDescMaterial & ", porque no tiene Gestión de Stock", "Atualizar Stock", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                        pidAlmacen.ToString & ", porque no tiene Gestión de Stock", "Atualizar Stock", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ActualizarStock", MessageBoxButtons.OK, MessageBoxIcon.Information)
