@@ -262,6 +262,8 @@ Public Class Financiero
                                 CType(Control, Windows.Forms.ComboBox).Text = Conexion.CargarDataTable(CadenaSQL, DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SoloLectura, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.SoloLectura).Rows(0).Item(0).ToString
                                 If CType(Control, Windows.Forms.ComboBox).Text.ToString <> "" Then
                                     idCombo = CType(Control, Windows.Forms.ComboBox).Text
+                                Else
+                                    idCombo = 0
                                 End If
                                 negFichas.CargarCombo(CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, idCombo, CType(Control, CLPComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.SoloLectura, NEGGeneral.General.tipoAcceso.SoloLectura)
 
@@ -377,6 +379,8 @@ Public Class Financiero
                             CType(Control, ComboBox).Text = Conexion.CargarDataTable(CadenaSQL, DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SoloLectura, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.SoloLectura).Rows(0).Item(0).ToString
                             If CType(Control, Windows.Forms.ComboBox).Text.ToString <> "" Then
                                 idCombo = CType(Control, Windows.Forms.ComboBox).Text
+                            Else
+                                idCombo = 0
                             End If
 
                             negFichas.CargarCombo(CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(Control, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, idCombo, CType(Control, CLPComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.SoloLectura, NEGGeneral.General.tipoAcceso.SoloLectura)
@@ -1501,8 +1505,12 @@ Public Class Financiero
 
             dt = negFichas.EjecutarSelect(CadenaSQL, NEGGeneral.General.tipoAcceso.SoloLectura)
             If dt.Rows.Count = 0 Then
+                Dim desCnt As String = pidCntFacturable.ToString
+                Conexion.AgregarParametro("idCntFacturable", pidCntFacturable)
+                Dim dtDes As DataTable = Conexion.CargarDataTable(" SELECT Descripcion FROM CntFacturable WHERE (idCntFacturable = @idCntFacturable)", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SoloLectura, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.SoloLectura)
+                If dtDes.Rows.Count > 0 Then desCnt = dtDes.Rows(0).Item(0).ToString
                 dt.Rows.Add(0, 0)
-                MessageBox.Show("El Concepto Facturable : " & dt.Rows(0).Item(1).ToString & vbCrLf & " no tiene ningun precio ni iva asignado ", "Precio concepto Facturable", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("El Concepto Facturable : " & desCnt & vbCrLf & " no tiene ningun precio ni iva asignado ", "Precio concepto Facturable", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             PrecioCntFacturable = dt
         Catch ex As Exception
@@ -1591,7 +1599,7 @@ Public Class Financiero
                 CadenaSQL = " SELECT Precio, Descuento, '' AS Nombre, 'PRECIO MATERIAL CLIENTE' AS Seguimiento " & _
                             " FROM RlMatCli " & _
                             " WHERE (idMaterial = " & pidMaterial & " ) AND (idCliente = " & pidCliente & ") "
-            ElseIf pTabla = "CNTFACTURABLE" Then
+            ElseIf pTabla.ToUpper = "CNTFACTURABLE" Then
                 CadenaSQL = " SELECT Precio, Descuento, '' AS Nombre, 'PRECIO CNTFACTURABLE CLIENTE' AS Seguimiento " & _
                            " FROM RlCntCli " & _
                            " WHERE (idCliente =  " & pidCliente & ") AND (idCntFacturable = " & pidMaterial & ") "
