@@ -543,6 +543,7 @@ Public Class General
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Throw
         End Try
         Return strSql
     End Function
@@ -588,7 +589,7 @@ Public Class General
 
                                     CadenaSQL = " SELECT " & CampoFisico & "  FROM " & NombreBBDD & "  WHERE id" & NombreBBDD & "=" & id & " "
                                     DirectCast(Ctl, TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Datatable, tipoAcceso.Forms).Rows(0)(0).ToString
-                                    If IsDate(DirectCast(Ctl, TextBoxEx).Text) Then DirectCast(Ctl, TextBoxEx).Text = String.Format(DirectCast(Ctl, TextBoxEx).Text, "dd/M/yyyy")
+                                    If IsDate(DirectCast(Ctl, TextBoxEx).Text) Then DirectCast(Ctl, TextBoxEx).Text = CDate(DirectCast(Ctl, TextBoxEx).Text).ToString("dd/M/yyyy")
 
                                 End If
                             ElseIf TypeOf (Ctl) Is ComboBoxEx Then
@@ -599,8 +600,11 @@ Public Class General
                                 DirectCast(Ctl, ComboBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Datatable, tipoAcceso.Forms).Rows(0)(0).ToString
                                 If DirectCast(Ctl, ComboBoxEx).Text.ToString <> "" Then
                                     I = DirectCast(Ctl, ComboBoxEx).Text
+                                    CargarCombo(DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "id" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "des" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, I, DirectCast(Ctl, ComboBoxEx), tipoConsulta.Datatable, tipoAcceso.Forms)
+                                Else
+                                    CargarCombo(DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "id" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "des" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, DirectCast(Ctl, ComboBoxEx), tipoConsulta.FormCombo, tipoAcceso.Forms)
+                                    DirectCast(Ctl, ComboBoxEx).SelectedIndex = -1
                                 End If
-                                CargarCombo(DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "id" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, "des" & DirectCast(Ctl, ComboBoxEx).CbBuscarEntidad.ToString, I, DirectCast(Ctl, ComboBoxEx), tipoConsulta.Datatable, tipoAcceso.Forms)
                             ElseIf TypeOf (Ctl) Is DateTimePicker Then
                                 posText = Ctl.Tag + 1
                                 CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & posText & " AND id = ( SELECT ID FROM SYSOBJECTS WHERE NAME='" & NombreBBDD & "')"
@@ -644,7 +648,7 @@ Public Class General
             Case "Int32"
                 If EsCombo And Len(txt.text) > 0 Then
                     If txt.SelectedIndex = -1 Then
-                        Return NombreCampo & "=" & Trim(txt.displaymember) & " ,"
+                        Return NombreCampo & "=0 ,"
                     Else
                         Return NombreCampo & "=" & Trim(txt.SelectedValue) & " ,"
                     End If
@@ -1383,7 +1387,7 @@ Public Class General
             cadena = " SELECT idPersonal " & _
             " FROM   CfgUsuario " & _
             " WHERE (idCfgUsuario = " & pidUsuario & ") "
-            idpersonal = EjecutarSelect(cadena, tipoAcceso.Datos).Rows(0)(0)
+            idpersonal = EjecutarSelect(cadena, tipoAcceso.Datos).Rows(0)(0).ToString
             If idpersonal.ToString <> "" Then
                 cadena = "SELECT Nombre + ' ' +  Apellido1 + ' ' + Apellido2 " & _
                 " FROM   Personal " & _
@@ -1391,7 +1395,7 @@ Public Class General
                 dt = EjecutarSelect(cadena)
                 If dt.Rows.Count <> 1 Then dt.Rows.Add("")
             Else
-                dt.Rows.Add("")
+                Return ""
             End If
             Return dt.Rows(0)(0).ToString
         Catch ex As Exception
