@@ -130,9 +130,10 @@ Public Class GeneralResto
             CadenaSql = "DELETE FROM " & tabla & " WHERE ID" & tabla & "=" & registro & ""
             Conexion.EjecutarSQL(CadenaSql, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
         Catch ex As Exception
-            ' Failures are only shown in a message box, so the caller cannot tell whether the row
-            ' was deleted.
+            ' Failures are shown in a message box and then passed on to the caller, so it can tell
+            ' that the row was not deleted.
             MessageBox.Show(ex.Message, "Eliminar Relacion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
     Public Enum tipoAcceso
