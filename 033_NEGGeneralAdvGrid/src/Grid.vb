@@ -75,6 +75,7 @@ Public Class Grid
                     ' and the id. Both branches then load it as a stored procedure.
                     If idConsulta = -1 Then
                         CadenaSql = ProcedimientoCargar(strSQL, IdUSuario)
+                        If CadenaSql = "0" Then Return Nothing
                         idConsulta = IDConsultaProcPredefinido
                         tipConsulta = tipoConsulta.P
                     Else
@@ -98,12 +99,12 @@ Public Class Grid
                         ' Text starting with EXEC is not scanned for tables; otherwise columns are
                         ' rebuilt only when the CONSULTA row for idConsulta is marked
                         ' "Automatica".
-                        If CadenaSql.Substring(0, 5).Contains("EXEC") = False Then
+                        If Left(CadenaSql, 5).Contains("EXEC") = False Then
                             Dim DTTablasDelProc As DataTable = New DataTable
                             DTTablasDelProc = Conexion.CargarDataTable("SELECT TIPOCONSULTA FROM CONSULTA WHERE IDCONSULTA =" & idConsulta, DATConSQLServer.ConexionSQLSERVER.tipoConsulta.S, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
                             If DTTablasDelProc.Rows.Count > 0 Then
                                 If DTTablasDelProc.Rows(0)(0).ToString = "Automatica" Then
-                                    BuscarTablasConsulta(DTTablaGrid, tipConsulta, CadenaSql)
+                                    BuscarTablasConsulta(DTTablaGrid, tipConsulta, If(tipConsulta = tipoConsulta.T, strSQL, CadenaSql))
                                 End If
                             End If
                         End If
@@ -400,12 +401,12 @@ Public Class Grid
                 I = InStr(Texto, "LEFT")
                 If I = 0 Then
                     I = InStr(Texto, "RIGHT")
-                    If I > 0 Then I = I - 6
+                    If I > 0 Then I = I - 5
                 Else
                     I = I - 5
                 End If
             Else
-                I = I - 6
+                I = I - 5
             End If
             Return I
         Catch ex As Exception
