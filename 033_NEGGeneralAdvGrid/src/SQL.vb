@@ -16,7 +16,12 @@ Public Class SQL
         Try
             Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+            Select Case MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+                Case DialogResult.Retry
+                    Return EjecutarSQL(cadenaSQL, tipAcceso)
+                Case DialogResult.Abort
+                    Throw
+            End Select
         End Try
     End Function
 
