@@ -199,7 +199,7 @@ Partial Public Class frmCita
 
         Try
             Try
-                Dim ofrmBuscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.TipoSQL, sql, "Buscar Entidad", "EntFacturable")
+                Using ofrmBuscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.TipoSQL, sql, "Buscar Entidad", "EntFacturable")
 
                 ofrmBuscar.ShowDialog(Me)
 
@@ -212,6 +212,7 @@ Partial Public Class frmCita
                     ' entity changes.
                     CargarTipDocEntidad()
                 End If
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "BusquedaProveedor_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
