@@ -94,8 +94,12 @@ Partial Public Class frmCita
             Dim formNuevoTratamiento As frmNuevoTratamiento
             ' The text boxes are passed in so the treatment form can fill them with the new
             ' treatment.
-            formNuevoTratamiento = New frmNuevoTratamiento(CInt(txtidPaciente.Text), txtPaciente.Text, txtidAgetratamiento, txtTratamiento)
-            formNuevoTratamiento.ShowDialog()
+            If txtidPaciente.Text <> "" Then
+                formNuevoTratamiento = New frmNuevoTratamiento(CInt(txtidPaciente.Text), txtPaciente.Text, txtidAgetratamiento, txtTratamiento)
+                formNuevoTratamiento.ShowDialog()
+            Else
+                MessageBox.Show("Para poder crear un tratamiento primero debe seleccionar el paciente", "Crear tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
 
 
         End If
@@ -227,7 +231,7 @@ Partial Public Class frmCita
                     End If
                     extenderIntervaloCorrecto = True
                 Else
-                    mostrarCitasOcupadas(cadenaIntervaloNoLibres, devolverHoraFinalCita(INTERVALOSEXTENDER))
+                    mostrarCitasOcupadas(cadenaIntervaloNoLibres, devolverHoraFinalCita(INTERVALOSEXTENDER + 1))
                 End If
             End If
 
