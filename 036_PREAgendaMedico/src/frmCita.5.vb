@@ -117,6 +117,8 @@ Partial Public Class frmCita
             ' entity fields may be partly filled.
             System.Windows.Forms.MessageBox.Show(ex.Message, "BtnBuscarPaciente_Click", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
 
+        Finally
+            FormBuscarPacienteWeb.Dispose()
         End Try
 
     End Sub
