@@ -43,6 +43,11 @@ Public Class frmConsulta
         Dim dtPerCosulta As DataTable = New DataTable()
         Dim strSql As String
 
+        If cmbTipSala.SelectedItem Is Nothing Then
+            MessageBox.Show("Seleccione una sala.", "Consulta", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
         dtPerCosulta = NGSql.EjecutarSelect("Select * from PerConsulta WHERE idPersonal=" & idPersonal)
 
         ' UPDATE only changes rows that already exist, so a professional with no PerConsulta row
