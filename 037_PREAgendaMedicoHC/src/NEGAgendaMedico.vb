@@ -184,6 +184,7 @@ Public Class NEGAgendaMedico
             Return CBool(ngFicha.EjecutarSelect(SQL, NEGGeneral.General.tipoAcceso.Normal).Rows(0).Item(0))
         Catch ex As Exception
             MessageBox.Show(ex.Message, "comprobarCitaFacturada", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return True
         End Try
     End Function
 
