@@ -95,10 +95,10 @@ Partial Public Class frmAgendaMedicoHC
         Dim i, NUMDIAS As Integer
 
         Try
-            ' Start and end months are compared as month numbers only.
+            ' Start and end months are compared as year and month together.
             cadenaSQL = "SELECT FecInicio,FecFin,NUMDIAS FROM  PerIncidencia WHERE  " & _
-                        "(IDPERSONAL=" & idPersonal & ") AND (MONTH(FecInicio) <= '" & _
-                        CDate(DiaActual).Month & "') 	AND (MONTH(FecFin) >= '" & CDate(DiaActual).Month & "')"
+                        "(IDPERSONAL=" & idPersonal & ") AND (YEAR(FecInicio)*100+MONTH(FecInicio) <= " & _
+                        (CDate(DiaActual).Year * 100 + CDate(DiaActual).Month) & ") 	AND (YEAR(FecFin)*100+MONTH(FecFin) >= " & (CDate(DiaActual).Year * 100 + CDate(DiaActual).Month) & ")"
 
 
             dt = NEGFichas.EjecutarSelect(cadenaSQL, 0)
@@ -215,7 +215,7 @@ Partial Public Class frmAgendaMedicoHC
                 BntElemento.FormatStyle.BackgroundGradientMode = Janus.Windows.ButtonBar.BackgroundGradientMode.Vertical
                 BntElemento.FormatStyle.ForeColor = Color.FromName(DtLeyendas.Rows(i).Item(3))
                 BntElemento.Visible = True
-                BntElemento.ToolTipText = DtLeyendas.Rows(i).Item(2)
+                BntElemento.ToolTipText = DtLeyendas.Rows(i).Item(1)
                 BntRelaciones.Groups("LeyendaCalendario").Items.Add(BntElemento)
             Next
         Catch ex As Exception
