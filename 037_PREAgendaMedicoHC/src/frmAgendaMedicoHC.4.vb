@@ -78,6 +78,7 @@ Partial Public Class frmAgendaMedicoHC
         Try
             Dim frm As New frmImprimirCitas(MdiParent, idCfgCampo, DiaActual, idPersonal, GVPersonal.GetRowCellValue(GVPersonal.FocusedRowHandle, "Profesional").ToString, GVPersonal.GetRowCellValue(GVPersonal.FocusedRowHandle, "Especialidad").ToString)
             frm.ShowDialog(Me)
+            frm.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "btnImprimir_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -139,17 +140,18 @@ Partial Public Class frmAgendaMedicoHC
                     If HisAnterior.Rows.Count > 0 Then
                         Resp = MsgBox("Desea borrar la digitalización anterior de esta historia clinica y crear una nueva digitalizació", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Borrar Historia Digitalizada")
                         ' 6 is the Yes answer of a YesNo message box.
-                        If Resp = 6 Then
-                            'Borrar los ficheros en directorio y BBDD
-                            IO.Directory.Delete(HisAnterior.Rows(0)(2).ToString, True)
-                            NEGFichas.EjecutarSQL("Delete from HCHisAnterior where idhc =" & orind, Global.NEGGeneral.General.tipoAcceso.Normal)
-                        Else
+                        If Resp <> 6 Then
                             Exit Sub
                         End If
                     End If
 
                     OpenFileDialog1.Multiselect = False
                     If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+                    If HisAnterior.Rows.Count > 0 Then
+                        'Borrar los ficheros en directorio y BBDD
+                        IO.Directory.Delete(HisAnterior.Rows(0)(2).ToString, True)
+                        NEGFichas.EjecutarSQL("Delete from HCHisAnterior where idhc =" & orind, Global.NEGGeneral.General.tipoAcceso.Normal)
+                    End If
                     OrigenFichero = OpenFileDialog1.FileName
                     ' The extension is everything from the first dot on: "hist.pdf" gives ".pdf",
                     ' "scan.v2.pdf" gives ".v2.pdf", and a name with no dot gives the whole name,
