@@ -66,6 +66,7 @@ Public Class frmAlergias
         cmdCancelar.Visible = False
         txtAleDescripcion.Enabled = False
         cmbTipAlergia.Enabled = False
+        GVAlergias_FocusedRowChanged(GVAlergias, Nothing)
 
     End Sub
 
@@ -85,9 +86,9 @@ Public Class frmAlergias
             ' Column indexes follow the SELECT in CargarAlergias: 0 idHCAlergia, 2 idTipAlergia, 4
             ' DescripcionAlergia. Reordering that query breaks these reads.
             idHCAlergia = GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(0))
-            idTipAlergia = GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(2))
+            idTipAlergia = Val(Convert.ToString(GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(2))))
             cmbTipAlergia.SelectedValue = GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(2))
-            txtAleDescripcion.Text = GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(4))
+            txtAleDescripcion.Text = Convert.ToString(GVAlergias.GetFocusedRowCellValue(GVAlergias.Columns(4)))
             cmdGuardar.Visible = False
             cmdCancelar.Visible = False
             txtAleDescripcion.Enabled = False
