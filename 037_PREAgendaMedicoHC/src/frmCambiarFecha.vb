@@ -21,7 +21,10 @@ Public Class frmCambiarFecha
             Dim General As New NEGFichas.General
             Dim SQL As String
             ' The date and time are written as the pickers' text, in Short format and HH:mm.
-            SQL = "UPDATE AGECITA SET Fecha='" & dtFecha.Text & "',HoraInicio='" & dtHora.Text & "' WHERE idAgeCita=" & idAgeCita
+            ' The end time keeps the appointment's length: 16:00 to 16:30 moved to 12:00 ends at 12:30.
+            Dim Horas As DataRow = General.EjecutarSelect("SELECT HoraInicio, HoraFin FROM AGECITA WHERE idAgeCita=" & idAgeCita, NEGGeneral.General.tipoAcceso.normal).Rows(0)
+            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(DateDiff(DateInterval.Minute, CDate(Horas(0)), CDate(Horas(1)))).ToString("HH:mm")
+            SQL = "UPDATE AGECITA SET Fecha='" & dtFecha.Text & "',HoraInicio='" & dtHora.Text & "',HoraFin='" & HoraFin & "' WHERE idAgeCita=" & idAgeCita
             General.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.normal)
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
