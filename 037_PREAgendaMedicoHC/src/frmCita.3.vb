@@ -184,6 +184,7 @@ Partial Public Class frmCita
             ngFicha.EjecutarSQL(cadenaSQL)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "editarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -246,6 +247,7 @@ Partial Public Class frmCita
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "guardarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -315,9 +317,10 @@ Partial Public Class frmCita
         If dtDatosDGTipAgeCita.Rows.Count > 0 Then
             Select Case dtDatosDGTipAgeCita.Rows(0).Item(0).ToString()
                 Case "True"
-                    Dim Firma As New VBTestSigCapt(txtPaciente.Text, dtHoraIni.Text, _
+                    Using Firma As New VBTestSigCapt(txtPaciente.Text, dtHoraIni.Text, _
                                                    txtEntFacturable.Text)
-                    Firma.ShowDialog(Me)
+                        Firma.ShowDialog(Me)
+                    End Using
                 Case "False"
             End Select
         End If
