@@ -33,8 +33,10 @@ Partial Public Class frmCita
 
 
         ElseIf sender.SOURCECONTROL.NAME.ToString.ToUpper = "BTNBUSCARAGETRATAMIENTO" Then
-            Dim Regist As New frmNuevoTratamiento(CInt(txtidPaciente.Text), txtPaciente.Text, txtidAgetratamiento, txtTratamiento)
-            Regist.ShowDialog()
+            If Not txtidPaciente.Text = "" Then
+                Dim Regist As New frmNuevoTratamiento(CInt(txtidPaciente.Text), txtPaciente.Text, txtidAgetratamiento, txtTratamiento)
+                Regist.ShowDialog()
+            End If
         End If
 
     End Sub
@@ -137,7 +139,7 @@ Partial Public Class frmCita
 
                         extenderIntervaloCorrecto = True
                     Else
-                        mostrarCitasOcupadas(stCitasOcupadas, devolverHoraFinalCita(INTERVALOSEXTENDER))
+                        mostrarCitasOcupadas(stCitasOcupadas, devolverHoraFinalCita(INTERVALOSEXTENDER + 1))
                     End If
 
                 End If
