@@ -89,6 +89,8 @@ Partial Public Class frmCita
             CargarDatosRevisiones()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarPaciente_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            buscarPacienteNew.Dispose()
         End Try
     End Sub
 
