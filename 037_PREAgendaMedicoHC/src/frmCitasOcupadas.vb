@@ -245,6 +245,8 @@ Public Class frmCitasOcupadas
 
             ' The times, patient and type shown here come from the rows that last had focus in
             ' each grid.
+            horainiL = GVCitasLibres.GetRowCellValue(filaSelL, "HoraInicio").ToString
+            horafinL = GVCitasLibres.GetRowCellValue(filaSelL, "HoraFin").ToString
             mensaje = "Se va a eliminar la siguiente cita: " + "        " + vbCrLf + "   - Hora inicio: " + horainiL + vbCrLf + "   - Hora fin: " + horafinL + vbCrLf + "   - Paciente: " + pacienteL + vbCrLf + "   - Tipo de cita: " + tipoL + vbCrLf + vbCrLf + "Va a ser sustituida por esta otra: " + vbCrLf + "   - Hora inicio: " + horainiO + vbCrLf + "   - Hora fin: " + horafinO + vbCrLf + "   - Paciente: " + pacienteO + vbCrLf + "   - Tipo de cita: " + tipoO + vbCrLf + vbCrLf + "¿ Desea continuar con los cambios ?."
 
             resultado = MessageBox.Show(mensaje, "Mover citas", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
@@ -257,6 +259,9 @@ Public Class frmCitasOcupadas
                 ' The upper row is removed by the handle of the last focused or checked row, which
                 ' also removes it from dtCitasOcupadas.
                 GVCitas.DeleteRow(filaSelO)
+                GVCitasLibres.DeleteRow(filaSelL)
+                idCitalibre = -1
+                selAntLibres = -1
             End If
 
         Catch ex As Exception
@@ -361,10 +366,11 @@ Public Class frmCitasOcupadas
             For Each dr As DataRow In dtCitasOcupadas.Rows
                 ' dr(1) is the upper table's column at index 1, which is its first original column
                 ' because Seleccion was moved to ordinal 0 just before. The constructor must
-                ' therefore call cargarCitasOcupadas before cargarCitasDia. If no matching row is
-                ' found, Select(...)(0) throws, and the loop stops, so later clashing rows stay in
-                ' the lower grid.
-                dtCitasDia.Rows.Remove(dtCitasDia.Select("idAgeCita=" + dr(1).ToString() + " ")(0))
+                ' therefore call cargarCitasOcupadas before cargarCitasDia. Deleted upper rows and
+                ' rows with no match in the day list are skipped.
+                If dr.RowState = DataRowState.Deleted Then Continue For
+                Dim filas() As DataRow = dtCitasDia.Select("idAgeCita=" + dr(1).ToString() + " ")
+                If filas.Length > 0 Then dtCitasDia.Rows.Remove(filas(0))
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "eliminarCitasGrid", MessageBoxButtons.OK, MessageBoxIcon.Information)
