@@ -64,6 +64,7 @@ Public Class frmConceptos
 
     Private Sub TBtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         Try
+            If GVConceptos.RowCount = 0 OrElse idAgeConcepto < 0 Then Exit Sub
             If MessageBox.Show("Se va a eliminar de la cita el concepto: " & Concepto & ". " & vbCrLf _
             & " ¿ Desea continuar ?" _
             , "Eliminar concepto", _
