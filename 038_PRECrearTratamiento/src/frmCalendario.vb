@@ -74,11 +74,11 @@ Public Class frmCalendario
     Private Sub frmCalendario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Si me han pasado alguna fecha relleno el datatable temporal que luego se utilizará para dibujar el calendario.
         If dtFechas.Rows.Count > 0 Then
-            ' From here both fields refer to the same table, so every add, remove or flag made in
-            ' the calendar is visible through dtFechas. A table passed in must have FECHA, TIPO,
+            ' From here dtFechasTmp holds a copy of dtFechas, so adds, removes or flags made in
+            ' the calendar reach dtFechas only after OK. A table passed in must have FECHA, TIPO,
             ' idTipAgeCita and Recepcionada in that order, because rows are added by position and
             ' drawn through fila(0) and fila(1).
-            dtFechasTmp = dtFechas
+            dtFechasTmp = dtFechas.Copy()
             ' Remaining sessions are the total minus every row that is not a CONSULTA (1) or a
             ' REVISION (11). For example, 10 sessions with 6 SESION, 1 INICIO and 2 CONSULTA rows
             ' leave 10 - 7 = 3.
@@ -268,7 +268,7 @@ Public Class frmCalendario
 
     Private Sub btnBorrarTodo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarTodo.Click
         ' Clear keeps the columns, so the column check in EditDateModified still passes. After
-        ' Load has shared the table, this also empties dtFechas.
+        ' Load has copied the table, dtFechas keeps its rows until OK.
         dtFechasTmp.Clear() 'Borro todos los elementos del datatable
         lblSesiones2.Text = numSesiones 'Pongo el número de sesiones de nuevo al total de sesiones
         DateNavigator1.ResumeLayout()
