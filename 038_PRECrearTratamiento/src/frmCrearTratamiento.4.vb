@@ -62,7 +62,9 @@ Partial Public Class frmCrearTratamiento
     End Sub
 
     Private Sub btnEliminarTratamiento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim strID As Integer = GVTratamiento.GetFocusedRowCellValue("idTraLinea").ToString
+        Dim valorID As Object = GVTratamiento.GetFocusedRowCellValue("idTraLinea")
+        If valorID Is Nothing Then Exit Sub
+        Dim strID As Integer = valorID.ToString
         Dim respuesta As Microsoft.VisualBasic.MsgBoxResult
         respuesta = MsgBox("Esta seguro que desea borrar el tratamiento RHB?", MsgBoxStyle.YesNo, "Eliminar Tratamiento RHB")
         If respuesta = MsgBoxResult.Yes Then
