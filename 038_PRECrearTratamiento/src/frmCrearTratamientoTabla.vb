@@ -40,7 +40,7 @@ Public Class frmCrearTratamientoTabla
         Me.dtFecIni.Value = Me.dtFecIni.Value.AddMonths(-6)
         Me.dtFecFin.Value = Me.dtFecFin.Value.AddMonths(6)
         ' Same text as in btnBuscarTratamientos_Click; keep both in step.
-        Me.NombreProc = "EXEC CrearTratamientoTabla '" & Me.dtFecIni.Value & "','" & Me.dtFecFin.Value & "'"
+        Me.NombreProc = "EXEC CrearTratamientoTabla '" & Me.dtFecIni.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "','" & Me.dtFecFin.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
         RefrescarGrid()
 
         Dim fcFac As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition
@@ -75,7 +75,12 @@ Public Class frmCrearTratamientoTabla
     Private Sub GV_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GV.FocusedRowChanged
         ' Caches the focused row's id and flags, which Modificar, Eliminar and double-click use;
         ' idTratamiento stays -1 until a row has been focused.
-        idTratamiento = CInt(GV.GetRowCellValue(GV.FocusedRowHandle, "idTratamiento"))
+        Dim valorId As Object = GV.GetRowCellValue(GV.FocusedRowHandle, "idTratamiento")
+        If valorId Is Nothing OrElse IsDBNull(valorId) Then
+            idTratamiento = -1
+        Else
+            idTratamiento = CInt(valorId)
+        End If
         facturado = CBool(GV.GetRowCellValue(GV.FocusedRowHandle, "Facturada"))
         recepcionado = CBool(GV.GetRowCellValue(GV.FocusedRowHandle, "Recepcionada"))
     End Sub
@@ -166,7 +171,7 @@ Public Class frmCrearTratamientoTabla
 
 #Region " Evendos que realizan Acciones"
     Private Sub btnBuscarTratamientos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBuscarTratamientos.Click
-        Me.NombreProc = "EXEC CrearTratamientoTabla '" & Me.dtFecIni.Value & "','" & Me.dtFecFin.Value & "'"
+        Me.NombreProc = "EXEC CrearTratamientoTabla '" & Me.dtFecIni.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "','" & Me.dtFecFin.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
         RefrescarGrid()
     End Sub
     Private Sub btnTodos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTodos.Click
