@@ -49,6 +49,7 @@ Public Class EA_HerramientaPrecios_T_General
     Public Overrides Sub EjecutarProceso(ByVal Caso As String)
         ' The base handler runs first for every Caso, including ones this form does not handle.
         MyBase.EjecutarProceso(Caso)
+        Try
         Select Case Caso
             Case tsiCopiar.Name
 
@@ -116,8 +117,6 @@ Public Class EA_HerramientaPrecios_T_General
                 txtPrecio.Text = "0"
 
         End Select
-
-        Try
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EjecutarProceso", MessageBoxButtons.OK, MessageBoxIcon.Information)
