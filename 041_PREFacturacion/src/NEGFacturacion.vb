@@ -7,8 +7,8 @@ Public Class NEGFacturacion
 
     Private agrupacion As tipFacturacion
     ''' <summary>
-    ''' Set only by cargarDesgloseIVA. The patient paths never call it, so they use the value left
-    ''' by the previous entity, or CABECERA (0) if none has run yet.
+    ''' Set by cargarDesgloseIVA. The per-patient path sets CABECERA (0), and the flat-fee path keeps
+    ''' the default CABECERA (0).
     ''' </summary>
     Private desgloseIVA As tipDesgloseIVA
     'Objetos
@@ -329,6 +329,7 @@ Public Class NEGFacturacion
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "crearFacturaCacecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 #End Region
@@ -354,6 +355,7 @@ Public Class NEGFacturacion
                 ' passed and the line stores its own VAT amount.
                 If desgloseIVA = tipDesgloseIVA.CABECERA Then
                     dt = ngFinanciero.CalcularLineaFinanciero(.Cantidad, .PreUni, .DescPor, Financiero.Entidad.FAVENTAS)
+                    oFaVentaLin.IVAEuros = 0
                 Else
                     dt = ngFinanciero.CalcularLineaFinanciero(.Cantidad, .PreUni, .DescPor, IVAPorcen, Financiero.Entidad.FAVENTAS)
                     oFaVentaLin.IVAEuros = dt.Rows(0)("IVAEUROS")
@@ -492,7 +494,7 @@ Public Class NEGFacturacion
 
             dt = ngFicha.EjecutarSelect(SQL, tipoAcceso.escritura)
 
-            If dt.Rows.Count = 1 Then
+            If dt.Rows.Count = 1 AndAlso CInt(dt.Rows(0)(0)) > 0 Then
                 Return True
             Else
                 MessageBox.Show("El paciente: " & devolderNombrePaciente(pidPaciente) & "no tiene activo los datos de igualado o las fechas no son correctas.", "Facturacion paciente igualado", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -521,6 +523,7 @@ Public Class NEGFacturacion
 
                 idpac = drCitaSel("idPaciente")
                 CargarInformacionDomicilioBanco(drCitaSel("idPaciente"), False)
+                desgloseIVA = tipDesgloseIVA.CABECERA
                 CargarInformacionPagoIVA(drCitaSel("idPaciente"), False)
                 oFaVenta.idPaciente = drCitaSel("idPaciente")
                 oFaVenta.PacientePrivado = True
@@ -965,13 +968,13 @@ Public Class NEGFacturacion
                 If dt.Rows(0)("idTipSistemaFacturacion") = 8 Then
 
 
-                    ' The filter applies to every selected appointment, not only this entity's,
-                    ' and is cleared again before returning.
-                    dtCitasSel.DefaultView.RowFilter = "NumExpediente<>''"
+                    ' The filter applies only to this entity's appointments, and is cleared again
+                    ' before returning.
+                    dtCitasSel.DefaultView.RowFilter = "idEntFacturable=" & pidEntidad & " AND NumExpediente<>''"
                     If dtCitasSel.DefaultView.Count = 0 Then
                         Resultado = False
                         Mensaje &= "    - Las citas no tienen un nº de expediente."
-                    ElseIf dtCitasSel.DefaultView.ToTable(True, "idPaciente", "idEntFacturable", "NumExpediente").Rows.Count > 1 Then
+                    ElseIf dtCitasSel.DefaultView.ToTable(True, "idPaciente", "idEntFacturable", "NumExpediente").Rows.Count > dtCitasSel.DefaultView.ToTable(True, "idPaciente", "idEntFacturable").Rows.Count Then
                         Resultado = False
                         Mensaje &= "    - Las citas tienen varios nº de expediente diferentes."
                     End If
