@@ -296,7 +296,12 @@ Partial Public Class FaVenta_F_General
                 Me.text_24.Text = dtSql.Rows(0).Item("idTipDiaPago").ToString ' para calcular la fecha de vencimiento factura/recibo
 
                 'Descripcion del dia de pago
-                Me.text_38.Text = NGFaVenta.ObtenerDescripcionDiaPago(Me.text_24.Text).Rows(0).Item("DesTipDiaPago")
+                Dim dtDiaPago As DataTable = If(Me.text_24.Text = "", New DataTable, NGFaVenta.ObtenerDescripcionDiaPago(Me.text_24.Text))
+                If dtDiaPago.Rows.Count > 0 Then
+                    Me.text_38.Text = dtDiaPago.Rows(0).Item("DesTipDiaPago")
+                Else
+                    Me.text_38.Text = ""
+                End If
 
 
                 'Descripcion de la condición de pago
