@@ -94,9 +94,10 @@ Partial Public Class FaVenta_F_General
             InitializeComponent()
 
         Catch ex As Exception
-            ' If InitializeComponent throws, only its message is shown and construction still
-            ' completes, so any control it had not yet created stays Nothing.
+            ' If InitializeComponent throws, its message is shown and the exception is passed
+            ' on, so no partly built form is returned.
             MessageBox.Show(ex.Message, "CONSTRUCTOR", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
         ' Add any initialization after the InitializeComponent() call.
