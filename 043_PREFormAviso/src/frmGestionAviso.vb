@@ -66,6 +66,7 @@ Public Class frmGestionAviso
                     FechaFin = "NULL"
                     dtFechFin.Checked = False
                 End If
+                If TDBGLeyendas.Columns(5).CellText(TDBGLeyendas.Row).ToString = "" Then FechaIni = "NULL"
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TDBGLeyendas_RowColChange", MessageBoxButtons.OK, MessageBoxIcon.Information)
