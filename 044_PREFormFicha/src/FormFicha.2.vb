@@ -18,6 +18,9 @@ Partial Public Class FormFicha
     ''' </summary>
     Private _CbAjustarSplitCabecera As TipoEspacio = TipoEspacio.Estandar
     Private _CbAjustarSplitTab As TipoEspacio = TipoEspacio.Estandar
+    Private _fuenteRelSel As New Font("Tahoma", 9, FontStyle.Bold)
+    Private _imgCarpetaLectura As Bitmap = My.Resources.CarpetaLectura.ToBitmap
+    Private _imgCarpetaEscritura As Bitmap = My.Resources.CarpetaEscritura.ToBitmap
     Dim NombreTablaRelSel As String = ""
 
 #End Region
@@ -423,8 +426,10 @@ Partial Public Class FormFicha
                             Me.TDBGrid1.GroupedColumns.RemoveAt(0)
                         End If
 
-                        Me.TDBGrid1.DataView = C1.Win.C1TrueDBGrid.DataViewEnum.Normal
-                        e.ClickedItem.Text = "Agrupar " & colOcultar
+                        If TDBGrid1.GroupedColumns.Count = 0 Then
+                            Me.TDBGrid1.DataView = C1.Win.C1TrueDBGrid.DataViewEnum.Normal
+                            e.ClickedItem.Text = "Agrupar " & colOcultar
+                        End If
 
 
                     Else
@@ -461,6 +466,7 @@ Partial Public Class FormFicha
                         ' tablaRel and user.
                         CF1 = New frmHerramientaDiseños(Me.TDBGrid1, Me.Name.ToString(), tablaRel, Me.idUsuario)
                         CF1.ShowDialog(Me)
+                        CF1.Dispose()
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "ConfigurarTStripMItem", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Try
@@ -697,15 +703,15 @@ Partial Public Class FormFicha
 
                 e.CellStyle.ForeColor = Color.Black
 
-                e.CellStyle.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                e.CellStyle.Font = _fuenteRelSel
 
             End If
 
             ' Any value other than "11", including an empty cell, gets the CarpetaEscritura icon.
             If TDBGridBTN.Columns(3).CellText(e.Row).ToString = "11" Then
-                e.CellStyle.ForegroundImage = My.Resources.CarpetaLectura.ToBitmap
+                e.CellStyle.ForegroundImage = _imgCarpetaLectura
             Else
-                e.CellStyle.ForegroundImage = My.Resources.CarpetaEscritura.ToBitmap
+                e.CellStyle.ForegroundImage = _imgCarpetaEscritura
             End If
 
         Catch ex As Exception
