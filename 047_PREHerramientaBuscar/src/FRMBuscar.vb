@@ -272,13 +272,13 @@ Public Class FRMBuscar
                 ' position and not by the ColID or ColDesc names, so the query must select the ID
                 ' first and the description second. Only the optional columns are looked up by
                 ' name.
-                DevolverColID = CStr(TDBGBuscar.Columns(0).Value)
-                DevolverColDesc = CStr(TDBGBuscar.Columns(1).Value)
+                DevolverColID = Convert.ToString(TDBGBuscar.Columns(0).Value)
+                DevolverColDesc = Convert.ToString(TDBGBuscar.Columns(1).Value)
                 If ColOpcional1 <> "" Then
-                    DevolverColOpcional1 = CStr(TDBGBuscar.Columns(ColOpcional1).Value)
+                    DevolverColOpcional1 = Convert.ToString(TDBGBuscar.Columns(ColOpcional1).Value)
                 End If
                 If ColOpcional2 <> "" Then
-                    DevolverColOpcional2 = CStr(TDBGBuscar.Columns(ColOpcional2).Value)
+                    DevolverColOpcional2 = Convert.ToString(TDBGBuscar.Columns(ColOpcional2).Value)
                 End If
             Else
                 negocioFichas.EditarRelacion(controlContenedor, dtCuadroBusqueda, TDBGBuscar, nomTablarel, tabla, esFormularioNormal)
