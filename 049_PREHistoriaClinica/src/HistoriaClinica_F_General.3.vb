@@ -325,7 +325,7 @@ Partial Public Class HistoriaClinica_F_General
                     End If
                     If visible Then
                         If Me.txthistratamientofarmacologico_8.Text = "" Then Me.txthistratamientofarmacologico_8.Text = 0
-                        Me.NEGHC.CalcularConsumoDiario(Me.txthistratamientofarmacologico_10.Text, Me.txthistratamientofarmacologico_12.Text, Me.txthistratamientofarmacologico_14.Text, Me.txthistratamientofarmacologico_16.Text, Me.txthistratamientofarmacologico_18.Text)
+                        Me.txthistratamientofarmacologico_19.Text = Me.NEGHC.CalcularConsumoDiario(Me.txthistratamientofarmacologico_10.Text, Me.txthistratamientofarmacologico_12.Text, Me.txthistratamientofarmacologico_14.Text, Me.txthistratamientofarmacologico_16.Text, Me.txthistratamientofarmacologico_18.Text)
                         ' Needs a selected item in cmb_31, because a SelectedIndex of -1 makes
                         ' Items throw. Column 2 of that row is used, as in the forecast, with the
                         ' start date _24.
