@@ -466,9 +466,9 @@ Partial Public Class HistoriaClinica_F_General
                 NegFicha.EjecutarSQL(sql)
 
 
-                ' The date literal uses the client's short date format, so the server must read it
-                ' with the same day and month order.
-                sql = "UPDATE HISTRATAMIENTOFARMACOLOGICO SET Cronico=0, FecFin='" & Date.Today.ToShortDateString & "' WHERE IDHISTRATAMIENTOFARMACOLOGICO=" & idTablaRel
+                ' The date literal uses the yyyyMMdd form, which the server reads the same way
+                ' whatever its day and month order.
+                sql = "UPDATE HISTRATAMIENTOFARMACOLOGICO SET Cronico=0, FecFin='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' WHERE IDHISTRATAMIENTOFARMACOLOGICO=" & idTablaRel
                 NegFicha.EjecutarSQL(sql)
 
 
