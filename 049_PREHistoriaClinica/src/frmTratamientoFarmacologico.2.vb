@@ -245,7 +245,7 @@ Partial Public Class frmTratamientoFarmacologico
                     If demoale Then
                         If txthistratamientofarmacologico_8.Text = "" Then txthistratamientofarmacologico_8.Text = "0"
 
-                        NEGHC.CalcularConsumoDiario(txthistratamientofarmacologico_10.Text, txthistratamientofarmacologico_12.Text, txthistratamientofarmacologico_14.Text, txthistratamientofarmacologico_16.Text, txthistratamientofarmacologico_18.Text)
+                        txthistratamientofarmacologico_19.Text = NEGHC.CalcularConsumoDiario(txthistratamientofarmacologico_10.Text, txthistratamientofarmacologico_12.Text, txthistratamientofarmacologico_14.Text, txthistratamientofarmacologico_16.Text, txthistratamientofarmacologico_18.Text).ToString
 
                         ' If nothing is selected in combo 31, SelectedIndex is -1 and this line
                         ' throws. The catch then shows the message, and the visibility changes
@@ -329,7 +329,7 @@ Partial Public Class frmTratamientoFarmacologico
 
                 If txthistratamientofarmacologico_8.Text = "" Then txthistratamientofarmacologico_8.Text = "0"
 
-                NEGHC.CalcularConsumoDiario(txthistratamientofarmacologico_10.Text, txthistratamientofarmacologico_12.Text, txthistratamientofarmacologico_14.Text, txthistratamientofarmacologico_16.Text, txthistratamientofarmacologico_18.Text)
+                txthistratamientofarmacologico_19.Text = NEGHC.CalcularConsumoDiario(txthistratamientofarmacologico_10.Text, txthistratamientofarmacologico_12.Text, txthistratamientofarmacologico_14.Text, txthistratamientofarmacologico_16.Text, txthistratamientofarmacologico_18.Text).ToString
 
                 txthistratamientofarmacologico_25.Text = NEGHC.CalcularFechaFinVisado(txthistratamientofarmacologico_8.Text, txthistratamientofarmacologico_19.Text, cmbhistratamientofarmacologico_31.Items(cmbhistratamientofarmacologico_31.SelectedIndex).row(2), txthistratamientofarmacologico_24.Text)
 
