@@ -74,7 +74,7 @@ Partial Public Class frmTratamientoFarmacologico
             ", " & vbTab & vbTab & "FechaIniEpisodioClinico='" & Replace(txthistratamientofarmacologico_28.Text, "'", "''") & "'" & _
             ", " & vbTab & vbTab & "FechaFinEpisodioClinico='" & Replace(txthistratamientofarmacologico_29.Text, "'", "''") & "'" & _
             ",  " & vbTab & vbTab & "DescripcionEpisodioClinico='" & Replace(txthistratamientofarmacologico_30.Text, "'", "''") & "'" & _
-            ",  " & vbTab & vbTab & "idTipPeriocidad=" & ValorNumerico(cmbhistratamientofarmacologico_31.Text) & _
+            ",  " & vbTab & vbTab & "idTipPeriocidad=" & ValorNumerico(Convert.ToString(cmbhistratamientofarmacologico_31.SelectedValue, CultureInfo.InvariantCulture)) & _
             ",  " & vbTab & vbTab & "FechaPrevistaFin='" & Replace(txthistratamientofarmacologico_32.Text, "'", "''") & "'" & _
             ",  " & vbTab & vbTab & "Observaciones='" & Replace(txthistratamientofarmacologico_33.Text, "'", "''") & "'" & _
             ",  " & vbTab & vbTab & "CFarmaco=" & ValorNumerico(txthistratamientofarmacologico_34.Text) & _
