@@ -84,7 +84,7 @@ Public Class frmLogin
 #Region "Funciones propias"
 
     Private Sub leerApariencia()
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         Dim linea As String
         Try
             sr = New StreamReader(My.Application.Info.DirectoryPath & "\login.cfg")
@@ -110,6 +110,10 @@ Public Class frmLogin
             sr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "leerApariencia", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            If sr IsNot Nothing Then
+                sr.Close()
+            End If
         End Try
     End Sub
 
