@@ -180,6 +180,9 @@ Partial Public Class frmEtiquetas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            FORM.reportDocument1.Close()
+            FORM.Dispose()
         End Try
 
 
@@ -206,7 +209,7 @@ Partial Public Class frmEtiquetas
             Me.TxtIniEti.Text = "1:1"
             ' The position counts across each row: (row - 1) * 3 + column, so "1:1" gives 1.
             PosEti = 1
-            Me.btnEt11.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.ListItem
+            Me.btnEt11.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.Standalone
             ' Unchecking the start option means later clicks no longer move the start.
             Me.RadioButton1.Checked = False
         End If

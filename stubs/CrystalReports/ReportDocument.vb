@@ -72,9 +72,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
             documento.Print()
         End Sub
 
-        ' Releases the report: the data handed to it is let go.
-        Public Sub Dispose() Implements IDisposable.Dispose
+        ' Closes the report: the data handed to it and to its subreports is let go.
+        Public Sub Close()
             Datos = Nothing
+            For Each s As ReportDocument In Subreports.Todos
+                s.Close()
+            Next
+        End Sub
+
+        ' Releases the report: it is closed.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
     End Class
 End Namespace
