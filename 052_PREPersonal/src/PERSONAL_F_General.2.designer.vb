@@ -242,7 +242,7 @@ Partial Class Personal_F_General
         Me.txtperanexo_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtperanexo_4.CbEsRequerido = False
         Me.txtperanexo_4.CbFormat = CLPTextBox.tbFormats.Ninguno
-        Me.txtperanexo_4.CbTipoTexto = CLPTextBox.TipTexto.Numerico
+        Me.txtperanexo_4.CbTipoTexto = CLPTextBox.TipTexto.Todos
         Me.txtperanexo_4.CbUserValues = Nothing
         Me.txtperanexo_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtperanexo_4.ForeColor = System.Drawing.Color.Black
