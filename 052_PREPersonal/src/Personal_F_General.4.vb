@@ -142,8 +142,9 @@ Partial Public Class Personal_F_General
                     End If
 
                     ' True means no other appointment configuration uses this type. Only then is
-                    ' the interval count required.
-                    If NGPersonal.ComprobarTipoCita(cmbpercfgagecita_2.SelectedItem(0).ToString) Then
+                    ' the interval count required. With no type selected, the missing type is already listed.
+                    If cmbpercfgagecita_2.SelectedValue Is Nothing Then
+                    ElseIf NGPersonal.ComprobarTipoCita(cmbpercfgagecita_2.SelectedItem(0).ToString) Then
                         'el tipo de cita no esta repetido -----> Comprobamos los demas datos
                         If txtpercfgagecita_3.Text = "" Then
                             vError = vError + " - Nº de intervalos a ocupar."
