@@ -276,14 +276,12 @@ Private Sub CargarCombos()
 End Sub
 
 Private Sub btnColorFondo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorFondo1.Click
-        ' The ShowDialog result is ignored and one dialog serves both buttons. Cancelling assigns
-        ' the colour last chosen for either box.
-        cuadroColor.ShowDialog()
+        If cuadroColor.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtColorFondo1.BackColor = cuadroColor.Color
 End Sub
 
 Private Sub btnColorFondo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorFondo2.Click
-    cuadroColor.ShowDialog()
+    If cuadroColor.ShowDialog() <> DialogResult.OK Then Exit Sub
     txtColorFondo2.BackColor = cuadroColor.Color
 End Sub
 
