@@ -84,6 +84,7 @@ Public Class AccionesTests
                        Sub(d)
                            Dim b = CType(d, PREHerramientaBuscarAG.frmBuscar)
                            b.GV.FocusedRowHandle = Enumerable.Range(0, b.GV.RowCount).First(Function(i) CInt(b.GV.GetRowCellValue(i, b.GV.Columns(0))) = id)
+                           BuscarTests.Apuntar(Rejilla(b.GC), b.GV.FocusedRowHandle)
                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Rejilla(b.GC), {EventArgs.Empty})
                        End Sub)
     End Sub

@@ -57,6 +57,7 @@ Public Class AgendaMedicoTests
             Sub(x)
                 Dim b = CType(x, PREHerramientaBuscarAG.frmBuscar)
                 b.GV.FocusedRowHandle = CType(b.GC.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
+                BuscarTests.Apuntar(Todos(b.GC).OfType(Of DataGridView).First, b.GV.FocusedRowHandle)
                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Todos(b.GC).OfType(Of DataGridView).First, {EventArgs.Empty})
             End Sub)
     End Sub

@@ -12,6 +12,13 @@ Public Class BuscarTests
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ' El puntero del ratón sobre la fila dada (en su primera columna visible) o, con -1, sobre la cabecera:
+    ' un doble clic del usuario cae donde está el puntero.
+    Friend Shared Sub Apuntar(ByVal rejilla As DataGridView, ByVal fila As Integer)
+        Dim celda = rejilla.GetCellDisplayRectangle(rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, fila, False)
+        Cursor.Position = rejilla.PointToScreen(New Point(celda.X + celda.Width \ 2, celda.Y + celda.Height \ 2))
+    End Sub
+
     Private Shared Function Rejilla(ByVal c As Control) As DataGridView
         If TypeOf c Is DataGridView Then Return CType(c, DataGridView)
         Return c.Controls.Cast(Of Control).Select(Function(h) Rejilla(h)).FirstOrDefault(Function(d) d IsNot Nothing)
@@ -129,6 +136,12 @@ Public Class BuscarTests
                            Dim b = CType(f, PREHerramientaBuscarAG.frmBuscar)
                            Assert.False(b.GV.Columns(0).Visible)
                            b.GV.FocusedRowHandle = 1
+                           ' El doble clic en la cabecera (p. ej. para ordenar) no elige la fila del foco.
+                           Apuntar(Rejilla(b.GC), -1)
+                           DobleClic(Rejilla(b.GC))
+                           Assert.Null(b.FilaADevolver)
+                           Assert.True(b.Visible)
+                           Apuntar(Rejilla(b.GC), 1)
                            DobleClic(Rejilla(b.GC))
                            f.Close()
                        End Sub)

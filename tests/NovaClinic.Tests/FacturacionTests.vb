@@ -48,6 +48,7 @@ Public Class FacturacionTests
                            Dim b = CType(f, PREHerramientaBuscarAG.frmBuscar)
                            Dim dt = CType(b.GC.DataSource, DataTable)
                            b.GV.FocusedRowHandle = dt.Rows.IndexOf(dt.Select(dt.Columns(0).ColumnName & " = " & id)(0))
+                           BuscarTests.Apuntar(b.GC.Controls(0).Controls.OfType(Of DataGridView).First, b.GV.FocusedRowHandle)
                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b.GC.Controls(0).Controls.OfType(Of DataGridView).First, {EventArgs.Empty})
                        End Sub)
     End Sub

@@ -139,6 +139,7 @@ Public Class HistoriaClinicaTests
                            Dim b = CType(x, PREHerramientaBuscarAG.frmBuscar)
                            b.GV.FocusedRowHandle = CType(b.GC.DataSource, DataTable).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r(0)) = id)
                            Dim rejilla = b.GC.Controls.OfType(Of DataGridView).Concat(b.GC.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of DataGridView))).First
+                           BuscarTests.Apuntar(rejilla, b.GV.FocusedRowHandle)
                            PacienteTests.Evento(rejilla, "OnDoubleClick")
                        End Sub)
     End Sub
