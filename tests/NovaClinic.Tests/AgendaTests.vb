@@ -285,6 +285,68 @@ Public Class AgendaTests
         End Using
     End Sub
 
+    ' El foco en la fila de la agenda (GVCitas) con el asunto dado.
+    Private Shared Function Elegir(ByVal f As Form, ByVal asunto As String) As Integer
+        Dim gv = CType(Campo(f, "GVCitas"), DevExpress.XtraGrid.Views.Grid.GridView)
+        gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) gv.GetRowCellValue(i, "Asunto").ToString = asunto)
+        Return gv.FocusedRowHandle
+    End Function
+
+    ' Cortar una entrada y copiar después otra: el pegado copia la segunda y no mueve ninguna.
+    <Fact>
+    Public Sub AG2_CortarYLuegoCopiarOtraPegaUnaCopia()
+        Limpiar()
+        Cita(1160, Julio10, "Cortada", False, 1)
+        Cita(1161, Julio10, "Copiada", False, 1)
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            Dia(f, Julio10)
+            Elegir(f, "Cortada")
+            Entorno.Pulsar(f, "TBtnCortar")
+            Elegir(f, "Copiada")
+            Entorno.Pulsar(f, "TBtnCopiar")
+            Dia(f, Julio5)
+            Entorno.Pulsar(f, "TBtnPegar")
+            Assert.Equal({"Copiada"}, Asuntos(f))
+            Assert.Equal({Julio10, Julio10}, Leer("SELECT FecInicio FROM AgeDiario WHERE idAgeDiario IN (1160, 1161)").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))))
+            Assert.Empty(Entorno.Mensajes)
+            f.Close()
+        End Using
+    End Sub
+
+    ' Dos entradas del mismo tipo, una hecha: solo la hecha se ve en gris, también tras volver a cargar el día.
+    <Fact>
+    Public Sub AG3_SoloLaEntradaHechaSeVeEnGris()
+        Limpiar()
+        Cita(1162, Julio10, "Hecha", False, 1)
+        Cita(1163, Julio10, "Pendiente", False, 1)
+        Leer("UPDATE RLAgePer SET Hecho = 1 WHERE idAgeDiario = 1162")
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+            mdi.Show()
+            Dim f = AbrirAgenda(mdi, 1)
+            Dia(f, Julio5)
+            Dia(f, Julio10)
+            Dim gv = CType(Campo(f, "GVCitas"), DevExpress.XtraGrid.Views.Grid.GridView)
+            Dim rejilla = CType(Campo(f, "GCCitas"), Control).Controls(0).Controls.OfType(Of DataGridView).First
+            ' El color con que se pinta la celda de la fila (el formato de la celda, como al dibujarla).
+            Dim letra = Function(asunto As String)
+                            Dim e As New DataGridViewCellFormattingEventArgs(0, Elegir(f, asunto), "", GetType(String), New DataGridViewCellStyle)
+                            GetType(DataGridView).GetMethod("OnCellFormatting", Privado).Invoke(rejilla, {e})
+                            Return e.CellStyle.ForeColor.ToArgb
+                        End Function
+            Assert.Equal(Color.Gray.ToArgb, letra("Hecha"))
+            Assert.Equal(Color.Black.ToArgb, letra("Pendiente"))
+            Assert.Equal(gv.RowCount, gv.FormatConditions.Count)
+            Assert.Empty(Entorno.Mensajes)
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AG4_RecategorizarPorLeyendaYMantenerLeyendas()
         Limpiar()
