@@ -49,6 +49,29 @@ Public Class DiseñosEstadisticaTests
         End Using
     End Sub
 
+    ' Nuevo y Cancelar no dejan fila vacía, y Eliminar borra después el diseño de la lista.
+    <Fact>
+    Public Sub CancelarUnNuevoNoDejaFilaYEliminarBorraElDiseñoListado()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
+        Call New NEGGeneralAdvGrid.SQL().EjecutarSQL("DELETE FROM CfgEstDiseño WHERE idConsulta = 9202 OR NombreDiseño IS NULL", 0)
+        Dim PV As New PivotGridControl
+        PV.DataSource = EstadisticaTests.Vista().DataSource
+        PV.Fields.Add("Paciente", PivotArea.RowArea)
+        Using f = Abrir(PV)
+            EstadisticaTests.Pulsar(f, "TBtnNuevo")
+            Guardar(f, "Por paciente")
+        End Using
+        Using f = Abrir(PV)
+            EstadisticaTests.Pulsar(f, "TBtnNuevo")
+            EstadisticaTests.Pulsar(f, "btnCancelar")
+            Assert.Equal(0, Leer("SELECT * FROM CfgEstDiseño WHERE NombreDiseño IS NULL").Rows.Count)
+            EstadisticaTests.Pulsar(f, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM CfgEstDiseño WHERE idConsulta = 9202").Rows.Count)
+        End Using
+    End Sub
+
     ' Un diseño guardado contando se carga contando, y el combo del resumen dice Cuenta.
     <Fact>
     Public Sub UnDiseñoGuardadoConCuentaSeCargaContando()

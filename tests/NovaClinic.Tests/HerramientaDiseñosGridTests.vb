@@ -60,4 +60,43 @@ Public Class HerramientaDiseñosGridTests
         End Using
     End Sub
 
+    ' Nuevo y Cancelar no dejan fila vacía; al editar el diseño predefinido, volver a marcarlo no avisa; Eliminar
+    ' borra el diseño de la lista.
+    <Fact>
+    Public Sub CancelarUnNuevoYRemarcarElPredefinidoActuanSobreElDiseñoListado()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM ConDiseño WHERE NombreFormulario = 'PruDiseño_F_General' OR NombreDiseño IS NULL")
+        Dim dt As New DataTable
+        dt.Columns.Add("Descripcion")
+        dt.Rows.Add("Consulta")
+        Using ficha As New Form, rejilla As New C1.Win.C1TrueDBGrid.C1TrueDBGrid With {.Dock = DockStyle.Fill}
+            ficha.Controls.Add(rejilla)
+            ficha.Show()
+            rejilla.DataSource = dt
+            Using f As New PREHerramientaControldiseñosGrid.frmHerramientaDiseños(rejilla, "PruDiseño_F_General", "prudiseñolin", 1)
+                f.Show()
+                Entorno.Esperar()
+                Dim predefinida = CType(f.Controls.Find("chkPredefinida", True)(0), CLPCheckBox.CheckBoxEx)
+                Pulsar(f, "TBtnNuevo")
+                CType(f.Controls.Find("txtNombreDiseño", True)(0), CLPTextBox.TextBoxEx).Text = "Predefinido"
+                predefinida.Checked = True
+                Pulsar(f, "btnAceptar")
+
+                Pulsar(f, "TBtnEditar")
+                predefinida.Checked = False
+                predefinida.Checked = True
+                Assert.Empty(Entorno.Mensajes)
+                Pulsar(f, "btnCancelar")
+
+                Pulsar(f, "TBtnNuevo")
+                Pulsar(f, "btnCancelar")
+                Assert.Equal(0, Datos.EjecutarSelect("SELECT * FROM ConDiseño WHERE NombreDiseño IS NULL").Rows.Count)
+                Pulsar(f, "TBtnEliminar")
+                Assert.Equal(0, Datos.EjecutarSelect("SELECT * FROM ConDiseño WHERE NombreFormulario = 'PruDiseño_F_General'").Rows.Count)
+            End Using
+        End Using
+    End Sub
+
 End Class
