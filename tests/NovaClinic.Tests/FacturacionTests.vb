@@ -287,6 +287,24 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    ' Un importe que no es número (solo el signo menos tecleado) da el aviso y no cambia precios.
+    <Fact>
+    Public Sub HerramientaPreciosConImporteNoNumericoAvisa()
+        Entidades()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim f = AbrirAccion(mdi, "PREEAHerramientaPrecios.EA_HerramientaPrecios_T_General", 422)
+            ElegirEnBuscar(1790)
+            Pulsar(f, "BtnBuscarEntidad")
+            CType(Campo(f, "radioAbsoluto"), RadioButton).Checked = True
+            Campo(f, "txtPrecio").Text = "-"
+            EjecutarOpcion(f, "actualizarprecios")
+            Assert.Single(Entorno.Mensajes, Function(m) m.StartsWith("EjecutarProceso: "))
+            Assert.Equal({"1700:40,00", "1701:20,00"}, Precios(1790))
+        End Using
+    End Sub
+
     Private Shared Function Facturas(ByVal f As frmEjecutarAccionAdvGrid) As List(Of Integer)
         Return CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idFaVenta"))).ToList
     End Function
