@@ -7,6 +7,7 @@ Public Class frmHerramientaDiseños
     ''' </summary>
     Private idConsulta As Integer = -1
     Private idConDiseño As Integer
+    Private nuevoReservado As Boolean
     Private NEGGeneralGrid As New NEGGeneralAdvGrid.Grid
     Private NEGGeneralSQL As New NEGGeneralAdvGrid.SQL
     Private NEGGeneralGeneral As New NEGGeneral.General
@@ -97,6 +98,7 @@ Public Class frmHerramientaDiseños
         GuardarFicheroBDD()
         txtNombreDiseño.CbTipoTexto = CLPTextBox.TipTexto.normal
         LimpiarDirectorioTMP()
+        nuevoReservado = False
         BotonesVisibles(False)
         CargarGrid()
     End Sub
@@ -104,6 +106,11 @@ Public Class frmHerramientaDiseños
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         BotonesVisibles(False)
         txtNombreDiseño.CbTipoTexto = CLPTextBox.TipTexto.normal
+        If nuevoReservado Then
+            NegocioFichas.EjecutarSQL(" DELETE FROM Condiseño  WHERE idCondiseño=" & idConDiseño & " ", 0)
+            nuevoReservado = False
+        End If
+        If GridView1.FocusedRowHandle >= 0 AndAlso GridView1.RowCount > 0 Then idConDiseño = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "idConDiseño")
     End Sub
 
     Private Sub TBtnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
@@ -115,6 +122,7 @@ Public Class frmHerramientaDiseños
         ' Without this insert, saving a new layout would change nothing.
         idConDiseño = NegocioFichas.CalcularIdMaximo("ConDiseño", NEGGeneral.General.tipoAcceso.Produccion)
         NegocioFichas.insertarId("ConDiseño", idConDiseño)
+        nuevoReservado = True
     End Sub
 
     Private Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
@@ -140,6 +148,7 @@ Public Class frmHerramientaDiseños
                                           " WHERE idCondiseño=" & idConDiseño & " ", 0)
             End If
             CargarGrid()
+            If GridView1.FocusedRowHandle >= 0 AndAlso GridView1.RowCount > 0 Then idConDiseño = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "idConDiseño")
         End If
     End Sub
 
