@@ -108,4 +108,20 @@ Public Class HerramientaDiseñosTests
         End Using
         Assert.Equal(0, Leer("SELECT * FROM ConDiseño WHERE idConsulta = 9102 AND idCfgUsuario = 1").Rows.Count)
     End Sub
+
+    ' Nuevo y Cancelar no dejan fila vacía, y Eliminar borra después el diseño de la lista.
+    <Fact>
+    Public Sub CancelarUnNuevoNoDejaFilaYEliminarBorraElDiseñoListado()
+        Entorno.Responder(DialogResult.Yes)
+        Using f = Abrir(9103, Rejilla(1))
+            Leer("DELETE FROM ConDiseño WHERE idConsulta = 9103 OR NombreDiseño IS NULL")
+            Pulsar(f, "TBtnNuevo")
+            Guardar(f, "Mio", False)
+            Pulsar(f, "TBtnNuevo")
+            Pulsar(f, "btnCancelar")
+            Assert.Equal(0, Leer("SELECT * FROM ConDiseño WHERE NombreDiseño IS NULL").Rows.Count)
+            Pulsar(f, "TBtnEliminar")
+            Assert.Equal(0, Leer("SELECT * FROM ConDiseño WHERE idConsulta = 9103").Rows.Count)
+        End Using
+    End Sub
 End Class
