@@ -60,9 +60,9 @@ Public Class EA_HistoricoCitas_T_General
 
             FechaDesde = DTPFechaDesde.Value.Date
             FechaHasta = DTPFechaHasta.Value.Date
-            ' Both dates are at midnight, so only the date part is sent, in the current culture's
-            ' format.
-            NuevoDatatable = NegocioFichas.EjecutarSelect("EXEC PEA_EA_HistoricoCitas_T_General '" & Paciente & "', " & CodPaciente & ", '" & FechaDesde & "', '" & FechaHasta & "' ")
+            ' Both dates are at midnight, so only the date part is sent, as yyyyMMdd text whatever
+            ' the client culture is.
+            NuevoDatatable = NegocioFichas.EjecutarSelect("EXEC PEA_EA_HistoricoCitas_T_General '" & Paciente & "', " & CodPaciente & ", '" & FechaDesde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FechaHasta.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' ")
             ' With no rows, the grid keeps its previous contents and only a message is shown.
             If NuevoDatatable.Rows.Count > 0 Then
                 Me.GC.DataSource = NuevoDatatable
@@ -163,8 +163,8 @@ Public Class EA_HistoricoCitas_T_General
 
             NombreRPT = "Facturacion_FREMAP.rpt"
             NombreInforme = "Informe FREMAP"
-            ' Sends the pickers' displayed text rather than Date values.
-            proc = proc & "Facturacion_FREMAP_RPT '" & Me.DTPFechaDesde.Text & "' , '" & Me.DTPFechaHasta.Text & "'"
+            ' Sends the pickers' dates as yyyyMMdd text.
+            proc = proc & "Facturacion_FREMAP_RPT '" & Me.DTPFechaDesde.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' , '" & Me.DTPFechaHasta.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             AbrirInforme(proc, NombreRPT, PRutaRPT)
         Catch ex As Exception
 
@@ -190,7 +190,7 @@ Public Class EA_HistoricoCitas_T_General
             NombreRPT = "Citas_Dia.rpt"
             NombreInforme = "Consultas Dia"
             ' Only the start date is used.
-            proc = "Citas_Profesionales '" & DTPFechaDesde.Text & "'"
+            proc = "Citas_Profesionales '" & DTPFechaDesde.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             AbrirInforme(proc, NombreRPT, PRutaRPT)
         Catch ex As Exception
 
