@@ -185,8 +185,8 @@ Public Class CobrosResidente
                            " SELECT  " & idGstCobro & _
                            ", " & _
                            " " & pdtPeriodosCobros.Rows(x)("idFaventa") & " ," & _
-                           " '" & pdtPeriodosCobros.Rows(x)("Fecha") & "'," & _
-                           " '" & dFechaVencimiento & "', " & _
+                           " '" & CDate(pdtPeriodosCobros.Rows(x)("Fecha")).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'," & _
+                           " '" & dFechaVencimiento.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                            " " & pdtPeriodosCobros.Rows(x)("idTipFormaPago") & ", " & _
                            " idResDestFactura, idResidente, Nombre," & _
                            " " & idResBanco & ", " & _

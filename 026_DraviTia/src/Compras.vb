@@ -275,7 +275,7 @@ Public Class Compras
                         " DescProPagoPor, DescProPagoEur " & _
                         " ) " & _
                     "   SELECT  " & idCabeceraNuevo & ", " & _
-                    "'" & vNumOficial & "', '" & fecha.ToShortDateString() & "', " & _
+                    "'" & vNumOficial & "', '" & fecha.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                     "idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, " & _
                     " 0, " & _
                     " SubTotal, DescPor, DescEur, " & _

@@ -179,7 +179,7 @@ Public Class PedidoVentaCompra
                         " RecargFinanPor, " & _
                         " RecargFinanEur, Total, idCfgContador " & _
                         " ) " & _
-                        "   SELECT  " & idCabeceraNuevo & ", '" & nombreContador & "', '" & fechaPedido.ToShortDateString & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " & _
+                        "   SELECT  " & idCabeceraNuevo & ", '" & nombreContador & "', '" & fechaPedido.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " & _
                                " SubTotal, " & Me.NegFichas.FormatoSql(desCuentoPro.ToString("#,##0.00")) & ", 0, " & _
                                " BaseImponible,  " & dtIvaProveedor.Rows(0)(0).ToString & ", " & Me.NegFichas.FormatoSql(dtIvaProveedor.Rows(0)(1).ToString) & ",  " & _
                                " " & Me.NegFichas.FormatoSql(dtIvaProveedor.Rows(0)(2).ToString) & ", RecargEquivEur, RecargFinanPor,  " & _

@@ -251,8 +251,8 @@ Public Class PrestamoAlbaran
                     idCabeceraNuevo = NegFichas.CalcularIdMaximo(ptablaCabDest)
 
                     ' Amounts are copied from the source header and later replaced by
-                    ' RecalcularTotal. The status is always 0. The date is sent as the local
-                    ' short-date text, so the server must read it in the same day/month order.
+                    ' RecalcularTotal. The status is always 0. The date is sent as yyyyMMdd,
+                    ' which the server reads the same under any day/month order.
                     cadenaSQLInsert = "INSERT INTO " & ptablaCabDest & _
                     " (  id" & ptablaCabDest & _
                     ", NumOficial, Fecha, " & _
@@ -263,7 +263,7 @@ Public Class PrestamoAlbaran
                     " RecargEquivPor,RecargEquivEur, RecargFinanPor, " & _
                     " RecargFinanEur, Total, idCfgContador, " & _
                     " DescProPagoPor, DescProPagoEur " & _
-                    " )    SELECT  " & idCabeceraNuevo & ", '" & NumOficial & "', '" & System.DateTime.Now.ToShortDateString & "', idCliente, Nombre, " & _
+                    " )    SELECT  " & idCabeceraNuevo & ", '" & NumOficial & "', '" & System.DateTime.Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', idCliente, Nombre, " & _
                     "RazonSocial, idCnPago, idTipFormaPago, " & _
                     " 0, " & _
                     " SubTotal, DescPor, DescEur, " & _

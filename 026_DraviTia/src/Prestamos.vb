@@ -276,8 +276,8 @@ Public Class Prestamos
                     ' ActualizarDomicilio and RecalcularTotal calls.
                     idCabeceraNuevo = NegFichas.CalcularIdMaximo(ptablaCabDest, tipoAcceso.SqlServer)
                     ' Amounts, payment terms and tax come from the source header as they
-                    ' stand, and the state is set to 0. The date is today's, sent as text in
-                    ' the current culture's short format. Single quotes in Nombre and
+                    ' stand, and the state is set to 0. The date is today's, sent as yyyyMMdd
+                    ' text. Single quotes in Nombre and
                     ' RazonSocial are doubled for the SQL literal.
                     sinsert = "INSERT INTO " + ptablaCabDest + " ( " +
                               " id" + _
@@ -292,7 +292,7 @@ Public Class Prestamos
                               " DescProPagoPor, DescProPagoEur " + _
                               " )   " +
                    " SELECT " + _
-                                " " & idCabeceraNuevo & ", '" + numOfi + "', '" + DateTime.Now.ToShortDateString + "'," + _
+                                " " & idCabeceraNuevo & ", '" + numOfi + "', '" + DateTime.Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) + "'," + _
                                 " " & idCliente & " , '" & Replace(dtCliente.Rows(0)("Nombre").ToString, "'", "''") & "'," + _
                                 " '" & Replace(dtCliente.Rows(0)("RazonSocial").ToString, "'", "''") & "' ," + _
                                 " idCnPago, idTipFormaPago, " + _
