@@ -119,7 +119,7 @@ Public Class Compras
                 If tablaPrincipalOri.ToUpper = "ALCOMPRACAB" Then
                     ' ALCOMPRACAB sources are processed in date order. Other sources are processed
                     ' in header id order.
-                    cadObtenerUltimo = " ORDER BY " & tablaPrincipalOri & ".Fecha"
+                    cadObtenerUltimo = " ORDER BY " & tablaPrincipalOri & ".Fecha, " & tablaPrincipalOri & ".id" & tablaPrincipalOri
                 Else
                     cadObtenerUltimo = " ORDER BY " & tablaPrincipalOri & ".id" & tablaPrincipalOri & ""
                 End If
@@ -181,7 +181,7 @@ Public Class Compras
                 ' source header must come out of the query next to each other.
                 If pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri) <> idCabOri Then
                     RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1)
-                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, CInt(pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri)), tablaLinDest)
                 End If
             End If
 
@@ -233,6 +233,8 @@ Public Class Compras
         If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
             RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
             EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+        ElseIf CInt(pdtFilasSeleccionadas.Rows(pnFila + 1)("id" & tablaPrincipalOri)) <> idCabOri Then
+            EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
         End If
 
     End Sub
@@ -242,8 +244,8 @@ Public Class Compras
         Dim dtEmpresaDatos As New DataTable
         Dim cadenaInsertar, vNumOficial As String
         ' Contador runs outside the Try, so its exceptions reach the caller. The "ERROR" result
-        ' skips the insert, leaves idCabeceraNuevo unchanged and leaves InsertarCabeceraOk as it
-        ' was.
+        ' skips the insert, leaves idCabeceraNuevo unchanged and InsertarCabeceraOk False.
+        InsertarCabeceraOk = False
         vNumOficial = Contador(ptablaCabDest)
         Try
             If vNumOficial <> "ERROR" Then

@@ -116,7 +116,7 @@ Public Class PrestamoAlbaran
                     nTipoAgrupacionCliente = CInt(dtRegistrosPorAgrupacion.Rows(indice)("id" & tablaTipAgrupacionCli))
                 End If
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
-                    cadenaORberBy = " ORDER BY " & tablaPrincipalOri & ".Fecha"
+                    cadenaORberBy = " ORDER BY " & tablaPrincipalOri & ".Fecha, " & tablaPrincipalOri & ".id" & tablaPrincipalOri
                 Else
                     ' Ordering by header id keeps each source document's lines adjacent, which
                     ' InsertaPorPresupuesto needs to open one new header per source document.

@@ -147,7 +147,7 @@ Public Class Prestamos
                 End If
 
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
-                    grupo = " ORDER BY " + tablaPrincipalOri + ".Fecha"
+                    grupo = " ORDER BY " + tablaPrincipalOri + ".Fecha, " + tablaPrincipalOri + ".id" + tablaPrincipalOri
                 Else
                     ' Ordering by header id keeps each source document's rows adjacent, which
                     ' InsertaPorPresupuesto relies on to detect document changes.
