@@ -80,6 +80,26 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
+    Public Sub F1_CadaPedidoServidoQuedaServidoPorDocumentoYPorCliente()
+        Responder()
+        Mensajes.Clear()
+        ' por documento (la agrupación 0 del cliente): dos albaranes, y los dos pedidos servidos del todo
+        PedidoVenta(18171, 4, 10)
+        PedidoVenta(18172, 4, 10)
+        Ventas("PedVenta", "PedVentaLinea", "AlVenta", "AlVentaLin", "PedVenta.idPedVenta IN (18171, 18172)", "PedVentaLinea.CantPteServir", 2601).EjecutarProceso()
+        Assert.Equal({2, 2}, Leer("SELECT COALESCE(idTipEstadoPedVenta, 0) FROM PedVenta WHERE idPedVenta IN (18171, 18172) ORDER BY idPedVenta").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+        ' por cliente (agrupación 1): un albarán con las dos líneas, y los dos pedidos servidos del todo
+        PedidoVenta(18173, 4, 10)
+        PedidoVenta(18174, 4, 10)
+        Call New DraviTia.Ventas("PedVenta", "PedVentaLinea", "", "AlVenta", "AlVentaLin", "", "TipAgrupacion",
+            Lineas("SELECT PedVenta.*, PedVentaLinea.*, PedVentaLinea.CantPteServir AS CantidadValida FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta IN (18173, 18174)"),
+            2601, 1, False).EjecutarProceso()
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(DISTINCT AlVentaLin.idAlVenta) FROM AlVentaLin INNER JOIN PedVentaLinea ON AlVentaLin.idPedVentaLinea = PedVentaLinea.idPedVentaLinea WHERE PedVentaLinea.idPedVenta IN (18173, 18174)")))
+        Assert.Equal({2, 2}, Leer("SELECT COALESCE(idTipEstadoPedVenta, 0) FROM PedVenta WHERE idPedVenta IN (18173, 18174) ORDER BY idPedVenta").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+        Assert.Empty(Mensajes)
+    End Sub
+
+    <Fact>
     Public Sub F1_PedidoDeCompraDesdeElDeVentaYSuAlbaranDeCompra()
         Responder()
         Mensajes.Clear()
