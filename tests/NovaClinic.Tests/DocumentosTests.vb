@@ -83,6 +83,8 @@ Public Class DocumentosTests
     Public Sub F1_CadaPedidoServidoQuedaServidoPorDocumentoYPorCliente()
         Responder()
         Mensajes.Clear()
+        ' los 16 collarines que se sirven aquí, para no dejar sin stock a las otras pruebas
+        Datos.EjecutarSQL("UPDATE MatAlmacen SET Stock = Stock + 16 WHERE idMaterial = 1802 AND idAlmacen = 1")
         ' por documento (la agrupación 0 del cliente): dos albaranes, y los dos pedidos servidos del todo
         PedidoVenta(18171, 4, 10)
         PedidoVenta(18172, 4, 10)
