@@ -104,6 +104,7 @@ Public Class Cobros
             Return dtPeriodosPago
         Catch ex As SqlClient.SqlException
             MessageBox.Show(ex.Message, "PeriodosCobro", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtPeriodosPago
         End Try
     End Function
     Private Sub CrearCobros(ByVal pdtPeriodosCobros As DataTable, ByVal pidCabOri As Integer)
@@ -210,6 +211,7 @@ Public Class Cobros
             Return dtBancoCliente
         Catch ex As SqlClient.SqlException
             MessageBox.Show(ex.Message, "BancoCliente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtBancoCliente
         End Try
     End Function
 

@@ -114,6 +114,7 @@ Public Class CobrosResidente
             Return dtfactura
         Catch ex As SqlException
             MessageBox.Show(ex.Message, "PeriodosCobro", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtfactura
 
         End Try
     End Function
@@ -250,6 +251,7 @@ Public Class CobrosResidente
             Return dtBanco
         Catch ex As SqlException
             MessageBox.Show(ex.Message, "BancoResidente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtBanco
 
         End Try
 
