@@ -546,13 +546,12 @@ Public Class FinancieroEA
                                 "  FROM   " & pTablaLinOri & "  WHERE  (id" & pTablaLinOri & " = " & pidLinOri & ") "
             CantPtePedir = NegFichas.EjecutarSelect(cadenaSQL).Rows(0)(0)
 
-            ' Each read converts a column of the selected row in turn. If one is empty, the
-            ' message is shown, that value and the ones after it stay at 0, and processing
-            ' continues with those zeros.
+            ' An empty column of the selected row is taken as 0 and the others are still read,
+            ' so the served quantity already on the source line is kept.
             Try
-                CantidadValida = odPedido(0)("CantidadValida")
-                CantServida = odPedido(0)("CantServida")
-                CantPteServir = odPedido(0)("CantPteServir")
+                If odPedido(0)("CantidadValida").ToString <> "" Then CantidadValida = odPedido(0)("CantidadValida")
+                If odPedido(0)("CantServida").ToString <> "" Then CantServida = odPedido(0)("CantServida")
+                If odPedido(0)("CantPteServir").ToString <> "" Then CantPteServir = odPedido(0)("CantPteServir")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Cantidades vacias", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
