@@ -678,7 +678,8 @@ Partial Public Class FormFicha
 
         ' Column 0 must name an existing tab page. A tab tagged "-1" disables Edit, Delete and
         ' New.
-        If CType(JTab.TabPages(CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString), Control).Tag.ToString = "-1" Then
+        If CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString <> "" AndAlso _
+           Convert.ToString(CType(JTab.TabPages(CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(0).Text.ToString), Control).Tag) = "-1" Then
             TBtnEditar.Enabled = False
             TBtnEliminar.Enabled = False
             TBtnNuevo.Enabled = False
