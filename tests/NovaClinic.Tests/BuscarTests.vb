@@ -128,6 +128,21 @@ Public Class BuscarTests
         End Using
     End Sub
 
+    ' T14: como en la recepción de citas (024), el concepto de la entidad se elige con su precio; el de un concepto
+    ' concertado sin precio vuelve vacío.
+    <Fact>
+    Public Sub ElegirConceptoSinPrecioDevuelveElPrecioVacio()
+        Entorno.Preparar()
+        Datos.EjecutarSQL("DELETE FROM RlEntCnt WHERE idRlEntCnt = 99003")
+        Datos.EjecutarSQL("INSERT INTO RlEntCnt (idRlEntCnt, idEntFacturable, idCntFacturable, Precio) VALUES (99003, 1700, 1702, NULL)")
+        Using buscar As New PREHerramientaBuscar.FRMBuscar("idCntFacturable", "idCntFacturable", " SELECT RlEntCnt.idRlEntCnt,CntFacturable.Descripcion,RlEntCnt.Precio FROM CntFacturable INNER JOIN    RlEntCnt ON CntFacturable.idCntFacturable = RlEntCnt.idCntFacturable  WHERE RlEntCnt.idEntFacturable=1700", "Precio", "", Nothing)
+            buscar.Show()
+            Elegir(buscar, 0, "99003")
+            Assert.Equal({"99003", "Revisión", ""}, {buscar.DevolverColID, buscar.DevolverColDesc, buscar.DevolverColOpcional1})
+        End Using
+        Datos.EjecutarSQL("DELETE FROM RlEntCnt WHERE idRlEntCnt = 99003")
+    End Sub
+
     <Fact>
     Public Sub ElegirDevuelveLaFilaDelProcedimiento()
         Entorno.Preparar()
