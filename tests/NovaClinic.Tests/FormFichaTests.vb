@@ -183,6 +183,34 @@ Public Class FormFichaTests
         End Using
     End Sub
 
+    ' La rejilla de la relación agrupada por dos columnas: "Ocultar" quita la última y deja la otra agrupada a la vista.
+    <Fact>
+    Public Sub QuitarUnaDeDosColumnasAgrupadasDejaLaOtraAgrupada()
+        Dim seguridad = Preparar()
+        Entorno.Responder(DialogResult.OK)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = Abrir(mdi, seguridad, 0)
+            Dim grid = CType(Entorno.Campo(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+            Dim agrupar = grid.ContextMenuStrip.Items("AgruparTStripMItem")
+            Dim clic = Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid.ContextMenuStrip, {New ToolStripItemClickedEventArgs(agrupar)})
+            ' La columna bajo el ratón (TDBGrid1_FetchCellTips).
+            GetType(PREFormFicha.FormFicha).GetField("colOcultar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, "Descripcion")
+            clic()
+            Assert.Equal("Ocultar Descripcion", agrupar.Text)
+            ' El usuario arrastra otra columna a la zona de agrupar.
+            grid.GroupedColumns.Add(grid.Columns("idPruFichaLin"))
+            clic()
+            Assert.Equal(1, grid.GroupedColumns.Count)
+            Assert.Equal(C1.Win.C1TrueDBGrid.DataViewEnum.GroupBy, grid.DataView)
+            clic()
+            Assert.Equal(0, grid.GroupedColumns.Count)
+            Assert.Equal(C1.Win.C1TrueDBGrid.DataViewEnum.Normal, grid.DataView)
+            Assert.Equal("Agrupar Descripcion", agrupar.Text)
+            f.Close()
+        End Using
+    End Sub
+
     ' T9: el menú Imprimir lista los informes de la relación (CfgInforme) y la rejilla se exporta a Excel.
     <Fact>
     Public Sub ListaLosInformesYExportaLaRelacionAExcel()
