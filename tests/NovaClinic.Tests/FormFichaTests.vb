@@ -211,6 +211,31 @@ Public Class FormFichaTests
         End Using
     End Sub
 
+    ' La cabecera de una ficha con dos listas (NEGFichas.RellenarText): la segunda, sin valor en el registro, no
+    ' muestra el de la primera.
+    <Fact>
+    Public Sub LaListaSinValorNoMuestraElDeLaAnterior()
+        Entorno.Preparar()
+        For Each orden In {"IF OBJECT_ID('PruCombo') IS NOT NULL DROP TABLE PruCombo",
+                           "CREATE TABLE PruCombo (idPruCombo int NOT NULL PRIMARY KEY, idTipPaciente int NULL, idTipIva int NULL)",
+                           "INSERT INTO PruCombo (idPruCombo, idTipPaciente, idTipIva) VALUES (1, 2, NULL)"}
+            Datos.EjecutarSQL(orden)
+        Next
+        Dim paciente As New CLPComboBox.ComboBoxEx With {.Name = "cmbtext_1", .Tag = "1", .CbBuscarEntidad = "TipPaciente"}
+        Dim iva As New CLPComboBox.ComboBoxEx With {.Name = "cmbtext_2", .Tag = "2", .CbBuscarEntidad = "TipIva", .Top = 30}
+        Dim cabecera As New SplitContainer With {.Name = "SplitContainer2"}
+        cabecera.Panel1.Controls.AddRange({paciente, iva})
+        Dim principal As New SplitContainer
+        principal.Panel2.Controls.Add(cabecera)
+        Using f As New Form With {.Name = "PruCombo_F_General"}
+            f.Controls.Add(principal)
+            f.Show()
+            Datos.RellenarText(f, 1)
+            Assert.Equal("Mutua", paciente.Text)
+            Assert.Equal("", iva.Text)
+        End Using
+    End Sub
+
     ' T9: el menú Imprimir lista los informes de la relación (CfgInforme) y la rejilla se exporta a Excel.
     <Fact>
     Public Sub ListaLosInformesYExportaLaRelacionAExcel()
