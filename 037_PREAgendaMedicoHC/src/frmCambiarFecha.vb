@@ -40,16 +40,18 @@ Public Class frmCambiarFecha
             Dim General As New NEGFichas.General
             Dim SQL As String
             Dim newID As Integer = General.CalcularIdMaximo("AGECITA", NEGGeneral.General.tipoAcceso.normal)
+            ' The copy lasts as long as the source: 16:00 to 16:30 copied to 12:00 ends at 12:30.
+            Dim Horas As DataRow = General.EjecutarSelect("SELECT HoraInicio, HoraFin FROM AGECITA WHERE idAgeCita=" & idAgeCita, NEGGeneral.General.tipoAcceso.normal).Rows(0)
+            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(DateDiff(DateInterval.Minute, CDate(Horas(0)), CDate(Horas(1)))).ToString("HH:mm")
             ' Insert without a column list, so the selected values must follow AGECITA's column
-            ' order. Only the id, date and both time columns take new values, and the start and
-            ' end times both get the new hour; every other field comes from the source
-            ' appointment.
+            ' order. Only the id, date and both time columns take new values; every other field
+            ' comes from the source appointment.
             SQL = "INSERT INTO AGECITA " & _
                    " SELECT " & newID & ", " & _
                    vbTab & "idTipAgecita,  " & _
                    vbTab & "'" & dtFecha.Text & "',  " & _
                    vbTab & "'" & dtHora.Text & "',  " & _
-                   vbTab & "'" & dtHora.Text & "',  " & _
+                   vbTab & "'" & HoraFin & "',  " & _
                    vbTab & "idEntFacturable,  " & _
                    vbTab & "idPaciente,  " & _
                    vbTab & "idPersonal,  " & _
