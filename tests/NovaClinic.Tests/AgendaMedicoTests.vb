@@ -663,4 +663,125 @@ Public Class AgendaMedicoTests
         Assert.Equal(antes, CInt(Leer(otrosDias).Rows(0)(0)))
     End Sub
 
+    ' Nuevo tratamiento desde el menú del botón buscar, sin paciente elegido: lo dice y no se cae.
+    <Fact>
+    Public Sub M2_NuevoTratamientoSinPacientePideElPaciente()
+        Using f = Agenda()
+            Dia(f, #6/14/2027#)
+            Using c = Editar(f, CInt(Citas(f).Rows(0)("idAgeCita")))
+                ElegirDelMenu(Entorno.Campo(c, "btnBuscarAgeTratamiento"), "MItemNuevoReg")
+                Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Crear tratamiento"))
+            End Using
+        End Using
+    End Sub
+
+    ' Cambiar fecha, Copiar y Mover: la cita de 16:00 a 16:30 llevada a las 12:00 de otro día dura lo mismo, hasta las 12:30.
+    <Fact>
+    Public Sub M3_CopiarYMoverLaCitaConservanSuDuracion()
+        Using f = Agenda()
+            Dia(f, #6/15/2027#)
+            Dim id = Reservar(f, "15/06/2027", "16:00", 1201)
+            Dim elegir = Sub(boton As String) Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmCambiarFecha,
+                Sub(c)
+                    Entorno.Campo(c, "dtFecha").Text = "16/06/2027"
+                    Entorno.Campo(c, "dtHora").Text = "12:00"
+                    Entorno.Pulsar(c, boton)
+                End Sub)
+            elegir("TBtnCopiar")
+            ElegirDelMenu(Entorno.Campo(f, "GCCitas"), "CambiarFechaTStripMtem")
+            f.GVCitas.FocusedRowHandle = Citas(f).Rows.Cast(Of DataRow).ToList.FindIndex(Function(r) CInt(r("idAgeCita")) = id)
+            elegir("TBtnMover")
+            ElegirDelMenu(Entorno.Campo(f, "GCCitas"), "CambiarFechaTStripMtem")
+            Dim llevadas = Leer("SELECT HoraInicio, HoraFin FROM AgeCita WHERE Fecha='16/06/2027' AND idPaciente=1201")
+            Assert.Equal(2, llevadas.Rows.Count)
+            For Each cita As DataRow In llevadas.Rows
+                Assert.Equal("12:00", cita(0))
+                Assert.Equal("12:30", cita(1))
+            Next
+            Entorno.Datos.EjecutarSQL("DELETE FROM AgeCita WHERE Fecha='16/06/2027'")
+        End Using
+    End Sub
+
+    ' Alergias: Nuevo y Cancelar, luego Editar y Guardar dejan la alergia como estaba; una alergia sin tipo ni
+    ' descripción enfocada después no se queda con los datos de la anterior al guardarla.
+    <Fact>
+    Public Sub M5_AlergiaCanceladaOSinDatosNoPisaOtra()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM HCAlergia WHERE idHC=1275")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HCAlergia VALUES (1275, 1275, 1, 'Penicilina'), (1276, 1275, NULL, NULL)")
+        Try
+            Using a As New PREAgendaMedicoHC.frmAlergias(1275)
+                a.Show()
+                Entorno.Esperar()
+                Dim filas = CType(a.GCAlergias.DataSource, DataTable).Rows.Cast(Of DataRow).ToList
+                a.GVAlergias.FocusedRowHandle = filas.FindIndex(Function(r) CInt(r("idHCAlergia")) = 1275)
+                Entorno.Esperar()
+                Entorno.Pulsar(a, "TBtnNuevo")
+                Entorno.Pulsar(a, "cmdCancelar")
+                Entorno.Pulsar(a, "TBtnEditar")
+                Entorno.Pulsar(a, "cmdGuardar")
+                a.GVAlergias.FocusedRowHandle = filas.FindIndex(Function(r) CInt(r("idHCAlergia")) = 1276)
+                Entorno.Esperar()
+                Entorno.Pulsar(a, "TBtnEditar")
+                Entorno.Pulsar(a, "cmdGuardar")
+            End Using
+            Dim alergias = Leer("SELECT idTipAlergia, DescripcionAlergia FROM HCAlergia WHERE idHC=1275 ORDER BY idHCAlergia")
+            Assert.Equal(1, CInt(alergias.Rows(0)(0)))
+            Assert.Equal("Penicilina", alergias.Rows(0)(1))
+            Assert.Equal("", Convert.ToString(alergias.Rows(1)(1)))
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCAlergia WHERE idHC=1275")
+        End Try
+    End Sub
+
+    ' Digitalizar con una historia ya digitalizada: Sí a borrarla y luego Cancelar al elegir el fichero la deja.
+    <Fact>
+    Public Sub M4_DigitalizarCanceladoConservaLaHistoriaAnterior()
+        Entorno.Preparar()
+        Dim carpeta = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "HISANTERIOR", "1277")
+        IO.Directory.CreateDirectory(carpeta)
+        IO.File.WriteAllText(IO.Path.Combine(carpeta, "anterior.pdf"), "historia anterior")
+        Entorno.Datos.EjecutarSQL("DELETE FROM HCHisAnterior WHERE idHC=1277")
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1277 OR IdPaciente=1202")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1277, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HCHisAnterior VALUES (1277, 1277, '" & carpeta & "/', 'anterior.pdf')")
+        Try
+            Using f = Agenda()
+                Dia(f, #6/17/2027#)
+                Reservar(f, "17/06/2027", "09:30", 1202, 1)
+                Entorno.Cuando(Function(x) TypeOf Dueño(x) Is OpenFileDialog,
+                    Sub(d) CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dueño(d)), Button).PerformClick())
+                Entorno.Pulsar(f, "btnDigitalizar")
+                Entorno.Esperar()
+            End Using
+            Assert.Equal(1, Leer("SELECT * FROM HCHisAnterior WHERE idHC=1277").Rows.Count)
+            Assert.True(IO.File.Exists(IO.Path.Combine(carpeta, "anterior.pdf")))
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCHisAnterior WHERE idHC=1277")
+            Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1277")
+            If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
+    ' Ausencias en el calendario de enero de 2027: la que cruza el año (30/12/2026, 4 días) se pinta, la de enero
+    ' de 2026 no.
+    <Fact>
+    Public Sub M1_AusenciasDelMesYAñoMostrados()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM PerIncidencia WHERE idPerIncidencia IN (1275, 1276)")
+        Entorno.Datos.EjecutarSQL("INSERT INTO PerIncidencia (idPerIncidencia, idPersonal, FecInicio, FecFin, NumDias) VALUES (1275, 1, '30/12/2026', '02/01/2027', 4), (1276, 1, '18/01/2026', '19/01/2026', 2)")
+        Try
+            Using f = Agenda()
+                Dia(f, #1/11/2027#)
+                Dim ausencias = CType(Entorno.Campo(f, "Calendario"), Pabo.Calendar.MonthCalendar).Dates.Where(Function(d) CInt(d.Tag) = 5).Select(Function(d) d.Date).ToList
+                Assert.Contains(#1/1/2027#, ausencias)
+                Assert.Contains(#1/2/2027#, ausencias)
+                Assert.DoesNotContain(#1/18/2027#, ausencias)
+                Assert.DoesNotContain(#1/18/2026#, ausencias)
+            End Using
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM PerIncidencia WHERE idPerIncidencia IN (1275, 1276)")
+        End Try
+    End Sub
+
 End Class
