@@ -152,6 +152,34 @@ Public Class FacturacionTests
     End Sub
 
     ' Una factura de la entidad 1790 (la de Citas) con dos líneas, como la deja la facturación.
+    ' Facturación por expediente: cada uno de los dos pacientes con su propio nº de expediente recibe su factura.
+    <Fact>
+    Public Sub FacturaPorExpedienteUnaFacturaPorPaciente()
+        Citas()
+        Ejecutar("UPDATE EntCnfFactura SET idTipSistemaFacturacion = 8 WHERE idEntCnfFactura = 1790",
+                 "UPDATE AgeCita SET NumExpediente = 'EXP-' + CAST(idAgeCita AS nvarchar(10)) WHERE idAgeCita IN (1790, 1791)")
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
+            ElegirEnFRMBuscar(1790)
+            Pulsar(f, "btnBuscarBanco")
+            ElegirEnFRMBuscar(1)
+            Pulsar(f, "BtnBuscarContador")
+            CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
+            CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
+            Pulsar(f, "btnBuscar")
+            For i = 0 To f.GV.RowCount - 1
+                f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
+            Next
+            Pulsar(f, "btnEjecutarProceso")
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
+            Entorno.Esperar(200)
+            Assert.Equal({"Facturación: La facturación se ha realizado correctamente"}, Entorno.Mensajes)
+            Assert.Equal({"1790|40", "1791|20"}, Leer("SELECT idPaciente, SubTotal FROM FaVenta WHERE idEntFacturable = 1790 ORDER BY idPaciente").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & CDbl(r(1)).ToString))
+        End Using
+    End Sub
+
     Private Shared Sub Factura()
         Citas()
         Ejecutar("DELETE FROM FaVentaLin WHERE idFaVenta = 1792", "DELETE FROM FaVentaAnexo WHERE idFaVenta = 1792", "DELETE FROM FaVenta WHERE idFaVenta = 1792",
