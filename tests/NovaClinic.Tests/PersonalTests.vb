@@ -49,6 +49,11 @@ Public Class PersonalTests
             Datos.EjecutarSQL("INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) SELECT ISNULL(MAX(idPerCfgAgeCita), 0) + 1, " & id & ", 1, 3 FROM PerCfgAgeCita")
             Pestaña(f, "percfgagecita")
             Pulsar(f, "TBtnNuevo")
+            ' Sin tipo de cita elegido, el aviso lo pide.
+            CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedIndex = -1
+            Pulsar(f, "btnAceptar")
+            Assert.Equal({"Comprobar Datos: Para poder continuar debe completar los siguientes datos : " & vbCrLf & " - Tipo de cita." & vbCrLf}, Entorno.Mensajes)
+            Entorno.Mensajes.Clear()
             CType(Campo(f, "cmbpercfgagecita_2"), ComboBox).SelectedValue = 1
             Campo(f, "txtpercfgagecita_3").Text = "2"
             Pulsar(f, "btnAceptar")
