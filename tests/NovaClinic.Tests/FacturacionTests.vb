@@ -180,6 +180,39 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    ' Tras la entidad 1790 con el IVA en cada línea, la cita de la entidad 1791, que factura por paciente, da una factura
+    ' del paciente con el IVA en la cabecera y ninguno en su línea.
+    <Fact>
+    Public Sub FacturaDelPacienteTrasEntidadConIvaPorLinea()
+        Citas()
+        Ejecutar("DELETE FROM EntCnfFactura WHERE idEntCnfFactura = 1791", "DELETE FROM PacAnexo WHERE idPacAnexo = 1791",
+                 "DELETE FROM FaVentaLin WHERE idFaVenta IN (SELECT idFaVenta FROM FaVenta WHERE idPaciente = 1791)", "DELETE FROM FaVenta WHERE idPaciente = 1791",
+                 "UPDATE EntCnfFactura SET idTipAplicacionIVA = 1 WHERE idEntCnfFactura = 1790",
+                 "INSERT INTO EntCnfFactura (idEntCnfFactura, idEntFacturable, idTipSistemaFacturacion, idTipCodificacion, idTipAplicacionIVA) VALUES (1791, 1791, 1, 1, 0)",
+                 "INSERT INTO PacAnexo (idPacAnexo, idPaciente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago) VALUES (1791, 1791, 4, 2, 2, 1)",
+                 "UPDATE AgeCita SET idEntFacturable = 1791 WHERE idAgeCita = 1791")
+        Entorno.Responder()
+        Using mdi = NuevoMdi()
+            Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
+            ElegirEnFRMBuscar(1790)
+            Pulsar(f, "btnBuscarBanco")
+            ElegirEnFRMBuscar(1)
+            Pulsar(f, "BtnBuscarContador")
+            CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
+            CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
+            Pulsar(f, "btnBuscar")
+            For i = 0 To f.GV.RowCount - 1
+                f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
+            Next
+            Pulsar(f, "btnEjecutarProceso")
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
+            Entorno.Esperar(200)
+            ' La de la entidad: 40 con el IVA (8,4) en la línea.
+            Assert.Equal("0|8,4|48,4", String.Join("|", Leer("SELECT V.IvaEuros, L.IVAEuros, V.Total FROM FaVenta V INNER JOIN FaVentaLin L ON L.idFaVenta = V.idFaVenta WHERE V.idEntFacturable = 1790").Rows.Cast(Of DataRow).Single.ItemArray.Select(Function(v) CDbl(v).ToString)))
+            Assert.Equal("4|4,2|0|24,2", String.Join("|", Leer("SELECT V.idTipIva, V.IvaEuros, L.IVAEuros, V.Total FROM FaVenta V INNER JOIN FaVentaLin L ON L.idFaVenta = V.idFaVenta WHERE V.idPaciente = 1791").Rows.Cast(Of DataRow).Single.ItemArray.Select(Function(v) CDbl(v).ToString)))
+        End Using
+    End Sub
+
     Private Shared Sub Factura()
         Citas()
         Ejecutar("DELETE FROM FaVentaLin WHERE idFaVenta = 1792", "DELETE FROM FaVentaAnexo WHERE idFaVenta = 1792", "DELETE FROM FaVenta WHERE idFaVenta = 1792",
