@@ -132,6 +132,36 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
+    ' Calculado con desayuno y cena, quitada la cena y marcado el visado: el fin del visado sale del total diario que
+    ' queda (20 unidades a 1 al día, 20 días).
+    <Fact>
+    Public Sub VisadoTrasQuitarUnaTomaUsaElTotalQueQueda()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = 1482")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1482)
+            PacienteTests.Pestaña(f, "histratamientofarmacologico")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txthistratamientofarmacologico_6").Text = "PARACETAMOL 1 G"
+            Campo(f, "txthistratamientofarmacologico_8").Text = "20"
+            CType(Campo(f, "chkhistratamientofarmacologico_9"), CheckBox).Checked = True
+            Campo(f, "txthistratamientofarmacologico_10").Text = "1"
+            CType(Campo(f, "chkhistratamientofarmacologico_15"), CheckBox).Checked = True
+            Campo(f, "txthistratamientofarmacologico_16").Text = "1"
+            CType(Campo(f, "cmbhistratamientofarmacologico_31"), ComboBox).SelectedValue = 1
+            CType(Campo(f, "txthistratamientofarmacologico_20"), DateTimePicker).Value = Date.Today
+            Pulsar(f, "btnCalcularFecha")
+            CType(Campo(f, "chkhistratamientofarmacologico_15"), CheckBox).Checked = False
+            CType(Campo(f, "txthistratamientofarmacologico_24"), DateTimePicker).Value = Date.Today
+            CType(Campo(f, "chkhistratamientofarmacologico_23"), CheckBox).Checked = True
+            Assert.Equal("1", Campo(f, "txthistratamientofarmacologico_19").Text)
+            Assert.Equal(Date.Today.AddDays(20), CType(Campo(f, "txthistratamientofarmacologico_25"), DateTimePicker).Value.Date)
+            Assert.Empty(Entorno.Mensajes)
+        End Using
+    End Sub
+
     ' Elige en la búsqueda (frmBuscar) la fila de la primera columna dada, con doble clic.
     Friend Shared Sub ElegirEnBuscar(ByVal id As Integer)
         Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
