@@ -12,7 +12,7 @@ Partial Public Class HistoriaClinica_F_General
                 ' An empty field is set to 0 so the CDbl below does not fail on "". The other
                 ' fields get no default, so an empty one ends in the catch message.
                 If txthistratamientofarmacologico_8.Text = "" Then txthistratamientofarmacologico_8.Text = 0
-                NEGHC.CalcularConsumoDiario(CDbl(txthistratamientofarmacologico_10.Text), _
+                txthistratamientofarmacologico_19.Text = NEGHC.CalcularConsumoDiario(CDbl(txthistratamientofarmacologico_10.Text), _
                                              CDbl(txthistratamientofarmacologico_12.Text), _
                                                 CDbl(txthistratamientofarmacologico_14.Text), _
                                                     CDbl(txthistratamientofarmacologico_16.Text), _
