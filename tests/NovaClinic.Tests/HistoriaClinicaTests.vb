@@ -133,7 +133,7 @@ Public Class HistoriaClinicaTests
     End Sub
 
     ' Calculado con desayuno y cena, quitada la cena y marcado el visado: el fin del visado sale del total diario que
-    ' queda (20 unidades a 1 al día, 20 días).
+    ' queda (20 unidades a 1 al día, 20 días); cambiada la dosis y luego el inicio del visado, del total nuevo.
     <Fact>
     Public Sub VisadoTrasQuitarUnaTomaUsaElTotalQueQueda()
         Entorno.Responder(DialogResult.Yes)
@@ -158,6 +158,10 @@ Public Class HistoriaClinicaTests
             CType(Campo(f, "chkhistratamientofarmacologico_23"), CheckBox).Checked = True
             Assert.Equal("1", Campo(f, "txthistratamientofarmacologico_19").Text)
             Assert.Equal(Date.Today.AddDays(20), CType(Campo(f, "txthistratamientofarmacologico_25"), DateTimePicker).Value.Date)
+            ' Con 2 en el desayuno y el visado desde mañana: 10 días desde mañana.
+            Campo(f, "txthistratamientofarmacologico_10").Text = "2"
+            CType(Campo(f, "txthistratamientofarmacologico_24"), DateTimePicker).Value = Date.Today.AddDays(1)
+            Assert.Equal(Date.Today.AddDays(11), CType(Campo(f, "txthistratamientofarmacologico_25"), DateTimePicker).Value.Date)
             Assert.Empty(Entorno.Mensajes)
         End Using
     End Sub
