@@ -276,7 +276,7 @@ Partial Public Class frmAgendaMedicoHC
                 objVerOcultarColumnas.StartPosition = FormStartPosition.CenterScreen
                 objVerOcultarColumnas.ShowDialog(Me)
             Case "CAMBIARFECHATSTRIPMTEM"
-                Dim objfrmCambiarFecha As New frmCambiarFecha(Me.IdCitaActual, DiaActual, Me.GVCitas.GetRowCellValue(Me.GVCitas.FocusedRowHandle, "HoraInicio"))
+                Dim objfrmCambiarFecha As New frmCambiarFecha(Me.IdCitaActual, DiaActual, Me.GVCitas.GetRowCellValue(Me.GVCitas.FocusedRowHandle, "HoraInicio"), Me.GVCitas.GetRowCellValue(Me.GVCitas.FocusedRowHandle, "HoraFin"))
                 ' The dialog opens 100 pixels left of and 60 pixels above the cursor, so it
                 ' appears close to where the menu was clicked.
                 objfrmCambiarFecha.SetDesktopLocation(Cursor.Position.X - 100, Cursor.Position.Y - 60)

@@ -1,12 +1,14 @@
 Public Class frmCambiarFecha
     Dim idAgeCita As Integer
-    Public Sub New(ByVal pidAgeCita As Integer, ByVal pfechaCita As String, ByVal phora As String)
+    Dim Duracion As Integer    ' minutes from the appointment's start to its end
+    Public Sub New(ByVal pidAgeCita As Integer, ByVal pfechaCita As String, ByVal phora As String, ByVal phoraFin As String)
 
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
         idAgeCita = pidAgeCita
         dtFecha.Text = pfechaCita
         dtHora.Text = phora
+        Duracion = DateDiff(DateInterval.Minute, CDate(phora), CDate(phoraFin))
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
     End Sub
 
@@ -22,8 +24,7 @@ Public Class frmCambiarFecha
             Dim SQL As String
             ' The date and time are written as the pickers' text, in Short format and HH:mm.
             ' The end time keeps the appointment's length: 16:00 to 16:30 moved to 12:00 ends at 12:30.
-            Dim Horas As DataRow = General.EjecutarSelect("SELECT HoraInicio, HoraFin FROM AGECITA WHERE idAgeCita=" & idAgeCita, NEGGeneral.General.tipoAcceso.normal).Rows(0)
-            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(DateDiff(DateInterval.Minute, CDate(Horas(0)), CDate(Horas(1)))).ToString("HH:mm")
+            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(Duracion).ToString("HH:mm")
             SQL = "UPDATE AGECITA SET Fecha='" & dtFecha.Text & "',HoraInicio='" & dtHora.Text & "',HoraFin='" & HoraFin & "' WHERE idAgeCita=" & idAgeCita
             General.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.normal)
             Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -41,8 +42,7 @@ Public Class frmCambiarFecha
             Dim SQL As String
             Dim newID As Integer = General.CalcularIdMaximo("AGECITA", NEGGeneral.General.tipoAcceso.normal)
             ' The copy lasts as long as the source: 16:00 to 16:30 copied to 12:00 ends at 12:30.
-            Dim Horas As DataRow = General.EjecutarSelect("SELECT HoraInicio, HoraFin FROM AGECITA WHERE idAgeCita=" & idAgeCita, NEGGeneral.General.tipoAcceso.normal).Rows(0)
-            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(DateDiff(DateInterval.Minute, CDate(Horas(0)), CDate(Horas(1)))).ToString("HH:mm")
+            Dim HoraFin As String = CDate(dtHora.Text).AddMinutes(Duracion).ToString("HH:mm")
             ' Insert without a column list, so the selected values must follow AGECITA's column
             ' order. Only the id, date and both time columns take new values; every other field
             ' comes from the source appointment.
