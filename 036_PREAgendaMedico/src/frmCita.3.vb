@@ -135,6 +135,7 @@ Partial Public Class frmCita
             ngFicha.EjecutarSQL(cadenaSQL)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "editarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -150,6 +151,7 @@ Partial Public Class frmCita
             idAgecita = codigo
         Catch ex As Exception
             MessageBox.Show(ex.Message, "guardarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -275,8 +277,9 @@ Partial Public Class frmCita
         Datos = ngFicha.EjecutarSelect("SELECT FirmaDigital FROM TipAgeCita WHERE idTipAgeCita=" + cmbTipoCita.SelectedItem(0).ToString)
         If Datos.Rows.Count > 0 Then
             If Datos.Rows(0).Item(0).ToString = "True" Then
-                Dim Firma As New VBTestSigCapt(txtPaciente.Text, dtHoraIni.Text, txtEntFacturable.Text)
-                Firma.ShowDialog(Me)
+                Using Firma As New VBTestSigCapt(txtPaciente.Text, dtHoraIni.Text, txtEntFacturable.Text)
+                    Firma.ShowDialog(Me)
+                End Using
             End If
         End If
     End Sub
