@@ -784,4 +784,52 @@ Public Class AgendaMedicoTests
         End Try
     End Sub
 
+    ' Una sesión de tres intervalos a las 09:00 choca con las citas de 09:30 y 10:00: la primera se mueve al hueco de
+    ' las 10:30, que sale de la lista de abajo; la segunda no puede ir al mismo hueco y va al siguiente, el de las 16:00.
+    <Fact>
+    Public Sub M3_ExtenderYMoverDosCitasALibresDistintos()
+        Entorno.Datos.EjecutarSQL("INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1290, 1, 7, 3)")
+        Try
+            Using f = Agenda()
+                Dia(f, #4/27/2027#)
+                Dim primera = Reservar(f, "27/04/2027", "09:30", 1201)
+                Dim segunda = Reservar(f, "27/04/2027", "10:00", 1202)
+                Dim id = Reservar(f, "27/04/2027", "09:00", 1200)
+                Using c = Editar(f, id)
+                    Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmCitasOcupadas,
+                        Sub(o)
+                            ' Clic en la casilla Seleccion de la fila dada de una rejilla.
+                            Dim marcar = Sub(rejilla As String, fila As Integer)
+                                             Dim g = Todos(Entorno.Campo(o, rejilla)).OfType(Of DataGridView).First
+                                             Dim casilla = g.Rows(fila).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.HeaderText = "Seleccion").Index)
+                                             g.CurrentCell = casilla
+                                             g.GetType.GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(casilla.ColumnIndex, fila)})
+                                         End Sub
+                            Dim libres = CType(CType(Entorno.Campo(o, "GCCitasLibres"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                            Dim hueco = libres.DefaultView.Cast(Of DataRowView).ToList.FindIndex(Function(r) CDate(r("HoraInicio")).ToString("HH:mm") = "10:30")
+                            ' Tras este aviso, para que las preguntas de Mover se contesten.
+                            o.BeginInvoke(Sub()
+                                              marcar("GCCitas", 0)
+                                              marcar("GCCitasLibres", hueco)
+                                              Entorno.Pulsar(o, "btnMover")
+                                              marcar("GCCitas", 0)
+                                              Entorno.Pulsar(o, "btnMover")
+                                              marcar("GCCitasLibres", hueco)
+                                              Entorno.Pulsar(o, "btnMover")
+                                              Entorno.Pulsar(o, "TBtnAceptar")
+                                          End Sub)
+                        End Sub)
+                    CType(Entorno.Campo(c, "cmbTipoCita"), ComboBox).SelectedValue = 7
+                    Entorno.Pulsar(c, "TBtnAceptar")
+                End Using
+                Assert.Contains(Entorno.Mensajes, Function(m) m.Contains("Seleccione una cita del cuadro inferior"))
+                Assert.Equal("10:30", Leer("SELECT HoraInicio FROM AgeCita WHERE idAgeCita=" & primera).Rows(0)(0))
+                Assert.Equal("16:00", Leer("SELECT HoraInicio FROM AgeCita WHERE idAgeCita=" & segunda).Rows(0)(0))
+                Assert.Equal("10:30", Leer("SELECT HoraFin FROM AgeCita WHERE idAgeCita=" & id).Rows(0)(0))
+            End Using
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM PerCfgAgeCita WHERE idPerCfgAgeCita=1290")
+        End Try
+    End Sub
+
 End Class
