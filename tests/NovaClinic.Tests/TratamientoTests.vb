@@ -491,4 +491,47 @@ Public Class TratamientoTests
         mdi.Close()
     End Sub
 
+    ' TR4: marcar un día en el calendario y cerrarlo con Cerrar deja las fechas del tratamiento como estaban, sin filtro.
+    <Fact>
+    Public Sub CalendarioCerradoSinAceptarNoCambiaLasFechas()
+        Responder(DialogResult.Yes)
+        Dim f = Ficha(Crear(), 4, New Date(2027, 2, 1))
+        Entorno.Cuando(Function(x) TypeOf x Is frmCalendario,
+                       Sub(x)
+                           ClicEnDia(CType(Campo(x, "DateNavigator1"), DevExpress.XtraScheduler.DateNavigator), New Date(2027, 2, 15))
+                           Pulsar(x, "TBtnCerrar")
+                       End Sub)
+        Pulsar(f, "btnEstablecerCitas")
+        Esperar()
+        Assert.Equal(4, f.dtFechas.Rows.Count)
+        Assert.Equal(4, f.dtFechas.DefaultView.Count)
+        f.Close()
+    End Sub
+
+    ' TR6 + TR1: Eliminar línea RHB sin líneas no falla; la lista vacía tras buscar no deja Modificar un tratamiento 0.
+    <Fact>
+    Public Sub SinFilasNiLineaRHBNiTratamientoQueModificar()
+        Dim f = Abierta(TratamientoCreado(Crear()))
+        Pulsar(f, "btnEliminarTratamiento")
+        f.Close()
+        Dim mdi As New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1200, 800)}
+        mdi.Show()
+        Dim l As New frmCrearTratamientoTabla
+        l.NombreForm = "PRECrearTratamiento.frmCrearTratamientoTabla"
+        l.idUsuario = 1
+        l.idCfgCampo = 311
+        Call New NEGGeneral.General().AbrirVentana(l, mdi, 0)
+        Esperar()
+        CType(Campo(l, "dtFecIni"), CLPDateTimePicker.DateTimePickerEx).Value = New Date(1901, 1, 13)
+        CType(Campo(l, "dtFecFin"), CLPDateTimePicker.DateTimePickerEx).Value = New Date(1901, 1, 14)
+        Pulsar(l, "btnBuscarTratamientos")
+        Assert.Equal(0, CType(l.GC.DataSource, DataTable).Rows.Count)
+        Responder()
+        Mensajes.Clear()
+        Pulsar(l, "btnModificar")
+        Assert.Contains(Mensajes, Function(m) m.Contains("Debe seleccionar un tratamiento"))
+        Assert.Empty(mdi.MdiChildren.OfType(Of frmCrearTratamiento))
+        mdi.Close()
+    End Sub
+
 End Class
