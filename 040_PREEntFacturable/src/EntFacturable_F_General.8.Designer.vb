@@ -1,4 +1,0 @@
-Partial Class EntFacturable_F_General
-    Inherits PREFormFicha.FormFicha
-
-End Class
