@@ -3,7 +3,7 @@ Imports PREEjecutarAccionAdvGrid
 Imports Xunit
 
 ''' <summary>
-''' M6 recepción de citas (024), M7 histórico de citas (025), B6 listado de facturación (018) y B5 eliminar líneas de
+''' Recepción de citas (024), histórico de citas (025), listado de facturación (018) y eliminar líneas de
 ''' facturas (017): las pantallas de acción abiertas como las abre MenuMDI.CrearEnsambladoEAExterna, sobre citas,
 ''' conceptos y facturas propias (ids 1301..1399).
 ''' </summary>
@@ -93,7 +93,7 @@ Public Class AccionesTests
         Return Enumerable.Range(0, f.GV.RowCount).Select(Function(i) f.GV.GetRowCellValue(i, columna).ToString).ToList
     End Function
 
-    ' M6: busca las citas del día, marca dos y las recepciona; sin ninguna marcada, el aviso del código.
+    ' Busca las citas del día, marca dos y las recepciona; sin ninguna marcada, el aviso del código.
     <Fact>
     Public Sub RecepcionaLasCitasMarcadas()
         Preparar()
@@ -121,7 +121,7 @@ Public Class AccionesTests
         End Using
     End Sub
 
-    ' M6: una cita marcada sin concepto facturable no se recepciona y el aviso la nombra; las demás, sí.
+    ' Una cita marcada sin concepto facturable no se recepciona y el aviso la nombra; las demás, sí.
     <Fact>
     Public Sub NoRecepcionaLaCitaSinConcepto()
         Preparar()
@@ -142,7 +142,7 @@ Public Class AccionesTests
         End Using
     End Sub
 
-    ' M7: las citas de un paciente elegido en la búsqueda y, sin paciente, las de todos; los dos informes en el visor.
+    ' Las citas de un paciente elegido en la búsqueda y, sin paciente, las de todos; los dos informes en el visor.
     <Fact>
     Public Sub HistoricoDeUnPacienteYDeTodosConSusInformes()
         Preparar()
@@ -178,7 +178,7 @@ Public Class AccionesTests
         Assert.Single(Entorno.Mensajes)
     End Sub
 
-    ' M7/T13: cada opción del menú Imprimir (los informes de la entrada, CfgInforme) abre su informe con las citas listadas.
+    ' Cada opción del menú Imprimir (los informes de la entrada, CfgInforme) abre su informe con las citas listadas.
     <Fact>
     Public Sub ImprimeLosInformesDelMenuConLasCitasListadas()
         Preparar()
@@ -204,7 +204,7 @@ Public Class AccionesTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' B6: las citas de una entidad elegida, solo las recepcionadas, y el listado a PDF.
+    ' Las citas de una entidad elegida, solo las recepcionadas, y el listado a PDF.
     <Fact>
     Public Sub ListaLasCitasDeLaEntidadRecepcionadas()
         Preparar()
@@ -238,7 +238,7 @@ Public Class AccionesTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' B5: las líneas de la factura de una entidad; al borrar las marcadas salen de FaVentaLin, la cita queda libre y la
+    ' Las líneas de la factura de una entidad; al borrar las marcadas salen de FaVentaLin, la cita queda libre y la
     ' cabecera se recalcula (IVA de la cabecera); la factura sin líneas se borra.
     <Fact>
     Public Sub EliminaLasLineasMarcadasYRecalculaLaFactura()
@@ -278,7 +278,7 @@ Public Class AccionesTests
         Assert.Empty(Entorno.Mensajes.Where(Function(m) Not m.StartsWith("Eliminar lineas de factura:")))
     End Sub
 
-    ' B5 con el IVA por línea (la cabecera sin IVA, como la deja 041): la cabecera se rehace con el IVA de las líneas que quedan.
+    ' Eliminar líneas con el IVA por línea (la cabecera sin IVA, como la deja 041): la cabecera se rehace con el IVA de las líneas que quedan.
     <Fact>
     Public Sub RecalculaLaFacturaConElIvaPorLinea()
         Preparar()

@@ -5,8 +5,8 @@ Imports C1.Win.C1TrueDBGrid
 Imports Xunit
 
 ''' <summary>
-''' A1-A3: permisos, grupos y usuarios (022 FRMAccesos); A4, A5 y S8: plantillas de Word y documentos (015
-''' FRMPlantillas, FRMDocumento); A6: avisos de agenda de las pestañas de las fichas (046).
+''' Permisos, grupos y usuarios (022 FRMAccesos); plantillas de Word y documentos (015
+''' FRMPlantillas, FRMDocumento); avisos de agenda de las pestañas de las fichas (046).
 ''' </summary>
 Public Class AdministracionTests
 
@@ -48,7 +48,7 @@ Public Class AdministracionTests
         Next
     End Sub
 
-    ' A1: el Ver dado a una entrada para un grupo pasa a sus subentradas y sale en el menú de sus usuarios al volver
+    ' El Ver dado a una entrada para un grupo pasa a sus subentradas y sale en el menú de sus usuarios al volver
     ' a entrar; quitado, desaparece. Para un usuario, sus permisos y la cascada van a CfgRUsuCam con su id.
     <Fact>
     Public Sub PermisosDeGrupoYDeUsuarioEnCascadaHastaElMenu()
@@ -97,7 +97,7 @@ Public Class AdministracionTests
         Esperar()
     End Sub
 
-    ' A2: un grupo nuevo sin nombre se rechaza con su mensaje; con nombre y departamento se guarda, se modifica y
+    ' Un grupo nuevo sin nombre se rechaza con su mensaje; con nombre y departamento se guarda, se modifica y
     ' se elimina.
     <Fact>
     Public Sub GrupoNuevoModificadoYEliminado()
@@ -135,7 +135,7 @@ Public Class AdministracionTests
         End Using
     End Sub
 
-    ' A3: usuarios que entran en un grupo (uno y todos) y salen (uno y todos).
+    ' Usuarios que entran en un grupo (uno y todos) y salen (uno y todos).
     <Fact>
     Public Sub UsuariosQueEntranYSalenDeUnGrupo()
         Entorno.Responder()
@@ -171,7 +171,7 @@ Public Class AdministracionTests
         Return Application.OpenForms.Cast(Of Form).Single(Function(x) x.Text.EndsWith(" - Word"))
     End Function
 
-    ' A4: plantilla sin nombre rechazada; nueva, ligada a una consulta, hecha en Word con los datos de la consulta,
+    ' Plantilla sin nombre rechazada; nueva, ligada a una consulta, hecha en Word con los datos de la consulta,
     ' cambiada en Word y subida; dada a un grupo; no se borra mientras un documento la usa, después sí.
     <Fact>
     Public Sub PlantillaDeWordLigadaAUnaConsulta()
@@ -237,7 +237,7 @@ Public Class AdministracionTests
         End Using
     End Sub
 
-    ' A5 / S8: "Mis documentos" (como lo crea el menú) pide la plantilla; hecho con una plantilla del grupo del
+    ' "Mis documentos" (como lo crea el menú) pide la plantilla; hecho con una plantilla del grupo del
     ' usuario, el documento guardado lleva el texto de la plantilla y los datos de su consulta. Desde la ventana de
     ' plantillas, Crear documento abre la misma ventana con la plantilla elegida.
     <Fact>
@@ -286,7 +286,7 @@ Public Class AdministracionTests
         Assert.Equal(2, Ids(documentos).Count)
     End Sub
 
-    ' A6: para un grupo, la pestaña Domicilio de la ficha de pacientes avisa a un usuario; al volver a abrir se lee
+    ' Para un grupo, la pestaña Domicilio de la ficha de pacientes avisa a un usuario; al volver a abrir se lee
     ' igual; el aviso se quita con sus destinatarios fuera.
     <Fact>
     Public Sub AvisoDeUnaPestañaParaUnGrupoConSusDestinatarios()
@@ -328,7 +328,7 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idCfgAgenda FROM CfgAgenda WHERE idCfgGrupo = 1096"))
     End Sub
 
-    ' A2: un grupo eliminado se lleva sus miembros, permisos, plantillas y avisos (con sus destinatarios): el grupo
+    ' Un grupo eliminado se lleva sus miembros, permisos, plantillas y avisos (con sus destinatarios): el grupo
     ' siguiente toma su id.
     <Fact>
     Public Sub GrupoEliminadoConLoQueCuelgaDeEl()
@@ -352,7 +352,7 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idCfgAgeEnvio FROM CfgAgeEnvio WHERE idCfgAgenda = 1097"))
     End Sub
 
-    ' A4: una plantilla eliminada se lleva sus grupos: la plantilla siguiente toma su id.
+    ' Una plantilla eliminada se lleva sus grupos: la plantilla siguiente toma su id.
     <Fact>
     Public Sub PlantillaEliminadaConSusGrupos()
         Entorno.Preparar()
@@ -369,7 +369,7 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idPlanGrupo FROM PlanGrupo WHERE idPlantilla = 1098"))
     End Sub
 
-    ' A6: un aviso quitado se lleva sus destinatarios: el aviso siguiente toma su id.
+    ' Un aviso quitado se lleva sus destinatarios: el aviso siguiente toma su id.
     <Fact>
     Public Sub AvisoQuitadoConSusDestinatarios()
         Entorno.Responder()
@@ -388,7 +388,7 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idCfgAgeEnvio FROM CfgAgeEnvio WHERE idCfgAgenda = 1099"))
     End Sub
 
-    ' A1: en la rejilla de permisos un permiso dado y uno quitado se ven distintos.
+    ' En la rejilla de permisos un permiso dado y uno quitado se ven distintos.
     <Fact>
     Public Sub PermisoDadoYQuitadoSeVenDistintos()
         Entorno.Preparar()
@@ -402,7 +402,7 @@ Public Class AdministracionTests
         End Using
     End Sub
 
-    ' A1: recién abierta, el grupo elegido en la lista enseña sus permisos; el doble clic cambia los suyos, no los del
+    ' Recién abierta, el grupo elegido en la lista enseña sus permisos; el doble clic cambia los suyos, no los del
     ' grupo ADMINISTRADORES.
     <Fact>
     Public Sub GrupoElegidoAlAbrirConSusPropiosPermisos()
@@ -418,7 +418,7 @@ Public Class AdministracionTests
         Assert.Equal({1, 1091}, Ids("SELECT idCfgGrupo FROM CfgRGruCam WHERE idCfgCampo = 1 AND Ver = 1 AND idCfgGrupo IN (1, 1091) ORDER BY idCfgGrupo"))
     End Sub
 
-    ' A1: al pasar al usuario y volver al grupo, la rejilla enseña los permisos del elegido y el doble clic cambia sus filas.
+    ' Al pasar al usuario y volver al grupo, la rejilla enseña los permisos del elegido y el doble clic cambia sus filas.
     <Fact>
     Public Sub PermisosDelUsuarioYVueltaAlGrupo()
         Entorno.Responder()
@@ -440,7 +440,7 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idCfgGrupo FROM CfgRGruCam WHERE idCfgCampo = 1 AND Ver = 1 AND idCfgGrupo = 1092"))
     End Sub
 
-    ' A4/A5: el texto escrito en Word tras los datos de la consulta de la plantilla sigue en el documento hecho con ella.
+    ' El texto escrito en Word tras los datos de la consulta de la plantilla sigue en el documento hecho con ella.
     <Fact>
     Public Sub DocumentoConElTextoTrasLosDatosDeLaPlantilla()
         Entorno.Preparar()

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' M1-M5, M8: la agenda médica (037 frmAgendaMedicoHC) como la abre el menú, con la cita (036), el episodio
+''' La agenda médica (037 frmAgendaMedicoHC) como la abre el menú, con la cita (036), el episodio
 ''' clínico y la asignación de consulta. Cada prueba trabaja en su propio día de 2027 (filas 1250..1299).
 ''' </summary>
 Public Class AgendaMedicoTests
@@ -71,18 +71,18 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M1_PersonalYHuecosDelDiaColoreadosDiaYProfesionalCambian()
+    Public Sub PersonalYHuecosDelDiaColoreadosDiaYProfesionalCambian()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE idPerLeyenda IN (1250, 1251)")
         Entorno.Datos.EjecutarSQL("INSERT INTO PerLeyenda VALUES (1250, 1, 'Libre', -7278960, -16777216, 0), (1251, 1, 'Consulta', -7876870, -16777216, 1)")
         Try
-            M1_Agenda()
+            ComprobarPersonalYHuecosDelDia()
         Finally
             Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE idPerLeyenda IN (1250, 1251)")
         End Try
     End Sub
 
-    Private Sub M1_Agenda()
+    Private Sub ComprobarPersonalYHuecosDelDia()
         Using f = Agenda()
             Dim personal = CType(f.GCPersonal.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idPersonal"))).ToList
             Assert.Contains(1, personal)
@@ -104,7 +104,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M2_CitaConPacienteBuscadoYConfirmadaCreaLaHistoria()
+    Public Sub CitaConPacienteBuscadoYConfirmadaCreaLaHistoria()
         Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE IdPaciente=1200")
         Using f = Agenda()
             Dia(f, #3/11/2027#)
@@ -146,7 +146,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M2_NuevaEntidadYNuevoPacienteDesdeElMenuDeLosBotonesBuscar()
+    Public Sub NuevaEntidadYNuevoPacienteDesdeElMenuDeLosBotonesBuscar()
         Using f = Agenda()
             Dia(f, #3/26/2027#)
             Using c = Editar(f, CInt(Citas(f).Rows(0)("idAgeCita")))
@@ -186,7 +186,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M2_ConceptosDeLaCitaAnadidosListadosYUnoQuitado()
+    Public Sub ConceptosDeLaCitaAnadidosListadosYUnoQuitado()
         Using f = Agenda()
             Dia(f, #3/30/2027#)
             Using c = Editar(f, Reservar(f, "30/03/2027", "10:00", 1200))
@@ -220,7 +220,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M3_CopiarCortarPegarLimpiarYEliminar()
+    Public Sub CopiarCortarPegarLimpiarYEliminar()
         Using f = Agenda()
             Dia(f, #3/12/2027#)
             Dim id = Reservar(f, "12/03/2027", "09:30", 1201)
@@ -257,7 +257,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M3_CambiarFechaMueveYCopiaLaCitaConSusConceptos()
+    Public Sub CambiarFechaMueveYCopiaLaCitaConSusConceptos()
         Using f = Agenda()
             Dia(f, #3/23/2027#)
             Dim id = Reservar(f, "23/03/2027", "16:00", 1201)
@@ -294,7 +294,7 @@ Public Class AgendaMedicoTests
     ' Una revisión (dos intervalos) a las 09:00 choca con la cita de las 09:30: en frmCitasOcupadas se marca y se libera
     ' (LimpiarCita, con sus conceptos); al aceptar, la revisión ocupa el hueco liberado hasta las 10:00.
     <Fact>
-    Public Sub M3_ExtenderUnaCitaSobreOtraLiberaLaOcupada()
+    Public Sub ExtenderUnaCitaSobreOtraLiberaLaOcupada()
         Using f = Agenda()
             Dia(f, #3/29/2027#)
             Dim ocupada = Reservar(f, "29/03/2027", "09:30", 1201)
@@ -324,7 +324,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M4_ImprimirLasCitasDelDia()
+    Public Sub ImprimirLasCitasDelDia()
         Using f = Agenda()
             Dia(f, #3/17/2027#)
             Reservar(f, "17/03/2027", "16:00", 1202)
@@ -346,7 +346,7 @@ Public Class AgendaMedicoTests
     End Function
 
     <Fact>
-    Public Sub M5_DobleClickEnUnaCitaConfirmadaAbreElEpisodioYGuardaLaEvolucion()
+    Public Sub DobleClickEnUnaCitaConfirmadaAbreElEpisodioYGuardaLaEvolucion()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1250 OR IdPaciente=1202")
         Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1250, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
@@ -379,7 +379,7 @@ Public Class AgendaMedicoTests
     End Function
 
     <Fact>
-    Public Sub M2_CitaNuevaConfirmadaImprimeSuTicketYLaTeleLaLlama()
+    Public Sub CitaNuevaConfirmadaImprimeSuTicketYLaTeleLaLlama()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("UPDATE CfgParametro SET Valor='1' WHERE RefParametro='IMPRIMIRTICKETAGENDA'")
         Try
@@ -432,7 +432,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M5_EpisodioConLaEdadRecetasImpresasAntecedentesYAlergias()
+    Public Sub EpisodioConLaEdadRecetasImpresasAntecedentesYAlergias()
         Entorno.Preparar()
         Dim limpiar = Sub()
                           For Each t In {"HCAlergia", "HCAntecedentes", "HCEpisodio", "HC"}
@@ -515,7 +515,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M4_DigitalizarLaHistoriaAnteriorLaCopiaYElEpisodioLaOfrece()
+    Public Sub DigitalizarLaHistoriaAnteriorLaCopiaYElEpisodioLaOfrece()
         Entorno.Preparar()
         ' La ruta de CfgRutaHisAnterior (RECURSOS\HISANTERIOR\) es relativa a la carpeta del programa, donde arranca.
         Dim carpeta = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "HISANTERIOR", "1291"), actual = IO.Directory.GetCurrentDirectory
@@ -560,7 +560,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M4_DiseñoDeLaRejillaGuardadoYAplicadoDesdeSuMenu()
+    Public Sub DiseñoDeLaRejillaGuardadoYAplicadoDesdeSuMenu()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM ConDiseño WHERE NombreFormulario='frmAgendaMedicoHC'")
         IO.Directory.CreateDirectory(IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "TMP"))
@@ -595,7 +595,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M8_AsignarConsultaAlProfesionalDesdeLaAgenda()
+    Public Sub AsignarConsultaAlProfesionalDesdeLaAgenda()
         Using f = Agenda()
             Dia(f, #3/22/2027#)
             f.GVPersonal.FocusedRowHandle = 0
@@ -613,7 +613,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M1_LeyendaHechaEnConfigLeyendasRecategorizaYColoreaConUnTipoDeLaCita()
+    Public Sub LeyendaHechaEnConfigLeyendasRecategorizaYColoreaConUnTipoDeLaCita()
         Entorno.Datos.EjecutarSQL("DELETE FROM PerLeyenda WHERE NomLeyenda='Leyenda M1'")
         Try
             Using f = Agenda()
@@ -654,7 +654,7 @@ Public Class AgendaMedicoTests
     End Sub
 
     <Fact>
-    Public Sub M1_AbrirLaAgendaSoloLlenaElDiaQueMuestra()
+    Public Sub AbrirLaAgendaSoloLlenaElDiaQueMuestra()
         Dim otrosDias = "SELECT COUNT(*) FROM AgeCita WHERE Fecha<>'" & Format(Today, "dd/MM/yyyy") & "'"
         Dim antes = CInt(Leer(otrosDias).Rows(0)(0))
         Using f = Agenda()
@@ -665,7 +665,7 @@ Public Class AgendaMedicoTests
 
     ' Nuevo tratamiento desde el menú del botón buscar, sin paciente elegido: lo dice y no se cae.
     <Fact>
-    Public Sub M2_NuevoTratamientoSinPacientePideElPaciente()
+    Public Sub NuevoTratamientoSinPacientePideElPaciente()
         Using f = Agenda()
             Dia(f, #6/14/2027#)
             Using c = Editar(f, CInt(Citas(f).Rows(0)("idAgeCita")))
@@ -677,7 +677,7 @@ Public Class AgendaMedicoTests
 
     ' Cambiar fecha, Copiar y Mover: la cita de 16:00 a 16:30 llevada a las 12:00 de otro día dura lo mismo, hasta las 12:30.
     <Fact>
-    Public Sub M3_CopiarYMoverLaCitaConservanSuDuracion()
+    Public Sub CopiarYMoverLaCitaConservanSuDuracion()
         Using f = Agenda()
             Dia(f, #6/15/2027#)
             Dim id = Reservar(f, "15/06/2027", "16:00", 1201)
@@ -705,7 +705,7 @@ Public Class AgendaMedicoTests
     ' Alergias: Nuevo y Cancelar, luego Editar y Guardar dejan la alergia como estaba; una alergia sin tipo ni
     ' descripción enfocada después no se queda con los datos de la anterior al guardarla.
     <Fact>
-    Public Sub M5_AlergiaCanceladaOSinDatosNoPisaOtra()
+    Public Sub AlergiaCanceladaOSinDatosNoPisaOtra()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM HCAlergia WHERE idHC=1275")
         Entorno.Datos.EjecutarSQL("INSERT INTO HCAlergia VALUES (1275, 1275, 1, 'Penicilina'), (1276, 1275, NULL, NULL)")
@@ -736,7 +736,7 @@ Public Class AgendaMedicoTests
 
     ' Digitalizar con una historia ya digitalizada: Sí a borrarla y luego Cancelar al elegir el fichero la deja.
     <Fact>
-    Public Sub M4_DigitalizarCanceladoConservaLaHistoriaAnterior()
+    Public Sub DigitalizarCanceladoConservaLaHistoriaAnterior()
         Entorno.Preparar()
         Dim carpeta = IO.Path.Combine(Entorno.Carpeta, "RECURSOS", "HISANTERIOR", "1277")
         IO.Directory.CreateDirectory(carpeta)
@@ -766,7 +766,7 @@ Public Class AgendaMedicoTests
     ' Ausencias en el calendario de enero de 2027: la que cruza el año (30/12/2026, 4 días) se pinta, la de enero
     ' de 2026 no.
     <Fact>
-    Public Sub M1_AusenciasDelMesYAñoMostrados()
+    Public Sub AusenciasDelMesYAñoMostrados()
         Entorno.Preparar()
         Entorno.Datos.EjecutarSQL("DELETE FROM PerIncidencia WHERE idPerIncidencia IN (1275, 1276)")
         Entorno.Datos.EjecutarSQL("INSERT INTO PerIncidencia (idPerIncidencia, idPersonal, FecInicio, FecFin, NumDias) VALUES (1275, 1, '30/12/2026', '02/01/2027', 4), (1276, 1, '18/01/2026', '19/01/2026', 2)")
@@ -787,7 +787,7 @@ Public Class AgendaMedicoTests
     ' Una sesión de tres intervalos a las 09:00 choca con las citas de 09:30 y 10:00: la primera se mueve al hueco de
     ' las 10:30, que sale de la lista de abajo; la segunda no puede ir al mismo hueco y va al siguiente, el de las 16:00.
     <Fact>
-    Public Sub M3_ExtenderYMoverDosCitasALibresDistintos()
+    Public Sub ExtenderYMoverDosCitasALibresDistintos()
         Entorno.Datos.EjecutarSQL("INSERT INTO PerCfgAgeCita (idPerCfgAgeCita, idPersonal, idTipAgeCita, NumIntervalosOcupar) VALUES (1290, 1, 7, 3)")
         Try
             Using f = Agenda()

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' AG1-AG9: la agenda y los mensajes (005 Agenda_T_Comunicacion, Agenda_F_Comunicacion, PerLeyenda), los
+''' La agenda y los mensajes (005 Agenda_T_Comunicacion, Agenda_F_Comunicacion, PerLeyenda), los
 ''' mensajes que mandan las fichas al grabar (NEGAgenda), el aviso de la bandeja, la pantalla de la sala de
 ''' espera (034 AvisosTV) y la caja de confirmación (030 FrmMessagePersonal).
 ''' </summary>
@@ -100,7 +100,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG1_AgendaDeHoyDeOtroDiaYDeOtraPersonaConSusPaneles()
+    Public Sub AgendaDeHoyDeOtroDiaYDeOtraPersonaConSusPaneles()
         Limpiar()
         Cita(1150, Date.Today, "Hoy", False, 1)
         Cita(1151, Julio5, "Cinco de julio", False, 1, 1100)
@@ -134,7 +134,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG1_UnDiaDeEsteMesYOtroDelSiguienteSeEligenConElRaton()
+    Public Sub UnDiaDeEsteMesYOtroDelSiguienteSeEligenConElRaton()
         Limpiar()
         Dim esteMes As New Date(Date.Today.Year, Date.Today.Month, If(Date.Today.Day = 20, 21, 20))
         Dim delSiguiente = New Date(Date.Today.Year, Date.Today.Month, 12).AddMonths(1)
@@ -158,7 +158,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG2_AG6_NuevoFechaLaEntradaHoyOElDiaElegido()
+    Public Sub NuevoFechaLaEntradaHoyOElDiaElegido()
         Limpiar()
         Dim elegido As New Date(Date.Today.Year, Date.Today.Month, If(Date.Today.Day = 20, 21, 20))
         Entorno.Mensajes.Clear()
@@ -189,7 +189,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG2_AG6_CitaNuevaConDosPersonasEditadaCopiadaCortadaYBorrada()
+    Public Sub CitaNuevaConDosPersonasEditadaCopiadaCortadaYBorrada()
         Limpiar()
         Entorno.Mensajes.Clear()
         Entorno.Responder(DialogResult.Yes)
@@ -213,7 +213,7 @@ Public Class AgendaTests
             Assert.Equal("Plan del mes", cita.Rows(0)("Descripcion"))
             Assert.Equal(Julio10, CDate(cita.Rows(0)("FecInicio")))
             Assert.Equal({"1:True", "1100:False"}, Leer("SELECT idPersonal, Propietario FROM RLAgePer WHERE idAgeDiario = " & id & " ORDER BY idPersonal").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CBool(r(1))))
-            ' AG6: ENVIOMENSAJE llega al equipo de cada persona de la entrada.
+            ' ENVIOMENSAJE llega al equipo de cada persona de la entrada.
             Assert.Equal({"PUESTO1", "PUESTO1100"}, Leer("SELECT Equipo FROM MensajeRed ORDER BY Equipo").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
             Assert.Equal({"Reunión"}, Asuntos(f))
 
@@ -258,7 +258,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG3_FinalizarConfirmarLeidoYHecho()
+    Public Sub FinalizarConfirmarLeidoYHecho()
         Limpiar()
         Cita(1155, Julio5, "Semanal", True, 1, 1100)
         Entorno.Mensajes.Clear()
@@ -294,7 +294,7 @@ Public Class AgendaTests
 
     ' Cortar una entrada y copiar después otra: el pegado copia la segunda y no mueve ninguna.
     <Fact>
-    Public Sub AG2_CortarYLuegoCopiarOtraPegaUnaCopia()
+    Public Sub CortarYLuegoCopiarOtraPegaUnaCopia()
         Limpiar()
         Cita(1160, Julio10, "Cortada", False, 1)
         Cita(1161, Julio10, "Copiada", False, 1)
@@ -319,7 +319,7 @@ Public Class AgendaTests
 
     ' Dos entradas del mismo tipo, una hecha: solo la hecha se ve en gris, también tras volver a cargar el día.
     <Fact>
-    Public Sub AG3_SoloLaEntradaHechaSeVeEnGris()
+    Public Sub SoloLaEntradaHechaSeVeEnGris()
         Limpiar()
         Cita(1162, Julio10, "Hecha", False, 1)
         Cita(1163, Julio10, "Pendiente", False, 1)
@@ -348,7 +348,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG4_RecategorizarPorLeyendaYMantenerLeyendas()
+    Public Sub RecategorizarPorLeyendaYMantenerLeyendas()
         Limpiar()
         Cita(1156, Julio5, "Mia", False, 1, 1100)
         Cita(1157, Julio10, "De Marta", False, 1100, 1)
@@ -390,7 +390,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG5_AvisoEnLaBandejaDeUnaEntradaNueva()
+    Public Sub AvisoEnLaBandejaDeUnaEntradaNueva()
         Limpiar()
         Cita(1158, Date.Today, "Hoy", False, 1)
         Entorno.Mensajes.Clear()
@@ -412,7 +412,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG5_ElAvisoDejaElegidaLaEntradaDelUsuario()
+    Public Sub ElAvisoDejaElegidaLaEntradaDelUsuario()
         Limpiar()
         Cita(1162, Date.Today, "Primera", False, 1)
         Cita(1163, Date.Today, "Segunda", False, 1)
@@ -438,7 +438,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG5_SinAvisoCuandoSeVaUnaEntrada()
+    Public Sub SinAvisoCuandoSeVaUnaEntrada()
         Limpiar()
         Cita(1164, Date.Today, "Primera", False, 1)
         Cita(1165, Date.Today, "Segunda", False, 1)
@@ -457,7 +457,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG6_QuitarYPonerPersonasDeLaEntrada()
+    Public Sub QuitarYPonerPersonasDeLaEntrada()
         Limpiar()
         Entorno.Mensajes.Clear()
         Entorno.Responder()
@@ -489,7 +489,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG7_ElMensajeDeUnaFichaGrabadaSaleEnLaAgendaDelDestinatario()
+    Public Sub ElMensajeDeUnaFichaGrabadaSaleEnLaAgendaDelDestinatario()
         Limpiar()
         Dim seguridad = FormFichaTests.Preparar()
         ' Avisos de agenda (046): la pestaña Líneas (99002) de la ficha de prueba avisa a Marta (usuario 1190).
@@ -528,7 +528,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG8_LaPantallaDeLaSalaDeEsperaListaLosLlamados()
+    Public Sub LaPantallaDeLaSalaDeEsperaListaLosLlamados()
         For Each t In {"AvisoTV", "AgeCita", "Paciente"}
             Leer("DELETE FROM " & t & " WHERE id" & t & " IN (1190, 1191)")
         Next
@@ -544,7 +544,7 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AG9_CajaDeConfirmacionConOpcionesOTexto()
+    Public Sub CajaDeConfirmacionConOpcionesOTexto()
         Dim opciones As New PREMessagePersonal.FrmMessagePersonal("Borrar", True, "¿Qué borro?", "Solo esta", "Todas")
         opciones.Show()
         CType(opciones.Controls.Find("Chk2", True)(0), Object).Checked = True

@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' T14: el buscador (047 FRMBuscar) busca una entidad con PBuscar_&lt;tabla&gt; y rellena las cajas de quien lo
-''' abre; T15: el selector (019 frmBuscar) devuelve la fila elegida de un procedimiento.
+''' El buscador (047 FRMBuscar) busca una entidad con PBuscar_&lt;tabla&gt; y rellena las cajas de quien lo
+''' abre; el selector (019 frmBuscar) devuelve la fila elegida de un procedimiento.
 ''' </summary>
 Public Class BuscarTests
 
@@ -68,7 +68,7 @@ Public Class BuscarTests
         DobleClic(grid)
     End Sub
 
-    ' T14: "Nuevo" en la búsqueda de entidades de la ficha del paciente abre la ficha de la entidad facturable (040) nueva;
+    ' "Nuevo" en la búsqueda de entidades de la ficha del paciente abre la ficha de la entidad facturable (040) nueva;
     ' grabada con Aceptar se cierra, y la búsqueda la encuentra.
     <Fact>
     Public Sub NuevoDesdeLaBusquedaAbreLaFichaDeLaEntidad()
@@ -104,7 +104,7 @@ Public Class BuscarTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' T14: tras un "Nuevo" sin ficha (CnPago no la tiene: el aviso del código), la condición de pago elegida en la búsqueda
+    ' Tras un "Nuevo" sin ficha (CnPago no la tiene: el aviso del código), la condición de pago elegida en la búsqueda
     ' de la ficha del paciente se muestra y se graba.
     <Fact>
     Public Sub CondicionDePagoElegidaTrasNuevoSinFicha()
@@ -128,7 +128,7 @@ Public Class BuscarTests
         End Using
     End Sub
 
-    ' T14: como en la recepción de citas (024), el concepto de la entidad se elige con su precio; el de un concepto
+    ' Como en la recepción de citas (024), el concepto de la entidad se elige con su precio; el de un concepto
     ' concertado sin precio vuelve vacío.
     <Fact>
     Public Sub ElegirConceptoSinPrecioDevuelveElPrecioVacio()

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' P3: los contadores (009 CfgContador_F_General sobre FormFicha) desde su tabla del menú (opCfgContador_T_General,
+''' Los contadores (009 CfgContador_F_General sobre FormFicha) desde su tabla del menú (opCfgContador_T_General,
 ''' tipo de ficha 1, NORMAL): el frmTabla genérico que crea MenuMDI, su Nuevo (MDI) y su doble clic.
 ''' </summary>
 Public Class CfgContadorTests
@@ -20,7 +20,7 @@ Public Class CfgContadorTests
         Pulsar(f, "BtnBuscarCfgCampo_CfgContCampo")
     End Sub
 
-    ' P3: un contador nuevo se graba y la tabla lo lista; su tabla predefinida se asigna (quitando la de otro
+    ' Un contador nuevo se graba y la tabla lo lista; su tabla predefinida se asigna (quitando la de otro
     ' contador, que Cancelar devuelve) y se quita; abierto con doble clic se cambia y se guarda.
     <Fact>
     Public Sub ContadorNuevoConSuTablaPredefinidaYModificado()
@@ -89,7 +89,7 @@ Public Class CfgContadorTests
         End Using
     End Sub
 
-    ' T12 desde la ficha: "Configurar Lista" del menú del combo de tipo abre la lista de TipContador y, al
+    ' Desde la ficha: "Configurar Lista" del menú del combo de tipo abre la lista de TipContador y, al
     ' cerrarla, el combo se recarga con lo que se añadió.
     <Fact>
     Public Sub ConfigurarListaDelComboRecargaLosTipos()

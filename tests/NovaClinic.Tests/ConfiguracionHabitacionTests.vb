@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' P4: el diálogo de asignación de habitación (010 frmConfiguracionHabitacion), abierto como en el ejemplo del
+''' El diálogo de asignación de habitación (010 frmConfiguracionHabitacion), abierto como en el ejemplo del
 ''' README para el residente 1601 de los datos de ejemplo, que ocupa la plaza 1601.
 ''' </summary>
 Public Class ConfiguracionHabitacionTests
@@ -26,7 +26,7 @@ Public Class ConfiguracionHabitacionTests
         Return String.Join(",", Leer("SELECT idCfgPlaHabitacionPlaza, idTipEstadoPlaza, idResidente FROM CfgPlaHabitacionPlaza WHERE idCfgPlaHabitacionPlaza BETWEEN 1601 AND 1603 ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
     End Function
 
-    ' P4: lista las plazas libres; elegida la 1603 y asignada, la 1601 queda libre y la 1603 ocupada por el
+    ' Lista las plazas libres; elegida la 1603 y asignada, la 1601 queda libre y la 1603 ocupada por el
     ' residente, con su movimiento, su contrato (habitación individual más su dependencia) y su último movimiento.
     <Fact>
     Public Sub AsignarUnaPlazaLibreMueveAlResidente()

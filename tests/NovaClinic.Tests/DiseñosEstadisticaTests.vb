@@ -3,7 +3,7 @@ Imports DevExpress.XtraPivotGrid
 Imports Xunit
 
 ''' <summary>
-''' G6: los diseños de la estadística (016 frmDiseñosEstadistica, que frmEstadistica abre con su PV).
+''' Los diseños de la estadística (016 frmDiseñosEstadistica, que frmEstadistica abre con su PV).
 ''' </summary>
 Public Class DiseñosEstadisticaTests
 

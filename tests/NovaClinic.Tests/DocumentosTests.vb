@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' F1-F4: el motor de documentos (026 DraviTia) y el deshacer de las cadenas (013, 035), llamados como los llama
+''' El motor de documentos (026 DraviTia) y el deshacer de las cadenas (013, 035), llamados como los llama
 ''' una pantalla de acciones: las líneas elegidas (cabecera.*, línea.*, CantidadValida) y la entrada de destino.
 ''' Cada prueba hace sus propios documentos del cliente y el proveedor de ejemplo (p026).
 ''' </summary>
@@ -35,7 +35,7 @@ Public Class DocumentosTests
     End Function
 
     <Fact>
-    Public Sub F1_PedidoDeVentaAAlbaranParcialYElAlbaranAFactura()
+    Public Sub PedidoDeVentaAAlbaranParcialYElAlbaranAFactura()
         Responder()
         Mensajes.Clear()
         PedidoVenta(18101, 4, 12.5)
@@ -66,7 +66,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F1_DosPedidosPorDocumentoDanDosAlbaranesConElIvaDeCadaUno()
+    Public Sub DosPedidosPorDocumentoDanDosAlbaranesConElIvaDeCadaUno()
         Responder()
         PedidoVenta(18111, 4, 10)
         PedidoVenta(18112, 3, 10)
@@ -80,7 +80,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F1_CadaPedidoServidoQuedaServidoPorDocumentoYPorCliente()
+    Public Sub CadaPedidoServidoQuedaServidoPorDocumentoYPorCliente()
         Responder()
         Mensajes.Clear()
         ' los 16 collarines que se sirven aquí, para no dejar sin stock a las otras pruebas
@@ -102,7 +102,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F1_PedidoDeCompraDesdeElDeVentaYSuAlbaranDeCompra()
+    Public Sub PedidoDeCompraDesdeElDeVentaYSuAlbaranDeCompra()
         Responder()
         Mensajes.Clear()
         PedidoVenta(18121, 4, 12.5)
@@ -129,7 +129,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F2_PrestamoAAlbaranYDevolucion()
+    Public Sub PrestamoAAlbaranYDevolucion()
         Responder()
         Mensajes.Clear()
         Datos.EjecutarSQL("DELETE FROM PrsLinea WHERE idPrestamo = 18131")
@@ -154,7 +154,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F3_CobrosDeUnaFacturaYPagosDeUnaFacturaDeCompra()
+    Public Sub CobrosDeUnaFacturaYPagosDeUnaFacturaDeCompra()
         Responder()
         Mensajes.Clear()
         Datos.EjecutarSQL("DELETE FROM GstCobro WHERE idFaVenta = 18141")
@@ -183,7 +183,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F4_BorrarFacturaYAlbaranDeCompraDevuelvenSusOrigenes()
+    Public Sub BorrarFacturaYAlbaranDeCompraDevuelvenSusOrigenes()
         Responder()
         Mensajes.Clear()
         PedidoVenta(18151, 4, 12.5)
@@ -211,7 +211,7 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
-    Public Sub F4_BorrarUnAlbaranDePrestamoNoCortaElRecorrido()
+    Public Sub BorrarUnAlbaranDePrestamoNoCortaElRecorrido()
         Responder()
         Mensajes.Clear()
         PedidoVenta(18161, 4, 12.5)

@@ -33,7 +33,7 @@ Public Class EA_PruAccion_T_General
 End Class
 
 ''' <summary>
-''' T13: la pantalla de acción (003) abierta como la abre MenuMDI.CrearEnsambladoEAExterna.
+''' La pantalla de acción (003) abierta como la abre MenuMDI.CrearEnsambladoEAExterna.
 ''' </summary>
 Public Class EjecutarAccionTests
 

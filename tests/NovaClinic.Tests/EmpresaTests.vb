@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' P2: la ficha de la empresa (002 Empresa_F_General sobre FormFicha) desde su tabla del menú
+''' La ficha de la empresa (002 Empresa_F_General sobre FormFicha) desde su tabla del menú
 ''' (opEmpresa_T_General, tipo de ficha 1, NORMAL).
 ''' </summary>
 Public Class EmpresaTests
@@ -26,7 +26,7 @@ Public Class EmpresaTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
     End Function
 
-    ' P2: la empresa de ejemplo abierta desde la tabla: una cuenta con los dígitos de control comprobados (la
+    ' La empresa de ejemplo abierta desde la tabla: una cuenta con los dígitos de control comprobados (la
     ' errónea se rechaza con su mensaje), un domicilio de facturación que crea el de envío, el logo elegido
     ' con el diálogo de archivo, las rutas de contabilidad con el de carpeta; la cabecera vacía se rechaza y,
     ' rellena, se graba.

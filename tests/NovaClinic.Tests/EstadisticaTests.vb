@@ -5,7 +5,7 @@ Imports DevExpress.XtraPivotGrid
 Imports Xunit
 
 ''' <summary>
-''' G5: la estadística (007 frmEstadistica) que frmTabla abre sobre las filas de su rejilla GV.
+''' La estadística (007 frmEstadistica) que frmTabla abre sobre las filas de su rejilla GV.
 ''' </summary>
 Public Class EstadisticaTests
 

@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
 ''' <summary>
-''' G7: estilos de fila por columna de la consulta (048 frmEstilosGrid, que frmTabla abre con su GV).
+''' Estilos de fila por columna de la consulta (048 frmEstilosGrid, que frmTabla abre con su GV).
 ''' </summary>
 Public Class EstilosGridTests
 

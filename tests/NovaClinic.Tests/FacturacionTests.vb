@@ -3,7 +3,7 @@ Imports PREEjecutarAccionAdvGrid
 Imports Xunit
 
 ''' <summary>
-''' Facturación (B1-B4, B7, B8): las pantallas de acción y fichas del grupo Facturación como las abre el menú, sobre
+''' Facturación: las pantallas de acción y fichas del grupo Facturación como las abre el menú, sobre
 ''' entidades, conceptos y facturas que crea cada prueba (ids 1790..1799).
 ''' </summary>
 Public Class FacturacionTests
@@ -104,7 +104,7 @@ Public Class FacturacionTests
         Return CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgecita"))).ToList
     End Function
 
-    ' B1: las citas facturables de noviembre; sin contador, sin filas marcadas y con las dos citas marcadas: una factura
+    ' Las citas facturables de noviembre; sin contador, sin filas marcadas y con las dos citas marcadas: una factura
     ' de la entidad con sus dos líneas, el banco propio en su anexo y las citas facturadas, que ya no salen.
     <Fact>
     Public Sub FacturaLasCitasMarcadasDeLaEntidad()
@@ -242,7 +242,7 @@ Public Class FacturacionTests
         Return tabla
     End Function
 
-    ' B2: la factura elegida en la lista, impresa con "Factura venta": el informe del sistema de facturación de su
+    ' La factura elegida en la lista, impresa con "Factura venta": el informe del sistema de facturación de su
     ' entidad en el visor, con sus líneas.
     <Fact>
     Public Sub ImprimeLaFacturaDeLaLista()
@@ -264,7 +264,7 @@ Public Class FacturacionTests
         End Using
     End Sub
 
-    ' B3: la factura abierta desde la lista: su entidad elegida otra vez (carga su domicilio y banco), un paciente de la
+    ' La factura abierta desde la lista: su entidad elegida otra vez (carga su domicilio y banco), un paciente de la
     ' entidad, la condición de pago (pronto pago), una línea nueva con el precio pactado del concepto, los totales
     ' recalculados, aceptar y cerrar; una factura nueva sin entidad no se acepta.
     <Fact>
@@ -315,7 +315,7 @@ Public Class FacturacionTests
         End Using
     End Sub
 
-    ' B7: copiar los conceptos de una entidad a otra; subir sus precios en euros y en porcentaje.
+    ' Copiar los conceptos de una entidad a otra; subir sus precios en euros y en porcentaje.
     <Fact>
     Public Sub HerramientaPreciosCopiaConceptosYSubePrecios()
         Entidades()
@@ -370,7 +370,7 @@ Public Class FacturacionTests
         Return CType(f.GC.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idFaVenta"))).ToList
     End Function
 
-    ' B8: las facturas elegidas, exportadas a STI Gest y a Visual Conta (con el nombre de la empresa): los ficheros y las
+    ' Las facturas elegidas, exportadas a STI Gest y a Visual Conta (con el nombre de la empresa): los ficheros y las
     ' facturas ya contabilizadas, que no vuelven a salir.
     <Fact>
     Public Sub ExportaFacturasAStiGestYVisualConta()
@@ -461,7 +461,7 @@ Public Class EntFacturableTests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Campo(f, caja), {EventArgs.Empty})
     End Sub
 
-    ' B4: una entidad facturable nueva desde su tabla del menú, con un paciente (su búsqueda llena nombre y apellidos),
+    ' Una entidad facturable nueva desde su tabla del menú, con un paciente (su búsqueda llena nombre y apellidos),
     ' un concepto (su búsqueda, con su precio y sesiones) y un documento (el fichero elegido en el diálogo), con los
     ' botones de la fila que se ven; grabada (Aceptar la cierra), listada y abierta otra vez con sus tres filas; Cerrar la cierra.
     <Fact>

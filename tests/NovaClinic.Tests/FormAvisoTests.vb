@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' T5: avisos del registro abierto en una ficha: alta con frmAviso y gestión (cambiar, borrar) con
+''' Avisos del registro abierto en una ficha: alta con frmAviso y gestión (cambiar, borrar) con
 ''' frmGestionAviso, desde el botón Avisos de la ficha.
 ''' </summary>
 Public Class FormAvisoTests

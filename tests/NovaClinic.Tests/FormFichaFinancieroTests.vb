@@ -20,7 +20,7 @@ Public Class PruFinan_F_General
 End Class
 
 ''' <summary>
-''' T10: aceptar la ficha financiera comprueba el contador, graba cabecera y totales y avisa a la tabla.
+''' Aceptar la ficha financiera comprueba el contador, graba cabecera y totales y avisa a la tabla.
 ''' </summary>
 Public Class FormFichaFinancieroTests
 

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' T11, H8, P5: las fichas simples (023 Prot10, 027 DiagCIE10, 032 DiasInhabil) desde su tabla del menú: el
+''' Las fichas simples (023 Prot10, 027 DiagCIE10, 032 DiasInhabil) desde su tabla del menú: el
 ''' frmTabla genérico que crea MenuMDI (tipo de ficha 0, SIMPLE), su Nuevo (MDI) y su doble clic.
 ''' </summary>
 Public Class FormFichaSimpleTests
@@ -13,7 +13,7 @@ Public Class FormFichaSimpleTests
         Entorno.Responder()
     End Sub
 
-    ' T11/H8: un procedimiento Prot10 nuevo se graba y la tabla lo lista; con doble clic se abre y se modifica.
+    ' Un procedimiento Prot10 nuevo se graba y la tabla lo lista; con doble clic se abre y se modifica.
     <Fact>
     Public Sub Prot10NuevoListadoYModificado()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
@@ -43,7 +43,7 @@ Public Class FormFichaSimpleTests
         End Using
     End Sub
 
-    ' T11/H8: Aceptar con un campo obligatorio vacío se rehúsa con el aviso y la ficha sigue abierta;
+    ' Aceptar con un campo obligatorio vacío se rehúsa con el aviso y la ficha sigue abierta;
     ' Cerrar el diagnóstico nuevo sin aceptarlo lo borra.
     <Fact>
     Public Sub DiagCIE10ObligatorioVacioYNuevoCerradoSeBorra()
@@ -66,7 +66,7 @@ Public Class FormFichaSimpleTests
         End Using
     End Sub
 
-    ' P5: un día inhábil nuevo toma el año de su fecha, se graba y se vuelve a abrir con su fecha.
+    ' Un día inhábil nuevo toma el año de su fecha, se graba y se vuelve a abrir con su fecha.
     <Fact>
     Public Sub DiaInhabilNuevoConSuAño()
         Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}

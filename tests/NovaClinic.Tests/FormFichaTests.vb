@@ -42,7 +42,7 @@ Public Class PruFicha_F_General
 End Class
 
 ''' <summary>
-''' T8: la ficha (FormFicha) abierta como la abre frmTabla, con la seguridad del usuario tras el login.
+''' La ficha (FormFicha) abierta como la abre frmTabla, con la seguridad del usuario tras el login.
 ''' </summary>
 Public Class FormFichaTests
 
@@ -236,7 +236,7 @@ Public Class FormFichaTests
         End Using
     End Sub
 
-    ' T9: el menú Imprimir lista los informes de la relación (CfgInforme) y la rejilla se exporta a Excel.
+    ' El menú Imprimir lista los informes de la relación (CfgInforme) y la rejilla se exporta a Excel.
     <Fact>
     Public Sub ListaLosInformesYExportaLaRelacionAExcel()
         Dim seguridad = Preparar()

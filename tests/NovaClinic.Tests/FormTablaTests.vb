@@ -5,7 +5,7 @@ Imports PREFormTablaAdvGrid
 Imports Xunit
 
 ''' <summary>
-''' T1-T4, T7: la tabla genérica (045 frmTabla) de Procedimientos Prot10 tal como la abre MenuMDI.CrearEnsambladoTabla,
+''' La tabla genérica (045 frmTabla) de Procedimientos Prot10 tal como la abre MenuMDI.CrearEnsambladoTabla,
 ''' con las consultas de un usuario de prueba (4545) para no tocar las del usuario 1.
 ''' </summary>
 Public Class FormTablaTests
@@ -76,7 +76,7 @@ Public Class FormTablaTests
         Return c.Controls.OfType(Of T).Concat(c.Controls.Cast(Of Control).SelectMany(Function(h) Buscar(Of T)(h)))
     End Function
 
-    ' T1: las filas de la consulta predefinida del usuario, con su diseño guardado (ConDiseño); Actualizar lee las nuevas.
+    ' Las filas de la consulta predefinida del usuario, con su diseño guardado (ConDiseño); Actualizar lee las nuevas.
     <Fact>
     Public Sub ListaLaConsultaPredefinidaConSuDiseñoYActualiza()
         Consultas(True)
@@ -107,7 +107,7 @@ Public Class FormTablaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' T2: sin consulta predefinida la tabla se abre con la que el usuario define y elige en el diálogo, que queda
+    ' Sin consulta predefinida la tabla se abre con la que el usuario define y elige en el diálogo, que queda
     ' predefinida; Config. Consultas cambia a otra (se lista con sus columnas) y Cancelar deja la que había.
     <Fact>
     Public Sub SinPredefinidaSeUsaLaElegidaYBusquedaLaCambia()
@@ -135,7 +135,7 @@ Public Class FormTablaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' T3: Herramientas exporta la tabla a PDF, DOC y XLS en RECURSOS.
+    ' Herramientas exporta la tabla a PDF, DOC y XLS en RECURSOS.
     <Fact>
     Public Sub ExportaAPdfDocYXls()
         Consultas(True)
@@ -155,7 +155,7 @@ Public Class FormTablaTests
         End Using
     End Sub
 
-    ' T4: Imprimir lleva los informes de CfgInforme de la entrada; el elegido muestra en frmReport las filas seleccionadas.
+    ' Imprimir lleva los informes de CfgInforme de la entrada; el elegido muestra en frmReport las filas seleccionadas.
     <Fact>
     Public Sub ImprimeElInformeDeLasFilasSeleccionadas()
         Consultas(True)
@@ -176,7 +176,7 @@ Public Class FormTablaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' T7: doble clic abre la ficha del registro desde DLLEXTERNAS; al aceptarla la tabla muestra el cambio y avisa al menú.
+    ' Doble clic abre la ficha del registro desde DLLEXTERNAS; al aceptarla la tabla muestra el cambio y avisa al menú.
     <Fact>
     Public Sub DobleClicAbreLaFichaYAlAceptarRefresca()
         Consultas(True)

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' T12: la lista de valores (FormTablaTipo) que abre el menú de un combo de ficha mantiene su tabla Tip*.
+''' La lista de valores (FormTablaTipo) que abre el menú de un combo de ficha mantiene su tabla Tip*.
 ''' </summary>
 Public Class FormTablaTipoTests
 

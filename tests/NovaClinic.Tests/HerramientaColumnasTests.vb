@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' G3: columnas de la rejilla de una ficha (004 frmColumnas), desde el menú de la rejilla de la ficha financiera.
+''' Columnas de la rejilla de una ficha (004 frmColumnas), desde el menú de la rejilla de la ficha financiera.
 ''' </summary>
 Public Class HerramientaColumnasTests
 

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' G2: diseños de la rejilla C1 de una ficha (028), abiertos como los abre el menú de la rejilla de la ficha.
+''' Diseños de la rejilla C1 de una ficha (028), abiertos como los abre el menú de la rejilla de la ficha.
 ''' </summary>
 Public Class HerramientaDiseñosGridTests
 

@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
 ''' <summary>
-''' G1: los diseños de la rejilla de una tabla (001 frmHerramientaDiseños, que frmTabla abre con su GC).
+''' Los diseños de la rejilla de una tabla (001 frmHerramientaDiseños, que frmTabla abre con su GC).
 ''' </summary>
 Public Class HerramientaDiseñosTests
     Private Const Formulario As String = "frmPruebaDiseños"

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' H1 a H7: las historias clínicas (049) desde su entrada del menú (opHistoriaClinica_T_General, CargaTabla: la
+''' Las historias clínicas (049) desde su entrada del menú (opHistoriaClinica_T_General, CargaTabla: la
 ''' tabla propia HistoriaClinica_T_General de DLLEXTERNAS) y su ficha HistoriaClinica_F_General.
 ''' </summary>
 Public Class HistoriaClinicaTests
@@ -40,7 +40,7 @@ Public Class HistoriaClinicaTests
         Return AbrirFicha(Of PREFormFicha.FormFicha)(AbrirHistorias(mdi), id)
     End Function
 
-    ' H1 y H3: la tabla lista la historia y el doble clic abre su ficha; en cada pestaña se añade, cambia y borra una fila.
+    ' La tabla lista la historia y el doble clic abre su ficha; en cada pestaña se añade, cambia y borra una fila.
     <Fact>
     Public Sub CadaPestañaAñadeCambiaYBorra()
         Entorno.Responder(DialogResult.Yes)
@@ -80,7 +80,7 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
-    ' H4: un tratamiento con dosis de desayuno y cena calcula su total diario y el fin previsto, se graba y se copia (el
+    ' Un tratamiento con dosis de desayuno y cena calcula su total diario y el fin previsto, se graba y se copia (el
     ' original queda terminado hoy); una toma marcada sin cantidad se lista en frmCamposVacios.
     <Fact>
     Public Sub TratamientoConDosisCopiaYCamposNoValidos()
@@ -178,7 +178,7 @@ Public Class HistoriaClinicaTests
                        End Sub)
     End Sub
 
-    ' H5: el diagnóstico toma el CIE-10 y el episodio de sus búsquedas; el tratamiento, el medicamento de la suya.
+    ' El diagnóstico toma el CIE-10 y el episodio de sus búsquedas; el tratamiento, el medicamento de la suya.
     <Fact>
     Public Sub BusquedasDeCIE10EpisodioYMedicamento()
         Entorno.Responder(DialogResult.Yes)
@@ -229,7 +229,7 @@ Public Class HistoriaClinicaTests
         Return String.Join(" / ", rejillas.Select(Function(r) String.Join(";", CType(r.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(fila) String.Join(",", fila.ItemArray)))))
     End Function
 
-    ' H7: el menú "Nuevo" de los botones de diagnóstico, episodio y medicamento abre su diálogo y crea el registro.
+    ' El menú "Nuevo" de los botones de diagnóstico, episodio y medicamento abre su diálogo y crea el registro.
     <Fact>
     Public Sub NuevoDiagnosticoEpisodioYMedicamentoDesdeLosMenus()
         Entorno.Responder(DialogResult.OK)
@@ -271,7 +271,7 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' T12: "Configurar Lista" del menú de un combo abre su lista de valores; al cerrarla el combo se recarga sin avisos.
+    ' "Configurar Lista" del menú de un combo abre su lista de valores; al cerrarla el combo se recarga sin avisos.
     <Fact>
     Public Sub ConfigurarListaDeUnComboSeCierraSinAvisos()
         Entorno.Responder(DialogResult.OK)
@@ -295,7 +295,7 @@ Public Class HistoriaClinicaTests
         Assert.False(Application.OpenForms.OfType(Of PREFormTablaTipo.FormTablaTipo).Any)
     End Sub
 
-    ' H6: el paciente y su historia con un episodio se dan de alta en "Nuevo tratamiento" (038), como los da el
+    ' El paciente y su historia con un episodio se dan de alta en "Nuevo tratamiento" (038), como los da el
     ' programa; la historia se imprime en Word (la plantilla de CfgDoc con los marcadores rellenos, guardada en su
     ' Ruta) y el informe de consulta externa de la pestaña de episodios se muestra en el visor.
     <Fact>
@@ -346,7 +346,7 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' H2: la tabla de historias imprime sus informes: las etiquetas de cubeta de la historia elegida o de todas y el
+    ' La tabla de historias imprime sus informes: las etiquetas de cubeta de la historia elegida o de todas y el
     ' informe de episodios entre las fechas del panel.
     <Fact>
     Public Sub InformesDeLaTablaYEtiquetasDeCubeta()

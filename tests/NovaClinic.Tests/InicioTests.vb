@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' S1 a S10: la entrada y la ventana principal de NovaClinic.exe, con sus instancias por defecto
+''' La entrada y la ventana principal de NovaClinic.exe, con sus instancias por defecto
 ''' (My.Forms), como las usa el programa.
 ''' </summary>
 Public Class InicioTests
@@ -50,7 +50,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub S1_S10_EntradaConServidoresBasesDeDatosYEnlaces()
+    Public Sub EntradaConServidoresBasesDeDatosYEnlaces()
         Dim login = Instancia("frmLogin")
         login.Show()
         Entorno.Esperar()
@@ -58,7 +58,7 @@ Public Class InicioTests
         Assert.Equal("Policlínicas", Ctl(login, "cmbBBDD").Text)
         Assert.Equal("NC_ACCESO", IO.File.ReadAllLines(IO.Path.Combine(Entorno.Carpeta, "gest_bd.cfg"))(2))
         Assert.True(Ctl(login, "lblTalleZoWeb").Visible)
-        ' S10: el enlace abre la web del proveedor con el programa del sistema, que aquí no hay.
+        ' El enlace abre la web del proveedor con el programa del sistema, que aquí no hay.
         Dim clic = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim ex = Assert.Throws(Of TargetInvocationException)(Function() clic.Invoke(Ctl(login, "lblSoltetixWeb"), {EventArgs.Empty}))
         Assert.IsType(Of System.ComponentModel.Win32Exception)(ex.InnerException)
@@ -66,7 +66,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub S2_S4_EntrarYRecorrerElMenu()
+    Public Sub EntrarYRecorrerElMenu()
         Entorno.Mensajes.Clear()
         Entrar("", "")
         Entrar("ADMIN", "MAL")
@@ -87,7 +87,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub S3_CancelarTerminaSinVentanaPrincipal()
+    Public Sub CancelarTerminaSinVentanaPrincipal()
         Dim login = Instancia("frmLogin")
         login.Show()
         Entorno.Esperar()
@@ -99,7 +99,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub S5_S6_AbrirTablaBotonesYCerrar()
+    Public Sub AbrirTablaBotonesYCerrar()
         Entrar("ADMIN", "ADMIN")
         Dim contadores = Menu.NavBar.Groups("grpParametros").ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink).First(Function(l) l.ItemName = "opCfgContador_T_General")
         contadores.PerformClick()
@@ -125,7 +125,7 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub S7_S9_BandejaYCambiarDeUsuario()
+    Public Sub BandejaYCambiarDeUsuario()
         Entrar("ADMIN", "ADMIN")
         Entorno.Mensajes.Clear()
         Menu.ContextMenu1.MenuItems(2).PerformClick()
@@ -149,9 +149,9 @@ Public Class InicioTests
         Salir()
     End Sub
 
-    ' S6: la ventana principal se cierra con una ficha abierta, aunque se esté editando su Anexo de números vacíos.
+    ' La ventana principal se cierra con una ficha abierta, aunque se esté editando su Anexo de números vacíos.
     <Fact>
-    Public Sub S6_SalirConUnaFichaAbierta()
+    Public Sub SalirConUnaFichaAbierta()
         Entrar("ADMIN", "ADMIN")
         Menu.NavBar.Groups("grpPersonalEmpresa").ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink).First(Function(l) l.ItemName = "opPersonal_T_General").PerformClick()
         Dim tabla As Object = Menu.MdiChildren.Single

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' H9, H10: la ficha del paciente (051 Paciente_F_General sobre FormFicha) desde su tabla del menú
+''' La ficha del paciente (051 Paciente_F_General sobre FormFicha) desde su tabla del menú
 ''' (opPaciente_T_General, tipo de ficha 1, NORMAL) y sus etiquetas (frmEtiquetas).
 ''' </summary>
 Public Class PacienteTests
@@ -20,7 +20,7 @@ Public Class PacienteTests
         Evento(grid, "OnClick")
     End Sub
 
-    ' H9: paciente nuevo; el DNI 12345678 recibe su letra al salir de la casilla y una letra equivocada se avisa;
+    ' Paciente nuevo; el DNI 12345678 recibe su letra al salir de la casilla y una letra equivocada se avisa;
     ' la edad sigue a la fecha de nacimiento; anexo, domicilio, contacto, banco (con el código de entidad del banco
     ' elegido) y entidad se graban; Aceptar y Cerrar cierran la ficha.
     <Fact>
@@ -106,7 +106,7 @@ Public Class PacienteTests
         End Using
     End Sub
 
-    ' T12: Configurar Lista del combo Sexo (clic derecho) se cierra con un Cerrar y el combo se recarga sin avisos.
+    ' Configurar Lista del combo Sexo (clic derecho) se cierra con un Cerrar y el combo se recarga sin avisos.
     <Fact>
     Public Sub ConfigurarListaDelSexoSeCierraSinAvisos()
         Entorno.Responder(DialogResult.OK)
@@ -120,7 +120,7 @@ Public Class PacienteTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' H9: de Anexo a Entidad sin errores: la casilla Activo se enlaza a la tabla de Entidad, no a la Letra del Anexo.
+    ' De Anexo a Entidad sin errores: la casilla Activo se enlaza a la tabla de Entidad, no a la Letra del Anexo.
     <Fact>
     Public Sub EntidadDespuesDelAnexoSinErrores()
         Dim errores As New List(Of String)
@@ -137,7 +137,7 @@ Public Class PacienteTests
         Assert.Empty(errores)
     End Sub
 
-    ' H9: la pestaña Consultas de la ficha lista las citas del paciente en la agenda.
+    ' La pestaña Consultas de la ficha lista las citas del paciente en la agenda.
     <Fact>
     Public Sub ConsultasListaLasCitasDelPaciente()
         Entorno.Responder(DialogResult.OK)
@@ -159,7 +159,7 @@ Public Class PacienteTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
-    ' H10: "Imprimir Etiquetas" de la pestaña Contacto abre las etiquetas del paciente; las casillas 3:2 (inicio) y
+    ' "Imprimir Etiquetas" de la pestaña Contacto abre las etiquetas del paciente; las casillas 3:2 (inicio) y
     ' 8:3 (fin) fijan las posiciones 8 y 24 y las etiquetas se imprimen sin error.
     <Fact>
     Public Sub EtiquetasDesdeLaPosicionElegida()

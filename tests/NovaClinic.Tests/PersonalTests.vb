@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' P1: la ficha del personal (052 Personal_F_General sobre FormFicha) desde su tabla del menú
+''' La ficha del personal (052 Personal_F_General sobre FormFicha) desde su tabla del menú
 ''' (opPersonal_T_General, tipo de ficha 1, NORMAL), con sus pestañas de relación y sus comprobaciones.
 ''' </summary>
 Public Class PersonalTests
@@ -20,7 +20,7 @@ Public Class PersonalTests
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' P1: un empleado nuevo con un documento (la letra del DNI al salir del número) y una configuración de citas,
+    ' Un empleado nuevo con un documento (la letra del DNI al salir del número) y una configuración de citas,
     ' grabado, abierto otra vez desde la tabla y cambiado.
     <Fact>
     Public Sub EmpleadoNuevoConDocumentoYCitasGrabadoYCambiado()
@@ -110,7 +110,7 @@ Public Class PersonalTests
         End Using
     End Sub
 
-    ' AG7: el aviso de Formación al grupo de ADMIN con ADMIN de destinatario: al grabar ADMIN una fila, la entrada le
+    ' El aviso de Formación al grupo de ADMIN con ADMIN de destinatario: al grabar ADMIN una fila, la entrada le
     ' llega una vez, como propietario, sin caja de error.
     <Fact>
     Public Sub AvisoDeFormacionAlQueGrabaSinError()
@@ -133,7 +133,7 @@ Public Class PersonalTests
         Next
     End Sub
 
-    ' P1: la ficha de LAURA FISIO, con su fila de Anexo de números vacíos (Edad, Nº Taquilla…) en la pestaña de solo
+    ' La ficha de LAURA FISIO, con su fila de Anexo de números vacíos (Edad, Nº Taquilla…) en la pestaña de solo
     ' lectura, se cierra con Cerrar.
     <Fact>
     Public Sub FichaConAnexoDeNumerosVaciosSeCierra()

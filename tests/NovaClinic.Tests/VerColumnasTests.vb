@@ -5,7 +5,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
 ''' <summary>
-''' G4: ver y ocultar columnas de la rejilla de una tabla (014 frmVerColumnas, que frmTabla abre con su GC).
+''' Ver y ocultar columnas de la rejilla de una tabla (014 frmVerColumnas, que frmTabla abre con su GC).
 ''' </summary>
 Public Class VerColumnasTests
 
