@@ -75,7 +75,7 @@ Public Class ConexionSQLSERVER
     End Property
 
     Private Function CadenaConexion(ByVal acceso As tipoAcceso) As String
-        Dim bd As String = If(CInt(acceso) = tipoAcceso.S, bdSeguridad, bdDatos)
+        Dim bd As String = If(acceso = tipoAcceso.S, bdSeguridad, bdDatos)
         Return "Data Source=" & servidor & ";Initial Catalog=" & bd & ";User ID=" & UsuBBDD & ";Password=" & PassBBDD
     End Function
 
