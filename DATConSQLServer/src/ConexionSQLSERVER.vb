@@ -91,7 +91,7 @@ Public Class ConexionSQLSERVER
         Using cn As New SqlConnection(CadenaConexion(acceso)), cmd As New SqlCommand(sql, cn)
             Try
                 Select Case CInt(tipo)
-                    Case 1, 3
+                    Case tipoConsulta.Procedimiento, 3
                         If Not sql.TrimStart.StartsWith("EXEC", StringComparison.OrdinalIgnoreCase) Then cmd.CommandType = CommandType.StoredProcedure
                     Case tipoConsulta.FormCombo
                         cmd.CommandText = "SELECT * FROM " & sql
