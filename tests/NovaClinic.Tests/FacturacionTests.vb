@@ -151,7 +151,6 @@ Public Class FacturacionTests
         End Using
     End Sub
 
-    ' Una factura de la entidad 1790 (la de Citas) con dos líneas, como la deja la facturación.
     ' Facturación por expediente: cada uno de los dos pacientes con su propio nº de expediente recibe su factura.
     <Fact>
     Public Sub FacturaPorExpedienteUnaFacturaPorPaciente()
@@ -161,20 +160,7 @@ Public Class FacturacionTests
         Entorno.Mensajes.Clear()
         Entorno.Responder()
         Using mdi = NuevoMdi()
-            Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
-            ElegirEnFRMBuscar(1790)
-            Pulsar(f, "btnBuscarBanco")
-            ElegirEnFRMBuscar(1)
-            Pulsar(f, "BtnBuscarContador")
-            CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
-            CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
-            Pulsar(f, "btnBuscar")
-            For i = 0 To f.GV.RowCount - 1
-                f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
-            Next
-            Pulsar(f, "btnEjecutarProceso")
-            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
-            Entorno.Esperar(200)
+            FacturarCitasDeNoviembre(mdi)
             Assert.Equal({"Facturación: La facturación se ha realizado correctamente"}, Entorno.Mensajes)
             Assert.Equal({"1790|40", "1791|20"}, Leer("SELECT idPaciente, SubTotal FROM FaVenta WHERE idEntFacturable = 1790 ORDER BY idPaciente").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & CDbl(r(1)).ToString))
         End Using
@@ -193,26 +179,32 @@ Public Class FacturacionTests
                  "UPDATE AgeCita SET idEntFacturable = 1791 WHERE idAgeCita = 1791")
         Entorno.Responder()
         Using mdi = NuevoMdi()
-            Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
-            ElegirEnFRMBuscar(1790)
-            Pulsar(f, "btnBuscarBanco")
-            ElegirEnFRMBuscar(1)
-            Pulsar(f, "BtnBuscarContador")
-            CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
-            CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
-            Pulsar(f, "btnBuscar")
-            For i = 0 To f.GV.RowCount - 1
-                f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
-            Next
-            Pulsar(f, "btnEjecutarProceso")
-            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
-            Entorno.Esperar(200)
+            FacturarCitasDeNoviembre(mdi)
             ' La de la entidad: 40 con el IVA (8,4) en la línea.
             Assert.Equal("0|8,4|48,4", String.Join("|", Leer("SELECT V.IvaEuros, L.IVAEuros, V.Total FROM FaVenta V INNER JOIN FaVentaLin L ON L.idFaVenta = V.idFaVenta WHERE V.idEntFacturable = 1790").Rows.Cast(Of DataRow).Single.ItemArray.Select(Function(v) CDbl(v).ToString)))
             Assert.Equal("4|4,2|0|24,2", String.Join("|", Leer("SELECT V.idTipIva, V.IvaEuros, L.IVAEuros, V.Total FROM FaVenta V INNER JOIN FaVentaLin L ON L.idFaVenta = V.idFaVenta WHERE V.idPaciente = 1791").Rows.Cast(Of DataRow).Single.ItemArray.Select(Function(v) CDbl(v).ToString)))
         End Using
     End Sub
 
+    ' Facturación de noviembre con el banco 1 y el contador 1, las citas 1790 y 1791 marcadas, por el menú del botón.
+    Private Shared Sub FacturarCitasDeNoviembre(ByVal mdi As Form)
+        Dim f = AbrirAccion(mdi, "PREFacturacion.EA_Facturacion_T_General", 411)
+        ElegirEnFRMBuscar(1790)
+        Pulsar(f, "btnBuscarBanco")
+        ElegirEnFRMBuscar(1)
+        Pulsar(f, "BtnBuscarContador")
+        CType(Campo(f, "dtFecInicio"), DateTimePicker).Value = #11/1/2026#
+        CType(Campo(f, "dtFecFin"), DateTimePicker).Value = #11/30/2026#
+        Pulsar(f, "btnBuscar")
+        For i = 0 To f.GV.RowCount - 1
+            f.GV.SetRowCellValue(i, "Seleccion", {1790, 1791}.Contains(CitasListadas(f)(i)))
+        Next
+        Pulsar(f, "btnEjecutarProceso")
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.CmBtnEjecutarProceso, {New ToolStripItemClickedEventArgs(f.CmBtnEjecutarProceso.Items("ActualizarDatos"))})
+        Entorno.Esperar(200)
+    End Sub
+
+    ' Una factura de la entidad 1790 (la de Citas) con dos líneas, como la deja la facturación.
     Private Shared Sub Factura()
         Citas()
         Ejecutar("DELETE FROM FaVentaLin WHERE idFaVenta = 1792", "DELETE FROM FaVentaAnexo WHERE idFaVenta = 1792", "DELETE FROM FaVenta WHERE idFaVenta = 1792",
