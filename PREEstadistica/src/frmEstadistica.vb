@@ -464,9 +464,10 @@ Public Class frmEstadistica
     End Sub
 
     Private Sub cmbTipoSumatorio_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoSumatorio.SelectedIndexChanged
-        ' This runs only when at least one field sits in the data area.
+        ' This runs only when at least one field sits in the data area and one of them is chosen;
+        ' moving the chosen field out of the data area leaves none chosen.
         If Me.cmbCamposSumatorio.Items.Count > 0 Then
-            If Me.cmbCamposSumatorio.SelectedItem.ToString <> "" Then
+            If Me.cmbCamposSumatorio.SelectedItem IsNot Nothing Then
                 ' SelectedValue is idCfgEstTipoResumen, used as the field's SummaryType, so those
                 ' ids must match the summary types.
                 Me.PV.Fields.Item(Me.cmbCamposSumatorio.SelectedItem.ToString).SummaryType = Me.cmbTipoSumatorio.SelectedValue

@@ -124,4 +124,22 @@ Public Class EstadisticaTests
         End Using
     End Sub
 
+    ' Con dos campos en datos, el elegido vuelve a filas y luego se cambia el tipo de resumen: ningún
+    ' campo queda elegido, así que el otro sigue sumando (antes: NullReferenceException).
+    <Fact>
+    Public Sub CambiarElResumenTrasSacarDeDatosElCampoElegido()
+        Entorno.Preparar()
+        Using f As New PREEstadistica.frmEstadistica(9201, 1, "frmPrueba", Vista())
+            f.Show()
+            Entorno.Esperar()
+            Dim PV = Control(Of PivotGridControl)(f, "PV")
+            PV.Fields("Importe").Area = PivotArea.DataArea
+            PV.Fields("Paciente").Area = PivotArea.DataArea
+            PV.Fields("Paciente").Area = PivotArea.RowArea
+            Control(Of ComboBox)(f, "cmbTipoSumatorio").SelectedValue = CInt(PivotSummaryType.Average)
+            Assert.Equal(PivotSummaryType.Sum, PV.Fields("Importe").SummaryType)
+            Assert.Equal({"Ana", "30"}, Fila(PV, 0))
+        End Using
+    End Sub
+
 End Class
