@@ -18,6 +18,11 @@ Public Class frmConfiguracionHabitacion
     ''' </summary>
     Dim PDependencia As Double
     Dim DTDatos As New DataTable
+    ''' <summary>
+    ''' Set by the Catch of ContratoResidente and CrearNuevoHistoricoMovimiento, which report their own
+    ''' errors and let GestionCambioHabitacion go on.
+    ''' </summary>
+    Dim FalloAlGuardar As Boolean
 
     Public SinAccion As Boolean
 
@@ -66,11 +71,15 @@ Public Class frmConfiguracionHabitacion
                     SinAccion = False
                     If MessageBox.Show("¿Estas seguro de que deseas asignar al Residente " & Residente & " a la siguiente habitación?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
 
-                        GestionCambioHabitacion()
-                        ' GestionCambioHabitacion catches its own errors, so this success message
-                        ' follows every confirmed attempt.
+                        ' GestionCambioHabitacion catches its own errors and returns False when no bed
+                        ' was selected or a step failed, so success is told only when it was saved.
+                        Dim Asignada As Boolean = GestionCambioHabitacion()
                         Me.Close()
-                        MessageBox.Show("Habitación asignada correctamente", "Asignar Habitación", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If Asignada Then
+                            MessageBox.Show("Habitación asignada correctamente", "Asignar Habitación", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Else
+                            MessageBox.Show("No se ha asignado la habitación", "Asignar Habitación", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End If
                     End If
             End Select
         Catch ex As Exception
@@ -94,8 +103,9 @@ Public Class frmConfiguracionHabitacion
         End Try
     End Sub
 
-    Sub GestionCambioHabitacion()
+    Function GestionCambioHabitacion() As Boolean
 
+        FalloAlGuardar = False
         Try
             Dim MovimientoConcertado As Boolean = False
             Dim idResTipMovimiento As Integer = 5
@@ -136,14 +146,16 @@ Public Class frmConfiguracionHabitacion
 
                     NGSQL.EjecutarSQL(" UPDATE Residente SET     Movimiento = '" & movimiento & "'" & _
                        "   WHERE (idResidente = " & idResidenteAsignar.ToString & ")", tipoAcceso.Consulta)
+                    GestionCambioHabitacion = Not FalloAlGuardar
 
                 End If
             Next
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GestionCambioHabitacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            GestionCambioHabitacion = False
         End Try
-    End Sub
+    End Function
 
     Sub ContratoResidente(ByVal pPrecioHabitacion As Double, ByVal pHabitacion As String, ByVal pEsConcertado As Boolean)
         Dim DependenciaConsecuencia As String
@@ -201,6 +213,7 @@ Public Class frmConfiguracionHabitacion
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "AlojarHabitacionResidente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            FalloAlGuardar = True
         End Try
 
     End Sub
@@ -232,6 +245,7 @@ Public Class frmConfiguracionHabitacion
                                    Replace(pDescripcionHabitacion, "'", "''") & "', " & pTipBaja & ")", tipoAcceso.Consulta)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearNuevoHistoricoMovimiento", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            FalloAlGuardar = True
         End Try
     End Sub
 

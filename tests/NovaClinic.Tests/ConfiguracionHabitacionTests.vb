@@ -65,4 +65,21 @@ Public Class ConfiguracionHabitacionTests
         Sembrar()
     End Sub
 
+    ' Si el usuario quita la marca de la plaza y asigna, no se le dice que se ha asignado (antes sí).
+    <Fact>
+    Public Sub AsignarSinPlazaMarcadaNoSeDaPorAsignada()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Sembrar()
+        Using f = Dialogo()
+            f.Show()
+            Esperar()
+            Dim gv = CType(CType(Campo(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            gv.SetRowCellValue(gv.FocusedRowHandle, "Seleccion", False)
+            Pulsar(f, "TBtnAsignar")
+            Assert.Equal("Asignar Habitación: No se ha asignado la habitación", Entorno.Mensajes.Last)
+        End Using
+        Sembrar()
+    End Sub
+
 End Class
