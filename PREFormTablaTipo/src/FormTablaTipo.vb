@@ -210,7 +210,7 @@ Public Class FormTablaTipo
                             Case 58, 61    'smalldatetime y datetime
                                 aux = aux & " '" & Replace(CStr(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))), "'", "''") & "' , "
 
-                            Case 62     'float
+                            Case 62, 59, 106, 108, 60, 122     'float, real, decimal, numeric, money y smallmoney
                                 aux = aux & " '" & Replace(Replace(CStr(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))), ",", "."), "'", "''") & "' , "
 
                             Case 56    'int
@@ -227,6 +227,9 @@ Public Class FormTablaTipo
                                 Else
                                     aux = aux & " '" & Replace(CStr(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))), "'", "''") & "' , "
                                 End If
+
+                            Case Else    'varchar, bigint, date y demás tipos: el valor entre comillas
+                                aux = aux & " '" & Replace(CStr(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))), "'", "''") & "' , "
 
                         End Select
 

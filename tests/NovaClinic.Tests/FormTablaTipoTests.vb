@@ -83,4 +83,27 @@ Public Class FormTablaTipoTests
         Leer("DELETE FROM TipSexo WHERE idTipSexo = 4")
     End Sub
 
+    ' Una lista con columnas varchar y decimal: cambiar el texto guarda la fila con su precio (antes esas
+    ' columnas no daban valor, el UPDATE fallaba y no se guardaba nada).
+    <Fact>
+    Public Sub CambioEnUnaTablaConVarcharYDecimal()
+        Entorno.Preparar()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder(DialogResult.OK)
+        For Each orden In {"IF OBJECT_ID('TipPrueba') IS NOT NULL DROP TABLE TipPrueba",
+                           "CREATE TABLE TipPrueba (idTipPrueba int NOT NULL PRIMARY KEY, DesTipPrueba varchar(50) NULL, Precio decimal(10,2) NULL)",
+                           "INSERT INTO TipPrueba VALUES (0, 'Uno', 1.5), (1, 'Dos', 2.25)",
+                           "EXEC sp_addextendedproperty N'MS_Description', N'Prueba', N'SCHEMA', N'dbo', N'TABLE', N'TipPrueba'"}
+            Datos.EjecutarSQL(orden)
+        Next
+        Using f As New PREFormTablaTipo.FormTablaTipo("tipprueba", 800, 600, 0)
+            f.Show()
+            Entorno.Esperar()
+            Dim dgv = Rejilla(f.Controls.Find("GCDatosTablaSel", True)(0))
+            Escribir(dgv, 1, 1, "Otro")
+            Assert.Empty(Entorno.Mensajes)
+            Assert.Equal("Otro|2,25", String.Join("|", Leer("SELECT DesTipPrueba, Precio FROM TipPrueba WHERE idTipPrueba = 1").Rows(0).ItemArray))
+        End Using
+    End Sub
+
 End Class
