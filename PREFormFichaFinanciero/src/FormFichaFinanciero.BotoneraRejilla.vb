@@ -543,7 +543,7 @@ Partial Public Class FormFichaFinanciero
                 estadoRelacion = tipestadoRelacion.Editar
                 'Pasa valores de la base al formulario
                 ' print the number on seleted row
-                idTablaRel = dt.Rows(Me.TDBGrid1.Row)(0)
+                idTablaRel = Me.TDBGrid1.Columns(0).CellValue(Me.TDBGrid1.Row)
                 negFichas.EditarRelacion(JTab, dt, TDBGrid1, tablaRel) 'carga los datos 
                 'la tabla donde se estan metiendo los datos vuelve a ser visible
                 negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, False)
@@ -601,7 +601,7 @@ Partial Public Class FormFichaFinanciero
             If TDBGrid1.RowCount > 0 Then
                 ' print the number on seleted row
                 ' The grid's own table: RowColChange also runs this while RefrescarGrid binds the grid, before dt is set.
-                idTablaRel = CType(TDBGrid1.DataSource, DataTable).Rows(Me.TDBGrid1.Row)(0)
+                idTablaRel = Me.TDBGrid1.Columns(0).CellValue(Me.TDBGrid1.Row)
                 negFichas.TabVisible(JTab, CType(TDBGrid1.DataSource, DataTable), TDBGrid1, tablaRel, True, False)
 
             End If

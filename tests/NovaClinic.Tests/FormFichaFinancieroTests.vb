@@ -84,4 +84,23 @@ Public Class FormFichaFinancieroTests
         End Using
     End Sub
 
+    ' Con la rejilla de líneas filtrada, Editar toma el id de la línea que se ve.
+    <Fact>
+    Public Sub EditarConLaRejillaFiltradaTomaLaLineaVista()
+        Using f = Abrir()
+            Dim lineas As New DataTable
+            lineas.Columns.Add("idPruFinanLin", GetType(Integer))
+            lineas.Columns.Add("Descripcion", GetType(String))
+            lineas.Rows.Add(1, "Primera")
+            lineas.Rows.Add(2, "Segunda")
+            Dim grid = CType(Entorno.Campo(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+            f.tablaRel = "prufinanlin"
+            f.dt = lineas
+            grid.DataSource = lineas
+            grid.Columns("Descripcion").FilterText = "Segunda"
+            f.editarRelacion()
+            Assert.Equal(2, CInt(f.idTablaRel))
+        End Using
+    End Sub
+
 End Class
