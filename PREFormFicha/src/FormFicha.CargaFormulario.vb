@@ -94,9 +94,8 @@ Partial Class FormFicha
         Try
             If TDBGrid1.RowCount > 0 Then
                 estadoRelacion = tipestadoRelacion.Editar
-                ' Column 0 of dt holds the related row's id, and the grid's row index is used
-                ' directly as the DataTable row index.
-                idTablaRel = dt.Rows(TDBGrid1.Row).Item(0)
+                ' Column 0 holds the related row's id, read from the row the grid shows (filtered or sorted).
+                idTablaRel = TDBGrid1.Columns(0).CellValue(TDBGrid1.Row)
                 negFichas.EditarRelacion(JTab, dt, TDBGrid1, tablaRel)
                 negFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, False)
                 negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, 3)
@@ -250,7 +249,7 @@ Partial Class FormFicha
             ' opens.
             If TDBGrid1.RowCount > 0 Then
                 ' The grid's own table: RowColChange also runs this while RefrescarGrid binds the grid, before dt is set.
-                idTablaRel = CType(TDBGrid1.DataSource, DataTable).Rows(TDBGrid1.Row).Item(0)
+                idTablaRel = TDBGrid1.Columns(0).CellValue(TDBGrid1.Row)
                 negFichas.TabVisible(JTab, CType(TDBGrid1.DataSource, DataTable), TDBGrid1, tablaRel, True, False)
             End If
         Catch ex As Exception

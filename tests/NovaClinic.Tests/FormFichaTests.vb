@@ -133,6 +133,39 @@ Public Class FormFichaTests
         End Using
     End Sub
 
+    ' Con la rejilla de la relación ordenada al revés (clic en la cabecera del id), Editar y Eliminar actúan sobre la
+    ' línea en la que se pulsa, no sobre la de esa posición en la tabla.
+    <Fact>
+    Public Sub EditarYEliminarConLaRejillaOrdenadaTocanLaLineaElegida()
+        Dim seguridad = Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = Abrir(mdi, seguridad, 0)
+            For Each texto In {"Primera", "Segunda"}
+                Pulsar(f, "TBtnNuevo")
+                f.txtprufichalin_2.Text = texto
+                Pulsar(f, "btnAceptar")
+            Next
+            Dim vista = Entorno.Campo(f, "TDBGrid1").Controls.OfType(Of DataGridView).First
+            Dim columna = Function(campo As String) vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = campo)
+            Dim elegirLaUltima = Sub()
+                                     vista.Sort(columna("idPruFichaLin"), System.ComponentModel.ListSortDirection.Descending)
+                                     vista.CurrentCell = vista(columna("Descripcion").Index, 0)
+                                 End Sub
+            Dim lineas = Function() Leer("SELECT Descripcion FROM PruFichaLin WHERE idPruFicha = " & f.idTabla & " ORDER BY idPruFichaLin").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList
+            elegirLaUltima()
+            Pulsar(f, "TBtnEditar")
+            f.txtprufichalin_2.Text = "Cambiada"
+            Pulsar(f, "btnAceptar")
+            Assert.Equal({"Primera", "Cambiada"}, lineas())
+            elegirLaUltima()
+            Pulsar(f, "TBtnEliminar")
+            Assert.Equal({"Primera"}, lineas())
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CerrarSinGrabarBorraSoloLaFichaNueva()
         Dim seguridad = Preparar()
