@@ -462,39 +462,39 @@ Public Class frmTabla
 
             ' The constructor taking idUsuario is tried first. When the type has none,
             ' MissingMethodException switches to the parameterless constructor. The handler
-            ' wiring, state, loading and opening below run only on that path.
+            ' wiring, state, loading and opening below run for either constructor.
             Try
                 Formulario = Activator.CreateInstance(tipoObjeto, New Object() {idUsuario})
             Catch e As MissingMethodException
                 'Si es el constructor cambia
                 Formulario = Activator.CreateInstance(tipoObjeto)
-                ' The CType casts require the loaded type to derive from the class that matches
-                ' tipoFormulario. Otherwise InvalidCastException reaches the outer Catch.
-                Select Case tipoFormulario.ToUpper
-                    Case "SIMPLE"
-                        AddHandler CType(Formulario, PREFormFichaSimple.FormFichaSimple).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
-                        AddHandler CType(Formulario, PREFormFichaSimple.FormFichaSimple).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
-                    Case "NORMAL"
-                        AddHandler CType(Formulario, PREFormFicha.FormFicha).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
-                        AddHandler CType(Formulario, PREFormFicha.FormFicha).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
-                    Case "FINANCIERO"
-                        AddHandler CType(Formulario, PREFormFichaFinanciero.FormFichaFinanciero).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
-                        AddHandler CType(Formulario, PREFormFichaFinanciero.FormFichaFinanciero).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
-                End Select
-
-                ' estadoFicha is stored upper-cased, so any casing of "pmodificar" matches. In
-                ' modify mode idTabla comes from the focused row; otherwise the detail form opens
-                ' for a new record.
-                If estadoFicha = "PMODIFICAR" Then
-                    Formulario.estadoPrincipal = Global.PREFormFicha.FormFicha.tipestadoPrincipal.pmodificar
-                    Formulario.idTabla = DevolveridTablaSeleccionada()
-                Else
-                    Formulario.estadoPrincipal = Global.PREFormFicha.FormFicha.tipestadoPrincipal.paniadir
-                End If
-                Formulario.Dock = DockStyle.Fill
-                Formulario.CargaFormulario(DtSeguridad, idUsuario)
-                NGGeneral.AbrirVentana(CType(Formulario, System.Windows.Forms.Form), MdiParent, NEGGeneral.General.tipoFormulario.normal)
             End Try
+            ' The CType casts require the loaded type to derive from the class that matches
+            ' tipoFormulario. Otherwise InvalidCastException reaches the outer Catch.
+            Select Case tipoFormulario.ToUpper
+                Case "SIMPLE"
+                    AddHandler CType(Formulario, PREFormFichaSimple.FormFichaSimple).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
+                    AddHandler CType(Formulario, PREFormFichaSimple.FormFichaSimple).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
+                Case "NORMAL"
+                    AddHandler CType(Formulario, PREFormFicha.FormFicha).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
+                    AddHandler CType(Formulario, PREFormFicha.FormFicha).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
+                Case "FINANCIERO"
+                    AddHandler CType(Formulario, PREFormFichaFinanciero.FormFichaFinanciero).Event_TBtnAceptar_Click, AddressOf Ficha_Cerrada_TBtnAceptar
+                    AddHandler CType(Formulario, PREFormFichaFinanciero.FormFichaFinanciero).Event_TBtnCerrar_Click, AddressOf Ficha_Cerrada_TBtnCerrar
+            End Select
+
+            ' estadoFicha is stored upper-cased, so any casing of "pmodificar" matches. In
+            ' modify mode idTabla comes from the focused row; otherwise the detail form opens
+            ' for a new record.
+            If estadoFicha = "PMODIFICAR" Then
+                Formulario.estadoPrincipal = Global.PREFormFicha.FormFicha.tipestadoPrincipal.pmodificar
+                Formulario.idTabla = DevolveridTablaSeleccionada()
+            Else
+                Formulario.estadoPrincipal = Global.PREFormFicha.FormFicha.tipestadoPrincipal.paniadir
+            End If
+            Formulario.Dock = DockStyle.Fill
+            Formulario.CargaFormulario(DtSeguridad, idUsuario)
+            NGGeneral.AbrirVentana(CType(Formulario, System.Windows.Forms.Form), MdiParent, NEGGeneral.General.tipoFormulario.normal)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearEnsambladoFicha", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         End Try

@@ -205,6 +205,34 @@ Public Class FormTablaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' Una ficha cuyo tipo tiene constructor (idUsuario) también se abre con el doble clic: aquí la de Prot10 con
+    ' ese constructor, en DLLEXTERNAS\PruUsuario.dll.
+    <Fact>
+    Public Sub DobleClicAbreLaFichaConConstructorDeUsuario()
+        Dim base = Assembly.LoadFrom(Path.Combine(Entorno.Carpeta, "DLLEXTERNAS", "PREProt10.dll")).GetType("PREProt10.Prot10_F_General")
+        Dim ens = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("PruUsuario"), Emit.AssemblyBuilderAccess.RunAndSave, Path.Combine(Entorno.Carpeta, "DLLEXTERNAS"))
+        Dim tipo = ens.DefineDynamicModule("PruUsuario", "PruUsuario.dll").DefineType("PruUsuario.Prot10_F_General", TypeAttributes.Public, base)
+        Dim il = tipo.DefineConstructor(MethodAttributes.Public, CallingConventions.Standard, {GetType(Integer)}).GetILGenerator
+        il.Emit(Emit.OpCodes.Ldarg_0)
+        il.Emit(Emit.OpCodes.Call, base.GetConstructor(Type.EmptyTypes))
+        il.Emit(Emit.OpCodes.Ret)
+        tipo.CreateType()
+        ens.Save("PruUsuario.dll")
+        Consultas(True)
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim tabla = Abrir(mdi)
+            tabla.DtSeguridad.Select("NombreInterno='op" & Nombre & "'")(0)("NombreEnsamblado") = "PruUsuario"
+            tabla.GV.FocusedRowHandle = 0
+            tabla.GC_DoubleClick(tabla.GC, EventArgs.Empty)
+            Entorno.Esperar()
+            Dim ficha = mdi.MdiChildren.OfType(Of PREFormFichaSimple.FormFichaSimple).Single
+            Assert.Equal("PruUsuario.Prot10_F_General", ficha.GetType.FullName)
+            Assert.Equal(Ids(tabla)(0), CInt(ficha.idTabla))
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' Sin la fila de permisos "op" + tabla, el doble clic da el mensaje y no abre nada (ni se cae).
     <Fact>
     Public Sub DobleClicSinPermisosDaMensaje()
