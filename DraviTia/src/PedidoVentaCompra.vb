@@ -137,9 +137,9 @@ Public Class PedidoVentaCompra
         If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
             ' Runs only on the last row, after every line has been priced. Reads idTipIva and RE
             ' from dtIvaProveedor and RecargoFinanciero and DtoProntoPago from dtCondicionPago.
-            ' Both were filled when row 0 wrote the header, so the supplier needs a
-            ' payment-condition row here.
-            RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, dtIvaProveedor.Rows(0)(0), dtCondicionPago.Rows(0)(1), dtIvaProveedor.Rows(0)(2), dtCondicionPago.Rows(0)(2), desCuentoPro)
+            ' Both were filled when row 0 wrote the header; a supplier without a payment
+            ' condition leaves dtCondicionPago empty and gets 0 for both.
+            RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, dtIvaProveedor.Rows(0)(0), If(dtCondicionPago.Rows.Count > 0, dtCondicionPago.Rows(0)(1), 0), dtIvaProveedor.Rows(0)(2), If(dtCondicionPago.Rows.Count > 0, dtCondicionPago.Rows(0)(2), 0), desCuentoPro)
         End If
 
     End Sub

@@ -129,6 +129,25 @@ Public Class DocumentosTests
     End Sub
 
     <Fact>
+    Public Sub PedidoDeCompraDeUnProveedorSinCondicionDePagoLlevaSusTotales()
+        Responder()
+        Mensajes.Clear()
+        PedidoVenta(18122, 4, 12.5)
+        Datos.EjecutarSQL("UPDATE ProAnexo SET idCnPago = NULL WHERE idProveedor = 1801")
+        Try
+            Call New DraviTia.PedidoVentaCompra("PedVenta", "PedVentaLinea", "", "PedCompra", "PedCompraLinea", "", "TipAgrupacion",
+                Lineas("SELECT PedVenta.*, PedVentaLinea.* FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta = 18122"),
+                0, 1801, "Suministros Sur", "Suministros Sur S.A.", 1804, New Date(2026, 12, 14)).EjecutarProceso()
+        Finally
+            Datos.EjecutarSQL("UPDATE ProAnexo SET idCnPago = 1801 WHERE idProveedor = 1801")
+        End Try
+        Assert.Empty(Mensajes)
+        ' 4 a 8 € = 32 €, con el 21 % de IVA y el 5,2 % de recargo de equivalencia
+        Assert.Equal(40.38, CDbl(Valor("SELECT PedCompra.Total FROM PedCompra INNER JOIN PedCompraLinea ON PedCompra.idPedCompra = PedCompraLinea.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 181220")), 2)
+        Assert.Equal("PRECIO MATERIAL PROVEEDOR", Valor("SELECT SeguimientoPrecio FROM PedCompraLinea WHERE idPedVentaLinea = 181220"))
+    End Sub
+
+    <Fact>
     Public Sub PrestamoAAlbaranYDevolucion()
         Responder()
         Mensajes.Clear()
