@@ -475,10 +475,12 @@ Public Class PedidoVentaCompra
                            " DESCPOR=0, " & _
                            " DESCEUR=0, " & _
                            " TOTAL=" & totalLinea & ", " & _
-                           " NombreTarifa='',  SeguimientoPrecio='" & pdtCalculoLinea.Rows(0)("SeguimientoPrecio").ToString & "'" & _
+                           " NombreTarifa='',  SeguimientoPrecio=@SeguimientoPrecio" & _
                            "  WHERE (IDPEDVENTALINEA=" & pidLinOrigen & " )"
 
-                Me.NegFichas.EjecutarSQL(cadenaSQL, NEGGeneral.General.tipoAcceso.Normal)
+                Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+                Conexion.AgregarParametro("SeguimientoPrecio", pdtCalculoLinea.Rows(0)("SeguimientoPrecio").ToString)
+                Conexion.EjecutarSQL(cadenaSQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
             End If
         Catch exp As Exception
             MessageBox.Show(exp.Message, "ActualizarDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
