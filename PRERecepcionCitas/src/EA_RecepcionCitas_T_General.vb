@@ -671,6 +671,13 @@ Public Class EA_RecepcionCitas_T_General
                             ' Quantity is read from the editor text, because on Enter the new
                             ' value is not yet in the row.
                             Me.crearConceptoCita(CInt(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "idAgeCita")), CInt(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "idRlEntCnt")), CInt(Me.GV.ActiveEditor.Text), CBool(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "Talon")), CBool(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "Datafono")))
+                            ' The row's concept was deleted and replaced, so it takes the lowest new id (the
+                            ' one the grid shows for the group), or DBNull when none were created; later
+                            ' cheque and card edits then reach the new rows.
+                            Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+                            Conexion.AgregarParametro("idAgeCita", CInt(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "idAgeCita")))
+                            Conexion.AgregarParametro("idRlEntCnt", CInt(Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "idRlEntCnt")))
+                            Me.GV.SetRowCellValue(Me.GV.FocusedRowHandle, "idAgeConcepto", Conexion.CargarDataTable("SELECT MIN(idAgeConcepto) FROM AgeConcepto WHERE idAgeCita=@idAgeCita AND idRlEntCnt=@idRlEntCnt", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.SQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D).Rows(0)(0))
 
                         End If
 

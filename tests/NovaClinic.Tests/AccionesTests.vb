@@ -121,6 +121,28 @@ Public Class AccionesTests
         End Using
     End Sub
 
+    ' Cambia a 2 la cantidad del concepto de la primera cita (Intro) y después le marca el talón: el talón queda guardado.
+    <Fact>
+    Public Sub TalonTrasCambiarLaCantidadDelConcepto()
+        Preparar()
+        Using mdi = NuevoMdi()
+            Dim f = Abrir(Of PRERecepcionCitas.EA_RecepcionCitas_T_General)(mdi, 112)
+            CType(Entorno.Campo(f, "dtFecInicio"), DateTimePicker).Value = Dia
+            CType(Entorno.Campo(f, "dtFecFin"), DateTimePicker).Value = Dia
+            Entorno.Pulsar(f, "btnBuscar")
+            Marcar(f, 0, "Cantidad")
+            Dim r = Rejilla(f.GC)
+            r.BeginEdit(True)
+            r.EditingControl.Text = "2"
+            GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(r, {Keys.Enter})
+            Entorno.Esperar(50)
+            Marcar(f, 0, "Talon")
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Rejilla(f.GC), {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal({2, 1}, Leer("SELECT COUNT(*), MAX(CAST(Talon AS int)) FROM AgeConcepto WHERE idAgeCita = 1301").Rows(0).ItemArray.Select(Function(v) CInt(v)))
+            Assert.Empty(Entorno.Mensajes)
+        End Using
+    End Sub
+
     ' Una cita marcada sin concepto facturable no se recepciona y el aviso la nombra; las demás, sí.
     <Fact>
     Public Sub NoRecepcionaLaCitaSinConcepto()
