@@ -92,11 +92,11 @@ Partial Public Class frmCrearTratamiento
             If dttratamiento.Rows.Count = 1 Then
                 Dim dr As DataRow = dttratamiento.Rows(0)
                 idPaciente = CInt(dr.Item("idPaciente"))
-                idMedico = CInt(dr.Item("idPersonalMedico"))
+                idMedico = If(IsDBNull(dr.Item("idPersonalMedico")), -1, CInt(dr.Item("idPersonalMedico")))
                 idConcepto = CInt(dr.Item("idCntFacturable"))
                 idEntidad = CInt(dr.Item("idEntFacturable"))
-                idEpClinico = CInt(dr.Item("idHisEpisodioClinico"))
-                idFisio = CInt(dr.Item("idPersonalFisio"))
+                idEpClinico = If(IsDBNull(dr.Item("idHisEpisodioClinico")), -1, CInt(dr.Item("idHisEpisodioClinico")))
+                idFisio = If(IsDBNull(dr.Item("idPersonalFisio")), -1, CInt(dr.Item("idPersonalFisio")))
                 idRlEntCnt = CInt(dr.Item("idRlEntCnt"))
 
                 txtDescripcionTrata.Text = dr.Item("DesTratamiento").ToString

@@ -384,13 +384,13 @@ Partial Public Class frmCrearTratamientoNuevo
                 rowPac = PacGenerales.Rows(0)
 
                 idPaciente = CInt(rowPac("idPaciente"))
-                ' These come straight from Tratamiento.*. A NULL id throws at CInt, and every
-                ' field after that line stays unfilled.
-                idMedico = CInt(rowPac("idPersonalMedico"))
+                ' These come straight from Tratamiento.*. The outer joins allow no doctor or physio:
+                ' a NULL one stays -1, as in a new treatment; the inner joins keep the rest non-NULL.
+                idMedico = If(IsDBNull(rowPac("idPersonalMedico")), -1, CInt(rowPac("idPersonalMedico")))
                 idConcepto = CInt(rowPac("idCntFacturable"))
                 idEntidad = CInt(rowPac("idEntFacturable"))
                 idEpClinico = CInt(rowPac("idHisEpisodioClinico"))
-                idFisio = CInt(rowPac("idPersonalFisio"))
+                idFisio = If(IsDBNull(rowPac("idPersonalFisio")), -1, CInt(rowPac("idPersonalFisio")))
                 idRlEntCnt = CInt(rowPac("idRlEntCnt"))
                 txtDescripcionTrata.Text = rowPac("DesTratamiento").ToString
                 txtFisio.Text = rowPac("Fisio").ToString

@@ -136,7 +136,7 @@ Partial Public Class frmCrearTratamientoNuevo
     ''' <summary>Guarda la cabecera del tratamiento sin tocar sus citas.</summary>
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
         valorHoras()
-        ' Sin entidad, paciente, concepto, episodio, médico y fisioterapeuta, rellenarDatos no lo volvería a abrir;
+        ' Pide entidad, paciente, concepto, episodio, médico y fisioterapeuta; sin los cuatro primeros rellenarDatos no lo volvería a abrir;
         ' las fechas no se piden: Aceptar no guarda citas, y uno aceptado sin ellas se reabre sin fechas.
         If Not validarDatos(txtNumSesiones.Text, False) Then Exit Sub
         If NuevoTratamiento Then

@@ -370,6 +370,20 @@ Public Class TratamientoTests
         Assert.Equal(New Date(2027, 3, 8), CDate(Leer("SELECT FecFin FROM Tratamiento WHERE idTratamiento = " & id).Rows(0)(0)))
     End Sub
 
+    ' TR7: un tratamiento sin episodio clínico, médico ni fisioterapeuta (unidos con LEFT OUTER JOIN) se abre relleno.
+    <Fact>
+    Public Sub SinEpisodioNiPersonalSeAbreRelleno()
+        Dim e = Crear()
+        Dim id = NuevoId("Tratamiento")
+        Datos.EjecutarSQL("INSERT INTO Tratamiento (idTratamiento, idPaciente, idEntFacturable, idRlEntCnt, DesTratamiento, NumSesiones) VALUES (" & id & ", " & e.Paciente & ", " & e.Entidad & ", " & e.Concepto & ", 'Sin episodio', 3)")
+        Responder()
+        Mensajes.Clear()
+        Dim f = Abierta(id)
+        Assert.Empty(Mensajes)
+        Assert.Equal({"Sin episodio", "3", "MUTUA PRUEBA " & e.Entidad}, {Campo(f, "txtDescripcionTrata").Text, Campo(f, "txtNumSesiones").Text, Campo(f, "txtEntidad").Text})
+        f.Close()
+    End Sub
+
     ' TR7: guardado con Aceptar (sin citas), vuelto a abrir y aceptado con otras notas, guarda las notas.
     <Fact>
     Public Sub AceptadoSinCitasSeVuelveAAceptar()
