@@ -323,9 +323,9 @@ Partial Public Class frmAgendaMedicoHC
                 dvEdicionCita.RowFilter = "idAgeCita=" & IdCitaActual & ""
             End If
 
-            ' The start and end times come from the focused grid row, not from the filtered view.
-            Dim frm As New frmCita(dvEdicionCita, GVCitas.GetFocusedRowCellValue("HoraInicio"), _
-                                   GVCitas.GetFocusedRowCellValue("HoraFin"), idUsuario)
+            ' The start and end times come from the appointment being edited, the filtered view's row.
+            Dim frm As New frmCita(dvEdicionCita, dvEdicionCita(0)("HoraInicio"), _
+                                   dvEdicionCita(0)("HoraFin"), idUsuario)
             frm.WindowState = FormWindowState.Normal
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
