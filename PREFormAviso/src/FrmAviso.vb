@@ -36,6 +36,8 @@ Public Class frmAviso
     Private Sub CrearAviso()
         Try
             idAviso = negFichas.CalcularIdMaximo("Aviso", Global.NEGGeneral.General.tipoAcceso.insercion)
+            Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
+            Conexion.AgregarParametro("FecInicio", dtFechIni.Value.Date)
             If dtFechFin.Checked = True Then
                 cadenaSQL = " INSERT INTO AVISO ( IDAVISO,IDTABLA, " & _
                             " IDCFGCAMPO,DESAVISO,IDTIPAVISO, " & _
@@ -43,7 +45,8 @@ Public Class frmAviso
                             " VALUES ( " & _
                             " " & idAviso & ", " & idTabla & ", " & " " & idCfgCampo & ", " & _
                                       "'" & txtAviso.Text.Replace("'", "''") & "'," & cmbTipoAviso.SelectedValue & ", " & _
-                                      " '" & dtFechIni.Text & "', '" & dtFechFin.Text & "')"
+                                      " @FecInicio, @FecFin)"
+                Conexion.AgregarParametro("FecFin", dtFechFin.Value.Date)
             Else
                 cadenaSQL = " INSERT INTO AVISO ( IDAVISO,IDTABLA, " & _
                             " IDCFGCAMPO,DESAVISO,IDTIPAVISO, " & _
@@ -51,9 +54,9 @@ Public Class frmAviso
                             " VALUES ( " & _
                             " " & idAviso & ", " & idTabla & ", " & " " & idCfgCampo & ", " & _
                                       "'" & txtAviso.Text.Replace("'", "''") & "'," & cmbTipoAviso.SelectedValue & ", " & _
-                                      " '" & dtFechIni.Text & "', NULL)"
+                                      " @FecInicio, NULL)"
             End If
-            negFichas.EjecutarSQL(cadenaSQL, Global.NEGGeneral.General.tipoAcceso.insercion)
+            Conexion.EjecutarSQL(cadenaSQL, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearAviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

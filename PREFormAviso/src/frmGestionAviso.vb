@@ -30,9 +30,9 @@ Public Class frmGestionAviso
         idTabla = pidTabla
         idCfgCampo = pidCfgCampo
 
-        ' FechaIni and FechaFin hold ready-made SQL fragments, either a quoted short date or NULL.
+        ' FechaIni and FechaFin hold ready-made SQL fragments, either a quoted yyyyMMdd date or NULL.
         ' FechaFin starts as NULL because dtFechFin is unchecked by default.
-        FechaIni = "'" & dtFechIni.Value.ToShortDateString & "'"
+        FechaIni = "'" & Format(dtFechIni.Value, "yyyyMMdd") & "'"
         FechaFin = "NULL"
     End Sub
 
@@ -51,7 +51,7 @@ Public Class frmGestionAviso
                 ' it showed before.
                 If TDBGLeyendas.Columns(5).CellText(TDBGLeyendas.Row).ToString <> "" Then
                     dtFechIni.Value = CDate(TDBGLeyendas.Columns(5).CellText(TDBGLeyendas.Row))
-                    FechaIni = "'" & dtFechIni.Value.ToShortDateString & "'"
+                    FechaIni = "'" & Format(dtFechIni.Value, "yyyyMMdd") & "'"
                 Else
                     FechaIni = "NULL"
                 End If
@@ -60,7 +60,7 @@ Public Class frmGestionAviso
                     ' Setting Value raises dtFechFin_ValueChanged with the old Checked state, so
                     ' FechaFin is assigned again right after to match this row.
                     dtFechFin.Value = CDate(TDBGLeyendas.Columns(6).CellText(TDBGLeyendas.Row))
-                    FechaFin = "'" & dtFechFin.Value.ToShortDateString & "'"
+                    FechaFin = "'" & Format(dtFechFin.Value, "yyyyMMdd") & "'"
                     dtFechFin.Checked = True
                 Else
                     FechaFin = "NULL"
@@ -189,11 +189,11 @@ Public Class frmGestionAviso
     Private Sub dtFechFin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtFechFin.ValueChanged, dtFechIni.ValueChanged
         Try
             If dtFechFin.Checked Then
-                FechaFin = "'" & dtFechFin.Value.ToShortDateString & "'"
+                FechaFin = "'" & Format(dtFechFin.Value, "yyyyMMdd") & "'"
             Else
                 FechaFin = "NULL"
             End If
-            FechaIni = "'" & dtFechIni.Value.ToShortDateString & "'"
+            FechaIni = "'" & Format(dtFechIni.Value, "yyyyMMdd") & "'"
         Catch ex As Exception
             MessageBox.Show(ex.Message, "dtFechFin_ValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -64,4 +64,52 @@ Public Class FormAvisoTests
         End Using
     End Sub
 
+    ' Con el formato regional de mes primero (en-US), el alta y el cambio guardan los días elegidos.
+    <Fact>
+    Public Sub AvisoConFechasEnFormatoDeMesPrimero()
+        Dim seguridad = FormFichaTests.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim f = FormFichaTests.Abrir(mdi, seguridad, 0)
+            Dim donde = " FROM Aviso WHERE idTabla = " & f.idTabla & " AND idCfgCampo = 99001"
+            Leer("DELETE" & donde)
+            Dim aviso As DataTable
+            Try
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                Entorno.Cuando(Function(x) TypeOf x Is PREFormAviso.frmAviso,
+                               Sub(x)
+                                   Control(Of TextBox)(x, "txtAviso").Text = "Revisión"
+                                   Control(Of DateTimePicker)(x, "dtFechIni").Value = New Date(2017, 7, 5)
+                                   Control(Of DateTimePicker)(x, "dtFechFin").Value = New Date(2017, 7, 20)
+                                   Control(Of DateTimePicker)(x, "dtFechFin").Checked = True
+                                   ' Tras la acción, para que una caja de error que salga se conteste.
+                                   x.BeginInvoke(New Action(Sub() Control(Of Button)(x, "btnAceptar").PerformClick()))
+                               End Sub)
+                Menu(f, "NuevoTStripMItem")
+                aviso = Leer("SELECT FecInicio, FecFin" & donde)
+                Assert.Equal({New Date(2017, 7, 5), New Date(2017, 7, 20)}, {CDate(aviso.Rows(0)(0)), CDate(aviso.Rows(0)(1))})
+
+                Entorno.Cuando(Function(x) TypeOf x Is PREFormAviso.frmGestionAviso,
+                               Sub(x)
+                                   Control(Of Button)(x, "TBtnEditar").PerformClick()
+                                   Control(Of TextBox)(x, "txtAviso").Text = "Revisado"
+                                   x.BeginInvoke(New Action(Sub()
+                                                                Control(Of Button)(x, "btnAceptar").PerformClick()
+                                                                Control(Of Button)(x, "TBtnCerrar").PerformClick()
+                                                            End Sub))
+                               End Sub)
+                Menu(f, "GestionTStripMItem")
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = cultura
+            End Try
+            aviso = Leer("SELECT DesAviso, FecInicio, FecFin" & donde)
+            Assert.Equal("Revisado", aviso.Rows(0)(0))
+            Assert.Equal({New Date(2017, 7, 5), New Date(2017, 7, 20)}, {CDate(aviso.Rows(0)(1)), CDate(aviso.Rows(0)(2))})
+            Leer("DELETE" & donde)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
