@@ -111,9 +111,11 @@ Partial Friend Class Agenda_F_Comunicacion
                                                                       "FROM UpdateEquipoRed INNER JOIN       RLAgePer ON UpdateEquipoRed.idPersonal = RLAgePer.idPersonal " & _
                                                                       " WHERE (idagediario=" & CLng(text_0.Text) & ")", General.tipoAcceso.Desarrollo)
 
+            Dim Conexion As New DATConSQLServer.ConexionSQLSERVER
             For i As Integer = 0 To dt.Rows.Count - 1
-                negFichas.EjecutarSQL("EXEC ENVIOMENSAJE 'Ha recibido un nuevo mensaje de " & nomPersonal.Replace("'", "''") & " para el día " & CDate(text_2.Text).Date & " en la Agenda de ERPCoDe'" & _
-                                      ", " & dt.Rows(i).Item(0).ToString, General.tipoAcceso.Desarrollo)
+                Conexion.AgregarParametro("mensaje", "Ha recibido un nuevo mensaje de " & nomPersonal & " para el día " & CDate(text_2.Text).Date & " en la Agenda de ERPCoDe")
+                Conexion.AgregarParametro("equipo", dt.Rows(i).Item(0).ToString)
+                Conexion.EjecutarSQL("EXEC ENVIOMENSAJE @mensaje, @equipo", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.D)
             Next
             cadenaSQL = "UPDATE RLAgePer SET Leido=1 WHERE IDAGEDIARIO=" & IdAgendaActual & " AND idPersonal=" & idUsuAge & ""
             negFichas.EjecutarSQL(cadenaSQL, General.tipoAcceso.Desarrollo)

@@ -188,6 +188,35 @@ Public Class AgendaTests
         End Using
     End Sub
 
+    ' El mensaje de red llega también al equipo cuyo nombre lleva un guion.
+    <Fact>
+    Public Sub ElMensajeLlegaAUnEquipoConGuion()
+        Limpiar()
+        Leer("UPDATE UpdateEquipoRed SET Nombre = 'PUESTO-1100' WHERE idPersonal = 1100")
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+                mdi.Show()
+                Dim f = AbrirAgenda(mdi, 1)
+                Entorno.Cuando(AddressOf Agenda_F,
+                               Sub(x)
+                                   Campo(x, "KrNavAgenda").SelectedPage = Campo(x, "KrPageInvolucrados")
+                                   DobleClic(Campo(x, "TDBGridPersonal"), 0, 1100)
+                                   ' Tras la acción, para que una caja de error que salga se conteste.
+                                   x.BeginInvoke(New Action(Sub() Entorno.Pulsar(x, "TBtnAceptar")))
+                               End Sub)
+                Entorno.Pulsar(f, "TBtnNuevo")
+                Entorno.Esperar()
+                Assert.Equal(1, Leer("SELECT * FROM MensajeRed WHERE Equipo = 'PUESTO-1100'").Rows.Count)
+                Assert.Empty(Entorno.Mensajes)
+                f.Close()
+            End Using
+        Finally
+            Leer("UPDATE UpdateEquipoRed SET Nombre = 'PUESTO1100' WHERE idPersonal = 1100")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CitaNuevaConDosPersonasEditadaCopiadaCortadaYBorrada()
         Limpiar()
