@@ -216,7 +216,6 @@ Public Class FRMGestionAvisosAgenda
         Try
             Dim drv As DataRowView = cmbGruposAccesos.SelectedItem
             IDGrupoActualAccesos = drv(0).ToString
-            CargarUsuarios(cmbUsuariosGrupoAccesos)
             TDBGPermisos.Splits(0).Caption = "Permisos para el Usuario : " & cmbUsuariosGrupoAccesos.Text
             If Not IsNothing(TRProgramas.SelectedNode) Then
                 CargarHijosTree((CInt(TRProgramas.SelectedNode.Tag)))

@@ -328,6 +328,24 @@ Public Class AdministracionTests
         Assert.Empty(Ids("SELECT idCfgAgenda FROM CfgAgenda WHERE idCfgGrupo = 1096"))
     End Sub
 
+    ' En los avisos de agenda, el usuario elegido del grupo queda elegido.
+    <Fact>
+    Public Sub AvisosDeAgendaConUnUsuarioElegidoDelGrupo()
+        Entorno.Responder()
+        Datos.EjecutarSQL("INSERT INTO CfgGrupo (idCfgGrupo, Nombre) VALUES (1095, 'PRUEBA A6 USUARIO')")
+        Datos.EjecutarSQL("INSERT INTO CfgUsuario (idCfgUsuario, Usuario, Password) VALUES (1094, 'PRUEBAA6B', 'X'), (1095, 'PRUEBAA6C', 'X')")
+        Datos.EjecutarSQL("INSERT INTO CfgRUsuGru (idCfgRUsuGru, idCfgGrupo, idCfgUsuario) VALUES (1094, 1095, 1094), (1095, 1095, 1095)")
+        Using f As New PREGestionAvisosAgenda.FRMGestionAvisosAgenda
+            f.Show()
+            Esperar()
+            CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 1095
+            Dim usuarios = CType(Campo(f, "cmbUsuariosGrupoAccesos"), ComboBox)
+            usuarios.SelectedValue = 1095
+            Assert.Equal(1095, CInt(usuarios.SelectedValue))
+            Assert.Equal("Permisos para el Usuario : PRUEBAA6C", Rejilla(f, "TDBGPermisos").Splits(0).Caption)
+        End Using
+    End Sub
+
     ' Un grupo eliminado se lleva sus miembros, permisos, plantillas y avisos (con sus destinatarios): el grupo
     ' siguiente toma su id.
     <Fact>
