@@ -118,6 +118,8 @@ Public Class frmConfiguracionHabitacion
                 idResTipMovimiento = 6
                 movimiento = "ESTANCIA PERMANENTE RESIDENCIA ( CONCERTADO )"
             End If
+            ' With no bed ticked nothing changes, so the resident keeps the bed held now.
+            If Not Enumerable.Range(0, GV.RowCount).Any(Function(n) CBool(GV.GetRowCellValue(n, "Seleccion"))) Then Return False
             ' The bed held under the previous stay type (5, or 6 when concerted) is released
             ' before the new one is occupied below.
             NGHistoricoMovimiento.LiberarHabitacion(NGHistoricoMovimiento.ObtenerIDHabitacion(idResTipMovimiento))

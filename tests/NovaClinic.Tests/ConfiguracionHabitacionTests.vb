@@ -65,7 +65,8 @@ Public Class ConfiguracionHabitacionTests
         Sembrar()
     End Sub
 
-    ' Si el usuario quita la marca de la plaza y asigna, no se le dice que se ha asignado (antes sí).
+    ' Si el usuario quita la marca de la plaza y asigna, no se le dice que se ha asignado (antes sí) y el
+    ' residente conserva su plaza (antes quedaba libre).
     <Fact>
     Public Sub AsignarSinPlazaMarcadaNoSeDaPorAsignada()
         Entorno.Responder(DialogResult.Yes)
@@ -79,6 +80,7 @@ Public Class ConfiguracionHabitacionTests
             Pulsar(f, "TBtnAsignar")
             Assert.Equal("Asignar Habitación: No se ha asignado la habitación", Entorno.Mensajes.Last)
         End Using
+        Assert.Equal("1601|2|1601,1602|0|,1603|0|", Plazas())
         Sembrar()
     End Sub
 
