@@ -176,7 +176,9 @@ Public Class Compras
 
             ' A change of source header closes the previous new document before InsertarCabeceras
             ' overwrites idCabeceraNuevo; after that its totals can no longer be recalculated.
-            If pnFila > 0 Then
+            ' Only a document whose header was written is closed: after a failed header
+            ' idCabeceraNuevo still names the document before it, and the source made nothing.
+            If pnFila > 0 And InsertarCabeceraOk Then
                 ' Header changes are found only by comparing with the row before, so lines of one
                 ' source header must come out of the query next to each other.
                 If pdtFilasSeleccionadas.Rows(pnFila - 1)("id" & tablaPrincipalOri) <> idCabOri Then
@@ -189,7 +191,7 @@ Public Class Compras
                 InsertarCabeceras(idCabOri, tablaPrincipalOri, tablaPrincipalDest)
                 InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
 
-                If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
+                If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 And InsertarCabeceraOk Then
                     RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
                     EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
                 End If
@@ -202,7 +204,7 @@ Public Class Compras
 
             ' The last row closes the document that is still open, because no later row will
             ' trigger the header-change branch.
-            If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
+            If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 And InsertarCabeceraOk Then
                 RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila)
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
             End If
@@ -230,11 +232,12 @@ Public Class Compras
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
         End If
 
+        ' With no header written nothing is closed, as in InsertaPorPresupuesto.
         If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-            RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
-            EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+            If InsertarCabeceraOk Then RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0)
+            If InsertarCabeceraOk Then EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
         ElseIf CInt(pdtFilasSeleccionadas.Rows(pnFila + 1)("id" & tablaPrincipalOri)) <> idCabOri Then
-            EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+            If InsertarCabeceraOk Then EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
         End If
 
     End Sub

@@ -244,4 +244,34 @@ Public Class DocumentosTests
         Assert.Equal(4.0, CDbl(Valor("SELECT CantPteServir FROM PedVentaLinea WHERE idPedVentaLinea = 181610")))
         Assert.Empty(Mensajes)
     End Sub
+
+    ' Un pedido de compra del proveedor de ejemplo con una línea de 2 collarines a 10 €, con el IVA y el contador dados.
+    Private Shared Sub PedidoCompra(ByVal id As Integer, ByVal idTipIva As Integer, ByVal idCfgContador As String)
+        Datos.EjecutarSQL("DELETE FROM PedCompraLinea WHERE idPedCompra = " & id)
+        Datos.EjecutarSQL("DELETE FROM PedCompra WHERE idPedCompra = " & id)
+        Datos.EjecutarSQL("INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, " &
+                          "RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur) " &
+                          "VALUES (" & id & ", 'PC0" & id & "', '01/12/2026', 1801, 'Suministros Sur', 'Suministros Sur S.A.', 1801, 1, 20, 0, 0, 20, " & idTipIva & ", 0, 0, 0, 0, 0, 20, " & idCfgContador & ", 0, 0)")
+        Datos.EjecutarSQL("INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IVAEuros, Total, " &
+                          "idAlmacen, CantServida, CantPteServir) VALUES (" & id & ", " & id & ", 1, 1802, 0, 'Collarín', 2, 10, 20, 0, 0, " & idTipIva & ", 0, 20, 1, 0, 2)")
+    End Sub
+
+    <Fact>
+    Public Sub UnPedidoDeCompraSinContadorNoTocaElAlbaranDelPedidoAnterior()
+        Responder()
+        Mensajes.Clear()
+        ' dos pedidos por documento: el primero con el contador de pedidos de compra (hay contador de albaranes de compra
+        ' de su tipo), el segundo, al 10 %, sin contador, así que no se le puede numerar albarán
+        PedidoCompra(18181, 4, "1804")
+        PedidoCompra(18182, 3, "NULL")
+        Call New DraviTia.Compras("PedCompra", "PedCompraLinea", "", "AlCompraCab", "AlCompraLin", "", "TipAgrupacion",
+            Lineas("SELECT PedCompra.*, PedCompraLinea.*, PedCompraLinea.CantPteServir AS CantidadValida FROM PedCompra INNER JOIN PedCompraLinea ON PedCompra.idPedCompra = PedCompraLinea.idPedCompra WHERE PedCompra.idPedCompra IN (18181, 18182)"),
+            2603, Today, False).EjecutarProceso()
+        Assert.Contains(Mensajes, Function(m) m.Contains("no tiene ningún contador"))
+        ' el albarán del primero sigue con su 21 %: 20 € + 4,20 €
+        Assert.Equal(24.2, CDbl(Valor("SELECT AlCompraCab.Total FROM AlCompraCab INNER JOIN AlCompraLin ON AlCompraCab.idAlCompraCab = AlCompraLin.idAlCompraCab WHERE AlCompraLin.idPedCompraLinea = 18181")), 2)
+        ' el segundo no tiene albarán y sigue sin servir
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM AlCompraLin WHERE idPedCompraLinea = 18182")))
+        Assert.Equal("NO SERVIDO", Valor("SELECT DesTipEstadoPedCompra FROM PedCompra INNER JOIN TipEstadoPedCompra ON PedCompra.idTipEstadoPedCompra = TipEstadoPedCompra.idTipEstadoPedCompra WHERE idPedCompra = 18182"))
+    End Sub
 End Class
