@@ -124,17 +124,19 @@ Public Class PedidoVentaCompra
         idLinOri = pdtFilasSeleccionadas.Rows(pnFila)("id" & tablaLinOri)
 
         ' Every row goes under the one header written for row 0, so a run yields a single purchase
-        ' order even when the lines come from several sales orders.
+        ' order even when the lines come from several sales orders. Without that header no line
+        ' is priced and no total recalculated: the pricing updates every purchase line made from
+        ' the sales line, so it would rewrite an earlier order's line.
         If pnFila = 0 Then
             InsertarCabeceras(idCabOri, tablaPrincipalOri, tablaPrincipalDest)
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
-            ActualizarDatosLinea(idLinOri, ReCalcularDatosLinea(idLinOri, pdtFilasSeleccionadas.Select("idPedVentaLinea=" & idLinOri & "")(0)))
+            If InsertarCabeceraOk Then ActualizarDatosLinea(idLinOri, ReCalcularDatosLinea(idLinOri, pdtFilasSeleccionadas.Select("idPedVentaLinea=" & idLinOri & "")(0)))
         Else
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
-            ActualizarDatosLinea(idLinOri, ReCalcularDatosLinea(idLinOri, pdtFilasSeleccionadas.Select("idPedVentaLinea=" & idLinOri & "")(0)))
+            If InsertarCabeceraOk Then ActualizarDatosLinea(idLinOri, ReCalcularDatosLinea(idLinOri, pdtFilasSeleccionadas.Select("idPedVentaLinea=" & idLinOri & "")(0)))
         End If
 
-        If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
+        If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 And InsertarCabeceraOk Then
             ' Runs only on the last row, after every line has been priced. Reads idTipIva and RE
             ' from dtIvaProveedor and RecargoFinanciero and DtoProntoPago from dtCondicionPago.
             ' Both were filled when row 0 wrote the header; a supplier without a payment
@@ -149,11 +151,12 @@ Public Class PedidoVentaCompra
         Dim dtIVA As New DataTable
         Dim sql As String
         Dim nombreContador As String
+        InsertarCabeceraOk = False
         nombreContador = Contador(ptablaCabDest, idCfgContadorPedCompra) ' Llamada al metodo Contador
 
         Try
-            ' When the counter returns "ERROR" nothing is written and InsertarCabeceraOk keeps its
-            ' previous value.
+            ' When the counter returns "ERROR" nothing is written and InsertarCabeceraOk stays
+            ' False.
             If nombreContador <> "ERROR" Then
                 ' Loaded before the insert because the header's DescPor is built from it, and the
                 ' same value is passed to RecalcularTotal.

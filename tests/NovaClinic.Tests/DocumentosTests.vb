@@ -274,4 +274,24 @@ Public Class DocumentosTests
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM AlCompraLin WHERE idPedCompraLinea = 18182")))
         Assert.Equal("NO SERVIDO", Valor("SELECT DesTipEstadoPedCompra FROM PedCompra INNER JOIN TipEstadoPedCompra ON PedCompra.idTipEstadoPedCompra = TipEstadoPedCompra.idTipEstadoPedCompra WHERE idPedCompra = 18182"))
     End Sub
+
+    <Fact>
+    Public Sub UnPedidoDeCompraSinContadorNoTocaElPedidoDeCompraAnterior()
+        Responder()
+        Mensajes.Clear()
+        PedidoVenta(18191, 4, 12.5)
+        Dim seleccion = Lineas("SELECT PedVenta.*, PedVentaLinea.* FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta = 18191")
+        Call New DraviTia.PedidoVentaCompra("PedVenta", "PedVentaLinea", "", "PedCompra", "PedCompraLinea", "", "TipAgrupacion", seleccion,
+            0, 1801, "Suministros Sur", "Suministros Sur S.A.", 1804, New Date(2026, 12, 14)).EjecutarProceso()
+        ' el pedido de compra ya se ha servido
+        Datos.EjecutarSQL("UPDATE PedCompraLinea SET CantServida = 4, CantPteServir = 0, idTipEstadoPedCompraLinea = 2 WHERE idPedVentaLinea = 181910")
+        Assert.Empty(Mensajes)
+        ' otro pedido de compra de la misma línea, sin contador: no se hace, y el anterior queda como estaba
+        Call New DraviTia.PedidoVentaCompra("PedVenta", "PedVentaLinea", "", "PedCompra", "PedCompraLinea", "", "TipAgrupacion", seleccion,
+            0, 1801, "Suministros Sur", "Suministros Sur S.A.", -1, New Date(2026, 12, 15)).EjecutarProceso()
+        Dim linea = Leer("SELECT CantServida, CantPteServir FROM PedCompraLinea WHERE idPedVentaLinea = 181910").Rows
+        Assert.Equal(1, linea.Count)
+        Assert.Equal({4.0, 0.0}, {CDbl(linea(0)(0)), CDbl(linea(0)(1))})
+        Assert.All(Mensajes, Sub(m) Assert.Contains("contador", m))
+    End Sub
 End Class
