@@ -459,6 +459,9 @@ Public Class PedidoVentaCompra
 
     Private Sub ActualizarDatosLinea(ByVal pidLinOrigen As Integer, ByVal pdtCalculoLinea As DataTable)
         Dim descuentoEuros As String
+        ' ReCalcularDatosLinea returns Nothing after showing its error; that line keeps the figures
+        ' it was copied with, and the remaining lines are still priced.
+        If pdtCalculoLinea Is Nothing Then Exit Sub
         ' Assumes a culture where "#,##0.00" writes "." for thousands and "," for decimals:
         ' "1.234,50" loses its "." to give "1234,50", then becomes "1234.50" for SQL.
         Dim PrecioCoste As String = Replace(pdtCalculoLinea.Rows(0)("PrecioCoste").ToString, ".", "")

@@ -294,4 +294,23 @@ Public Class DocumentosTests
         Assert.Equal({4.0, 0.0}, {CDbl(linea(0)(0)), CDbl(linea(0)(1))})
         Assert.All(Mensajes, Sub(m) Assert.Contains("contador", m))
     End Sub
+
+    <Fact>
+    Public Sub UnaLineaSinMaterialNoCortaElPedidoDeCompra()
+        Responder()
+        Mensajes.Clear()
+        ' el primer pedido de venta lleva una línea sin material (portes), el segundo una de collarines
+        PedidoVenta(18201, 4, 6)
+        Datos.EjecutarSQL("UPDATE PedVentaLinea SET idMaterial = NULL, DesLinea = 'Portes' WHERE idPedVenta = 18201")
+        PedidoVenta(18202, 4, 12.5)
+        Call New DraviTia.PedidoVentaCompra("PedVenta", "PedVentaLinea", "", "PedCompra", "PedCompraLinea", "", "TipAgrupacion",
+            Lineas("SELECT PedVenta.*, PedVentaLinea.* FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta IN (18201, 18202)"),
+            0, 1801, "Suministros Sur", "Suministros Sur S.A.", 1804, New Date(2026, 12, 14)).EjecutarProceso()
+        ' la línea sin material no tiene precio de proveedor y lo dice; la de collarines entra con el suyo, en el mismo pedido
+        Assert.Contains(Mensajes, Function(m) m.StartsWith("ReCalcularDatosLinea"))
+        Dim linea = Leer("SELECT PreUni, SeguimientoPrecio, idPedCompra FROM PedCompraLinea WHERE idPedVentaLinea = 182020").Rows(0)
+        Assert.Equal(8.0, CDbl(linea("PreUni")))
+        Assert.Equal("PRECIO MATERIAL PROVEEDOR", linea("SeguimientoPrecio"))
+        Assert.Equal(CInt(linea("idPedCompra")), CInt(Valor("SELECT idPedCompra FROM PedCompraLinea WHERE idPedVentaLinea = 182010")))
+    End Sub
 End Class
