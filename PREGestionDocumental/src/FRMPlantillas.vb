@@ -165,7 +165,7 @@ Public Class FRMPlantillas
             End If
 
             ' A new template starts from the base .dot file in RECURSOS\DOT. An edit opens the
-            ' copy of the stored blob that LeerFicheroBBDD wrote.
+            ' copy of the stored blob that LeerFicheroBBDD wrote, or the base file while none is stored.
             oWord.Documents.Add(RutaPlantilla, True, 0)
             oWord.ActiveDocument.ConsultaSel(idConsulta, NegFichas.DevolverUsuario, NegFichas.DevolverPass, NegFichas.DevolverBBDDDatos, NegFichas.DevolverServidor)
             RutaTMP = My.Application.Info.DirectoryPath & "\RECURSOS\TMP\TMP_" & idPlantilla & ".dot"
@@ -315,16 +315,19 @@ Public Class FRMPlantillas
     End Sub
 
     ''' <summary>
-    ''' Writes the stored blob to TMP_&lt;idPlantilla&gt;.dot and returns that path. This path and
-    ''' file name must match the ones in AbrirPlantillaWord and GuardarFicheroBDD, because all three
-    ''' share the same temporary file.
+    ''' Writes the stored blob to TMP_&lt;idPlantilla&gt;.dot and returns that path; with no blob stored, it
+    ''' returns the base template's path. The TMP path and file name must match the ones in
+    ''' AbrirPlantillaWord and GuardarFicheroBDD, because all three share the same temporary file.
     ''' </summary>
     Private Function LeerFicheroBBDD() As String
         Try
 
 
             Dim fichero() As Byte
-            fichero = NegFichas.EjecutarSelect(" SELECT Plantilla  FROM PLANTILLA  WHERE idPlantilla=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos).Rows.Item(0).Item("Plantilla")
+            Dim dato As Object = NegFichas.EjecutarSelect(" SELECT Plantilla  FROM PLANTILLA  WHERE idPlantilla=" & idPlantilla & "", Global.NEGGeneral.General.tipoAcceso.Tablas_Datos).Rows.Item(0).Item("Plantilla")
+            ' A template whose Word file was never uploaded opens the base template, as a new one does.
+            If IsDBNull(dato) Then Return My.Application.Info.DirectoryPath.ToString() & "\RECURSOS\DOT\PCobaltoWord.dot"
+            fichero = dato
 
             Dim lTamanyo As Long
             ' This pairs with GuardarFicheroBDD. That method uploads fs.Length + 1 bytes, so

@@ -490,4 +490,29 @@ Public Class AdministracionTests
         Assert.Contains("Monitorización fetal", texto)
         Assert.Contains("Atentamente, la dirección.", texto)
     End Sub
+
+    ' Una plantilla cuyo fichero de Word nunca se subió (aceptada y cancelada sin guardar en servidor) se
+    ' modifica, sin error, desde la plantilla base, como una nueva, con los datos de su consulta; guardada, queda
+    ' su fichero.
+    <Fact>
+    Public Sub PlantillaSinFicheroSeModificaDesdeLaBase()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("INSERT INTO Plantilla (idPlantilla, idUsuario, Referencia, Nombre, idConsulta) VALUES (1090, 1, 'A4N', 'Plantilla A4 sin fichero', 222)")
+        Using f As New PREGestionDocumental.FRMPlantillas(1)
+            f.Show()
+            Esperar()
+            Celda(Rejilla(f, "TDBGPlantillas"), "idPlantilla", 1090, "Nombre")
+            Pulsar(f, "TBtnEditar")
+            Pulsar(f, "btnAceptar")
+            Dim texto = Word().Controls.OfType(Of TextBox).Single.Text
+            Word().Close()
+            Pulsar(f, "TbtnGuardarServidor")
+            Assert.DoesNotContain(Entorno.Mensajes, Function(m) m.StartsWith("LeerFicheroBBDD"))
+            Assert.Contains("PCobaltoWord.dot", texto)
+            Assert.Contains("=== Consulta: Prot10_T_General_Todos", texto)
+        End Using
+        Assert.False(IsDBNull(Leer("SELECT Plantilla FROM Plantilla WHERE idPlantilla = 1090").Rows(0)(0)))
+    End Sub
 End Class
