@@ -441,7 +441,7 @@ Public Class FRMPlantillas
 
     ''' <summary>
     ''' pSoloLectura switches the two text boxes between normal and required text. pNuevo also
-    ''' clears the fields and shows the accept, cancel and search controls.
+    ''' clears the fields and the chosen query and shows the accept, cancel and search controls.
     ''' </summary>
     Private Sub CajasVisibles(ByVal pSoloLectura As Boolean, ByVal pNuevo As Boolean)
         If pSoloLectura = True Then
@@ -456,6 +456,7 @@ Public Class FRMPlantillas
             txtReferencia.Text = ""
             txtNombrePlantilla.Text = ""
             consulta_1.Text = ""
+            idConsulta = -2
             btnAceptar.Visible = True
             btnCancelar.Visible = True
             BtnBuscarConsulta_Consulta.Enabled = True

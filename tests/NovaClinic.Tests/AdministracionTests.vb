@@ -491,6 +491,29 @@ Public Class AdministracionTests
         Assert.Contains("Atentamente, la dirección.", texto)
     End Sub
 
+    ' Nueva tras elegir una plantilla ligada a una consulta, aceptada sin buscar consulta: la nueva queda sin
+    ' consulta (Word no trae datos), no ligada a la de la fila elegida.
+    <Fact>
+    Public Sub PlantillaNuevaSinConsultaTrasElegirOtra()
+        Entorno.Preparar()
+        Entorno.Responder(DialogResult.Yes)
+        Datos.EjecutarSQL("INSERT INTO Plantilla (idPlantilla, idUsuario, Referencia, Nombre, idConsulta) VALUES (1100, 1, 'A4C', 'Plantilla A4 con consulta', 222)")
+        Using f As New PREGestionDocumental.FRMPlantillas(1)
+            f.Show()
+            Esperar()
+            Celda(Rejilla(f, "TDBGPlantillas"), "idPlantilla", 1100, "Nombre")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txtReferencia").Text = "A4S"
+            Campo(f, "txtNombrePlantilla").Text = "Plantilla A4 sin consulta"
+            Pulsar(f, "btnAceptar")
+            Dim texto = Word().Controls.OfType(Of TextBox).Single.Text
+            Word().Close()
+            Pulsar(f, "TBtnCancelar")
+            Assert.DoesNotContain("=== Consulta: ", texto)
+        End Using
+        Assert.Equal(-2, CInt(Leer("SELECT idConsulta FROM Plantilla WHERE Referencia = 'A4S'").Rows(0)(0)))
+    End Sub
+
     ' Una plantilla cuyo fichero de Word nunca se subió (aceptada y cancelada sin guardar en servidor) se
     ' modifica, sin error, desde la plantilla base, como una nueva, con los datos de su consulta; guardada, queda
     ' su fichero.
