@@ -216,8 +216,8 @@ Public Class FormTablaTipo
                             Case 56    'int
                                 aux = aux & " " & CInt(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))) & " , "
 
-                            Case 231    'nvarchar
-                                If Len(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))) > dt.Rows(0).Item(0) Then 'dt.Rows(0).Item(0)Cuando exista la campo en SQL 1 = Lo Cortamos en la funcion Left(cadena,dt.Rows(0).Item(0)) y le añadimos  " , " manualmente
+                            Case 231    'nvarchar (prec -1 is nvarchar(max): no length limit)
+                                If dt.Rows(0).Item(0) <> -1 AndAlso Len(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador))) > dt.Rows(0).Item(0) Then 'dt.Rows(0).Item(0)Cuando exista la campo en SQL 1 = Lo Cortamos en la funcion Left(cadena,dt.Rows(0).Item(0)) y le añadimos  " , " manualmente
                                     MessageBox.Show("La longitud de la columna " & GVDatosTablaSel.Columns(contador).Caption & " " & "es superior al máximo permitido (" & dt.Rows(0).Item(0) & " caracteres)" & vbCrLf & "Solo se guardarán los primeros " & dt.Rows(0).Item(0) & " caracteres", "Longitud Máxima", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                                     aux = aux & " '" & Replace(Microsoft.VisualBasic.Left(GVDatosTablaSel.GetRowCellValue(FilaActual.RowHandle, GVDatosTablaSel.Columns(contador)), dt.Rows(0).Item(0)), "'", "''") & "' , " 'Cortamos la cadena 

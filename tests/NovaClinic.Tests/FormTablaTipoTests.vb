@@ -106,4 +106,27 @@ Public Class FormTablaTipoTests
         End Using
     End Sub
 
+    ' Una lista con una columna nvarchar(max) (precisión -1): cambiar el texto lo guarda entero, sin aviso de
+    ' longitud (antes todo valor pasaba por largo, cortarlo a -1 caracteres fallaba y la fila no se guardaba).
+    <Fact>
+    Public Sub CambioEnUnaTablaConNvarcharMax()
+        Entorno.Preparar()
+        Entorno.Mensajes.Clear()
+        Entorno.Responder(DialogResult.OK)
+        For Each orden In {"IF OBJECT_ID('TipPrueba') IS NOT NULL DROP TABLE TipPrueba",
+                           "CREATE TABLE TipPrueba (idTipPrueba int NOT NULL PRIMARY KEY, DesTipPrueba nvarchar(max) NULL)",
+                           "INSERT INTO TipPrueba VALUES (0, N''), (1, N'Nota breve')",
+                           "EXEC sp_addextendedproperty N'MS_Description', N'Prueba', N'SCHEMA', N'dbo', N'TABLE', N'TipPrueba'"}
+            Datos.EjecutarSQL(orden)
+        Next
+        Using f As New PREFormTablaTipo.FormTablaTipo("tipprueba", 800, 600, 0)
+            f.Show()
+            Entorno.Esperar()
+            Dim dgv = Rejilla(f.Controls.Find("GCDatosTablaSel", True)(0))
+            Escribir(dgv, 1, 1, "Nota larga")
+            Assert.Empty(Entorno.Mensajes)
+            Assert.Equal("Nota larga", Leer("SELECT DesTipPrueba FROM TipPrueba WHERE idTipPrueba = 1").Rows(0)(0))
+        End Using
+    End Sub
+
 End Class
