@@ -56,17 +56,14 @@ Public Class frmVerAutorizaciones
                                 "HAVING   (idTratamiento = " & idTratamiento & ") " & _
                                 " AND (Confirmar = 0) ", tipoAcceso.ficha)
                     ' The grouped query returns no row, not a zero count, when the treatment has
-                    ' no unconfirmed appointments, so the check is skipped then.
-                    If dtTemp.Rows.Count > 0 Then
-                        ' Sessions may not exceed the unconfirmed appointments: 5 sessions against
-                        ' 3 unconfirmed shows the message, 5 against 5 passes.
-                        If totalTra > CInt(dtTemp.Rows(0)("Total").ToString) Then
-                            MsgBox("No tiene suficientes citas sin confirmar para poder eliminar la autorizacion." & vbCrLf & _
-                              "  Si quiere eliminar está autorizacion, vaya a la agenda y quite la marca de CONFIRMADA a las citas que quiera eliminar", MsgBoxStyle.Information, "Autorizaciones")
-                        Else
-                            eliminarAutorizacion(CInt(GVCitas.GetFocusedRowCellValue("idTraAutorizacion")), totalTra)
-                        End If
-
+                    ' no unconfirmed appointments, so no row counts as zero.
+                    ' Sessions may not exceed the unconfirmed appointments: 5 sessions against
+                    ' 3 unconfirmed shows the message, 5 against 5 passes.
+                    If totalTra > If(dtTemp.Rows.Count > 0, CInt(dtTemp.Rows(0)("Total").ToString), 0) Then
+                        MsgBox("No tiene suficientes citas sin confirmar para poder eliminar la autorizacion." & vbCrLf & _
+                          "  Si quiere eliminar está autorizacion, vaya a la agenda y quite la marca de CONFIRMADA a las citas que quiera eliminar", MsgBoxStyle.Information, "Autorizaciones")
+                    Else
+                        eliminarAutorizacion(CInt(GVCitas.GetFocusedRowCellValue("idTraAutorizacion")), totalTra)
                     End If
 
                 End If

@@ -306,6 +306,28 @@ Public Class TratamientoTests
         Assert.Equal({2, 7, 4}, Leer("SELECT idTipAgecita FROM AgeCita WHERE idTratamiento = " & id & " ORDER BY Fecha").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
+    ' TR5: con todas las citas de sesión confirmadas, borrar la autorización de 2 sesiones avisa de que no hay
+    ' citas sin confirmar bastantes y no la borra (antes la consulta no daba fila y no se decía nada).
+    <Fact>
+    Public Sub BorrarAutorizacionSinCitasSinConfirmarAvisa()
+        Dim id = TratamientoCreado(Crear())
+        AñadirAutorizacion(id)
+        Datos.EjecutarSQL("UPDATE AgeCita SET Confirmar = 1 WHERE idTratamiento = " & id)
+        Entorno.Mensajes.Clear()
+        Dim v As New frmVerAutorizaciones(id)
+        v.Show()
+        Esperar()
+        Dim gv = CType(v.GetType.GetField("_GVCitas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(v), DevExpress.XtraGrid.Views.Grid.GridView)
+        gv.FocusedRowHandle = 0
+        Responder(DialogResult.Yes)
+        Pulsar(v, "btnEliminarAutorizacion")
+        Esperar()
+        Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Autorizaciones: No tiene suficientes citas sin confirmar"))
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM TraAutorizacion WHERE idTratamiento = " & id).Rows(0)(0)))
+        Assert.Equal(5, CInt(Leer("SELECT COUNT(*) FROM AgeCita WHERE idTratamiento = " & id).Rows(0)(0)))
+        Pulsar(v, "TBtnCerrar")
+    End Sub
+
     ' TR4: ver las autorizaciones y cerrar sin borrar deja en la ficha lo escrito.
     <Fact>
     Public Sub VerAutorizacionesSinBorrarConservaLoEscrito()
