@@ -343,7 +343,7 @@ Partial Public Class HistoriaClinica_F_General
                     Me.txthistratamientofarmacologico_25.Visible = visible
                     Me.LabelVisadoFin.Visible = visible
                     Me.LabelVisadoIni.Visible = visible
-                    If visible Then Me.txthistratamientofarmacologico_24.Value = Me.txthistratamientofarmacologico_25.Value
+                    If visible Then Me.txthistratamientofarmacologico_25.Text = Me.NEGHC.CalcularFechaFinVisado(Me.txthistratamientofarmacologico_8.Text, Me.txthistratamientofarmacologico_19.Text, Me.cmbhistratamientofarmacologico_31.Items(cmbhistratamientofarmacologico_31.SelectedIndex).row(2), Me.txthistratamientofarmacologico_24.Text)
 
 
                 Case "chkhistratamientofarmacologico_22"

@@ -166,6 +166,39 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
+    ' Marcado el visado, su inicio pasado a mañana, desmarcado y vuelto a marcar: el inicio sigue siendo mañana y el fin
+    ' sale de él (20 unidades a 1 al día, 20 días), no del fin anterior.
+    <Fact>
+    Public Sub VisadoVueltoAMarcarConservaSuInicio()
+        Entorno.Responder(DialogResult.Yes)
+        Entorno.Mensajes.Clear()
+        Datos.EjecutarSQL("DELETE FROM HisTratamientoFarmacologico WHERE idHistoriaClinica = 1482")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+            mdi.Show()
+            Dim f = Ficha(mdi, 1482)
+            PacienteTests.Pestaña(f, "histratamientofarmacologico")
+            Pulsar(f, "TBtnNuevo")
+            Campo(f, "txthistratamientofarmacologico_6").Text = "PARACETAMOL 1 G"
+            Campo(f, "txthistratamientofarmacologico_8").Text = "20"
+            CType(Campo(f, "chkhistratamientofarmacologico_9"), CheckBox).Checked = True
+            Campo(f, "txthistratamientofarmacologico_10").Text = "1"
+            CType(Campo(f, "cmbhistratamientofarmacologico_31"), ComboBox).SelectedValue = 1
+            CType(Campo(f, "txthistratamientofarmacologico_20"), DateTimePicker).Value = Date.Today
+            Pulsar(f, "btnCalcularFecha")
+            Dim visado = CType(Campo(f, "chkhistratamientofarmacologico_23"), CheckBox)
+            Dim inicio = CType(Campo(f, "txthistratamientofarmacologico_24"), DateTimePicker)
+            Dim fin = CType(Campo(f, "txthistratamientofarmacologico_25"), DateTimePicker)
+            visado.Checked = True
+            inicio.Value = Date.Today.AddDays(1)
+            Assert.Equal(Date.Today.AddDays(21), fin.Value.Date)
+            visado.Checked = False
+            visado.Checked = True
+            Assert.Equal(Date.Today.AddDays(1), inicio.Value.Date)
+            Assert.Equal(Date.Today.AddDays(21), fin.Value.Date)
+            Assert.Empty(Entorno.Mensajes)
+        End Using
+    End Sub
+
     ' Elige en la búsqueda (frmBuscar) la fila de la primera columna dada, con doble clic.
     Friend Shared Sub ElegirEnBuscar(ByVal id As Integer)
         Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
