@@ -29,6 +29,7 @@ Partial Public Class frmTratamientoFarmacologico
 
             'Inicializacion del formulario
             InitializeComponent()
+            NEGHC = New NEGHistoriaClinica.General(pidTabla, pidTablaHija)
 
             'Cargamos los combox
             CargarComboxFicha()

@@ -199,6 +199,33 @@ Public Class HistoriaClinicaTests
         End Using
     End Sub
 
+    ' El formulario suelto de tratamiento (frmTratamientoFarmacologico), nuevo, con 20 unidades a 1 al día desde hoy.
+    Private Shared Function TratamientoSuelto() As Form
+        Entorno.Preparar()
+        Dim tipo = Assembly.LoadFrom(Path.Combine(Carpeta, "DLLEXTERNAS", "PREHistoriaClinica.dll")).GetType("PREHistoriaClinica.frmTratamientoFarmacologico")
+        Dim f = CType(Activator.CreateInstance(tipo, {1482, 0, [Enum].ToObject(tipo.GetNestedType("AccionARealizar"), 0)}), Form)
+        f.Show()
+        Campo(f, "txthistratamientofarmacologico_8").Text = "20"
+        CType(Campo(f, "chkhistratamientofarmacologico_9"), CheckBox).Checked = True
+        Campo(f, "txthistratamientofarmacologico_10").Text = "1"
+        CType(Campo(f, "cmbhistratamientofarmacologico_31"), ComboBox).SelectedValue = 1
+        CType(Campo(f, "txthistratamientofarmacologico_20"), DateTimePicker).Value = Date.Today
+        Return f
+    End Function
+
+    ' CALCULAR en frmTratamientoFarmacologico da el total diario y el fin previsto (20 días).
+    <Fact>
+    Public Sub TratamientoSueltoCalculaTotalYFinPrevisto()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Using f = TratamientoSuelto()
+            Pulsar(f, "btnCalcularFecha")
+            Assert.Equal("1", Campo(f, "txthistratamientofarmacologico_19").Text)
+            Assert.StartsWith(Date.Today.AddDays(20).ToShortDateString, Campo(f, "txthistratamientofarmacologico_32").Text)
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' Elige en la búsqueda (frmBuscar) la fila de la primera columna dada, con doble clic.
     Friend Shared Sub ElegirEnBuscar(ByVal id As Integer)
         Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
