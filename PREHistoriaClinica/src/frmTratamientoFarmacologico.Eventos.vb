@@ -269,10 +269,9 @@ Partial Public Class frmTratamientoFarmacologico
                     LabelVisadoIni.Visible = demoale
 
                     If demoale Then
-                        ' Assigning the start date raises
-                        ' txthistratamientofarmacologico_24_ValueChanged. While box 23 is checked,
-                        ' that handler recomputes the approval end date from the new start date.
-                        txthistratamientofarmacologico_24.Value = txthistratamientofarmacologico_25.Value
+                        ' The start date is kept; now that it is shown, the approval end date is
+                        ' computed again from it.
+                        txthistratamientofarmacologico_25.Text = NEGHC.CalcularFechaFinVisado(txthistratamientofarmacologico_8.Text, txthistratamientofarmacologico_19.Text, cmbhistratamientofarmacologico_31.Items(cmbhistratamientofarmacologico_31.SelectedIndex).row(2), txthistratamientofarmacologico_24.Text)
                     End If
                 Case "chkhistratamientofarmacologico_22"
 

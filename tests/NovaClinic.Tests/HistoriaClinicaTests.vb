@@ -226,6 +226,27 @@ Public Class HistoriaClinicaTests
         Assert.Empty(Entorno.Mensajes)
     End Sub
 
+    ' En frmTratamientoFarmacologico, el visado marcado, su inicio pasado a mañana, desmarcado y vuelto a marcar conserva
+    ' el inicio; el fin sale de él (20 días).
+    <Fact>
+    Public Sub TratamientoSueltoVisadoVueltoAMarcarConservaSuInicio()
+        Entorno.Responder(DialogResult.OK)
+        Entorno.Mensajes.Clear()
+        Using f = TratamientoSuelto()
+            Dim visado = CType(Campo(f, "chkhistratamientofarmacologico_23"), CheckBox)
+            Dim inicio = CType(Campo(f, "txthistratamientofarmacologico_24"), DateTimePicker)
+            Dim fin = CType(Campo(f, "txthistratamientofarmacologico_25"), DateTimePicker)
+            visado.Checked = True
+            inicio.Value = Date.Today.AddDays(1)
+            Assert.Equal(Date.Today.AddDays(21), fin.Value.Date)
+            visado.Checked = False
+            visado.Checked = True
+            Assert.Equal(Date.Today.AddDays(1), inicio.Value.Date)
+            Assert.Equal(Date.Today.AddDays(21), fin.Value.Date)
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+    End Sub
+
     ' Elige en la búsqueda (frmBuscar) la fila de la primera columna dada, con doble clic.
     Friend Shared Sub ElegirEnBuscar(ByVal id As Integer)
         Entorno.Cuando(Function(x) TypeOf x Is PREHerramientaBuscarAG.frmBuscar,
