@@ -9,7 +9,7 @@ Partial Friend Class Agenda_F_Comunicacion
     Dim negGeneral As New NEGGeneral.General
     Private Sub CargarNombreUsuarioAgenda()
         Try
-            txtEnviadoPor.Text = negFichas.EjecutarSelect(" SELECT Nombre + ' ' + Apellido1 + ' ' + Apellido2  " & _
+            txtEnviadoPor.Text = negFichas.EjecutarSelect(" SELECT ISNULL(Nombre, '') + ' ' + ISNULL(Apellido1, '') + ' ' + ISNULL(Apellido2, '')  " & _
                                                                   "FROM RLAgePer INNER JOIN   Personal ON RLAgePer.idPersonal = Personal.idPersonal " & _
                                                                   "WHERE    (RLAgePer.idAgeDiario =  " & IdAgendaActual & ") AND (RLAgePer.Propietario = 1) ", General.tipoAcceso.Desarrollo).Rows(0)(0)
             nomPersonal = txtEnviadoPor.Text

@@ -517,6 +517,35 @@ Public Class AgendaTests
         End Using
     End Sub
 
+    ' El propietario sin segundo apellido (la ficha de Personal lo graba NULL si se deja vacío) firma la entrada.
+    <Fact>
+    Public Sub PropietarioSinSegundoApellidoFirmaLaEntrada()
+        Limpiar()
+        Leer("UPDATE Personal SET Apellido2 = NULL WHERE idPersonal = 1")
+        Entorno.Mensajes.Clear()
+        Entorno.Responder()
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 800}
+                mdi.Show()
+                Dim f = AbrirAgenda(mdi, 1)
+                Dim enviadoPor As String = Nothing
+                Entorno.Cuando(AddressOf Agenda_F,
+                               Sub(x)
+                                   enviadoPor = Entorno.Campo(x, "txtEnviadoPor").Text
+                                   x.BeginInvoke(New Action(Sub() Entorno.Pulsar(x, "TBtnAceptar")))
+                               End Sub)
+                Entorno.Pulsar(f, "TBtnNuevo")
+                Entorno.Esperar()
+                Assert.Empty(Entorno.Mensajes)
+                Assert.Equal("ADMINISTRADOR", enviadoPor.Trim)
+                Assert.Contains("Ha recibido un nuevo mensaje de ADMINISTRADOR", Leer("SELECT Mensaje FROM MensajeRed WHERE Equipo = 'PUESTO1'").Rows(0)(0).ToString)
+                f.Close()
+            End Using
+        Finally
+            Leer("UPDATE Personal SET Apellido2 = '' WHERE idPersonal = 1")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ElMensajeDeUnaFichaGrabadaSaleEnLaAgendaDelDestinatario()
         Limpiar()
