@@ -211,6 +211,8 @@ Partial Public Class frmEpiClinico
 
     Private Sub GVHistorico_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GVHistorico.DoubleClick
         Dim FrmEvolucion As frmEvolucion
+        ' An empty history has no focused row, so there is nothing to open.
+        If GVHistorico.FocusedRowHandle < 0 Then Exit Sub
         Select Case TablaActual
             Case "HCEpiEvolucion"
                 FrmEvolucion = New frmEvolucion(GVHistorico.GetFocusedRowCellValue("idHCEpiEvolucion"), _
@@ -228,6 +230,7 @@ Partial Public Class frmEpiClinico
     Private Sub btnEliminarEvolucion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminarEvolucion.Click
         Try
 
+            If GVHistorico.FocusedRowHandle < 0 Then Exit Sub
             Select Case TablaActual
                 Case "HCEpiEvolucion"
                     If MsgBox("¿Está seguro que desea eliminar la evolución seleccionada?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Eliminar Evolución") = MsgBoxResult.Yes Then

@@ -734,6 +734,50 @@ Public Class AgendaMedicoTests
         End Try
     End Sub
 
+    ' El episodio de una cita confirmada, con su histórico vacío: doble clic en la rejilla del histórico
+    ' (Evolución y Tratamiento) y Eliminar no encuentran fila y el episodio sigue sin error.
+    <Fact>
+    Public Sub HistoricoVacioDelEpisodioDobleClicYEliminarSinError()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1253 OR IdPaciente=1202")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1253, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
+        Try
+            Dim fallo As Exception = Nothing
+            Using f = Agenda()
+                Dia(f, #6/21/2027#)
+                Reservar(f, "21/06/2027", "09:00", 1202, 1)
+                Entorno.Mensajes.Clear()
+                Dim e As Form = Nothing
+                Dim trabajo As MethodInvoker = Sub()
+                        Try
+                            Dim rejilla = Todos(Entorno.Campo(e, "GCHistorico")).OfType(Of DataGridView).First
+                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, {EventArgs.Empty})
+                            Entorno.Pulsar(e, "btnEliminarEvolucion")
+                            Dim pestañas = CType(Entorno.Campo(e, "JTab"), Janus.Windows.UI.Tab.UITab)
+                            pestañas.SelectedTab = pestañas.TabPages.Cast(Of Janus.Windows.UI.Tab.UITabPage).First(Function(p) p.Key = "HCEpiTratamiento" AndAlso p.TabVisible)
+                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, {EventArgs.Empty})
+                            Entorno.Pulsar(e, "btnEliminarEvolucion")
+                        Catch ex As Exception
+                            fallo = ex
+                        Finally
+                            Entorno.Pulsar(e, "TBtnCerrar")
+                        End Try
+                    End Sub
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmEpiClinico,
+                    Sub(x)
+                        e = x
+                        x.BeginInvoke(trabajo)
+                    End Sub)
+                Lanzar(f, "GVCitas_DoubleClick", f.GVCitas, EventArgs.Empty)
+            End Using
+            If fallo IsNot Nothing Then Throw fallo
+            Assert.Empty(Entorno.Mensajes)
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCEpisodio WHERE idHC=1253")
+            Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1253")
+        End Try
+    End Sub
+
     ' Digitalizar con una historia ya digitalizada: Sí a borrarla y luego Cancelar al elegir el fichero la deja.
     <Fact>
     Public Sub DigitalizarCanceladoConservaLaHistoriaAnterior()
