@@ -26,13 +26,19 @@ Partial Public Class frmEpiClinico
     Private Sub CargarDatosTratamiento()
         Try
             ' Grid columns are read by position (0 and 3 to 13), so reordering the grid columns
-            ' changes which fields are loaded. If there is no focused row, or a cell value cannot
-            ' be converted, the empty Catch stops loading silently. Fields set before that point
-            ' keep the new values, and the rest keep the old ones.
+            ' changes which fields are loaded. A NULL cell loads as an empty field. With no focused
+            ' row (GVHistorico_DoubleClick returns before calling this), the first line throws and
+            ' the empty Catch leaves every field as it was.
             Me.idHCEpiTratamiento = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(0)).ToString
             TratamientoCreado = True
             Me.txtTraMedicamento.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(3)).ToString
-            Me.dtTraFecDispensacion.Value = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(4)).ToString
+            ' A prescription whose save did not complete has no dispensing date; it shows today's,
+            ' as LimpiarTxt does, so loading goes on to the remaining fields.
+            If Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(4)).ToString <> "" Then
+                Me.dtTraFecDispensacion.Value = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(4)).ToString
+            Else
+                Me.dtTraFecDispensacion.Value = Date.Now
+            End If
             Me.txtTraNumEnvases.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(5)).ToString
             Me.txtTraDuracion.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(6)).ToString
             Me.txtTraPosologia.Text = Me.GVHistorico.GetFocusedRowCellValue(Me.GVHistorico.Columns(7)).ToString

@@ -778,6 +778,74 @@ Public Class AgendaMedicoTests
         End Try
     End Sub
 
+    ' Una receta cuyo guardado no terminó (la fila de insertarId, sin fecha ni datos) y otra completa: tras abrir
+    ' la completa, abrir la incompleta no deja en la ficha los datos de la otra, y guardarla no se los copia.
+    <Fact>
+    Public Sub RecetaSinFechaAbiertaTrasOtraNoSeQuedaConSusDatos()
+        Entorno.Preparar()
+        Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1254 OR IdPaciente=1202")
+        Entorno.Datos.EjecutarSQL("INSERT INTO HC (idHC, IdPaciente, Nombre, Ape1, Ape2) VALUES (1254, 1202, 'MARÍA', 'GARCÍA', 'VIDAL')")
+        Try
+            Dim fallo As Exception = Nothing
+            Dim numEnvases As String = Nothing, posologia As String = Nothing
+            Using f = Agenda()
+                Dia(f, #6/22/2027#)
+                Reservar(f, "22/06/2027", "09:00", 1202, 1)
+                Dim e As Form = Nothing
+                Dim trabajo As MethodInvoker = Sub()
+                        Try
+                            Dim pestañas = CType(Entorno.Campo(e, "JTab"), Janus.Windows.UI.Tab.UITab)
+                            Dim tratamiento = pestañas.TabPages.Cast(Of Janus.Windows.UI.Tab.UITabPage).First(Function(p) p.Key = "HCEpiTratamiento" AndAlso p.TabVisible)
+                            pestañas.SelectedTab = tratamiento
+                            Dim alGuardar As Object = Entorno.Campo(e, "chkImprimirAlGuardar")
+                            alGuardar.Checked = False
+                            Entorno.Campo(e, "txtTraMedicamento").Text = "Ibuprofeno 600"
+                            Entorno.Campo(e, "txtTraNumEnvases").Text = "2"
+                            Entorno.Campo(e, "txtTraPosologia").Text = "1 cada 8 h"
+                            Entorno.Pulsar(e, "btnGuardarySeguir")
+                            ' Lo que deja un guardado que falla tras insertarId: la fila con sus ids y nada más.
+                            Dim episodio = CInt(e.GetType.GetField("idHCEpisodio", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(e))
+                            Entorno.Datos.EjecutarSQL("INSERT INTO HCEpiTratamiento (idHCEpiTratamiento, idHCEpisodio) SELECT MAX(idHCEpiTratamiento) + 1, " & episodio & " FROM HCEpiTratamiento")
+                            pestañas.SelectedTab = pestañas.TabPages.Cast(Of Janus.Windows.UI.Tab.UITabPage).First(Function(p) p.Key = "HCEpiEvolucion")
+                            pestañas.SelectedTab = tratamiento
+                            Dim gv = CType(CType(Entorno.Campo(e, "GCHistorico"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                            Dim rejilla = Todos(Entorno.Campo(e, "GCHistorico")).OfType(Of DataGridView).First
+                            Dim doble = Sub(medicamento As String)
+                                            Dim filas = CType(CType(Entorno.Campo(e, "GCHistorico"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Cast(Of DataRow).ToList
+                                            gv.FocusedRowHandle = filas.FindIndex(Function(r) r("Medicamento").ToString = medicamento)
+                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, {EventArgs.Empty})
+                                        End Sub
+                            doble("Ibuprofeno 600")
+                            doble("")
+                            numEnvases = Entorno.Campo(e, "txtTraNumEnvases").Text
+                            posologia = Entorno.Campo(e, "txtTraPosologia").Text
+                            Entorno.Campo(e, "txtTraMedicamento").Text = "Omeprazol 20"
+                            Entorno.Pulsar(e, "btnGuardarySeguir")
+                        Catch ex As Exception
+                            fallo = ex
+                        Finally
+                            Entorno.Pulsar(e, "TBtnAceptar")
+                        End Try
+                    End Sub
+                Entorno.Cuando(Function(x) TypeOf x Is PREAgendaMedicoHC.frmEpiClinico,
+                    Sub(x)
+                        e = x
+                        x.BeginInvoke(trabajo)
+                    End Sub)
+                Lanzar(f, "GVCitas_DoubleClick", f.GVCitas, EventArgs.Empty)
+            End Using
+            If fallo IsNot Nothing Then Throw fallo
+            Assert.Equal("", numEnvases)
+            Assert.Equal("", posologia)
+            Dim recetas = Leer("SELECT T.Medicamento, T.NumEnvases, T.Posologia FROM HCEpiTratamiento T INNER JOIN HCEpisodio E ON T.idHCEpisodio=E.idHCEpisodio WHERE E.idHC=1254 ORDER BY T.idHCEpiTratamiento")
+            Assert.Equal({"Ibuprofeno 600|2|1 cada 8 h", "Omeprazol 20||"}, recetas.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & r(1).ToString & "|" & r(2).ToString).ToArray)
+        Finally
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCEpiTratamiento WHERE idHCEpisodio IN (SELECT idHCEpisodio FROM HCEpisodio WHERE idHC=1254)")
+            Entorno.Datos.EjecutarSQL("DELETE FROM HCEpisodio WHERE idHC=1254")
+            Entorno.Datos.EjecutarSQL("DELETE FROM HC WHERE idHC=1254")
+        End Try
+    End Sub
+
     ' Digitalizar con una historia ya digitalizada: Sí a borrarla y luego Cancelar al elegir el fichero la deja.
     <Fact>
     Public Sub DigitalizarCanceladoConservaLaHistoriaAnterior()
