@@ -40,19 +40,18 @@ End Sub
 Private Sub GridView1_SelectionChanged(ByVal sender As Object, ByVal e As DevExpress.Data.SelectionChangedEventArgs) Handles GridView1.SelectionChanged
     Try
         If GridControl1.MainView.RowCount > 0 Then
-            ' Every field is read from the focused row. When a cell is DBNull, the assignment
-            ' throws and the empty Catch stops there. Fields already set keep their new values and
-            ' the later ones keep the previous row's values.
+            ' Every field is read from the focused row. A DBNull text cell shows as empty and a
+            ' DBNull colour as the boxes' White, so no field keeps the previous row's value.
             idConEstilo = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "IdConEstilo")
-            txtVal1.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "Valor1")
-            txtVal2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "Valor2")
-            txtTamañoFuente.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "TamañoFuente")
+            txtVal1.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "Valor1").ToString
+            txtVal2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "Valor2").ToString
+            txtTamañoFuente.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "TamañoFuente").ToString
             cmbCondiciones.SelectedValue = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "idCfgTipCondicionEstilo")
             ' Colours are stored as the Integer from ToArgb. For example, opaque red is stored as
             ' -65536 (&HFFFF0000) and FromArgb(-65536) gives it back.
-            txtColorFondo1.BackColor = Color.FromArgb(CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo")))
-            txtColorFondo2.BackColor = Color.FromArgb(CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo2")))
-            cmbColumnas.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "NombreColumna")
+            txtColorFondo1.BackColor = If(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo").ToString = "", Color.White, Color.FromArgb(CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo"))))
+            txtColorFondo2.BackColor = If(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo2").ToString = "", Color.White, Color.FromArgb(CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "ColorFondo2"))))
+            cmbColumnas.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "NombreColumna").ToString
         End If
     Catch ex As Exception
 

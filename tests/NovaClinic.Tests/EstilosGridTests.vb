@@ -58,4 +58,40 @@ Public Class EstilosGridTests
         Assert.Equal({"12/03/1980", "-45,50"}, {condicion.Value1, condicion.Value2})
         Assert.Equal(10.5F, condicion.Appearance.Font.Size)
     End Sub
+
+    Private Shared Function Abrir(ByVal idConsulta As Integer, ByVal GV As GridView) As PREHerramientaEstilosGrid.frmEstilosGrid
+        Call New NEGFichas.General().EjecutarSQL("INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta) VALUES (" & idConsulta & ", 1, 'frmPruebaEstilos', 'Todos')", 0)
+        Dim f As New PREHerramientaEstilosGrid.frmEstilosGrid(idConsulta, GV, "frmPruebaEstilos", 1)
+        f.Show()
+        Entorno.Esperar()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub UnEstiloSinColorMuestraYGuardaSusDatosYNoLosDelAnterior()
+        Entorno.Preparar()
+        Dim GV = CType(HerramientaDiseñosTests.Rejilla(3).MainView, GridView)
+        Dim naranja As String = Color.Orange.ToArgb.ToString
+        Entorno.Responder()
+        Entorno.Mensajes.Clear()
+        Call New NEGFichas.General().EjecutarSQL("INSERT INTO ConEstilo (IdConEstilo, IdConsulta, NombreColumna, idCfgTipCondicionEstilo, Valor1, Valor2, ColorFondo, ColorFondo2, TamañoFuente) VALUES " _
+            & "(9311, 9303, 'Nombre', 1, 'Paciente 1', '', '" & naranja & "', '" & naranja & "', '9'), " _
+            & "(9312, 9303, 'Telefono', 1, '600000002', NULL, NULL, NULL, NULL)", 0)
+        Using f = Abrir(9303, GV)
+            Dim estilos = CType(CType(f.Controls.Find("GridControl1", True)(0), GridControl).MainView, GridView)
+            Dim fila = Function(id As Integer) Enumerable.Range(0, estilos.RowCount).First(Function(i) CInt(estilos.GetRowCellValue(i, "IdConEstilo")) = id)
+            estilos.FocusedRowHandle = fila(9312)
+            estilos.FocusedRowHandle = fila(9311)
+            estilos.FocusedRowHandle = fila(9312)
+            Entorno.Esperar(100)
+            Assert.Equal("Telefono", f.Controls.Find("cmbColumnas", True)(0).Text)
+            HerramientaDiseñosTests.Pulsar(f, "TBtnEditar")
+            HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
+        End Using
+        Assert.Empty(Entorno.Mensajes)
+        Dim guardado = Entorno.Leer("SELECT NombreColumna, Valor1, ColorFondo FROM ConEstilo WHERE IdConEstilo = 9312").Rows(0)
+        Assert.Equal({"Telefono", "600000002"}, {guardado(0).ToString, guardado(1).ToString})
+        Assert.NotEqual(naranja, guardado(2).ToString)
+    End Sub
+
 End Class
