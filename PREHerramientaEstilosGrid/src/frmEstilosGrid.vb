@@ -128,9 +128,10 @@ Private Sub TBtnCargarDiseño_Click(ByVal sender As System.Object, ByVal e As Sy
         formato.Condition = CInt(dtDatosEst.Rows(i).Item("IdCfgTipCondicionEstilo").ToString())
         formato.Value1 = dtDatosEst.Rows(i).Item("Valor1").ToString()
         formato.Value2 = dtDatosEst.Rows(i).Item("Valor2").ToString()
-        ' TamañoFuente must convert to a number. An empty value makes CSng throw and ends the
-        ' loop.
-        formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        ' An empty or non-numeric TamañoFuente leaves the appearance's own font unchanged.
+        If IsNumeric(dtDatosEst.Rows(i).Item("TamañoFuente")) Then
+            formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        End If
         ' An empty colour leaves the appearance's own back colour unchanged.
         If Not dtDatosEst.Rows(i).Item("ColorFondo").ToString = "" Then
             formato.Appearance.BackColor = Color.FromArgb(CInt(dtDatosEst.Rows(i).Item("ColorFondo").ToString))
@@ -190,7 +191,9 @@ Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.E
         formato.Condition = CInt(dtDatosEst.Rows(i).Item("IdCfgTipCondicionEstilo").ToString())
         formato.Value1 = dtDatosEst.Rows(i).Item("Valor1").ToString()
         formato.Value2 = dtDatosEst.Rows(i).Item("Valor2").ToString()
-        formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        If IsNumeric(dtDatosEst.Rows(i).Item("TamañoFuente")) Then
+            formato.Appearance.Font = New Font("Tahoma", CSng(dtDatosEst.Rows(i).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        End If
         If Not dtDatosEst.Rows(i).Item("ColorFondo").ToString = "" Then
             formato.Appearance.BackColor = Color.FromArgb(CInt(dtDatosEst.Rows(i).Item("ColorFondo").ToString))
         End If

@@ -67,6 +67,15 @@ Public Class EstilosGridTests
         Return f
     End Function
 
+    ' Un estilo nuevo en la ventana: columna de la lista, valor y tamaño de letra tecleados (sin tamaño si es "").
+    Private Shared Sub NuevoEstilo(ByVal f As Form, ByVal columna As Integer, ByVal valor As String, ByVal tamaño As String)
+        HerramientaDiseñosTests.Pulsar(f, "TBtnNuevo")
+        CType(f.Controls.Find("cmbColumnas", True)(0), ComboBox).SelectedIndex = columna
+        HerramientaDiseñosTests.Teclear(f, "txtVal1", valor)
+        If tamaño <> "" Then HerramientaDiseñosTests.Teclear(f, "txtTamañoFuente", tamaño)
+        HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
+    End Sub
+
     <Fact>
     Public Sub UnEstiloSinColorMuestraYGuardaSusDatosYNoLosDelAnterior()
         Entorno.Preparar()
@@ -92,6 +101,34 @@ Public Class EstilosGridTests
         Dim guardado = Entorno.Leer("SELECT NombreColumna, Valor1, ColorFondo FROM ConEstilo WHERE IdConEstilo = 9312").Rows(0)
         Assert.Equal({"Telefono", "600000002"}, {guardado(0).ToString, guardado(1).ToString})
         Assert.NotEqual(naranja, guardado(2).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub CargarDiseñoConUnEstiloSinTamañoDeLetraAplicaTodos()
+        Entorno.Preparar()
+        Dim GV = CType(HerramientaDiseñosTests.Rejilla(3).MainView, GridView)
+        Using f = Abrir(9304, GV)
+            NuevoEstilo(f, 1, "Paciente 1", "")
+            NuevoEstilo(f, 2, "600000002", "9")
+            HerramientaDiseñosTests.Pulsar(f, "TBtnCargarDiseño")
+            f.Close()
+        End Using
+        Assert.Equal(2, GV.FormatConditions.Count)
+        Assert.Equal(9.0F, GV.FormatConditions.Cast(Of StyleFormatCondition).Single(Function(c) c.Column Is GV.Columns("Telefono")).Appearance.Font.Size)
+    End Sub
+
+    <Fact>
+    Public Sub AceptarConUnEstiloDeTamañoNoNumericoAplicaTodosYCierra()
+        Entorno.Preparar()
+        Dim GV = CType(HerramientaDiseñosTests.Rejilla(3).MainView, GridView)
+        Using f = Abrir(9305, GV)
+            NuevoEstilo(f, 1, "Paciente 1", "normal")
+            NuevoEstilo(f, 2, "600000002", "9")
+            HerramientaDiseñosTests.Pulsar(f, "TBtnAceptar")
+            Assert.False(f.Visible)
+        End Using
+        Assert.Equal(2, GV.FormatConditions.Count)
+        Assert.Equal(9.0F, GV.FormatConditions.Cast(Of StyleFormatCondition).Single(Function(c) c.Column Is GV.Columns("Telefono")).Appearance.Font.Size)
     End Sub
 
 End Class
