@@ -63,7 +63,7 @@ Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.Ev
         NegocioFichas.EjecutarSQL(" UPDATE ConEstilo " _
                                   & " SET " _
                                      & " IDCONSULTA=" & idConsulta & " , " _
-                                     & " NombreColumna='" & cmbColumnas.SelectedItem.ToString().Replace("'", "''") & "'," _
+                                     & " NombreColumna='" & cmbColumnas.Text.Replace("'", "''") & "'," _
                                      & " IdCfgTipCondicionEstilo='" & cmbCondiciones.SelectedValue() & "'," _
                                         & " Valor1='" & txtVal1.Text.Replace("'", "''") & "'," _
                                         & " Valor2='" & txtVal2.Text.Replace("'", "''") & "'," _

@@ -131,4 +131,15 @@ Public Class EstilosGridTests
         Assert.Equal(9.0F, GV.FormatConditions.Cast(Of StyleFormatCondition).Single(Function(c) c.Column Is GV.Columns("Telefono")).Appearance.Font.Size)
     End Sub
 
+    <Fact>
+    Public Sub AceptarUnEstiloNuevoSinElegirColumnaLoGuarda()
+        Entorno.Preparar()
+        Dim GV = CType(HerramientaDiseñosTests.Rejilla(3).MainView, GridView)
+        Using f = Abrir(9306, GV)
+            HerramientaDiseñosTests.Pulsar(f, "TBtnNuevo")
+            HerramientaDiseñosTests.Teclear(f, "txtVal1", "Paciente 1")
+            HerramientaDiseñosTests.Pulsar(f, "btnAceptar")
+        End Using
+        Assert.Equal("Paciente 1", Entorno.Leer("SELECT Valor1 FROM ConEstilo WHERE IdConsulta = 9306").Rows(0)(0).ToString)
+    End Sub
 End Class
