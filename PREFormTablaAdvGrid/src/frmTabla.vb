@@ -677,9 +677,11 @@ Public Class frmTabla
             CondiciónEstilo.Column = GV.Columns(DtEstilos.Rows(intFilas)("NombreColumna").ToString)
             CondiciónEstilo.Condition = CInt(DtEstilos.Rows(intFilas)("IdCfgTipCondicionEstilo").ToString)
             CondiciónEstilo.Value1 = DtEstilos.Rows(intFilas)("Valor1").ToString
-            ' TamañoFuente and the condition id must be numeric text, and CSng parses in the
-            ' current culture.
-            CondiciónEstilo.Appearance.Font = New System.Drawing.Font("Tahoma", CSng(DtEstilos.Rows(intFilas)("TamañoFuente").ToString), System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            ' The condition id must be numeric text, and CSng parses in the current culture. An
+            ' empty or non-numeric TamañoFuente leaves the appearance's own font unchanged.
+            If IsNumeric(DtEstilos.Rows(intFilas)("TamañoFuente")) Then
+                CondiciónEstilo.Appearance.Font = New System.Drawing.Font("Tahoma", CSng(DtEstilos.Rows(intFilas)("TamañoFuente").ToString), System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            End If
             If CDbl(DtEstilos.Rows(intFilas)("IdCfgTipCondicionEstilo").ToString) = 3 Or _
              CDbl(DtEstilos.Rows(intFilas)("IdCfgTipCondicionEstilo").ToString) = 4 Then  'La condicion es Entre o Entre (Excl Valores)
                 CondiciónEstilo.Value2 = DtEstilos.Rows(intFilas)("Valor2").ToString

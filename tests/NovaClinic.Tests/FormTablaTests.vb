@@ -247,4 +247,21 @@ Public Class FormTablaTests
             Assert.Single(mdi.MdiChildren)
         End Using
     End Sub
+
+    ' Estilos > Cargar Apariencia aplica cada estilo guardado de la consulta; uno sin tamaño de letra no corta los demás.
+    <Fact>
+    Public Sub CargarAparienciaConUnEstiloSinTamañoDeLetraAplicaTodos()
+        Consultas(True)
+        Datos.EjecutarSQL("DELETE FROM ConEstilo WHERE IdConsulta = 4501")
+        Datos.EjecutarSQL("INSERT INTO ConEstilo (IdConEstilo, IdConsulta, NombreColumna, idCfgTipCondicionEstilo, Valor1, Valor2, ColorFondo, ColorFondo2, TamañoFuente) VALUES " _
+            & "(4501, 4501, 'Codigo', 1, '00.01', '', '', '', ''), (4502, 4501, 'Descripcion', 1, 'Prueba', '', '', '', '9')")
+        Using mdi As New Form With {.IsMdiContainer = True, .Width = 1000, .Height = 800}
+            mdi.Show()
+            Dim tabla = Abrir(mdi)
+            Dim estilos = CType(GetType(frmTabla).GetProperty("EstilosTStripMItem", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(tabla), ToolStripMenuItem)
+            estilos.DropDownItems("CARGARAPARIENCIATSTRIPMITEM").PerformClick()
+            Assert.Equal(2, tabla.GV.FormatConditions.Count)
+            Assert.Equal(9.0F, tabla.GV.FormatConditions.Cast(Of DevExpress.XtraGrid.StyleFormatCondition).Single(Function(c) c.Column Is tabla.GV.Columns("Descripcion")).Appearance.Font.Size)
+        End Using
+    End Sub
 End Class
